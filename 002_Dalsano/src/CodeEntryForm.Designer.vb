@@ -1,0 +1,201 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class CodeEntryForm
+    Inherits Digital.Forms.FrmBase
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla nell'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CodeEntryForm))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.TextBoxEx1 = New Digital.Controls.TextBoxEx()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.ComboBoxEx2 = New Digital.Controls.ComboBoxEx()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.ComboBoxEx1 = New Digital.Controls.ComboBoxEx()
+        Me.NumberBox1 = New Digital.Controls.NumberBox()
+        Me.MainPanel.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Images
+        '
+        Me.Images.ImageStream = CType(resources.GetObject("Images.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.Images.Images.SetKeyName(0, Chr(1097 Mod 256) & Chr(117 Mod 256) & Chr(1073 Mod 256) & Chr(118 Mod 256) & "" & Chr(1118 Mod 256) & Chr(115 Mod 256) & Chr(121 Mod 256) & Chr(1091 Mod 256) & Chr(1109 Mod 256) & Chr(1076 Mod 256) & "" & Chr(117 Mod 256) & Chr(113 Mod 256) & Chr(108 Mod 256) & Chr(1077 Mod 256) & Chr(1088 Mod 256) & Chr(1117 Mod 256) & "" & Chr(1099 Mod 256) & Chr(1092 Mod 256) & Chr(118 Mod 256) & Chr(1074 Mod 256) & Chr(114 Mod 256) & Chr(117 Mod 256) & Chr(1085 Mod 256) & Chr(35 Mod 256) & "" & Chr(51 Mod 256) & Chr(1089 Mod 256) & Chr(1086 Mod 256) & Chr(1101 Mod 256) & Chr(1084 Mod 256) & Chr(121 Mod 256) & Chr(1076 Mod 256) & "" & Chr(35 Mod 256) & Chr(1082 Mod 256) & Chr(1104 Mod 256) & Chr(100 Mod 256) & Chr(1114 Mod 256) & Chr(1091 Mod 256) & Chr(108 Mod 256) & Chr(1072 Mod 256) & Chr(45 Mod 256))
+        Me.Images.Images.SetKeyName(1, Chr(115 Mod 256) & Chr(121 Mod 256) & Chr(1091 Mod 256) & Chr(1104 Mod 256) & Chr(1076 Mod 256) & "" & Chr(1082 Mod 256) & Chr(1104 Mod 256) & Chr(100 Mod 256) & Chr(1114 Mod 256) & Chr(1091 Mod 256) & Chr(108 Mod 256) & Chr(1072 Mod 256) & "" & Chr(1097 Mod 256) & Chr(117 Mod 256) & Chr(1073 Mod 256) & Chr(118 Mod 256) & "" & Chr(1118 Mod 256) & Chr(115 Mod 256) & Chr(121 Mod 256) & Chr(1091 Mod 256) & Chr(1109 Mod 256) & Chr(1076 Mod 256) & "" & Chr(117 Mod 256) & Chr(113 Mod 256) & Chr(108 Mod 256) & Chr(1077 Mod 256) & Chr(1088 Mod 256) & Chr(1117 Mod 256) & "" & Chr(1099 Mod 256) & Chr(1092 Mod 256) & Chr(118 Mod 256) & Chr(1074 Mod 256) & Chr(114 Mod 256) & Chr(117 Mod 256) & Chr(1085 Mod 256) & Chr(35 Mod 256) & "" & Chr(51 Mod 256) & Chr(1089 Mod 256) & Chr(1086 Mod 256) & Chr(1101 Mod 256) & Chr(1084 Mod 256) & Chr(121 Mod 256) & Chr(1076 Mod 256) & "" & Chr(35 Mod 256) & Chr(1082 Mod 256) & Chr(1104 Mod 256) & Chr(100 Mod 256) & Chr(1114 Mod 256) & Chr(1091 Mod 256) & Chr(108 Mod 256) & Chr(1072 Mod 256) & Chr(45 Mod 256))
+        Me.Images.Images.SetKeyName(2, Chr(1101 Mod 256) & Chr(1092 Mod 256) & Chr(1103 Mod 256) & Chr(1077 Mod 256) & Chr(1094 Mod 256) & Chr(1085 Mod 256) & "" & Chr(45 Mod 256))
+        Me.Images.Images.SetKeyName(3, Chr(51 Mod 256) & Chr(553 Mod 256) & Chr(1100 Mod 256) & Chr(1091 Mod 256) & Chr(1085 Mod 256) & "" & Chr(35 Mod 256) & Chr(1087 Mod 256) & Chr(1091 Mod 256) & Chr(1089 Mod 256) & Chr(1115 Mod 256) & Chr(1090 Mod 256) & "" & Chr(1088 Mod 256) & Chr(1103 Mod 256) & Chr(100 Mod 256) & Chr(1086 Mod 256) & Chr(1082 Mod 256) & "" & Chr(1104 Mod 256) & Chr(49 Mod 256))
+        Me.Images.Images.SetKeyName(4, Chr(1101 Mod 256) & Chr(1092 Mod 256) & Chr(1103 Mod 256) & Chr(1077 Mod 256) & Chr(1094 Mod 256) & Chr(1085 Mod 256) & "" & Chr(49 Mod 256))
+        Me.Images.Images.SetKeyName(5, Chr(115 Mod 256) & Chr(121 Mod 256) & Chr(1091 Mod 256) & Chr(1104 Mod 256) & Chr(1076 Mod 256) & "" & Chr(1082 Mod 256) & Chr(1104 Mod 256) & Chr(100 Mod 256) & Chr(1114 Mod 256) & Chr(1091 Mod 256) & Chr(108 Mod 256) & Chr(1072 Mod 256) & "" & Chr(1097 Mod 256) & Chr(117 Mod 256) & Chr(1073 Mod 256) & Chr(118 Mod 256) & "" & Chr(1088 Mod 256) & Chr(1117 Mod 256) & Chr(1087 Mod 256) & Chr(1088 Mod 256) & Chr(1110 Mod 256) & Chr(49 Mod 256))
+        Me.Images.Images.SetKeyName(6, Chr(1088 Mod 256) & Chr(1103 Mod 256) & Chr(100 Mod 256) & Chr(1086 Mod 256) & Chr(1082 Mod 256))
+        Me.Images.Images.SetKeyName(7, Chr(1101 Mod 256) & Chr(1092 Mod 256) & Chr(1103 Mod 256) & Chr(1077 Mod 256) & Chr(1094 Mod 256) & Chr(1085 Mod 256) & "" & Chr(56 Mod 256))
+        Me.Images.Images.SetKeyName(8, Chr(1088 Mod 256) & Chr(1103 Mod 256) & Chr(100 Mod 256) & Chr(1086 Mod 256) & Chr(1082 Mod 256))
+        Me.Images.Images.SetKeyName(9, Chr(1101 Mod 256) & Chr(1092 Mod 256) & Chr(1103 Mod 256) & Chr(1077 Mod 256) & Chr(1094 Mod 256) & Chr(1085 Mod 256) & "" & Chr(50 Mod 256))
+        Me.Images.Images.SetKeyName(10, Chr(51 Mod 256) & Chr(553 Mod 256) & Chr(1100 Mod 256) & Chr(1091 Mod 256) & Chr(1085 Mod 256) & "" & Chr(35 Mod 256) & Chr(1087 Mod 256) & Chr(1091 Mod 256) & Chr(1089 Mod 256) & Chr(1115 Mod 256) & Chr(1090 Mod 256) & "" & Chr(1088 Mod 256) & Chr(1103 Mod 256) & Chr(100 Mod 256) & Chr(1086 Mod 256) & Chr(1082 Mod 256) & "" & Chr(1104 Mod 256) & Chr(50 Mod 256))
+        Me.Images.Images.SetKeyName(11, Chr(1101 Mod 256) & Chr(1092 Mod 256) & Chr(1103 Mod 256) & Chr(1077 Mod 256) & Chr(1094 Mod 256) & Chr(1085 Mod 256) & "" & Chr(50 Mod 256))
+        '
+        'MainPanel
+        '
+        Me.MainPanel.Controls.Add(Me.GroupBox1)
+        Me.MainPanel.TabIndex = 2
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.ForeColor = System.Drawing.Color.Red
+        Me.Label1.Location = New System.Drawing.Point(10, 30)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(40, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = Chr(78 Mod 256) + Chr(1086 Mod 256) + Chr(1084 Mod 256) + Chr(1077 Mod 256) + Chr(1088 Mod 256) + ":"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(10, 67)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(46, 13)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = Chr(1076 Mod 256) + Chr(1072 Mod 256) + Chr(1090 Mod 256) + Chr(1072 Mod 256) + ":"
+        '
+        'TextBoxEx1
+        '
+        Me.TextBoxEx1.Location = New System.Drawing.Point(115, 135)
+        Me.TextBoxEx1.Name = "TextBoxEx1"
+        Me.TextBoxEx1.NotNull = True
+        Me.TextBoxEx1.PrimaryKey = False
+        Me.TextBoxEx1.SearchKey = False
+        Me.TextBoxEx1.Size = New System.Drawing.Size(595, 20)
+        Me.TextBoxEx1.TabIndex = 7
+        Me.TextBoxEx1.Table = Nothing
+        Me.TextBoxEx1.Tag = "nameplt"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(10, 137)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(62, 13)
+        Me.Label3.TabIndex = 6
+        Me.Label3.Text = Chr(1085 Mod 256) + Chr(1072 Mod 256) + Chr(1080 Mod 256) + Chr(1084 Mod 256) + Chr(1077 Mod 256) + Chr(1085 Mod 256) + Chr(1086 Mod 256) + Chr(1074 Mod 256) + Chr(1072 Mod 256) + Chr(1085 Mod 256) + Chr(1080 Mod 256) + Chr(1077 Mod 256) + ":"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.ComboBoxEx2)
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Controls.Add(Me.ComboBoxEx1)
+        Me.GroupBox1.Controls.Add(Me.NumberBox1)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.TextBoxEx1)
+        Me.GroupBox1.Controls.Add(Me.Label3)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 15)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(740, 330)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = Chr(1087 Mod 256) + Chr(1072 Mod 256) + Chr(1088 Mod 256) + Chr(1072 Mod 256) + Chr(1084 Mod 256) + Chr(1077 Mod 256) + Chr(1090 Mod 256) + Chr(1088 Mod 256) + Chr(1099 Mod 256)
+        '
+        'ComboBoxEx2
+        '
+        Me.ComboBoxEx2.CodeDataType = Digital.Controls.ComboBoxEx.CodeDataTypeValues.Number
+        Me.ComboBoxEx2.DisplayMember = "cmnt"
+        Me.ComboBoxEx2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxEx2.FormattingEnabled = True
+        Me.ComboBoxEx2.Location = New System.Drawing.Point(115, 95)
+        Me.ComboBoxEx2.Name = "ComboBoxEx2"
+        Me.ComboBoxEx2.NotNull = True
+        Me.ComboBoxEx2.PrimaryKey = False
+        Me.ComboBoxEx2.SearchKey = False
+        Me.ComboBoxEx2.Size = New System.Drawing.Size(270, 21)
+        Me.ComboBoxEx2.TabIndex = 5
+        Me.ComboBoxEx2.Tag = "cmnt"
+        Me.ComboBoxEx2.ValueMember = "id"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(10, 100)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(44, 13)
+        Me.Label7.TabIndex = 4
+        Me.Label7.Text = Chr(1088 Mod 256) + Chr(1072 Mod 256) + Chr(1079 Mod 256) + Chr(1076 Mod 256) + Chr(1077 Mod 256) + Chr(1083 Mod 256) + ":"
+        '
+        'ComboBoxEx1
+        '
+        Me.ComboBoxEx1.CodeDataType = Digital.Controls.ComboBoxEx.CodeDataTypeValues.Number
+        Me.ComboBoxEx1.DisplayMember = "namer"
+        Me.ComboBoxEx1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxEx1.FormattingEnabled = True
+        Me.ComboBoxEx1.Location = New System.Drawing.Point(115, 60)
+        Me.ComboBoxEx1.Name = "ComboBoxEx1"
+        Me.ComboBoxEx1.NotNull = True
+        Me.ComboBoxEx1.PrimaryKey = False
+        Me.ComboBoxEx1.SearchKey = True
+        Me.ComboBoxEx1.Size = New System.Drawing.Size(270, 21)
+        Me.ComboBoxEx1.TabIndex = 3
+        Me.ComboBoxEx1.Tag = "namer"
+        Me.ComboBoxEx1.ValueMember = "id"
+        '
+        'NumberBox1
+        '
+        Me.NumberBox1.AllowNegative = False
+        Me.NumberBox1.AutoIncrement = False
+        Me.NumberBox1.DecimalLength = 0
+        Me.NumberBox1.FormatThousand = False
+        Me.NumberBox1.IntegerLength = 0
+        Me.NumberBox1.Location = New System.Drawing.Point(115, 25)
+        Me.NumberBox1.Multiline = True
+        Me.NumberBox1.Name = "NumberBox1"
+        Me.NumberBox1.NotNull = True
+        Me.NumberBox1.Number = 0.0R
+        Me.NumberBox1.PrimaryKey = True
+        Me.NumberBox1.SearchKey = False
+        Me.NumberBox1.Size = New System.Drawing.Size(65, 20)
+        Me.NumberBox1.TabIndex = 1
+        Me.NumberBox1.Table = Nothing
+        Me.NumberBox1.Tag = "id"
+        Me.NumberBox1.Text = "Текст"
+        Me.NumberBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumberBox1.Value = "Текст"
+        '
+        'CodeEntryForm
+        '
+        Me.ClientSize = New System.Drawing.Size(765, 461)
+        Me.Name = "Frm204"
+        Me.Text = Chr(1051 Mod 256) + Chr(1072 Mod 256) + Chr(1073 Mod 256) + Chr(1086 Mod 256) + Chr(1088 Mod 256) + Chr(1072 Mod 256) + Chr(1090 Mod 256) + Chr(1086 Mod 256) + Chr(1088 Mod 256) + Chr(1085 Mod 256) + Chr(1099 Mod 256) + Chr(1077 Mod 256) + " " + Chr(1087 Mod 256) + Chr(1072 Mod 256) + Chr(1088 Mod 256) + Chr(1072 Mod 256) + Chr(1084 Mod 256) + Chr(1077 Mod 256) + Chr(1090 Mod 256) + Chr(1088 Mod 256) + Chr(1099 Mod 256)
+        Me.MainPanel.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Private WithEvents Label1 As System.Windows.Forms.Label
+    Private WithEvents Label3 As System.Windows.Forms.Label
+    Private WithEvents TextBoxEx1 As Digital.Controls.TextBoxEx
+    Private WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBoxEx1 As Digital.Controls.ComboBoxEx
+    Friend WithEvents NumberBox1 As Digital.Controls.NumberBox
+    Friend WithEvents ComboBoxEx2 As Digital.Controls.ComboBoxEx
+    Private WithEvents Label7 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,690 @@
+Imports Digital
+Imports Digital.Controls
+Imports Digital.Database
+Imports Digital.Forms
+Imports Digital.Utils.Utils
+
+
+Partial Public Class ConcessionListForm
+   Inherits FrmBase
+
+   '----------------------------------------------------------------------------------------------------
+   '     Form Events (eventi della form)
+   '----------------------------------------------------------------------------------------------------
+
+   Private Sub ConcessionListForm_OnLoadData() Handles Me.OnLoadData
+      '
+      ' Lettura dati
+      '
+      '
+      ' pulizia della form
+      '
+      ' --- interfaccia utente ------------------------------------------------------------
+
+      lvwReferent.Items.Clear()
+      lvwPlan.Items.Clear()
+      SecondListView.Items.Clear()
+      FirstListView.Items.Clear()
+
+      trw1.Clear()
+
+      '
+      ' dati anagrafici ------------------------------------------------------------
+      '
+      SeventhCaptionLabel.Text = String.Empty
+      NinthCaptionLabel.Text = String.Empty
+      EleventhCaptionLabel.Text = String.Empty
+
+      '
+      '  Verifica se ci sono dati 
+      '
+      If rs.Rows > 0 Then
+         '
+         ' dati anagrafici ------------------------------------------------------------
+         '
+
+         DropDown.LoadData(ResourceStrings.Resolve(-1070169940) & rs.GetValue(ResourceStrings.Resolve(-1070183523)))
+         ' Each list is loaded with a query built from the stored key, then that key is selected;
+         ' selecting before loading would find no item.
+         DropDown.SelectItemByData(rs.GetValue(ResourceStrings.Resolve(-1070183523)))
+         SecondDropDown.LoadData(ResourceStrings.Resolve(-1070169880) & rs.GetValue(ResourceStrings.Resolve(-1070183500)))
+         SecondDropDown.SelectItemByData(rs.GetValue(ResourceStrings.Resolve(-1070183500)))
+
+         ThirdDropDown.LoadData(ResourceStrings.Resolve(-1070169940) & rs.GetValue(ResourceStrings.Resolve(-1070183537)))
+         ThirdDropDown.SelectItemByData(rs.GetValue(ResourceStrings.Resolve(-1070183537)))
+
+         LoadRelatedData()
+
+         ' Each value goes through CDblEx, is formatted with the same format string and gets the
+         ' same suffix.
+         SeventhCaptionLabel.Text = CDblEx(rs.GetValue(ResourceStrings.Resolve(-1070123017))).ToString(ResourceStrings.Resolve(-1070159479)) & ResourceStrings.Resolve(-1070173066)
+         NinthCaptionLabel.Text = CDblEx(rs.GetValue(ResourceStrings.Resolve(-1070123036))).ToString(ResourceStrings.Resolve(-1070159479)) & ResourceStrings.Resolve(-1070173066)
+         EleventhCaptionLabel.Text = CDblEx(rs.GetValue(ResourceStrings.Resolve(-1070123499))).ToString(ResourceStrings.Resolve(-1070159479)) & ResourceStrings.Resolve(-1070173066)
+
+      End If
+
+      ' Confirm is available only when a record was read.
+      ConfirmButton.Enabled = (rs.Rows > 0)
+
+   End Sub
+
+
+   Private Sub ConcessionListForm_OnNewData() Handles Me.OnNewData
+      '
+      ' inizializza i dati
+      '
+
+      txtCode.Value = -1
+      ' A new record starts with code -1 and revision 0, and the code cannot be typed in.
+      txtCode.ReadOnly = True
+
+      txtRev.Value = 0
+
+      OptionCheckBox.Checked = True
+
+      ' pulizia dell'interfaccia utente
+      lvwReferent.Items.Clear()
+      lvwPlan.Items.Clear()
+      FirstListView.Items.Clear()
+      SecondListView.Items.Clear()
+
+      trw1.Clear()
+
+      ' pulizia dati anagrafici
+      dtpMEDate.DateValue = Today.ToShortDateString
+      ' Dates are assigned as short date strings in the current culture.
+      dtpRevDate.DateValue = Today.ToShortDateString
+      dtpApprovDate.DateValue = Today.ToShortDateString
+      dtpAEDate.DateValue = Today.ToShortDateString
+      dtpMIDate.DateValue = Today.ToShortDateString
+      dtpCIDate.DateValue = Today.ToShortDateString
+      dtpWIDate.DateValue = Today.ToShortDateString
+      DateBox.DateValue = Today.ToShortDateString
+
+      ConfirmButton.Enabled = False
+
+   End Sub
+
+   Private Sub ConcessionListForm_OnPrepareToModify() Handles Me.OnPrepareToModify
+      '
+      ' preparazione alla modifica
+      '
+
+      ConfirmButton.Enabled = False
+
+   End Sub
+
+   Private Sub ConcessionListForm_OnSetControls() Handles Me.OnSetControls
+      '
+      ' SetControls - description
+
+      cbxMacCode.LoadData(ResourceStrings.Resolve(-1070123517))
+      cbxItemKind.LoadData(ResourceStrings.Resolve(-1070123393))
+      cbxCategory.LoadData(ResourceStrings.Resolve(-1070169196))
+      cbxPeriodicitaApprovazione.LoadData(ResourceStrings.Resolve(-1070123348))
+
+      cbxFkSupplier.LoadData(ResourceStrings.Resolve(-1070123287))
+
+      cbxFkReferent.LoadData(ResourceStrings.Resolve(-1070124766))
+
+      cbxFkDept.LoadData(ResourceStrings.Resolve(-1070169588))
+
+      ' elimina il primo item della lista
+      cbxFkDept.Items.RemoveAt(0)
+
+      trw1.ListControl.GridLines = True
+
+      ' Read-only access disables these two menu items.
+      If AccessType = FormManager.FormAccess.ReadOnly Then
+         ' attività di sola consultazione
+         FourthMenuItem.Enabled = False
+         SeventhMenuItem.Enabled = False
+      End If
+
+      trw1.RootNodeDescription = AppUtils.Translate(trw1.RootNodeDescription)
+
+   End Sub
+
+   '----------------------------------------------------------------------------------------------------
+   '    Controls Events and functions (routine richiamate dai controlli)
+   '----------------------------------------------------------------------------------------------------
+
+#Region "      Controls Events      "
+
+   Private Sub trw1_OnMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+      '
+      ' mostra il menu contestuale
+      ShowContextMenu(e)
+   End Sub
+
+
+#End Region
+
+
+   Private Sub LoadNodeRelations(ByVal level As Integer, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+      '
+      ' Carica la ListView con tutti gli item che sono in relazione con quello cliccato
+      '
+
+      Dim db As New DBase
+
+      db.Start(ApplicationData.DbEnv)
+
+      Dim sql As String
+
+      Select Case level
+
+         Case 1 ' --- relazioni con il tipo ---
+            ' Level 1 reads the key from the clicked node's DataRow; level 2 also reads its
+            ' parent's row, so the Tag of both nodes must be a DataRow.
+            sql = ResourceStrings.Resolve(-1070124655) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070185578) & CType(e.Node.Tag, DataRow)(ResourceStrings.Resolve(-1070124556))
+
+         Case 2 ' --- relazioni con il sottotipo ---
+            sql = ResourceStrings.Resolve(-1070125029) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070185578) & CType(e.Node.Parent.Tag, DataRow)(ResourceStrings.Resolve(-1070124556)) & ResourceStrings.Resolve(-1070124263) & CType(e.Node.Tag, DataRow)(ResourceStrings.Resolve(-1070170979))
+
+         Case Else
+            ' Any other level lists relations of the current record instead of the clicked node.
+            sql = ResourceStrings.Resolve(-1070124276) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & ResourceStrings.Resolve(-1070174640)
+      End Select
+
+      If sql <> String.Empty Then
+         db.SQL(sql)
+         '
+         ' carica nella listview il DataTable già caricato con i valori
+         '
+         trw1.ListControl.DataSource(db.GetDataTable)
+         ' Recorded only after the list is filled, so OpenSelectedTreeItem opens the form that
+         ' matches the rows actually shown.
+         _currentIndex = level
+      End If
+
+      db.CloseDb()
+
+      '
+      db = Nothing
+
+   End Sub
+
+   Private Sub SetColumnWidth(ByRef e As System.Windows.Forms.ColumnHeader)
+      '
+      ' setta le colonne visibili sul form
+      '
+
+      Select Case e.Tag
+         Case ResourceStrings.Resolve(-1070170979)
+            ' Only the column whose Tag matches this key gets 60 pixels; every other column gets
+            ' 120.
+            e.Width = 60
+         Case Else
+            e.Width = 120
+      End Select
+
+      e.Text = AppUtils.GetColumnCaption(e.Tag)
+
+   End Sub
+
+   Private Sub OpenSelectedTreeItem()
+      '
+      ' visualizza i dati del elemento della lista cliccato
+      '
+
+      Dim keyID As String
+      Dim Frm1 As System.Windows.Forms.Form
+
+      '
+      ' se non esiste un items selezionato non fa nulla
+      '
+      If trw1.ListControl.SelectedItems.Count <> 1 Then Return
+
+      '
+      ' recupera il valore da aprire
+      '
+      keyID = trw1.ListControl.SelectedItems(0).Text
+
+      ' Relies on LoadNodeRelations having run; before any load the field is 0 and falls to Case
+      ' Else.
+      Select Case _currentIndex
+
+         Case 1, 2
+
+            Dim objForm As New ConfigurationForm
+            '
+            ' controlla se la maschera non sia già aperta
+            '
+            For Each Frm1 In MdiParent.MdiChildren
+               If Frm1.Name = objForm.Name Then
+                  Frm1.Close()
+               End If
+            Next
+            '
+            ' setta la chiave della maschera da mostrare
+            '
+            objForm.CurrentCode = keyID
+            '
+            ' crea le maschere in modo interno
+            '
+            AppUtils.OpenChildForm(MdiParent, objForm, False)
+
+         Case Else
+
+            Dim objForm As New RecordDetailForm
+            '
+            ' controlla se la maschera non sia già aperta
+            '
+            For Each Frm1 In MdiParent.MdiChildren
+               If Frm1.Name = objForm.Name Then
+                  Frm1.Close()
+               End If
+            Next
+            '
+            ' setta la chiave della maschera da mostrare
+            '
+            objForm.CurrentCode = keyID
+            '
+            ' crea le maschere in modo interno
+            '
+            AppUtils.OpenChildForm(MdiParent, objForm, False)
+
+      End Select
+
+   End Sub
+
+   Private Sub lvw_OnDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+      '
+      ' Apre una form in  visualizzazione
+      '
+      Dim keyId As String
+      Dim Frm1 As System.Windows.Forms.Form
+
+      keyId = CType(sender, ListViewEx).SelectedItems(0).Text
+
+      ' An empty key opens nothing.
+      If keyId = String.Empty Then Exit Sub
+
+      ' Only the list with this name opens a window; double-clicks on other lists do nothing.
+      Select Case CType(sender, ListViewEx).Name
+         Case ResourceStrings.Resolve(-1070126602)
+            Dim Frm As New DataEntryForm4
+            '
+            ' controlla se la maschera non sia già aperta
+            '
+            For Each Frm1 In MdiParent.MdiChildren
+               If Frm1.Name = Frm.Name Then
+                  Frm1.Close()
+               End If
+            Next
+            '
+            ' setta la chiave della maschera da mostrare
+            '
+            Frm.CurrentCode = keyId
+            '
+            ' crea le maschere in modo interno
+            '
+            AppUtils.OpenChildForm(MdiParent, Frm, False)
+      End Select
+
+   End Sub
+
+   Private Sub ApplyColumnHeader(ByRef e As System.Windows.Forms.ColumnHeader)
+      '
+      ' applica le impostazioni standard alla colonna
+      '
+
+      AppUtils.ApplyHeaderSettings(e)
+
+   End Sub
+
+   '***************************************************************************************************
+   '  Carica e visualizza le maschere di gestione collegate
+   '***************************************************************************************************
+
+   Private Sub llbLinkRegistry(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+      '
+      ' Chiamata dalla evento OnLinkClick dei vari LinkLabel
+      '
+      ' apre una form secondo il tipo specificato
+      '
+      Dim keyID As String
+      Dim Frm As New DataEntryForm4
+
+      keyID = CType(sender, LinkLabel).Name
+
+      ' With Status 0 the linked record opens as a non-modal MDI child; with any other status it
+      ' opens as a modal dialog whose returned code is written back to this record.
+      If Status = 0 Then
+
+         If rs.Rows > 0 Then
+            Select Case keyID
+               Case ResourceStrings.Resolve(-1070169637) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183523))
+               Case ResourceStrings.Resolve(-1070105668) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183537))
+            End Select
+            '
+            ' crea le maschere in modo interno
+            '
+            AppUtils.OpenChildForm(MdiParent, Frm, False)
+         Else
+            ' --- dato non caricato ---
+            AppUtils.OpenChildFormByName(MdiParent, ResourceStrings.Resolve(-1070169928))
+         End If
+
+
+      Else
+         '
+         ' PREPARA IL FORM DA VISUALIZZARE
+         '
+         Frm.FormBorderStyle = FormBorderStyle.Fixed3D
+         Frm.StartPosition = FormStartPosition.CenterParent
+
+         Frm.EditButton.Visible = False
+
+         If rs.Rows > 0 Then
+            Select Case keyID
+               Case ResourceStrings.Resolve(-1070169637) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183523))
+               Case ResourceStrings.Resolve(-1070105668) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183537))
+            End Select
+         End If
+
+         Frm.ShowDialog()
+
+         ' verifica se la form di dettaglio ha restituito un codice
+         '
+
+         If (Status = 2 Or Status = 1) AndAlso Frm.CurrentCode <> String.Empty Then
+            '
+            '  memorizza il codice restituito nel controllo collegato
+            '
+            Select Case CType(sender, LinkLabel).Name
+               Case ResourceStrings.Resolve(-1070169637)
+                  rs.SetValue(ResourceStrings.Resolve(-1070183523), Frm.CurrentCode)
+                  ' The list is reloaded for the new code before selecting it, so the chosen item
+                  ' is present in the list.
+                  DropDown.LoadData(ResourceStrings.Resolve(-1070169940) & Frm.CurrentCode)
+                  DropDown.SelectItemByData(Frm.CurrentCode)
+               Case ResourceStrings.Resolve(-1070105668)
+                  rs.SetValue(ResourceStrings.Resolve(-1070183537), Frm.CurrentCode)
+                  ThirdDropDown.LoadData(ResourceStrings.Resolve(-1070169940) & Frm.CurrentCode)
+                  ThirdDropDown.SelectItemByData(Frm.CurrentCode)
+            End Select
+         End If
+
+         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
+         Frm.Dispose()
+
+      End If
+
+
+   End Sub
+
+   Private Sub llbMechSig(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+      '
+      ' Chiamata dalla evento OnLinkClick del LinkLabel
+      '
+      ' apre la form di configurazione collegata
+      '
+      Dim Frm As New ConfigurationForm
+
+      If Status = 0 Then
+
+         Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183500))
+         '
+         ' crea le maschere in modo interno
+         '
+         AppUtils.OpenChildForm(MdiParent, Frm, False)
+
+      Else
+         '
+         ' PREPARA IL FORM DA VISUALIZZARE
+         '
+         Frm.FormBorderStyle = FormBorderStyle.Fixed3D
+         Frm.StartPosition = FormStartPosition.CenterParent
+
+         Frm.GetButton56.Visible = False
+
+         If rs.Rows > 0 Then
+            Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183500))
+         End If
+
+         Frm.ShowDialog()
+
+         ' verifica se la form di dettaglio ha restituito un codice
+         '
+         If (Status = 2 Or Status = 1) AndAlso Frm.CurrentCode <> String.Empty Then
+            '
+            rs.SetValue(ResourceStrings.Resolve(-1070183500), Frm.CurrentCode)
+            ' Reload first, then select, as for the other linked lists.
+            SecondDropDown.LoadData(ResourceStrings.Resolve(-1070124544) & Frm.CurrentCode)
+            SecondDropDown.SelectItemByData(Frm.CurrentCode)
+         End If
+
+         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
+         Frm.Dispose()
+
+      End If
+
+   End Sub
+
+#Region "      Menù Popup di albero e tabella      "
+
+   Private Sub mnuOnLvwComposizione(ByVal sender As Object, ByVal e As System.EventArgs)
+
+      '
+      ' esegue l'azione indicata nel Tag della voce di menu
+      '
+      HandleMenuAction(CInt(CType(sender, ToolStripMenuItem).Tag))
+
+   End Sub
+#End Region
+
+   '----------------------------------------------------------------------------------------------------
+   '      Code Controls Events and functions (routine richiamate dal codice)
+   '----------------------------------------------------------------------------------------------------
+
+#Region "      code Controls Events      "
+
+   Private Sub cbxKind_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+      '
+      ' imposta l'anno di approvazione basandosi sulla data di revisione corrente e 
+      ' la periodicità di revisione selezionata
+      '
+      Dim iAggiunta As Integer
+      Dim Value As String
+
+      ' Skips changes made while ChangeByCode is set, so values set by the code are not
+      ' overwritten by this recalculation.
+      If ChangeByCode Then Exit Sub
+      '
+      ' verifica se esiste un periodo di rivisione
+      '
+      If CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject) Is Nothing Then Exit Sub
+
+      If CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data = String.Empty Then Exit Sub
+
+      Value = ResourceStrings.Resolve(-1070124475) & CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data
+
+      ' The Double is converted to Integer by rounding half to even, so a period of 1.5 adds 2
+      ' years and 2.5 also adds 2 years.
+      iAggiunta = CDblEx(GetItem(Value))
+
+      ' DateAdd by years keeps day and month; a revision on 29 February plus 1 year gives 28
+      ' February.
+      dtpApprovDate.DateValue = DateAdd(DateInterval.Year, iAggiunta, dtpRevDate.Value)
+
+
+   End Sub
+
+   Private Sub cbxReazione_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+      '
+      ' imposta la data di revisione basandosi sull'elemento selezionato
+      '
+      Dim sReaz As String
+      Dim Value As String
+
+      ' Acts only while Status is 1; in any other state choosing an item leaves the revision date
+      ' as it is.
+      If Status <> 1 Then Exit Sub
+
+      If CType(SecondDropDown.SelectedItem, ItemObject) Is Nothing Then Exit Sub
+
+      Value = ResourceStrings.Resolve(-1070124405) & CType(SecondDropDown.SelectedItem, ItemObject).Data
+
+      sReaz = CStrEx(GetItem(Value))
+
+      ' An empty lookup result keeps the current revision date; a non-empty one is parsed by CDate
+      ' with the current culture, and a value it cannot read throws.
+      If sReaz <> String.Empty Then
+         dtpRevDate.DateValue = CDate(sReaz)
+      End If
+
+   End Sub
+
+   Private Sub cbxPeriodicitaApprovazione_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+      '
+      ' imposta l'anno di approvazione basandosi sulla data di revisione corrente e 
+      ' la periodicità di revisione selezionata
+      '
+      Dim iAggiunta As Integer
+      Dim Value As String
+
+      If ChangeByCode Then Exit Sub
+      '
+      ' verifica se esiste un periodo di rivisione
+      '
+      If CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject) Is Nothing Then Exit Sub
+
+      If CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data = String.Empty Then Exit Sub
+
+      Value = ResourceStrings.Resolve(-1070124475) & CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data
+
+      iAggiunta = CDblEx(GetItem(Value))
+
+      ' Same lookup and year arithmetic as cbxKind_OnItemChanged; keep the two in step.
+      dtpApprovDate.Value = DateAdd(DateInterval.Year, iAggiunta, dtpRevDate.Value)
+
+   End Sub
+
+   Private Sub lvwModifica(ByVal sender As Object, ByVal e As System.EventArgs)
+      '
+      ' opzione di modifica selezionata dal menu
+      '
+      ShowContextMenu(Nothing)
+
+   End Sub
+
+#End Region
+
+   '----------------------------------------------------------------------------------------------------
+   '     Private Void Functions (routine private)
+   '----------------------------------------------------------------------------------------------------
+
+#Region "      Private Void Functions      "
+
+   Private Sub LoadRelatedData()
+      '
+      ' Carica la TreeView e setta i DataSet da utilizzare nelle query correlate
+      '
+      Dim Code As String
+      Dim relation As DataRelation
+      Dim ds As System.Data.DataSet
+      Dim dt As DataTable()
+
+      Dim db As New DBase
+      ' With no record nothing is queried and the lists stay as the caller cleared them.
+      If rs.Rows = 0 Then Return
+
+      Cursor.Current = Cursors.WaitCursor
+
+      '
+      ' legge il codice
+      ' 
+      Code = rs.GetValue(ResourceStrings.Resolve(-1070170979))
+
+      db.Start(ApplicationData.DbEnv)
+
+      Dim Item As String
+
+      ' --- carica la prima lista ---
+      Dim sql As String = ResourceStrings.Resolve(-1070124334) & Code & ResourceStrings.Resolve(-1070121629) & Code
+      db.SQL(sql)
+      lvwReferent.DataSource(db.GetDataTable)
+
+      ' --- carica la seconda lista ---
+      sql = ResourceStrings.Resolve(-1070121890) & Code & ResourceStrings.Resolve(-1070174640)
+      db.SQL(sql)
+      lvwPlan.DataSource(db.GetDataTable)
+
+      ' --- carica la terza lista ---
+      If rs.GetValue(ResourceStrings.Resolve(-1070123751)) = ResourceStrings.Resolve(-1070178016) Then
+         sql = ResourceStrings.Resolve(-1070121155) & AppUtils.Translate(ResourceStrings.Resolve(-1070121043)) & _
+               ResourceStrings.Resolve(-1070120996) & AppUtils.Translate(ResourceStrings.Resolve(-1070120961)) & _
+               ResourceStrings.Resolve(-1070120978) & AppUtils.Translate(ResourceStrings.Resolve(-1070121443)) & _
+               ResourceStrings.Resolve(-1070121415) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & _
+               ResourceStrings.Resolve(-1070121325)
+
+      Else
+         sql = ResourceStrings.Resolve(-1070121311) & AppUtils.Translate(ResourceStrings.Resolve(-1070121043)) & _
+               ResourceStrings.Resolve(-1070120996) & AppUtils.Translate(ResourceStrings.Resolve(-1070120961)) & _
+               ResourceStrings.Resolve(-1070120978) & AppUtils.Translate(ResourceStrings.Resolve(-1070121443)) & _
+               ResourceStrings.Resolve(-1070121415) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & _
+               ResourceStrings.Resolve(-1070121325)
+
+      End If
+
+      db.SQL(sql)
+      SecondListView.DataSource(db.GetDataTable)
+
+      ' --- carica la quarta lista ---
+      sql = ResourceStrings.Resolve(-1070122665) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & ResourceStrings.Resolve(-1070122852)
+      db.SQL(sql)
+      FirstListView.DataSource(db.GetDataTable)
+
+      ' --- carica i dati da visualizzare e configurare ---
+
+      sql = ResourceStrings.Resolve(-1070122875) & rs.GetValue(ResourceStrings.Resolve(-1070183500))
+      Item = GetItem(sql)
+      ' Computed before the tree queries and kept in the field, because LoadNodeRelations reuses
+      ' it, so it always reflects the record loaded last.
+      _isAlternateCode = (Item = ResourceStrings.Resolve(-1070178016))
+
+      ds = New DataSet
+      dt = New DataTable(2) {}
+      sql = ResourceStrings.Resolve(-1070122802) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070122088) & rs.GetValue(ResourceStrings.Resolve(-1070183500)) & ResourceStrings.Resolve(-1070122071) & rs.GetValue(ResourceStrings.Resolve(-1070170979))
+      db.SQL(sql)
+      ' Copy gives a table that belongs to no DataSet, which Tables.Add requires, since a
+      ' DataTable can belong to only one DataSet.
+      dt(0) = db.GetDataTable.Copy
+      dt(0).TableName = ResourceStrings.Resolve(-1070122349)
+      sql = ResourceStrings.Resolve(-1070122362) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070135863) & Code
+      db.SQL(sql)
+      dt(1) = db.GetDataTable.Copy
+      dt(1).TableName = ResourceStrings.Resolve(-1070136291)
+      ds.Tables.Add(dt(0))
+      ds.Tables.Add(dt(1))
+
+      Dim relName As String = ResourceStrings.Resolve(-1070136313)
+      ' Both tables must have a column with this name; if either lookup returns Nothing, the
+      ' DataRelation constructor throws.
+      Dim Columns As System.Data.DataColumn() = New DataColumn() {dt(0).Columns(ResourceStrings.Resolve(-1070124556))}
+      Dim childColumns As System.Data.DataColumn() = New DataColumn() {dt(1).Columns(ResourceStrings.Resolve(-1070124556))}
+      ' Adding the relation also adds a unique constraint on the parent column and a foreign key
+      ' on the child column, so duplicate parent keys or child rows with no parent make
+      ' Relations.Add throw.
+      relation = New DataRelation(relName, Columns, childColumns)
+
+      ds.Relations.Add(relation)
+
+      ' The tree's value member is the same column that links the two tables in the relation.
+      trw1.ValueMember = ResourceStrings.Resolve(-1070124556)
+      trw1.DisplayMember = ResourceStrings.Resolve(-1070154925)
+
+      trw1.TreeViewDataSource = ds
+      '
+      db.CloseDb()
+
+      db = Nothing
+
+      Cursor.Current = Cursors.Arrow
+
+   End Sub
+#End Region
+
+End Class

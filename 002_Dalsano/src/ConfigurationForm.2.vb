@@ -1,0 +1,483 @@
+Imports Digital.Controls
+Imports Digital.Database
+Imports Digital.Utils
+
+Partial Public Class ConfigurationForm
+    Inherits Digital.Forms.FrmBase
+
+    Friend WithEvents FourthPopupMenuItem As ToolStripMenuItem
+    Friend WithEvents EighthPopupMenuItem As ToolStripMenuItem
+    Private WithEvents Label26 As Label
+    Private WithEvents Label29 As Label
+    Friend WithEvents FourthLinkLabel As LinkLabel
+
+#Region "FORM EVENTS"
+
+    Private Sub TranslateControlText(ByRef e As System.Windows.Forms.Control) Handles Me.OnTranslate
+
+        e.Text = AppHelper.Translate(e.Text)
+
+    End Sub
+
+    Private Sub AppendStatusText(ByRef strMsg As String) Handles Me.OnDelete
+
+        If _currentCode <> String.Empty Then
+            strMsg = StringTable.Resolve(-1070120016) & _currentCode
+        End If
+
+        If _currentInterment <> String.Empty Then
+            strMsg = StringTable.Resolve(-1070081973) & _currentInterment
+        End If
+
+    End Sub
+
+    Private Sub ConfirmProceed(ByRef bCancel As Boolean) Handles Me.OnCustomInit
+
+        Dim iCount As Integer
+        Dim sSQL As String
+
+        sSQL = StringTable.Resolve(-1070081924) & rs.GetValue(StringTable.Resolve(-1070170979))
+        iCount = CInt(Utils.GetItem(sSQL))
+        If iCount > 0 AndAlso AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070181537) & iCount & StringTable.Resolve(-1070081862), _
+            MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringTable.Resolve(-1070178145)) = MsgBoxResult.No Then
+            bCancel = True
+            Exit Sub
+        End If
+
+        sSQL = StringTable.Resolve(-1070081259) & rs.GetValue(StringTable.Resolve(-1070170979))
+        iCount = CInt(Utils.GetItem(sSQL))
+        If iCount > 0 AndAlso AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070181537) & iCount & StringTable.Resolve(-1070081185), _
+            MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringTable.Resolve(-1070178145)) = MsgBoxResult.No Then
+            bCancel = True
+            Exit Sub
+        End If
+
+    End Sub
+
+    Private Sub LoadRecordData(ByVal bIsNew As Boolean) _
+        Handles Me.OnInsertModifyData
+
+        Dim rsApp As DBase
+        Dim idCombo As String
+        Dim sSQL As String
+
+        If bIsNew = True Then
+
+            NumberBox01.Value = CStr(AppHelper.GetNextSequence(TableName))
+            DatabaseMaintenance.BuildNumberCode(GetNumber18, GetDate43, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(GetNumber15, GetDate44, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(GetNumber4, GetDate46, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(GetNumber8, GetDate45, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(NumberBox04, GetDate48, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(NumberBox05, GetDate47, StringTable.Resolve(-1070171682))
+
+        End If
+
+        rsApp = New DBase
+        rsApp.Start(Digital.ApplicationData.DbEnv)
+        rsApp.FillSchema = False
+
+        idCombo = CType(GetDropDown23.SelectedItem, ItemObject).Data
+        sSQL = StringTable.Resolve(-1070120018) & idCombo
+
+        rsApp.SQL(sSQL)
+        rs.SetValue(StringTable.Resolve(-1070154929), rsApp.GetValue(StringTable.Resolve(-1070180115)))
+        rs.SetValue(StringTable.Resolve(-1070119956), rsApp.GetValue(StringTable.Resolve(-1070158577)))
+        rs.SetValue(StringTable.Resolve(-1070120432), rsApp.GetValue(StringTable.Resolve(-1070161161)))
+
+        idCombo = CType(GetDropDown24.SelectedItem, ItemObject).Data
+        sSQL = StringTable.Resolve(-1070120018) & idCombo
+
+        rsApp.SQL(sSQL)
+        rs.SetValue(StringTable.Resolve(-1070120434), rsApp.GetValue(StringTable.Resolve(-1070180115)))
+        rs.SetValue(StringTable.Resolve(-1070120385), rsApp.GetValue(StringTable.Resolve(-1070158577)))
+        rs.SetValue(StringTable.Resolve(-1070120413), rsApp.GetValue(StringTable.Resolve(-1070161161)))
+
+        idCombo = CType(GetDropDown25.SelectedItem, ItemObject).Data
+        sSQL = StringTable.Resolve(-1070120018) & idCombo
+
+        rsApp.SQL(sSQL)
+        rs.SetValue(StringTable.Resolve(-1070154896), rsApp.GetValue(StringTable.Resolve(-1070180115)))
+        rs.SetValue(StringTable.Resolve(-1070081102), rsApp.GetValue(StringTable.Resolve(-1070158577)))
+        rs.SetValue(StringTable.Resolve(-1070081114), rsApp.GetValue(StringTable.Resolve(-1070161161)))
+        rsApp.CloseDb()
+        rsApp = Nothing
+
+    End Sub
+
+    Private Sub LoadFormData() Handles Me.OnLoadData
+
+        Dim Rs As DBase = New DBase
+
+        Me.Cursor = Cursors.WaitCursor
+        TaxButton.Enabled = False
+
+        Rs.Start(Digital.ApplicationData.DbEnv)
+        Rs.FillSchema = False
+
+        If rs.Rows > 0 Then
+
+            GetDropDown23.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070106403)))
+            GetDropDown23.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070106403)))
+
+            GetDropDown24.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070106492)))
+            GetDropDown24.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070106492)))
+
+            GetDropDown25.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070072950)))
+            GetDropDown25.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070072950)))
+
+            GetButton56.Enabled = True
+
+            Dim sOldIdDocument As String
+            Dim sSQL As String
+            Dim sTableList As String = rs.GetValue(StringTable.Resolve(-1070170979))
+
+            sOldIdDocument = rs.GetValue(StringTable.Resolve(-1070081068))
+            If sOldIdDocument <> String.Empty Then
+                Do While sOldIdDocument <> String.Empty
+                    sTableList = sTableList & StringTable.Resolve(-1070183041) & sOldIdDocument
+                    sSQL = StringTable.Resolve(-1070081082) & sOldIdDocument
+                    sOldIdDocument = Utils.GetItem(sSQL)
+                Loop
+
+                sSQL = StringTable.Resolve(-1070081534) & sTableList & StringTable.Resolve(-1070095014)
+            Else
+                sSQL = StringTable.Resolve(-1070094983) & sTableList
+            End If
+
+            Rs.SQL(sSQL)
+            GetListView29.DataSource(Rs.GetDataTable())
+
+            sSQL = StringTable.Resolve(-1070095203) & rs.GetValue(StringTable.Resolve(-1070155029))
+            Rs.SQL(sSQL)
+            GetListView34.DataSource(Rs.GetDataTable())
+
+            sSQL = StringTable.Resolve(-1070094507) & rs.GetValue(StringTable.Resolve(-1070170979))
+            Rs.SQL(sSQL)
+            GetListView36.DataSource(Rs.GetDataTable())
+
+            sSQL = StringTable.Resolve(-1070094340) & rs.GetValue(StringTable.Resolve(-1070170979))
+            Rs.SQL(sSQL)
+            GetListView38.DataSource(Rs.GetDataTable())
+
+            If rs.GetValue(StringTable.Resolve(-1070119697)) <> String.Empty Then
+                GetPictureBox42.ImageLocation = AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
+                GetPictureBox42.Visible = True
+            Else
+                GetPictureBox42.ImageLocation = String.Empty
+                GetPictureBox42.Visible = False
+            End If
+
+            GetButton41.Tag = GetPictureBox42.ImageLocation
+
+        Else
+            GetButton56.Enabled = False
+        End If
+
+        Rs.CloseDb()
+        Rs = Nothing
+
+        Me.Cursor = Cursors.Arrow
+
+    End Sub
+
+    Private Sub ResetToNewRecord() Handles Me.OnNewData
+
+        NumberBox01.Value = -1
+
+        NumberBox01.ReadOnly = True
+        TabControl01.SelectedIndex = 0
+        NumberBox02.Value = _currentInterment
+
+        ComboBox03.SelectedIndex = 1
+
+        GetButton56.Enabled = False
+        GetText39.ReadOnly = True
+        TaxButton.Enabled = True
+
+    End Sub
+
+    Private Sub EnterViewMode() Handles Me.OnPrepareToModify
+
+        _originalCode = rs.GetValue(StringTable.Resolve(-1070155029))
+
+        GetButton56.Enabled = False
+        GetText39.ReadOnly = True
+        TaxButton.Enabled = True
+
+    End Sub
+
+    Private Sub InitializeControls() Handles Me.OnSetControls
+
+        ComboBox01.Items.Add(New ItemObject(AppHelper.Translate(StringTable.Resolve(-1070118024)), StringTable.Resolve(-1070176520)))
+        ComboBox01.Items.Add(New ItemObject(AppHelper.Translate(StringTable.Resolve(-1070118026)), StringTable.Resolve(-1070176528)))
+        ComboBox01.Items.Add(New ItemObject(AppHelper.Translate(StringTable.Resolve(-1070118044)), StringTable.Resolve(-1070193618)))
+
+        ComboBox02.LoadData(StringTable.Resolve(-1070094594))
+        ComboBox03.LoadData(StringTable.Resolve(-1070096126))
+        ComboBox04.LoadData(StringTable.Resolve(-1070096055))
+        ComboBox05.LoadData(StringTable.Resolve(-1070095951))
+        GetComboBox2.LoadData(StringTable.Resolve(-1070096359))
+        GetComboBox54.LoadData(StringTable.Resolve(-1070096257))
+        GetComboBox52.LoadData(StringTable.Resolve(-1070096255))
+        ComboBoxEx9.LoadData(StringTable.Resolve(-1070117960))
+
+        Dim sWhere As String
+
+        sWhere = StringTable.Resolve(-1070118226)
+
+        ImportButton.Tag = Utils.GetItem(sWhere)
+        If ImportButton.Tag <> String.Empty Then
+            ImportButton.Visible = True
+        End If
+
+        If AppHelper.Settings.CurrentUser = StringTable.Resolve(-1070115555) Then
+            TaxButton.Visible = True
+        End If
+
+        If AccessType = 1 Then
+            GetMenuItem59.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub SaveChanges(ByVal bAborted As Boolean) _
+        Handles Me.OnUpdateData
+
+        Dim sNewIdDocumentList As String
+        Dim sSQL As String
+        Dim sOldIdDocument As String
+
+        If bAborted = False AndAlso rs.GetValue(StringTable.Resolve(-1070155029)) <> _originalCode Then
+
+            sSQL = StringTable.Resolve(-1070096172) & rs.GetValue(StringTable.Resolve(-1070170979)) & StringTable.Resolve(-1070095537)
+            sNewIdDocumentList = Utils.GetItem(sSQL)
+            If sNewIdDocumentList <> String.Empty Then
+                AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070095443) & sNewIdDocumentList & StringTable.Resolve(-1070095371), _
+                    MsgBoxStyle.Information, StringTable.Resolve(-1070178145))
+            End If
+
+            sSQL = StringTable.Resolve(-1070095868) & _originalCode & StringTable.Resolve(-1070095537)
+            sOldIdDocument = Utils.GetItem(sSQL)
+
+            If sNewIdDocumentList <> String.Empty And _
+                sNewIdDocumentList <> sOldIdDocument Then
+
+                If AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070095675) & sNewIdDocumentList & _
+                    StringTable.Resolve(-1070093045) & _originalCode & _
+                    StringTable.Resolve(-1070093021) & rs.GetValue(StringTable.Resolve(-1070155029)) & _
+                    StringTable.Resolve(-1070112275), _
+                    MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringTable.Resolve(-1070178145)) = MsgBoxResult.Yes Then
+
+                    sSQL = StringTable.Resolve(-1070092940) & _
+                        rs.GetValue(StringTable.Resolve(-1070155029)) & _
+                        StringTable.Resolve(-1070125420) & sNewIdDocumentList
+                    Utils.ExecuteQuery(sSQL)
+
+                End If
+
+            End If
+
+            If sNewIdDocumentList <> String.Empty And _
+                sNewIdDocumentList = sOldIdDocument Then
+
+                sSQL = StringTable.Resolve(-1070092940) & _
+                    rs.GetValue(StringTable.Resolve(-1070155029)) & _
+                    StringTable.Resolve(-1070125420) & sNewIdDocumentList
+                Utils.ExecuteQuery(sSQL)
+
+            End If
+
+        End If
+
+        If GetText39.Text <> String.Empty And GetButton41.Tag <> String.Empty AndAlso _
+            Not System.IO.File.Exists(AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & GetText39.Text) Then
+            Try
+                System.IO.File.Copy(CStr(GetButton41.Tag), AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & GetText39.Text)
+            Catch ex As System.Exception
+                AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070115574) & GetButton41.Tag & StringTable.Resolve(-1070115504) _
+                    & AppHelper.Settings.StartupPath, MsgBoxStyle.Exclamation, _
+                    StringTable.Resolve(-1070178145))
+            End Try
+        End If
+
+    End Sub
+
+    Private Sub OpenLinkTarget(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+
+        If Status <> 2 And Status <> 1 Then
+            Dim fr As CemeteryMapForm = New CemeteryMapForm
+            Dim sIdDocument As String
+            Dim sSQL As String
+
+            sSQL = StringTable.Resolve(-1070108110) & rs.GetValue(StringTable.Resolve(-1070155029))
+            sIdDocument = Utils.GetItem(sSQL)
+            If sIdDocument <> String.Empty Then
+                fr.SelectedCode = Utils.CIntEx(sIdDocument)
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), fr, True)
+            Else
+                AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070114378), MsgBoxStyle.Exclamation, StringTable.Resolve(-1070178145))
+            End If
+        Else
+
+            Dim sCodice As String
+            Dim sSQL As String
+
+            sSQL = StringTable.Resolve(-1070092922)
+            sCodice = Utils.GetItem(sSQL)
+
+            If sCodice = StringTable.Resolve(-1070177820) Then
+                Dim dlg As New RecordPickerDialog2
+                dlg.WindowState = FormWindowState.Maximized
+                dlg.ShowDialog()
+                If dlg.IdRecord > 0 Then
+                    NumberBox02.Value = dlg.IdRecord
+                Else
+                    NumberBox02.Text = String.Empty
+                End If
+                dlg.Dispose()
+            Else
+                Dim dlg As New RecordPickerDialog
+                dlg.WindowState = FormWindowState.Maximized
+                dlg.ShowDialog()
+                If dlg.IdRecord > 0 Then
+                    NumberBox02.Value = dlg.IdRecord
+                Else
+                    NumberBox02.Text = String.Empty
+                End If
+                dlg.Dispose()
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub EditLinkedItem(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
+        Handles LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, FourthLinkLabel.LinkClicked
+
+        Dim llCurrent As LinkLabel
+
+        llCurrent = CType(sender, LinkLabel)
+
+        Select Case Status
+            Case 0, 3
+                Dim frNew As New DataEntryForm
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), frNew, False)
+
+            Case 1, 2
+                Using fr As New DataEntryForm
+                    fr.FormBorderStyle = FormBorderStyle.Fixed3D
+                    fr.ShowDialog()
+
+                    Dim cbo As DropDownEx = Nothing
+                    Dim iNewId As Integer = CInt(fr.ToolBarMode.Value)
+                    rs.SetValue(CStr(llCurrent.Tag), CStr(iNewId))
+
+                    Select Case llCurrent.Tag
+                        Case StringTable.Resolve(-1070106403)
+                            cbo = GetDropDown23
+                        Case StringTable.Resolve(-1070106492)
+                            cbo = GetDropDown24
+                        Case StringTable.Resolve(-1070072950)
+                            cbo = GetDropDown25
+                    End Select
+
+                    If Not cbo Is Nothing Then
+                        cbo.LoadData(StringTable.Resolve(-1070120367) & iNewId)
+                        cbo.SelectItemByData(CStr(iNewId))
+                    End If
+                End Using
+
+        End Select
+
+    End Sub
+
+    Private Sub HandleTaxClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ShowContextMenu(Nothing)
+
+    End Sub
+
+    Private Sub BrowseImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If Status = 1 Or Status = 2 Then
+
+            Dim oFileDialog As New OpenFileDialog
+            oFileDialog.Title = StringTable.Resolve(-1070092804)
+            oFileDialog.Filter = StringTable.Resolve(-1070115429)
+
+            GetButton41.Tag = String.Empty
+
+            If oFileDialog.ShowDialog() = DialogResult.OK Then
+                Dim sFileName As String
+                sFileName = oFileDialog.FileName.Substring(oFileDialog.FileName.LastIndexOf(StringTable.Resolve(-1070176594)) + 1)
+                GetText39.Text = sFileName
+                GetPictureBox42.ImageLocation = oFileDialog.FileName
+                GetPictureBox42.Visible = True
+                GetButton41.Tag = oFileDialog.FileName
+            Else
+                GetText39.Text = String.Empty
+                GetButton41.Tag = String.Empty
+                GetPictureBox42.ImageLocation = Nothing
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub OnLoadClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton.Click
+
+        ImportRecord()
+
+    End Sub
+
+    Private Sub OnViewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxButton.Click
+
+        SaveRecord()
+
+    End Sub
+
+    Private Sub OpenSelectedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If Status <> 0 Then
+            AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070114820), MsgBoxStyle.Information, StringTable.Resolve(-1070178145))
+            Exit Sub
+        End If
+
+        Dim fr As ConcessionListForm
+        fr = CType(AppHelper.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), StringTable.Resolve(-1070154831)), ConcessionListForm)
+        fr.Open(Me, StringTable.Resolve(-1070093287) & _
+                GetListView34.SelectedItems(0).Text & StringTable.Resolve(-1070174640))
+
+    End Sub
+
+#End Region
+
+    Private Sub SortColumnHeader(ByRef e As ColumnHeader)
+
+        AppHelper.ApplyHeaderSettings(e)
+
+    End Sub
+
+    Private Sub OpenImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If rs.Rows <> 0 Then
+            If rs.GetValue(StringTable.Resolve(-1070119697)) = String.Empty Then
+                Exit Sub
+            End If
+
+            Dim p As New System.Diagnostics.ProcessStartInfo
+
+            p.FileName = AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
+            p.UseShellExecute = True
+            p.WorkingDirectory = AppHelper.Settings.StartupPath
+
+            Dim proc As System.Diagnostics.Process = System.Diagnostics.Process.Start(p)
+            If proc IsNot Nothing Then
+                proc.Dispose()
+            End If
+        End If
+
+    End Sub
+
+End Class

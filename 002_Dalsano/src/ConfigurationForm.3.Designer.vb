@@ -1,0 +1,65 @@
+Partial Public Class ConfigurationForm
+    Inherits Digital.Forms.FrmBase
+
+    Friend WithEvents ninthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents seventhComboBox As Digital.Controls.ComboBoxEx
+    Friend WithEvents tenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents sixthNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents eleventhLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents twelfthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents thirteenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents seventhNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents fourteenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents twelfthTextBox As Digital.Controls.TextBoxEx
+    Friend WithEvents fifteenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents twentiethLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents thirteenthTextBox As Digital.Controls.TextBoxEx
+    Friend WithEvents sixteenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents eighthNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents seventeenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents eighteenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents ninthNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents nineteenthLabelEx As Digital.Controls.LabelEx
+    Friend WithEvents sixthGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents seventhGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents eighthGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents firstDropDown As Digital.Controls.DropDownEx
+    Friend WithEvents secondDropDown As Digital.Controls.DropDownEx
+    Friend WithEvents thirdDropDown As Digital.Controls.DropDownEx
+    Friend WithEvents fourthCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents toolTips As System.Windows.Forms.ToolTip
+    Friend WithEvents fifthTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents mapList As Digital.Controls.ListViewEx
+    Private WithEvents tenthLabel As System.Windows.Forms.Label
+    Friend WithEvents tenthDateBox As Digital.Controls.DateBox
+    Friend WithEvents tabImages As System.Windows.Forms.ImageList
+    Friend WithEvents sixthTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents docList As Digital.Controls.ListViewEx
+    Friend WithEvents seventhTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents lampList As Digital.Controls.ListViewEx
+    Friend WithEvents eighthTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents policeList As Digital.Controls.ListViewEx
+    Private WithEvents fifthTextBox As Digital.Controls.TextBoxEx
+    Private WithEvents nineteenthLabel As System.Windows.Forms.Label
+    Friend WithEvents browseButton As System.Windows.Forms.Button
+    Friend WithEvents photoBox As System.Windows.Forms.PictureBox
+    Friend WithEvents eleventhDateBox As Digital.Controls.DateBox
+    Friend WithEvents ninthDateBox As Digital.Controls.DateBox
+    Friend WithEvents eighthDateBox As Digital.Controls.DateBox
+    Friend WithEvents twelfthDateBox As Digital.Controls.DateBox
+    Friend WithEvents sixthDateBox As Digital.Controls.DateBox
+    Friend WithEvents seventhDateBox As Digital.Controls.DateBox
+    Friend WithEvents ninthGroupBox As System.Windows.Forms.GroupBox
+    Private WithEvents fourteenthTextBox As Digital.Controls.TextBoxEx
+    Private WithEvents twentyFifthLabel As System.Windows.Forms.Label
+    Friend WithEvents eighthComboBox As Digital.Controls.ComboBoxEx
+    Private WithEvents twentyThirdLabel As System.Windows.Forms.Label
+    Friend WithEvents thirdComboBox As Digital.Controls.ComboBoxEx
+    Private WithEvents twentiethLabel As System.Windows.Forms.Label
+    Friend WithEvents menuButton As System.Windows.Forms.Button
+    Friend WithEvents popupMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents firstPopupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents secondPopupMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents popupMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,199 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ItemQuantityForm
+    Inherits Digital.Forms.FrmGraphics
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ItemQuantityForm))
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.ListView1 = New Digital.Controls.ListViewEx()
+        Me.ListView2 = New Digital.Controls.ListViewEx()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.RemoveButton = New System.Windows.Forms.Button()
+        Me.AddButton = New System.Windows.Forms.Button()
+        Me.AddQtyButton = New System.Windows.Forms.Button()
+        Me.RemoveQtyButton = New System.Windows.Forms.Button()
+        Me.ToolTips = New System.Windows.Forms.ToolTip(Me.components)
+        Me.SuspendLayout()
+        '
+        'GraphicLabel1
+        '
+        Me.GraphicLabel1.Text = "* Campi Obbligatori"
+        '
+        'ExitButton
+        '
+        Me.ExitButton.Location = New System.Drawing.Point(577, 434)
+        Me.ExitButton.Visible = False
+        '
+        'OkButton
+        '
+        Me.OkButton.Location = New System.Drawing.Point(668, 434)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(25, 230)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(218, 17)
+        Me.Label2.TabIndex = 13
+        Me.Label2.Text = "Fascicoli UQ3 per l'incontro selezionato"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(25, 35)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(134, 17)
+        Me.Label1.TabIndex = 10
+        Me.Label1.Text = "Documenti disponibili"
+        '
+        'ListView1
+        '
+        Me.ListView1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ListView1.AutoGenerateColumns = Digital.Controls.ListViewEx.AutoGenerateValues.Disabled
+        Me.ListView1.FullRowSelect = True
+        Me.ListView1.GridLines = True
+        Me.ListView1.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+        Me.ListView1.HideSelection = False
+        Me.ListView1.Location = New System.Drawing.Point(25, 60)
+        Me.ListView1.MultiSelect = False
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.Size = New System.Drawing.Size(705, 125)
+        Me.ListView1.TabIndex = 16
+        Me.ListView1.UseCompatibleStateImageBehavior = False
+        Me.ListView1.View = System.Windows.Forms.View.Details
+        '
+        'ListView2
+        '
+        Me.ListView2.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ListView2.AutoGenerateColumns = Digital.Controls.ListViewEx.AutoGenerateValues.Disabled
+        Me.ListView2.FullRowSelect = True
+        Me.ListView2.GridLines = True
+        Me.ListView2.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+        Me.ListView2.HideSelection = False
+        Me.ListView2.Location = New System.Drawing.Point(25, 260)
+        Me.ListView2.MultiSelect = False
+        Me.ListView2.Name = "ListView2"
+        Me.ListView2.Size = New System.Drawing.Size(705, 125)
+        Me.ListView2.TabIndex = 17
+        Me.ListView2.UseCompatibleStateImageBehavior = False
+        Me.ListView2.View = System.Windows.Forms.View.Details
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(475, 230)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(118, 17)
+        Me.Label3.TabIndex = 18
+        Me.Label3.Text = "Modifica quantità"
+        '
+        'RemoveButton
+        '
+        Me.RemoveButton.Image = CType(resources.GetObject("RemoveButton.Image"), System.Drawing.Image)
+        Me.RemoveButton.Location = New System.Drawing.Point(350, 195)
+        Me.RemoveButton.Name = "RemoveButton"
+        Me.RemoveButton.Size = New System.Drawing.Size(45, 45)
+        Me.RemoveButton.TabIndex = 15
+        Me.ToolTips.SetToolTip(Me.RemoveButton, "Rimuovi l'associazione al documento selezionato")
+        Me.RemoveButton.UseVisualStyleBackColor = True
+        '
+        'AddButton
+        '
+        Me.AddButton.Image = CType(resources.GetObject("AddButton.Image"), System.Drawing.Image)
+        Me.AddButton.Location = New System.Drawing.Point(405, 195)
+        Me.AddButton.Name = "AddButton"
+        Me.AddButton.Size = New System.Drawing.Size(45, 45)
+        Me.AddButton.TabIndex = 12
+        Me.ToolTips.SetToolTip(Me.AddButton, "Associa i documenti selezionati")
+        Me.AddButton.UseVisualStyleBackColor = True
+        '
+        'AddQtyButton
+        '
+        Me.AddQtyButton.Image = CType(resources.GetObject("AddQtyButton.Image"), System.Drawing.Image)
+        Me.AddQtyButton.Location = New System.Drawing.Point(610, 225)
+        Me.AddQtyButton.Name = "AddQtyButton"
+        Me.AddQtyButton.Size = New System.Drawing.Size(30, 23)
+        Me.AddQtyButton.TabIndex = 19
+        Me.ToolTips.SetToolTip(Me.AddQtyButton, "Aumenta la quantità del fascicolo selezionato")
+        Me.AddQtyButton.UseVisualStyleBackColor = True
+        '
+        'RemoveQtyButton
+        '
+        Me.RemoveQtyButton.Image = CType(resources.GetObject("RemoveQtyButton.Image"), System.Drawing.Image)
+        Me.RemoveQtyButton.Location = New System.Drawing.Point(645, 225)
+        Me.RemoveQtyButton.Name = "RemoveQtyButton"
+        Me.RemoveQtyButton.Size = New System.Drawing.Size(30, 23)
+        Me.RemoveQtyButton.TabIndex = 20
+        Me.ToolTips.SetToolTip(Me.RemoveQtyButton, "Diminuisce la quantità del fascicolo selezionato")
+        Me.RemoveQtyButton.UseVisualStyleBackColor = True
+        '
+        'ItemQuantityForm
+        '
+        Me.ClientSize = New System.Drawing.Size(765, 461)
+        Me.Controls.Add(Me.RemoveQtyButton)
+        Me.Controls.Add(Me.AddQtyButton)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.ListView2)
+        Me.Controls.Add(Me.ListView1)
+        Me.Controls.Add(Me.RemoveButton)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.AddButton)
+        Me.Controls.Add(Me.Label1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "Frm611"
+        Me.Text = "Associa fascicolo - incontro"
+        Me.TipControl = Me.ToolTips
+        Me.Controls.SetChildIndex(Me.GuideButton, 0)
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.AddButton, 0)
+        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.RemoveButton, 0)
+        Me.Controls.SetChildIndex(Me.ListView1, 0)
+        Me.Controls.SetChildIndex(Me.GraphicLabel1, 0)
+        Me.Controls.SetChildIndex(Me.GraphicLabel2, 0)
+        Me.Controls.SetChildIndex(Me.OkButton, 0)
+        Me.Controls.SetChildIndex(Me.ExitButton, 0)
+        Me.Controls.SetChildIndex(Me.ListView2, 0)
+        Me.Controls.SetChildIndex(Me.Label3, 0)
+        Me.Controls.SetChildIndex(Me.AddQtyButton, 0)
+        Me.Controls.SetChildIndex(Me.RemoveQtyButton, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents RemoveButton As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents AddButton As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ListView1 As Digital.Controls.ListViewEx
+    Friend WithEvents ListView2 As Digital.Controls.ListViewEx
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents AddQtyButton As System.Windows.Forms.Button
+    Friend WithEvents RemoveQtyButton As System.Windows.Forms.Button
+    Friend WithEvents ToolTips As System.Windows.Forms.ToolTip
+End Class

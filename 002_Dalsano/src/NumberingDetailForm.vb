@@ -1,0 +1,36 @@
+Public Class NumberingDetailForm
+    Inherits Digital.Forms.FrmBase
+
+    Public Sub New()
+        MyBase.New()
+
+        'Inizializzazione del designer
+        InitializeComponent()
+
+        'Assegna il nome alla tabella associata alla finestra.
+        Me.TableName = ResourceStrings.Resolve(-1070183226)
+    End Sub
+
+    ''' <summary>
+    ''' Only inserts take the next sequence code; edits keep the record's existing code.
+    ''' </summary>
+    Private Sub InsertModifyData(ByVal insert As Boolean) Handles MyBase.OnInsertModifyData
+        If insert Then
+            NumberBox1.Value = CStr(AppUtils.GetNextSequence(TableName))
+        End If
+    End Sub
+
+    Private Sub NewData() Handles MyBase.OnNewData
+        'Imposta il codice
+        NumberBox1.Value = CStr(-1)
+
+        ' -1 is a placeholder that insert replaces, so the code box stays read-only.
+        NumberBox1.ReadOnly = True
+    End Sub
+
+
+    Private Sub InsertModifyData(ByRef c As Control) Handles MyBase.OnTranslate
+        c.Text = AppUtils.Translate(c.Text)
+    End Sub
+
+End Class
