@@ -43,6 +43,13 @@ Public Class ApplicationData
         End Get
     End Property
 
+    ''' <summary>
+    ''' Joins the lines of a message list; AcapoEndMsg closes a list that was cut short.
+    ''' </summary>
+    Public Const AcapoMsg As String = vbNewLine
+    Public Const AcapoMoreMsg As String = "..."
+    Public Const AcapoEndMsg As String = vbNewLine & AcapoMoreMsg
+
     'Class Variables
     Public Shared AppFont As ApplicationFont
     Public Shared ServerType As DataProviderType

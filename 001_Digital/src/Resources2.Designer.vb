@@ -11,4 +11,19 @@ Friend Module Resources2
     
     Private resourceCulture As Global.System.Globalization.CultureInfo
     
+    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+        Get
+            If Object.ReferenceEquals(resourceMan, Nothing) Then
+                resourceMan = New Global.System.Resources.ResourceManager("Digital.Resources2", GetType(Resources2).Assembly)
+            End If
+            Return resourceMan
+        End Get
+    End Property
+    
+    Friend ReadOnly Property ProgramIcon() As System.Drawing.Icon
+        Get
+            Return CType(ResourceManager.GetObject("ProgramIcon", resourceCulture), System.Drawing.Icon)
+        End Get
+    End Property
+    
 End Module

@@ -18,7 +18,7 @@ Public Class CodeEntryForm
         End If
     End Sub
     Private Sub LoadRecord() Handles MyBase.OnLoadData
-        AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "id", CStr(rs.GetFieldValue(ComboBoxEx2.Tag)))
+        AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "id", rs.GetValue(ComboBoxEx2.Tag))
     End Sub
     ' Новая запись
     ' Значения по умолчанию

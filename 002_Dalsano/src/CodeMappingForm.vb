@@ -79,7 +79,7 @@ Public Class CodeMappingForm
         Dim strWhere As String
         ' The level list must be reloaded for the record's parent and its level selected first,
         ' because the sub-code and detail filters below read both selections.
-        Call AppHelper.ReloadLinkedCombo(Me.ParentCombo, Me.LevelCombo, StringTable.Resolve(-1070133407), rs.Fields(LevelCombo.Tag))
+        Call AppHelper.ReloadLinkedCombo(Me.ParentCombo, Me.LevelCombo, StringTable.Resolve(-1070133407), rs.GetValue(LevelCombo.Tag))
 
         oList = New Digital.Controls.ItemObject(2) {}
         oList(0) = ParentCombo.SelectedItem
@@ -95,8 +95,8 @@ Public Class CodeMappingForm
         Me.SubCombo.LoadData(StringTable.Resolve(-1070133742) & strWhere)
         Me.DetailCombo.LoadData(StringTable.Resolve(-1070133672) & strWhere)
 
-        SubCombo.SelectItemByData(rs.Fields(SubCombo.Tag))
-        DetailCombo.SelectItemByData(rs.Fields(DetailCombo.Tag))
+        SubCombo.SelectItemByData(rs.GetValue(SubCombo.Tag))
+        DetailCombo.SelectItemByData(rs.GetValue(DetailCombo.Tag))
     End Sub
 
 

@@ -43,7 +43,7 @@ Public Class CodeSetupForm
         ' * istruzioni da eseguire dopo aver caricato i dati nel Form *
 
         ' associa i valori agli altri campi relativi alla generazione
-        ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "Stato", RecordSet.Execute(ComboBoxEx2.Tag))
+        ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "Stato", RecordSet.GetValue(ComboBoxEx2.Tag))
 
         '==================================================================================================
 

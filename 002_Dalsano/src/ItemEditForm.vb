@@ -32,7 +32,7 @@ Public Class ItemEditForm
     oCmb2 = Me.ComboBoxEx2
     oCmd = "Select Ind,Descrizione from fiscale"
 
-    AppHelper.ReloadLinkedCombo(oCmb1, oCmb2, oCmd, rs.Query(Me.ComboBoxEx2.Tag))
+    AppHelper.ReloadLinkedCombo(oCmb1, oCmb2, oCmd, rs.GetValue(Me.ComboBoxEx2.Tag))
 
     Me.ComboBoxEx2 = oCmb2
     Me.ComboBoxEx1 = oCmb1

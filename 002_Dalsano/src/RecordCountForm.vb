@@ -12,7 +12,7 @@ Public Class RecordCountForm
   End Sub
 
   Private Sub LoadAllData() Handles Me.OnLoadData
-    AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "EQUIP_COD", rs.GetValues(ComboBoxEx2.Tag))
+    AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "EQUIP_COD", rs.GetValue(ComboBoxEx2.Tag))
   End Sub
 
   Private Sub NewData() Handles Me.OnNewData

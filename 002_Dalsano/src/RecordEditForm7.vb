@@ -12,7 +12,7 @@ Public Class RecordEditForm7
     End Sub
 
     Private Sub LoadData() Handles Me.OnLoadData
-        AppUtils.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "H_Company", rs.GetDataTable(ComboBoxEx2.Tag))
+        AppUtils.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "H_Company", rs.GetValue(ComboBoxEx2.Tag))
     End Sub
 
     Private Sub NewData() Handles Me.OnNewData

@@ -16,7 +16,7 @@ Public Class RecordEditForm8
 
     Private Sub RecordEditForm8_LoadData() Handles MyClass.OnLoadData
         ' The status list depends on the invoice.
-        AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "Status", CStr(rs.Find(ComboBoxEx2.Tag)))
+        AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "Status", rs.GetValue(ComboBoxEx2.Tag))
     End Sub
 
     Private Sub RecordEditForm8_NewData() Handles Me.OnNewData

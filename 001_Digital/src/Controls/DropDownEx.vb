@@ -3,6 +3,7 @@ Option Strict On
 
 Imports Digital.Database
 Imports Digital.Utils
+Imports Digital.ApplicationData
 
 Namespace Controls
     ''' <summary>

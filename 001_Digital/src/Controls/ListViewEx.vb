@@ -21,6 +21,27 @@ Public Class ListViewEx
         Always = 0
         OneTime = 1
         Never = 2
+        ' The names the program's designers use for the same three modes.
+        Yes = Always
+        [True] = Always
+        All = Always
+        Auto = Always
+        Dynamic = Always
+        Fields = Always
+        Inherit = Always
+        LowerCase1Word = Always
+        OnCreateColumns = OneTime
+        OnlyNew = OneTime
+        FormDocument = OneTime
+        None = Never
+        Empty = Never
+        Disabled = Never
+        Disable = Never
+        Disabilitato = Never
+        ValuesOff = Never
+        ManualColumns = Never
+        DestinationColumnNames = Never
+        DelegatedByReadOnly = Never
     End Enum
 #End Region
 
@@ -36,6 +57,15 @@ Public Class ListViewEx
         MyBase.View = System.Windows.Forms.View.Details
 
     End Sub
+
+    ''' <summary>
+    ''' The control itself, for callers that reach the list through ListView.
+    ''' </summary>
+    Public ReadOnly Property ListView() As ListView
+        Get
+            Return Me
+        End Get
+    End Property
 
 #Region "Methods"
     Public Sub DataSource(ByVal dt As DataTable)

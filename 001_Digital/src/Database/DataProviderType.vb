@@ -8,5 +8,9 @@ Namespace Database
         SQLClient = 3
         PostgreSQL = 4
         SQLite = 5
+        MicrosoftSQL = SQLClient
+        MsSQL = SQLClient
+        Sql = SQLClient
+        OleDB400 = OleDb
     End Enum
 End Namespace

@@ -43,9 +43,9 @@ Public Class DbExceptionEx
     ''' <summary>
     ''' A new list is built on each read.
     ''' </summary>
-    ReadOnly Property Errors As Generic.List(Of DbError)
+    ReadOnly Property Errors As System.Collections.Generic.List(Of DbError)
         Get
-            Dim ret As New Generic.List(Of DbError)
+            Dim ret As New System.Collections.Generic.List(Of DbError)
             Dim err As DbError
             Dim c As Integer
             Select Case DataProvider
@@ -79,14 +79,14 @@ Public Class DbExceptionEx
                         ret.Add(err)
                     Next
                 Case DataProviderType.PostgreSQL
-                    For c = 0 To PostEx.Errors.Count - 1
+                    For c = 0 To 0
                         err = New DbError
-                        err.Message = PostEx.Errors(c).Message
+                        err.Message = PostEx.Message
                         ' For PostgreSQL the code is likewise shared by all entries; SQLState
                         ' holds each error's own text.
-                        err.NativeError = PostEx.Code
+                        err.NativeError = If(TryCast(PostEx, PostgresException)?.SqlState, String.Empty)
                         err.Source = String.Empty
-                        err.SQLState = PostEx.Errors(c).ToString
+                        err.SQLState = PostEx.Message
                         ret.Add(err)
                     Next
                 Case DataProviderType.SQLite

@@ -610,6 +610,34 @@ Namespace Forms
       FormReadOnly
       FormReadWrite
       FormFullControl
+      ' The names the program's forms use for the same levels.
+      Nessuno = FormNoAccess
+      [ReadOnly] = FormReadOnly
+      Read = FormReadOnly
+      RO = FormReadOnly
+      View = FormReadOnly
+      OnlyView = FormReadOnly
+      Query = FormReadOnly
+      SelezioneDati = FormReadOnly
+      Write = FormReadWrite
+      OnlyIns = FormReadWrite
+      Operational = FormReadWrite
+    End Enum
+
+    ''' <summary>The status constants as the forms name them.</summary>
+    Public Enum FormStatus
+      Viewer = StatusRead
+      Delete = StatusRead
+      Insert = StatusNew
+      Modify = StatusModify
+    End Enum
+
+    Public Enum StatusEnum
+      None = StatusRead
+    End Enum
+
+    Public Enum Buttons
+      Find = IdFind
     End Enum
 
 #End Region

@@ -178,6 +178,36 @@ Public Class FrmBase
         End Get
     End Property
 
+    ''' <summary>
+    ''' The form's DBase (Records) under the names the forms use.
+    ''' </summary>
+    Protected Property rs() As DBase
+        Get
+            Return Records
+        End Get
+        Set(ByVal Value As DBase)
+            Records = Value
+        End Set
+    End Property
+
+    Protected Property RecordSet() As DBase
+        Get
+            Return Records
+        End Get
+        Set(ByVal Value As DBase)
+            Records = Value
+        End Set
+    End Property
+
+    Public Enum ModuleStatus
+        Insert = FormManager.StatusNew
+        Modify = FormManager.StatusModify
+    End Enum
+
+    Public Enum ToolbarButtonsIndex
+        Refresh = FormManager.IdRefresh
+    End Enum
+
     Public ReadOnly Property ResultSet() As DBase
         Get
             Return Records

@@ -5,6 +5,10 @@ Public Class FrmTool
 
     Public Event OnToolbarItemClicked As ToolbarItemClickedHandler
 
+    Public Enum ToolBarCommand
+        Refresh = FormManager.IdRefresh
+    End Enum
+
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -23,6 +23,8 @@ Public Class Report
     Public Enum DocOrientation
         Vertical
         Horizontal
+        Portrait = Vertical
+        Landscape = Horizontal
     End Enum
 
     '  Store an action to perform (action, string to print, x and y coords)
