@@ -51,7 +51,7 @@ Public Class CemeteryMapForm
 #Region " On Form Translate "
     Private Sub OnFormTranslate(ByRef senderControl As Control) Handles MyBase.OnTranslate
 
-        senderControl.Text = AppUtils.Translate(senderControl.Text)
+        senderControl.Text = AppHelper.Translate(senderControl.Text)
     End Sub
 #End Region
 
@@ -228,7 +228,7 @@ Public Class CemeteryMapForm
 
                 Dim oDb As New Digital.Database.DBase
                 oDb.Start(Digital.ApplicationData.DbEnv)
-                oDb.SQL("SELECT * FROM events_view WHERE " & AppUtils.AppPaths.RecordFilter)
+                oDb.SQL("SELECT * FROM events_view WHERE " & AppHelper.AppPaths.RecordFilter)
                 Dim TextBuffer As String = "Command,Year,Row,Position,Code,Situation,Width,Height,DeathPerson,InterventRow,InterventPosition,Row(Text),StartDate,EndDate,GraveName,TextRotation,DrawingRotation"
                 For I As Integer = 0 To oDb.Rows - 1
                     TextBuffer &= oDb.GetValue("Id_Record") & ","
@@ -241,7 +241,7 @@ Public Class CemeteryMapForm
                     sw.Close()
                     sw.Dispose()
                 End Using
-                AppUtils.ShowFormattedMessage("Database esportato nel file: {0}", MsgBoxStyle.Information, "Avviso", xPath)
+                AppHelper.ShowFormattedMessage("Database esportato nel file: {0}", MsgBoxStyle.Information, "Avviso", xPath)
 
         End Select
 
@@ -253,7 +253,7 @@ Public Class CemeteryMapForm
         ' Items 6, 7 and 8 work on the whole map and never read _SelectedCode, so only items 1 to
         ' 5 require a catalogued space (nonzero code) to be selected.
         If Not (Item = 6) And Not (Item = 7) And Not (Item = 8) AndAlso _SelectedCode = 0 Then
-            AppUtils.ShowFormattedMessage("Attenzione! Procedere prima alla catalogazione dello spazio selezionato.", MsgBoxStyle.Exclamation, "Avviso")
+            AppHelper.ShowFormattedMessage("Attenzione! Procedere prima alla catalogazione dello spazio selezionato.", MsgBoxStyle.Exclamation, "Avviso")
             Exit Sub
         End If
 
@@ -278,24 +278,24 @@ Public Class CemeteryMapForm
 
                 If CurrentId <> String.Empty Then
                     LoculoForm.CurrentCode = CurrentId
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), LoculoForm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), LoculoForm, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
+                    AppHelper.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
                 End If
             Case 2
                 'Modifica Inumazione
                 Dim InumazioneForm As ConfigurationForm = New ConfigurationForm
 
-                AppUtils.CloseChildForm(CType(Me.MdiParent, MainMdiForm), InumazioneForm.Name)
+                AppHelper.CloseChildForm(CType(Me.MdiParent, MainMdiForm), InumazioneForm.Name)
 
                 CurrentCommand = "SELECT Code FROM Tbl_Loculi WHERE RowNumber = " & _SelectedCode
                 CurrentId = Digital.Utils.Utils.GetItem(CurrentCommand)
 
                 If CurrentId <> String.Empty Then
                     InumazioneForm.CurrentInterment = CurrentId
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), InumazioneForm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), InumazioneForm, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
+                    AppHelper.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
                 End If
 
             Case 3
@@ -317,10 +317,10 @@ Public Class CemeteryMapForm
 
                     ' The child is found by name and cast to ConcessionListForm. The cast throws
                     ' if that name opens a form of another type.
-                    Dim DefuntiForm As ConcessionListForm = CType(AppUtils.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), "AnagraficaFromMapForm"), ConcessionListForm)
+                    Dim DefuntiForm As ConcessionListForm = CType(AppHelper.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), "AnagraficaFromMapForm"), ConcessionListForm)
                     DefuntiForm.Open(Me, CurrentId)
                 Else
-                    AppUtils.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
+                    AppHelper.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
                 End If
                 ' The connection is closed whether or not rows were found.
                 oDb.CloseDb()
@@ -330,7 +330,7 @@ Public Class CemeteryMapForm
                 'Modifica Ministri D'Anima
                 Dim MinistriFrom As New DataEntryForm4
 
-                AppUtils.CloseChildForm(CType(Me.MdiParent, MainMdiForm), MinistriFrom.Name)
+                AppHelper.CloseChildForm(CType(Me.MdiParent, MainMdiForm), MinistriFrom.Name)
 
                 CurrentCommand = "SELECT Code FROM Tbl_Loculi WHERE RowNumber = " & _SelectedCode
                 CurrentId = Digital.Utils.Utils.GetItem(CurrentCommand)
@@ -341,24 +341,24 @@ Public Class CemeteryMapForm
 
                 If CurrentId <> String.Empty Then
                     MinistriFrom.CurrentCode = CurrentId
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), MinistriFrom, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), MinistriFrom, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
+                    AppHelper.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
                 End If
             Case 5
                 'Modifica Concessioni
                 Dim ConcessioniFrom As New DetailForm
 
-                AppUtils.CloseChildForm(CType(Me.MdiParent, MainMdiForm), ConcessioniFrom.Name)
+                AppHelper.CloseChildForm(CType(Me.MdiParent, MainMdiForm), ConcessioniFrom.Name)
 
                 CurrentCommand = "SELECT Id_Concession FROM Events WHERE Id_Record = " & _SelectedCode
                 CurrentId = Digital.Utils.Utils.GetItem(CurrentCommand)
 
                 If CurrentId <> String.Empty Then
                     ConcessioniFrom.CurrentCode = CurrentId
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), ConcessioniFrom, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), ConcessioniFrom, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
+                    AppHelper.ShowFormattedMessage("Non è possibile accedere alla scheda selezionata", MsgBoxStyle.Exclamation, "Avviso")
                 End If
             Case 6
                 Dim oImage As Image = Map.GetMapImage()
@@ -373,7 +373,7 @@ Public Class CemeteryMapForm
                         ' A cancelled dialog leaves FileName empty, so no file is written.
                         If mydocpath <> String.Empty Then
                             oImage.Save(mydocpath)
-                            AppUtils.ShowFormattedMessage("Immagine salvata nel file: {0}", MsgBoxStyle.Information, "Mappa del Cimitero", mydocpath)
+                            AppHelper.ShowFormattedMessage("Immagine salvata nel file: {0}", MsgBoxStyle.Information, "Mappa del Cimitero", mydocpath)
                         End If
                         SaveFileDialog1.Dispose()
                     End With
@@ -394,7 +394,7 @@ Public Class CemeteryMapForm
                 If PrintDoc.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     Me.Doc.PrinterSettings = PrintDoc.PrinterSettings
                     Me.Doc.DefaultPageSettings.Landscape = True
-                    Me.Doc.DocumentName = AppUtils.Translate("Mappa del Cimitero")
+                    Me.Doc.DocumentName = AppHelper.Translate("Mappa del Cimitero")
                     Me.Doc.Print()
                 End If
                 PrintDoc.Dispose()
@@ -465,7 +465,7 @@ Public Class CemeteryMapForm
         ' The loop variable is typed ToolStripMenuItem, so adding a separator to EditMenu would
         ' make this cast fail.
         For Each xItem As System.Windows.Forms.ToolStripMenuItem In EditMenu.Items
-            xItem.Text = AppUtils.Translate(xItem.Text)
+            xItem.Text = AppHelper.Translate(xItem.Text)
         Next
 
     End Sub

@@ -23,7 +23,7 @@ Inherits Digital.Forms.FrmGraphics
     End Sub
     Private Sub ChartForm_OnTranslate(ByRef Ctrl As Control) Handles MyBase.OnTranslate
 
-        Ctrl.Text = AppUtils.Translate(Ctrl.Text)
+        Ctrl.Text = AppHelper.Translate(Ctrl.Text)
 
     End Sub
     Private Sub ChartForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -137,11 +137,11 @@ Inherits Digital.Forms.FrmGraphics
         Dim Query As String
 
         CurrDb.Start(Digital.ApplicationData.DbEnv)
-        Query = "SELECT ENTE FROM ENTE WHERE ID_ENTE=" & AppUtils.Settings.Number & " ORDER BY ENTE"
+        Query = "SELECT ENTE FROM ENTE WHERE ID_ENTE=" & AppHelper.Settings.Number & " ORDER BY ENTE"
         Ente = Utils.GetItem(Query)
         ' Without an organisation no filter is loaded and no chart is drawn.
         If Ente = String.Empty Then
-            AppUtils.ShowFormattedMessage("Non è possibile procedere, devi prima definire l'Ente di appartenenza", MsgBoxStyle.Exclamation, String.Empty, New String() {})
+            AppHelper.ShowFormattedMessage("Non è possibile procedere, devi prima definire l'Ente di appartenenza", MsgBoxStyle.Exclamation, String.Empty, New String() {})
             Exit Sub
         End If
         ' This is set before loading so the index changes below do not redraw. The single

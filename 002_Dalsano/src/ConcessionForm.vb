@@ -54,7 +54,7 @@ Public Class ConcessionForm
 
     Private Sub Translate(ByRef Ctrl As Control) Handles MyBase.OnTranslate
 
-        Ctrl.Text = AppUtils.Translate(Ctrl.Text)
+        Ctrl.Text = AppHelper.Translate(Ctrl.Text)
 
     End Sub
 
@@ -75,10 +75,10 @@ Public Class ConcessionForm
 
     Private Sub CustomPrepareToInsertModify(ByVal InsertModify As Boolean) Handles MyBase.OnInsertModifyData
         If InsertModify Then
-            NumberBox1.Value = AppUtils.GetNextSequence(Me.TableName)
+            NumberBox1.Value = AppHelper.GetNextSequence(Me.TableName)
 
             If Not SpecialCheckBox.Checked Then
-                ValueBox.Value = AppUtils.GetOrCreateId(CInt(NumberBox2.Value))
+                ValueBox.Value = AppHelper.GetOrCreateId(CInt(NumberBox2.Value))
             Else
                 'Azzera Nota
                 NumberBox2.Value = 0
@@ -91,7 +91,7 @@ Public Class ConcessionForm
             rs.SetValue("PROGRESSIVO", nroRiga)
             rs.SetValue("", IdConcessione)
 
-            SearchNumberBox.Value = AppUtils.GetNextNumber(CInt(YearSearchBox.Value), Me.TableName)
+            SearchNumberBox.Value = AppHelper.GetNextNumber(CInt(YearSearchBox.Value), Me.TableName)
         End If
     End Sub
 
@@ -201,7 +201,7 @@ Public Class ConcessionForm
 
         newfrm.PrintReport("Dalsano.lbx", IdConcessione, rs.GetValue("CODICE_402"))
 
-        AppUtils.ShowFormDialog(newfrm)
+        AppHelper.ShowFormDialog(newfrm)
     End Sub
 
     Private Sub RecoverIndicators(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceButton.Click
@@ -210,11 +210,11 @@ Public Class ConcessionForm
         Dim Number As Int32
         Dim aSql As String
 
-        If AppUtils.ShowFormattedMessage(Message & Today.Year & "", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text, New String() {}) = MsgBoxResult.No Then
+        If AppHelper.ShowFormattedMessage(Message & Today.Year & "", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, Me.Text, New String() {}) = MsgBoxResult.No Then
             Exit Sub
         End If
 
-        Number = AppUtils.GetOrCreateId(Today.Year)
+        Number = AppHelper.GetOrCreateId(Today.Year)
 
         aSql = "" & Today.Year & "" & Number.ToString() & "" & rs.GetValue("CODICE_402")
 
@@ -229,7 +229,7 @@ Public Class ConcessionForm
 
     Private Sub OpenLink(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
-        Dim frm As ConcessionListForm = CType(AppUtils.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), ""), ConcessionListForm)
+        Dim frm As ConcessionListForm = CType(AppHelper.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), ""), ConcessionListForm)
         frm.Open(Me, LinkLabel1.Text)
 
     End Sub

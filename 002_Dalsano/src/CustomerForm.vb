@@ -30,7 +30,7 @@ Public Class CustomerForm
     End Sub
 
     Private Sub AssignListViewEvt(ByRef ctrl As Control) Handles Me.OnTranslate
-        ctrl.Text = AppUtils.Translate(ctrl.Text)
+        ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
 
     Private Sub FilterQuery(ByRef sql As String) Handles Me.OnCustomInit
@@ -44,12 +44,12 @@ Public Class CustomerForm
         Dim sql As String = "SELECT COUNT(*) FROM T021CHIUSURE WHERE CODE = " & rs.GetValue("CODE")
         rows = Digital.Utils.Utils.GetItem(sql)
         If rows > 0 Then
-            Dim res As MsgBoxResult = AppUtils.ShowFormattedMessage("Cancellare tutti i record figli correlati?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Dalsano", New String() {})
+            Dim res As MsgBoxResult = AppHelper.ShowFormattedMessage("Cancellare tutti i record figli correlati?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Dalsano", New String() {})
             ' Answering No cancels the whole delete, so the closure stays along with its children.
             If res = MsgBoxResult.No Then cancelled = True : Exit Sub
             ' Costs and materials are both keyed by the closure's CODE and are removed before the
             ' closure itself.
-            sql = "DELETE FROM T036COSTI WHERE CODE = " & rs.GetValue("CODE") & ResourceStrings.Resolve(-1070174640)
+            sql = "DELETE FROM T036COSTI WHERE CODE = " & rs.GetValue("CODE") & StringTable.Resolve(-1070174640)
             Digital.Utils.Utils.ExecuteQuery(sql)
             sql = "DELETE FROM T035MATERIALI WHERE CODE = " & rs.GetValue("CODE")
             Digital.Utils.Utils.ExecuteQuery(sql)
@@ -64,7 +64,7 @@ Public Class CustomerForm
         If IsNew = True Then
             ' The next sequence value for this table replaces the -1 placeholder set in
             ' Table_Load.
-            MasterCtrl.CODE.Value = AppUtils.GetNextSequence(Me.TableName)
+            MasterCtrl.CODE.Value = AppHelper.GetNextSequence(Me.TableName)
             MasterCtrl.UpdateValues()
         End If
     End Sub
@@ -98,7 +98,7 @@ Public Class CustomerForm
         frmp.Tag = Me
         frmp.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         frmp.PrintReport("P028CHIUSURE", rs.GetValue("CODE"))
-        AppUtils.ShowFormDialog(frmp)
+        AppHelper.ShowFormDialog(frmp)
     End Sub
     ''' <summary>
     ''' Analisi dei materiali
@@ -107,18 +107,18 @@ Public Class CustomerForm
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' A non-zero Status means there are unsaved edits. The analysis form receives only the
         ' code of the current record.
-        If Status <> 0 Then AppUtils.ShowFormattedMessage("Prima di eseguire l'operazione è necessario salvare le modifiche.", MsgBoxStyle.Information, "Dalsano", New String() {}) : Exit Sub
+        If Status <> 0 Then AppHelper.ShowFormattedMessage("Prima di eseguire l'operazione è necessario salvare le modifiche.", MsgBoxStyle.Information, "Dalsano", New String() {}) : Exit Sub
 
-        If rs.Rows = 0 Then AppUtils.ShowFormattedMessage("Inserire o selezionare almeno un record prima di continuare.", MsgBoxStyle.Information, "Dalsano", New String() {}) : Exit Sub
+        If rs.Rows = 0 Then AppHelper.ShowFormattedMessage("Inserire o selezionare almeno un record prima di continuare.", MsgBoxStyle.Information, "Dalsano", New String() {}) : Exit Sub
 
         Dim frm430 As New DocumentDetailForm
         frm430.DocCode = rs.GetValue("CODE")
         frm430.FrmCaller = Me.Name
-        AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), frm430, False)
+        AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), frm430, False)
     End Sub
 
     Private Sub AssignColumnText(ByRef col As ColumnHeader) Handles ListView1.OnColumnAdding, ListView2.OnColumnAdding
-        AppUtils.ApplyHeaderSettings(col)
+        AppHelper.ApplyHeaderSettings(col)
     End Sub
 
     Private Sub LoadCurrentData()

@@ -35,7 +35,7 @@ Public Class DocumentSearchForm
 
 #Region " EventHandler "
     Private Sub DocumentSearchForm_OnTranslate(ByRef sender As Control) Handles Me.OnTranslate
-        sender.Text = AppUtils.Translate(sender.Text)
+        sender.Text = AppHelper.Translate(sender.Text)
     End Sub
 
     Private Sub DocumentSearchForm_OnCustomInit(ByRef QueryText As String) Handles Me.OnCustomInit
@@ -59,7 +59,7 @@ Public Class DocumentSearchForm
         If IsInsert Then
             ' New records take the next sequence value for the table before the control suggests
             ' the rest.
-            MasterCtrl.TextBox1.Value = AppUtils.GetNextSequence(TableName)
+            MasterCtrl.TextBox1.Value = AppHelper.GetNextSequence(TableName)
             MasterCtrl.SuggestData()
         End If
     End Sub
@@ -109,27 +109,27 @@ Public Class DocumentSearchForm
         frm.Tag = Me
         frm.FormBorderStyle = FormBorderStyle.Sizable
         frm.PrintReport("Frm406.PrescriberReportDefinitionFile.Text", rs.GetValue("OPN_NDOC"))
-        AppUtils.ShowFormDialog(frm)
+        AppHelper.ShowFormDialog(frm)
     End Sub
 
     Private Sub OpenButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenButton.Click
         ' Opening the detail form is refused while the form is in any status other than None.
         If (Me.Status <> FormManager.StatusEnum.None) Then
-            AppUtils.ShowFormattedMessage("Completare la modifica corrente prima di proseguire.", MsgBoxStyle.Information, "Avviso!", New String() {})
+            AppHelper.ShowFormattedMessage("Completare la modifica corrente prima di proseguire.", MsgBoxStyle.Information, "Avviso!", New String() {})
             Exit Sub
         End If
         If (rs.Rows = 0) Then
-            AppUtils.ShowFormattedMessage("Selezionare il record da movimentare prima di proseguire.", MsgBoxStyle.Information, "Avviso!", New String() {})
+            AppHelper.ShowFormattedMessage("Selezionare il record da movimentare prima di proseguire.", MsgBoxStyle.Information, "Avviso!", New String() {})
             Exit Sub
         End If
         Dim Frm As New DocumentDetailForm
         Frm.DocCode = rs.GetValue("OPN_NDOC")
         Frm.FrmCaller = Me.Name
-        AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), Frm, False)
+        AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), Frm, False)
     End Sub
 
     Private Sub Lv_ColumnAdding(ByRef sender As ColumnHeader) Handles SummaryList.OnColumnAdding, HistoryList.OnColumnAdding
-        AppUtils.ApplyHeaderSettings(sender)
+        AppHelper.ApplyHeaderSettings(sender)
     End Sub
 
 #End Region

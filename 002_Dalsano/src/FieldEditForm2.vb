@@ -10,7 +10,7 @@ Public Class FieldEditForm2
     Private Sub InsertModifyData(ByVal IsInsert As Boolean) Handles MyBase.OnInsertModifyData
         If IsInsert Then
             ' Only inserts take a new number from the table sequence; edits keep the existing key.
-            IdBox.Value = CStr(AppUtils.GetNextSequence(TableName))
+            IdBox.Value = CStr(AppHelper.GetNextSequence(TableName))
         End If
     End Sub
 
@@ -23,17 +23,17 @@ Public Class FieldEditForm2
 
     Private Sub SetControls() Handles MyBase.OnSetControls
         '<SetComboItems AutoGeneration="On">
-        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("LBLYES"), "1"))
-        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("LBLNO"), "0"))
-        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("LBLCHOICE"), "Scelta 1"))
-        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("LBLCHOICE"), "Scelta 2"))
-        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("LBLCHOICE"), "Scelta 3"))
+        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("LBLYES"), "1"))
+        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("LBLNO"), "0"))
+        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("LBLCHOICE"), "Scelta 1"))
+        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("LBLCHOICE"), "Scelta 2"))
+        TypeCombo.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("LBLCHOICE"), "Scelta 3"))
         '</SetComboItems>
     End Sub
 
     Private Sub Translate(ByRef c As Control) Handles MyBase.OnTranslate
         ' The caption set in the designer is the translation key.
-        c.Text = AppUtils.Translate(c.Text)
+        c.Text = AppHelper.Translate(c.Text)
     End Sub
 
 End Class

@@ -8,7 +8,7 @@ Public Class Frm433
 
     Private Sub Translate(ByRef Control As System.Windows.Forms.Control) Handles MyBase.OnTranslate
         'translate not automatic vb.net control
-        Control.Text = AppUtils.Translate(Control.Text)
+        Control.Text = AppHelper.Translate(Control.Text)
     End Sub
     Public Sub New()
 

@@ -25,7 +25,7 @@ Partial Public Class Frm801
   End Sub
 
   Private Sub TranslateControl(ByRef Ctrl As Control) Handles MyBase.OnTranslate
-    Ctrl.Text = AppUtils.Translate(Ctrl.Text)
+    Ctrl.Text = AppHelper.Translate(Ctrl.Text)
   End Sub
 
   Private Sub Frm801_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -48,9 +48,9 @@ Partial Public Class Frm801
       IdRecord = Me.Grid.SelectedRows(0).Cells("IdRecord").Value.ToString
 
       dlg.IdRecord = IdRecord
-      AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), dlg, False)
+      AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), dlg, False)
     Else
-      AppUtils.ShowFormattedMessage("Scegliere un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Scegliere un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
     End If
   End Sub
 
@@ -65,11 +65,11 @@ Partial Public Class Frm801
     ' selection dialog and goes straight to the "Excel" case.
     ExportType = sender.Tag
     If ExportType = "Stampa" And AccessType = FormManager.FormAccess.View Then
-      AppUtils.ShowFormattedMessage("Il processo automatico non è accessibile in modalità Visualizzazione", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Il processo automatico non è accessibile in modalità Visualizzazione", MsgBoxStyle.Exclamation, "Attenzione")
       Exit Sub
     End If
     If Grid.SelectedRows.Count = 0 Then
-      AppUtils.ShowFormattedMessage("Scegliere almeno un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Scegliere almeno un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
       Exit Sub
     End If
     Dim ExportSelection As CodeSelectionDialog
@@ -115,11 +115,11 @@ Partial Public Class Frm801
         ListForm = New InvoicePrintForm
         ListForm.PrintType = "Stampa"
         ListForm.Selection = IdList
-        AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), ListForm, False)
+        AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), ListForm, False)
     End Select
     Me.Bar.Visible = False
     If ErrorLog <> String.Empty Then
-      AppUtils.ShowFormattedMessage(ErrorLog, MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage(ErrorLog, MsgBoxStyle.Exclamation, "Attenzione")
     End If
   End Sub
 
@@ -129,22 +129,22 @@ Partial Public Class Frm801
       Dim dlg As New DetailForm
       IdRecord = Grid.SelectedRows(0).Cells("NumeroCommessa").Value
       dlg.CurrentCode = IdRecord
-      AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), dlg, False)
+      AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), dlg, False)
     Else
-      AppUtils.ShowFormattedMessage("Scegliere un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Scegliere un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
     End If
   End Sub
 
   Private Sub ButtonModify_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExtraButton.Click
     'Escludo la modifica
     If AccessType = FormManager.FormAccess.View Then
-      AppUtils.ShowFormattedMessage("Il processo automatico non è accessibile in modalità Visualizzazione", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Il processo automatico non è accessibile in modalità Visualizzazione", MsgBoxStyle.Exclamation, "Attenzione")
       Exit Sub
     End If
 
     'Determino la selezione eseguita
     If Me.Grid.SelectedRows.Count = 0 Then
-      AppUtils.ShowFormattedMessage("Scegliere almeno un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Scegliere almeno un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
       Exit Sub
     End If
 
@@ -238,12 +238,12 @@ Partial Public Class Frm801
 
     'Controllo che venga selezionato almento 1 ordine
     If Me.Grid.Rows.Count = 0 Then
-      AppUtils.ShowFormattedMessage("Scegliere almeno un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Scegliere almeno un ordine dalla griglia", MsgBoxStyle.Exclamation, "Attenzione")
       Exit Sub
     End If
 
     'Chiedo la conferma prima di procedere alla generazione.
-    If AppUtils.ShowFormattedMessage("Confermi la generazione degli ordini da produzione per i " & Customer.ToString & " clienti selezionati ?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Attenzione") = MsgBoxResult.No Then
+    If AppHelper.ShowFormattedMessage("Confermi la generazione degli ordini da produzione per i " & Customer.ToString & " clienti selezionati ?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Attenzione") = MsgBoxResult.No Then
       Exit Sub
     End If
 
@@ -255,9 +255,9 @@ Partial Public Class Frm801
     cn = New Database.DBase
     cn.Start(ApplicationData.DbEnv)
     Year = Dlg.YearSelected
-    OrderAdd = AppUtils.GetOrCreateId(Year)
+    OrderAdd = AppHelper.GetOrCreateId(Year)
     RepeatYear = Dlg.YearSelected
-    MaxRelease = AppUtils.GetNextNumber(RepeatYear, "Ordini")
+    MaxRelease = AppHelper.GetNextNumber(RepeatYear, "Ordini")
 
     StrSql = ""
     RecordId = Utils.CIntEx(Utils.GetItem(StrSql))
@@ -266,7 +266,7 @@ Partial Public Class Frm801
     StrSql = "DELETE FROM Ordini WHERE Ordini.idRecord IS NOT null"
     cn.SQL(StrSql)
 
-    Me.GraphicLabel2.Text = AppUtils.Translate("Ricerca dati da esportare")
+    Me.GraphicLabel2.Text = AppHelper.Translate("Ricerca dati da esportare")
     Application.DoEvents()
     Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
@@ -332,7 +332,7 @@ Partial Public Class Frm801
 
       'Aggiornamento record
       Dt.MoveNext()
-      Me.GraphicLabel2.Text = AppUtils.Translate("Trattamento record @N del totale di @M").Replace("@N", Index.ToString).Replace("@M", Dt.Rows.ToString)
+      Me.GraphicLabel2.Text = AppHelper.Translate("Trattamento record @N del totale di @M").Replace("@N", Index.ToString).Replace("@M", Dt.Rows.ToString)
       Application.DoEvents()
     Next
     'Aggiorno il soggetto responsabile 
@@ -341,9 +341,9 @@ Partial Public Class Frm801
 
     Me.Cursor = System.Windows.Forms.Cursors.Arrow
     If NoDateReq = False Then
-      AppUtils.ShowFormattedMessage("Creati @N nuovi ordini da produzione a partire dall'ordine @M per l'anno @Y", MsgBoxStyle.Information, "Attenzione", CStr(Dt.Rows), ", ", CStr(OrderAdd + Index - 1), Year.ToString)
+      AppHelper.ShowFormattedMessage("Creati @N nuovi ordini da produzione a partire dall'ordine @M per l'anno @Y", MsgBoxStyle.Information, "Attenzione", CStr(Dt.Rows), ", ", CStr(OrderAdd + Index - 1), Year.ToString)
     Else
-      AppUtils.ShowFormattedMessage("Creati @N nuovi ordini da produzione a partire dall'ordine @M per l'anno @Y dei quali @L senza data precisa", MsgBoxStyle.Information, "Attenzione", CStr(Dt.Rows), ", ", CStr(OrderAdd + Index - 1), Year.ToString, ", ")
+      AppHelper.ShowFormattedMessage("Creati @N nuovi ordini da produzione a partire dall'ordine @M per l'anno @Y dei quali @L senza data precisa", MsgBoxStyle.Information, "Attenzione", CStr(Dt.Rows), ", ", CStr(OrderAdd + Index - 1), Year.ToString, ", ")
     End If
     Me.GraphicLabel2.Text = String.Empty
   End Sub
@@ -380,10 +380,10 @@ Partial Public Class Frm801
 
       Else
         Cursor.Current = Cursors.Arrow
-        AppUtils.ShowFormattedMessage("Impossibile esportare il risultato della ricerca in Excel", MsgBoxStyle.Exclamation, "Windows Excel")
+        AppHelper.ShowFormattedMessage("Impossibile esportare il risultato della ricerca in Excel", MsgBoxStyle.Exclamation, "Windows Excel")
       End If
     Else
-      AppUtils.ShowFormattedMessage("Non vi sono dati contenuti nella griglia da esportare", MsgBoxStyle.Exclamation, "Attenzione")
+      AppHelper.ShowFormattedMessage("Non vi sono dati contenuti nella griglia da esportare", MsgBoxStyle.Exclamation, "Attenzione")
     End If
   End Sub
 
@@ -457,7 +457,7 @@ Partial Public Class Frm801
     StrSql &= " ORDER BY Ordini.IDRecord"
 
     Dt.SQL(StrSql)
-    AppUtils.LoadGridFromDatabase(Grid, Dt)
+    AppHelper.LoadGridFromDatabase(Grid, Dt)
     Me.GraphicLabel2.Text = Dt.Rows & " trovati"
     ' The total is shown with thousands grouping and two decimals in the current culture. For
     ' example, 12345.6 appears as "12.345,60" under Italian settings.
@@ -477,15 +477,15 @@ Partial Public Class Frm801
     ' ComboBox1 must hold at least two items after LoadData.
     ComboBox1.SelectedIndex = 1
 
-    Me.ComboBox2.Items.Add(New ItemObject(AppUtils.Translate("Tutti"), "Manuale"))
-    Me.ComboBox2.Items.Add(New ItemObject(AppUtils.Translate("Commessa ClipLab"), "Commessa ClipLab"))
-    Me.ComboBox2.Items.Add(New ItemObject(AppUtils.Translate("<vuoto>"), String.Empty))
+    Me.ComboBox2.Items.Add(New ItemObject(AppHelper.Translate("Tutti"), "Manuale"))
+    Me.ComboBox2.Items.Add(New ItemObject(AppHelper.Translate("Commessa ClipLab"), "Commessa ClipLab"))
+    Me.ComboBox2.Items.Add(New ItemObject(AppHelper.Translate("<vuoto>"), String.Empty))
     Me.ComboBox2.SelectedIndex = 0
     ' An item with an empty value adds no condition in FindButton_Click, so index 0 of ComboBox3
     ' means no filter.
-    Me.ComboBox3.Items.Add(New ItemObject(AppUtils.Translate("<Tutti>"), String.Empty))
-    Me.ComboBox3.Items.Add(New ItemObject(AppUtils.Translate("Attivi"), "Manuale"))
-    Me.ComboBox3.Items.Add(New ItemObject(AppUtils.Translate("Passivi"), "Commessa ClipLab"))
+    Me.ComboBox3.Items.Add(New ItemObject(AppHelper.Translate("<Tutti>"), String.Empty))
+    Me.ComboBox3.Items.Add(New ItemObject(AppHelper.Translate("Attivi"), "Manuale"))
+    Me.ComboBox3.Items.Add(New ItemObject(AppHelper.Translate("Passivi"), "Commessa ClipLab"))
     Me.ComboBox3.SelectedIndex = 0
     For Each Ctrl As Control In CtrlList
       If TypeOf Ctrl Is Digital.Controls.DateBox Then

@@ -18,7 +18,7 @@ Public Class FrmDemo
         InitializeComponent()
     End Sub
     Private Sub FrmDemo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AppUtils.TranslateForm(Me)
+        AppHelper.TranslateForm(Me)
         HardDisk = MyLicense.GetCryptData
         SerialBox.Text = HardDisk
     End Sub
@@ -29,23 +29,23 @@ Public Class FrmDemo
     Private Sub HandleActivateButton(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActivateButton.Click
         Me.NameBox.Text = Me.NameBox.Text.Trim
         If Me.NameBox.Text = String.Empty Then
-            AppUtils.ShowFormattedMessage("Bitte geben Sie einen vollständigen Nachnamen ein! ", MsgBoxStyle.Exclamation, Me.Text)
+            AppHelper.ShowFormattedMessage("Bitte geben Sie einen vollständigen Nachnamen ein! ", MsgBoxStyle.Exclamation, Me.Text)
             Me.NameBox.Focus()
             Exit Sub
         End If
         Me.CompanyBox.Text = Me.CompanyBox.Text.Trim
         If Me.CompanyBox.Text = String.Empty Then
-            AppUtils.ShowFormattedMessage("Bitte geben Sie einen vollständigen Firmennamen ein! ", MsgBoxStyle.Exclamation, Me.Text)
+            AppHelper.ShowFormattedMessage("Bitte geben Sie einen vollständigen Firmennamen ein! ", MsgBoxStyle.Exclamation, Me.Text)
             Me.CompanyBox.Focus()
             Exit Sub
         End If
         Me.EmailBox.Text = Me.EmailBox.Text.Trim.ToLower
         If Me.EmailBox.Text = String.Empty Then
-            AppUtils.ShowFormattedMessage("Bitte geben Sie eine gültige Email Adresse ein!", MsgBoxStyle.Exclamation, Me.Text)
+            AppHelper.ShowFormattedMessage("Bitte geben Sie eine gültige Email Adresse ein!", MsgBoxStyle.Exclamation, Me.Text)
             EmailBox.Focus()
             Exit Sub
         ElseIf Not MyLicense.IsValidEmail(EmailBox.Text) Then
-            AppUtils.ShowFormattedMessage("Ungültige Email Adresse. ", MsgBoxStyle.Exclamation, Me.Text)
+            AppHelper.ShowFormattedMessage("Ungültige Email Adresse. ", MsgBoxStyle.Exclamation, Me.Text)
             EmailBox.Focus()
             Exit Sub
         End If
@@ -53,7 +53,7 @@ Public Class FrmDemo
         Dim Str As String = SecurityLicense(Me.NameBox.Text, Me.CompanyBox.Text, Me.EmailBox.Text, Me.HardDisk)
         If Str.StartsWith("Ihr Lizenzcode") Then
             Me.LicenseBox.Text = Str.Split(vbCrLf)(1).Trim
-            Using sw As New System.IO.StreamWriter(AppUtils.AppPaths.ApplicationPath + "\DigitalLic.dll")
+            Using sw As New System.IO.StreamWriter(AppHelper.AppPaths.ApplicationPath + "\DigitalLic.dll")
                 sw.WriteLine(Me.NameBox.Text)
                 sw.WriteLine(Me.CompanyBox.Text)
                 sw.WriteLine(Me.EmailBox.Text)
@@ -62,7 +62,7 @@ Public Class FrmDemo
             End Using
             Call HandleGOButton(Me.OkButton, Nothing)
         Else
-            AppUtils.ShowFormattedMessage("Die Aktivierung ist fehlgeschlagen.", MsgBoxStyle.Exclamation, "Aktivierung")
+            AppHelper.ShowFormattedMessage("Die Aktivierung ist fehlgeschlagen.", MsgBoxStyle.Exclamation, "Aktivierung")
         End If
 
     End Sub
@@ -74,7 +74,7 @@ Public Class FrmDemo
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            AppUtils.ShowFormattedMessage("Der Lizenzkey bzw. Demo Key ist ungültig", MsgBoxStyle.Critical, "Inaktivierte Kopie")
+            AppHelper.ShowFormattedMessage("Der Lizenzkey bzw. Demo Key ist ungültig", MsgBoxStyle.Critical, "Inaktivierte Kopie")
             LicenseBox.Text = String.Empty
 
         End If

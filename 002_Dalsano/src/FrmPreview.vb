@@ -27,7 +27,7 @@ Public Class FrmPreview
     End Sub
 
     Private Sub FrmPreview_OnTranslate(ByRef root As Control) Handles MyBase.OnTranslate
-        root.Text = AppUtils.Translate(root.Text)
+        root.Text = AppHelper.Translate(root.Text)
     End Sub
 
     Private Sub FrmPreview_OnButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.OnButtonClick
@@ -71,7 +71,7 @@ Public Class FrmPreview
 
         Tb = Me.CodeComboBox.SelectedItem
         If Tb.Text = String.Empty Then
-            AppUtils.ShowFormattedMessage("Occorre selezionare un documento", MsgBoxStyle.Exclamation, "Compilazione file")
+            AppHelper.ShowFormattedMessage("Occorre selezionare un documento", MsgBoxStyle.Exclamation, "Compilazione file")
             Exit Sub
         End If
 
@@ -113,7 +113,7 @@ Public Class FrmPreview
 
         Db.SQL(sqlstr)
         If Db.Rows = 0 Then
-            AppUtils.ShowFormattedMessage("Non è stato trovato nessun modello!", MsgBoxStyle.Exclamation, "Compilazione file")
+            AppHelper.ShowFormattedMessage("Non è stato trovato nessun modello!", MsgBoxStyle.Exclamation, "Compilazione file")
             Windows.Forms.Cursor.Current = Cursors.Arrow
             Exit Sub
         End If
@@ -121,7 +121,7 @@ Public Class FrmPreview
 
         If Not pagePath = "Unknown" Then
 
-            pageContent = oDoc.ReadFileText(AppUtils.Settings.FBPath & "\" & pagePath)
+            pageContent = oDoc.ReadFileText(AppHelper.Settings.FBPath & "\" & pagePath)
 
             If Not pageContent = String.Empty Then
 
@@ -155,7 +155,7 @@ Public Class FrmPreview
         Windows.Forms.Cursor.Current = Cursors.Arrow
 
         If Not oDoc.GetMissingFields() = String.Empty Then
-            AppUtils.ShowFormattedMessage("oDoc", MsgBoxStyle.Exclamation, "Compilazione file", "Messaggi: " & vbCrLf & oDoc.GetMissingFields())
+            AppHelper.ShowFormattedMessage("oDoc", MsgBoxStyle.Exclamation, "Compilazione file", "Messaggi: " & vbCrLf & oDoc.GetMissingFields())
             Windows.Forms.Clipboard.SetText(oDoc.GetMissingFields())
         End If
 
@@ -170,7 +170,7 @@ Public Class FrmPreview
         Dim rstr As String
         Dim str As String
 
-        sqlstr = "Select filepath, descrizione from ml_tipogruppidoc where codice = " & AppUtils.Settings.q_Like_String & "'"
+        sqlstr = "Select filepath, descrizione from ml_tipogruppidoc where codice = " & AppHelper.Settings.q_Like_String & "'"
         str = Digital.Utils.Utils.GetItem(sqlstr)
         rstr = ""
         For Each st As String In Sector.Split(",")

@@ -24,14 +24,14 @@ Public Class ItemBrowserForm
     End Sub
 
     Private Sub Translate(ByRef ctr As System.Windows.Forms.Control) Handles MyBase.OnTranslate
-        ctr.Text = AppUtils.Translate(ctr.Text)
+        ctr.Text = AppHelper.Translate(ctr.Text)
 
     End Sub
 
     Private Sub InsertModifyData(ByVal IsNew As Boolean) Handles MyBase.OnInsertModifyData
 
         If IsNew Then
-            Me.NumberBox1.Value = AppUtils.GetNextSequence(TableName)
+            Me.NumberBox1.Value = AppHelper.GetNextSequence(TableName)
         End If
 
     End Sub
@@ -90,7 +90,7 @@ Public Class ItemBrowserForm
 
         ' The button's Tag holds the name of the form to open. The cast throws if the parent form
         ' is not a MainMdiForm.
-        AppUtils.OpenChildFormByName(CType(Me.ParentForm, MainMdiForm), CStr(CType(sender, Button).Tag))
+        AppHelper.OpenChildFormByName(CType(Me.ParentForm, MainMdiForm), CStr(CType(sender, Button).Tag))
 
     End Sub
 
@@ -108,7 +108,7 @@ Public Class ItemBrowserForm
         ' Cleared first so a reload does not stack a second root node.
         Me.TreeView1.Nodes.Clear()
 
-        t1Node.Text = AppUtils.Translate("DATI RAMI IMPOSTATI")
+        t1Node.Text = AppHelper.Translate("DATI RAMI IMPOSTATI")
 
         For Each rw In ds.Tables(0).Rows
             t2Node = New TreeNode
@@ -132,7 +132,7 @@ Public Class ItemBrowserForm
     End Sub
 
     Private Sub Ridim(ByRef sender As System.Windows.Forms.ColumnHeader) Handles ListView1.OnColumnAdding
-        AppUtils.ApplyHeaderSettings(sender)
+        AppHelper.ApplyHeaderSettings(sender)
     End Sub
 #End Region
 

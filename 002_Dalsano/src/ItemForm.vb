@@ -35,7 +35,7 @@ Public Class ItemForm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub FrmTranslate(ByRef e As Control) Handles MyBase.OnTranslate
-        e.Text = AppUtils.Translate(e.Text)
+        e.Text = AppHelper.Translate(e.Text)
     End Sub
 
 #End Region
@@ -53,7 +53,7 @@ Public Class ItemForm
 
             ' Only when the flag is true is the -1 placeholder from FrmNewData replaced by the
             ' next sequence value for XPEGM.
-            CodeBox.Value = CStr(AppUtils.GetNextSequence(Me.TableName))
+            CodeBox.Value = CStr(AppHelper.GetNextSequence(Me.TableName))
 
         End If
 
@@ -160,7 +160,7 @@ Public Class ItemForm
         Select Case Status
             Case Digital.Forms.FormManager.FormStatus.Viewer, Digital.Forms.FormManager.FormStatus.Delete
                 Dim MyFrm107 As New DataEntryForm
-                AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), MyFrm107, False)
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), MyFrm107, False)
             Case Digital.Forms.FormManager.FormStatus.Insert, Digital.Forms.FormManager.FormStatus.Modify
                 Using MyFrm107 As New DataEntryForm
                     MyFrm107.FormBorderStyle = FormBorderStyle.Fixed3D
@@ -235,9 +235,9 @@ Public Class ItemForm
         MyCommand = "INSERT INTO Tipo_modello (Intervento, Descrizione) VALUES('" & Replace(RecordSet.GetValue("Descrizione"), "'", "''") & "', '" & Replace(newDesc, "'", "''") & "')"
         MyDbase.Execute(MyCommand)
         If MyDbase.LastErrorMsg = String.Empty Then
-            AppUtils.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato aggiornato a " & newDesc, MsgBoxStyle.Information, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato aggiornato a " & newDesc, MsgBoxStyle.Information, Me.Text, New String() {})
         Else
-            AppUtils.ShowFormattedMessage("Si è verificato un errore durante l'aggiornamento dell'intervento N°" & MyDbase.LastErrorMsg, MsgBoxStyle.Critical, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Si è verificato un errore durante l'aggiornamento dell'intervento N°" & MyDbase.LastErrorMsg, MsgBoxStyle.Critical, Me.Text, New String() {})
         End If
         ' The connection is closed whether the command succeeded or failed.
         MyDbase.CloseDb()
@@ -260,9 +260,9 @@ Public Class ItemForm
         MyCommand = "UPDATE Tipo_modello SET Descrizione = REPLACE(Descrizione, '" & Replace(RecordSet.GetValue("Descrizione"), "'", "''") & "', '" & Replace(newDesc, "'", "''") & "')"
         MyDbase.Execute(MyCommand)
         If MyDbase.LastErrorMsg = String.Empty Then
-            AppUtils.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato aggiornato a " & newDesc, MsgBoxStyle.Information, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato aggiornato a " & newDesc, MsgBoxStyle.Information, Me.Text, New String() {})
         Else
-            AppUtils.ShowFormattedMessage("Si è verificato un errore durante l'aggiornamento del tipo modello N°" & MyDbase.LastErrorMsg, MsgBoxStyle.Critical, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Si è verificato un errore durante l'aggiornamento del tipo modello N°" & MyDbase.LastErrorMsg, MsgBoxStyle.Critical, Me.Text, New String() {})
         End If
         MyDbase.CloseDb()
 
@@ -278,14 +278,14 @@ Public Class ItemForm
         Msg = "Il tipo modello verrà eliminato da tutti gli elementi a cui è stato associato, ciascun elemento assumerà il tipo <NESSUNO> e potra quindi essere riassegnato." & vbCrLf _
             & "Vuoi eliminare il tipo modello N°" & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & "?"
 
-        If AppUtils.ShowFormattedMessage(Msg, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Me.Text, New String() {}) = MsgBoxResult.No Then
+        If AppHelper.ShowFormattedMessage(Msg, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, Me.Text, New String() {}) = MsgBoxResult.No Then
             Exit Sub
         End If
         Dim MyCode As Long
         ' The record's Descrizione must parse as a whole number; "12" gives "WHERE Codice = 12",
         ' while text shows an error and skips the database.
         If Not Long.TryParse(RecordSet.GetValue("Descrizione"), System.Globalization.NumberStyles.Integer, System.Globalization.CultureInfo.InvariantCulture, MyCode) Then
-            AppUtils.ShowFormattedMessage("Si è verificato un errore durante la cancellazione del tipo modello N°" & RecordSet.GetValue("Descrizione"), MsgBoxStyle.Critical, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Si è verificato un errore durante la cancellazione del tipo modello N°" & RecordSet.GetValue("Descrizione"), MsgBoxStyle.Critical, Me.Text, New String() {})
             Exit Sub
         End If
         Dim MyDbase As New DBase
@@ -296,9 +296,9 @@ Public Class ItemForm
         MyDbase.Execute(MyCommand)
 
         If MyDbase.LastErrorMsg = String.Empty Then
-            AppUtils.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato eliminato. Aggiorna le intestazioni della griglia per visualizzare le modifiche.", MsgBoxStyle.Information, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato eliminato. Aggiorna le intestazioni della griglia per visualizzare le modifiche.", MsgBoxStyle.Information, Me.Text, New String() {})
         Else
-            AppUtils.ShowFormattedMessage("Si è verificato un errore durante la cancellazione del tipo modello N°" & MyDbase.LastErrorMsg, MsgBoxStyle.Critical, Me.Text, New String() {})
+            AppHelper.ShowFormattedMessage("Si è verificato un errore durante la cancellazione del tipo modello N°" & MyDbase.LastErrorMsg, MsgBoxStyle.Critical, Me.Text, New String() {})
         End If
         MyDbase.CloseDb()
 

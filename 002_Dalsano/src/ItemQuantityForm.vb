@@ -42,7 +42,7 @@ Public Class ItemQuantityForm
         ' Must run after IdOp and IdDoc are read, because the ListView1 query embeds them.
         RefreshList()
 
-        AppUtils.TranslateForm(Me)
+        AppHelper.TranslateForm(Me)
 
     End Sub
 
@@ -93,7 +93,7 @@ Public Class ItemQuantityForm
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         'controlla se vi sono elementi selezionati nella lista
         If ListView1.ListView.SelectedItems.Count = 0 Then
-            AppUtils.ShowFormattedMessage("Selezionare un elemento", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
+            AppHelper.ShowFormattedMessage("Selezionare un elemento", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
         Else
 
 
@@ -116,7 +116,7 @@ Public Class ItemQuantityForm
     Private Sub RemoveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveButton.Click
         'controlla se vi sono elementi selezionati nella lista
         If ListView2.ListView.SelectedItems.Count = 0 Then
-            AppUtils.ShowFormattedMessage("Selezionare un elemento", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
+            AppHelper.ShowFormattedMessage("Selezionare un elemento", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
         Else
 
 
@@ -135,7 +135,7 @@ Public Class ItemQuantityForm
     End Sub
 
     Private Sub ListView1_OnColumnAdding(ByRef Column As System.Windows.Forms.ColumnHeader) Handles ListView1.OnColumnAdding, ListView2.OnColumnAdding
-        AppUtils.ApplyHeaderSettings(Column)
+        AppHelper.ApplyHeaderSettings(Column)
     End Sub
 
     Private Sub AddQtyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddQtyButton.Click, RemoveQtyButton.Click
@@ -143,7 +143,7 @@ Public Class ItemQuantityForm
         Dim PrezzoTot As Double
 
         If ListView2.ListView.SelectedItems.Count = 0 Then
-            AppUtils.ShowFormattedMessage("Selezionare un elemento", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
+            AppHelper.ShowFormattedMessage("Selezionare un elemento", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
         Else
 
             ' These indices follow the column order of the ListView2 query in RefreshList, so

@@ -18,7 +18,7 @@ Partial Public Class ItemReportForm2
 
 #Region "Translation"
     Private Sub TranslateControl(ByRef ctl As Control) Handles MyBase.OnTranslate
-        ctl.Text = AppUtils.Translate(ctl.Text)
+        ctl.Text = AppHelper.Translate(ctl.Text)
     End Sub
 #End Region
 
@@ -33,7 +33,7 @@ Partial Public Class ItemReportForm2
     End Sub
 
     Private Sub ExcelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExcelButton.Click
-        AppUtils.ExportDataTable(dtGriglia)
+        AppHelper.ExportDataTable(dtGriglia)
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberBox1.ValueChanged
@@ -100,12 +100,12 @@ Partial Public Class ItemReportForm2
         dtGriglia.Columns.Add("STATUS", Type.GetType("System.String"))
 
         For Each dtColumn In dtGriglia.Columns
-            dtColumn.Caption = AppUtils.GetColumnCaption(dtColumn.ColumnName)
+            dtColumn.Caption = AppHelper.GetColumnCaption(dtColumn.ColumnName)
         Next dtColumn
 
         For intI As Integer = 1 To intMaxMatrixScheda
             dtColumn = New DataColumn("SCHEDA_" & intI.ToString, Type.GetType("System.String"))
-            dtColumn.Caption = AppUtils.Translate("&Picklist;[Nr]").Replace("[Nr]", intI.ToString)
+            dtColumn.Caption = AppHelper.Translate("&Picklist;[Nr]").Replace("[Nr]", intI.ToString)
             dtGriglia.Columns.Add(dtColumn)
         Next intI
 
@@ -147,7 +147,7 @@ Partial Public Class ItemReportForm2
         Dim intOrdineCaricare As Int32 = 1
 
         If NumberBox1.Text = String.Empty Or StartBox.Text = String.Empty Or NumberBox3.Text = String.Empty Or CodeBox.Text = String.Empty Or ToBox.Text = String.Empty Then
-            AppUtils.ShowFormattedMessage("MsgMancanoParametri", MsgBoxStyle.Exclamation, Me.Text)
+            AppHelper.ShowFormattedMessage("MsgMancanoParametri", MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
 
@@ -183,7 +183,7 @@ Partial Public Class ItemReportForm2
         If dtPagamenti.Rows.Count = 0 Then
             ResultGrid.DataSource = Nothing
             Cursor = Cursors.Arrow
-            AppUtils.ShowFormattedMessage("MsgNoData", MsgBoxStyle.Exclamation, Me.Text)
+            AppHelper.ShowFormattedMessage("MsgNoData", MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
 
@@ -277,7 +277,7 @@ Partial Public Class ItemReportForm2
 
         Digital.Utils.Utils.FillGrid(ResultGrid, dtGriglia)
 
-        GraphicLabel2.Text = AppUtils.Translate("&Picklist;0514;[Nr]").Replace("[Nr]", dtGriglia.Rows.Count.ToString)
+        GraphicLabel2.Text = AppHelper.Translate("&Picklist;0514;[Nr]").Replace("[Nr]", dtGriglia.Rows.Count.ToString)
         ExcelButton.Enabled = True
         Cursor = Cursors.Arrow
 

@@ -8,7 +8,7 @@ Public Class NumberingDetailForm
         InitializeComponent()
 
         'Assegna il nome alla tabella associata alla finestra.
-        Me.TableName = ResourceStrings.Resolve(-1070183226)
+        Me.TableName = StringTable.Resolve(-1070183226)
     End Sub
 
     ''' <summary>
@@ -16,7 +16,7 @@ Public Class NumberingDetailForm
     ''' </summary>
     Private Sub InsertModifyData(ByVal insert As Boolean) Handles MyBase.OnInsertModifyData
         If insert Then
-            NumberBox1.Value = CStr(AppUtils.GetNextSequence(TableName))
+            NumberBox1.Value = CStr(AppHelper.GetNextSequence(TableName))
         End If
     End Sub
 
@@ -30,7 +30,7 @@ Public Class NumberingDetailForm
 
 
     Private Sub InsertModifyData(ByRef c As Control) Handles MyBase.OnTranslate
-        c.Text = AppUtils.Translate(c.Text)
+        c.Text = AppHelper.Translate(c.Text)
     End Sub
 
 End Class

@@ -15,7 +15,7 @@ Public Class ObjectMapDialog
 #Region "Form Events"
 
     Private Overloads Sub Translate(ByRef Control As Control) Handles Me.OnTranslate
-        Control.Text = AppUtils.Translate(Control.Text)
+        Control.Text = AppHelper.Translate(Control.Text)
     End Sub
 
     Private Sub ObjectMapDialog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

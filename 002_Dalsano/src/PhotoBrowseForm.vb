@@ -12,7 +12,7 @@ Public Class PhotoBrowseForm
 
     Private Sub Translate(ByRef e As Control) Handles Me.OnTranslate
 
-        e.Text = AppUtils.Translate(e.Text)
+        e.Text = AppHelper.Translate(e.Text)
 
     End Sub
 
@@ -70,7 +70,7 @@ Public Class PhotoBrowseForm
         Dim e_ As New RecordDetailForm
 
         e_.CurrentCode = propertyId
-        AppUtils.OpenChildForm(CType(MdiParent, MainMdiForm), e_, False)
+        AppHelper.OpenChildForm(CType(MdiParent, MainMdiForm), e_, False)
 
     End Sub
 
@@ -109,7 +109,7 @@ Public Class PhotoBrowseForm
         e_.CurrentCode = strID
 
 
-        AppUtils.OpenChildForm(CType(MdiParent, MainMdiForm), e_, False)
+        AppHelper.OpenChildForm(CType(MdiParent, MainMdiForm), e_, False)
 
     End Sub
 
@@ -206,7 +206,7 @@ Public Class PhotoBrowseForm
 
         Map.SetSelectedFeature(1000 * 1000 * 1000)
 
-        OkButton.Text = AppUtils.Translate("NEW")
+        OkButton.Text = AppHelper.Translate("NEW")
         OkButton.Enabled = False
 
     End Sub

@@ -76,7 +76,7 @@ Public Class PrintSelectionDialog
         Me.ReportData = New ReportBuilder
 
         'Recupero il template
-        xmlDoc = ReportData.ReadFileText(AppUtils.Settings.cv & "\dbx\" & ItemC.Data)
+        xmlDoc = ReportData.ReadFileText(AppHelper.Settings.cv & "\dbx\" & ItemC.Data)
         ReportData.SetCurrentCode("tblDocet")
         ReportData.SetResultText(xmlDoc)
         ReportData.SetDatabase(Me.dbWindows)
@@ -118,6 +118,6 @@ Public Class PrintSelectionDialog
         ' This throws when no configuration has Tipo 'OM'.
         Me.DocBox.SelectedIndex = 0
 
-        AppUtils.TranslateForm(Me)
+        AppHelper.TranslateForm(Me)
     End Sub
 End Class

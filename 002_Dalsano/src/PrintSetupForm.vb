@@ -20,7 +20,7 @@ Public Class PrintSetupForm
   End Sub
 
   Private Sub TranslateControl(ByRef ctrl As Control) Handles Me.OnTranslate
-    ctrl.Text = AppUtils.Translate(ctrl.Text)
+    ctrl.Text = AppHelper.Translate(ctrl.Text)
   End Sub
 
   Private Sub HideUnusedColumn()
@@ -49,7 +49,7 @@ Public Class PrintSetupForm
 
   Private Sub FrmBase_ChangeImpost(ByVal ini As Boolean) Handles Me.OnInsertModifyData
     If ini Then
-      IdBox.Value = AppUtils.GetNextSequence(TableName)
+      IdBox.Value = AppHelper.GetNextSequence(TableName)
     End If
   End Sub
 

@@ -87,7 +87,7 @@ Public Class PrinterSelectionDialog
             _Dbase.SQL(Sql)
 
             _FirmData = New ReportBuilder
-            StyleSheet = _FirmData.ReadFileText(AppUtils.AppPaths.MainPath & "\XSLT\" & Item.Data)
+            StyleSheet = _FirmData.ReadFileText(AppHelper.AppPaths.MainPath & "\XSLT\" & Item.Data)
             _FirmData.SetCurrentCode("Firma")
             _FirmData.SetResultText(StyleSheet)
             _FirmData.SetDatabase(_Dbase)
@@ -110,7 +110,7 @@ Public Class PrinterSelectionDialog
 
         ' Printer combo
         Dim Printer As String
-        AppUtils.TranslateForm(Me)
+        AppHelper.TranslateForm(Me)
 
         For Each Printer In PrinterSettings.InstalledPrinters
 

@@ -470,7 +470,7 @@ Partial Class RecordBrowserForm
         '
         'DateBox2
         '
-        Me.DateBox2.CustomFormat = ResourceStrings.Resolve(-1070173066)
+        Me.DateBox2.CustomFormat = StringTable.Resolve(-1070173066)
         Me.DateBox2.DateValue = String.Empty
         Me.DateBox2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateBox2.Location = New System.Drawing.Point(240, 89)
@@ -486,7 +486,7 @@ Partial Class RecordBrowserForm
         '
         'DateBox1
         '
-        Me.DateBox1.CustomFormat = ResourceStrings.Resolve(-1070173066)
+        Me.DateBox1.CustomFormat = StringTable.Resolve(-1070173066)
         Me.DateBox1.DateValue = String.Empty
         Me.DateBox1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateBox1.Location = New System.Drawing.Point(141, 89)

@@ -43,7 +43,7 @@ Public Class RecordBrowserForm
 #Region "Menu"
 
     Private Sub OnTranslateControl(ByRef ctrl As Control) Handles Me.OnTranslate
-        ctrl.Text = AppUtils.Translate(ctrl.Text)
+        ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
 
     Private Sub RecordBrowserForm_OnButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.OnButtonClick
@@ -213,7 +213,7 @@ Public Class RecordBrowserForm
                     d.SetValue(d.GetField(i), d.GetValue(i))
             End Select
         Next
-        d.UpdateRecord(ResourceStrings.Resolve(-1070171682))
+        d.UpdateRecord(StringTable.Resolve(-1070171682))
         UpdateStatus(d.GetValue("IDDOC"))
         ' Undoes the lock set by IDLClick. Keep this list in step with IDLClick and
         ' OnUpdateCancel.
@@ -502,7 +502,7 @@ Public Class RecordBrowserForm
         Dim s As String = "Vuoi aprire il documento ?"
         Dim t As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Question
         Dim u As String = "?"
-        If AppUtils.ShowFormattedMessage(s, CType(t, MsgBoxStyle), u, New String() {filename}) = MsgBoxResult.Yes Then
+        If AppHelper.ShowFormattedMessage(s, CType(t, MsgBoxStyle), u, New String() {filename}) = MsgBoxResult.Yes Then
             sql = "Excel "
             d.Execute(sql)
         End If
@@ -598,12 +598,12 @@ Public Class RecordBrowserForm
         ' DBase is opened first because the lookups below and UpdateStatus use it.
         DBase.Start(Digital.ApplicationData.DbEnv)
         Map.SetSelectedFeature(1000000000)
-        OkButton.Text = AppUtils.Translate("A")
+        OkButton.Text = AppHelper.Translate("A")
         ' The button stays disabled until UpdateStatus(Integer) loads a record.
         OkButton.Enabled = False
         Dim num As String = Digital.Utils.Utils.GetItem("Select fDOC from DB where idce = 1")
         If num = String.Empty Then
-            AppUtils.ShowFormattedMessage("Errore Codice", MsgBoxStyle.Critical, "?", New String() {})
+            AppHelper.ShowFormattedMessage("Errore Codice", MsgBoxStyle.Critical, "?", New String() {})
         Else
             ForzanteTag = CInt(num)
         End If
@@ -618,13 +618,13 @@ Public Class RecordBrowserForm
 
     Private Sub OnOK()
         If TextBox1.Text = String.Empty Or TextBox2.Text = String.Empty Or TextBox3.Text = String.Empty Or TextBox4.Text = String.Empty Then
-            GraphicLabel2.Text = AppUtils.Translate("Dati Incompleti")
+            GraphicLabel2.Text = AppHelper.Translate("Dati Incompleti")
             TextBox1.Focus()
             Return
         End If
         ' OnFieldLostFocus produces dd/MM/yyyy, which is exactly 10 characters.
         If TextBox3.Text.Length <> 10 Or TextBox4.Text.Length <> 10 Then
-            GraphicLabel2.Text = AppUtils.Translate("Dati Data errati")
+            GraphicLabel2.Text = AppHelper.Translate("Dati Data errati")
             TextBox1.Focus()
             Return
         End If
@@ -658,7 +658,7 @@ Public Class RecordBrowserForm
         DBase.SetValue("VADO", "V")
         DBase.SetValue("IDCO", "-")
         DBase.SetValue("FIUME", FileNameCib)
-        DBase.UpdateRecord(ResourceStrings.Resolve(-1070171682))
+        DBase.UpdateRecord(StringTable.Resolve(-1070171682))
 
         ' The reload and lookup updates run before the fields are cleared below, since the
         ' lookup updates read TextBox1 and TextBox2.

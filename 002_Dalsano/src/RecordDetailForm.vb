@@ -69,7 +69,7 @@ Public Class RecordDetailForm
                         LoadData()
 
                     Else
-                        AppUtils.ShowFormattedMessage("Record non trovato!", MsgBoxStyle.Exclamation, "Dalsano", New String() {})
+                        AppHelper.ShowFormattedMessage("Record non trovato!", MsgBoxStyle.Exclamation, "Dalsano", New String() {})
                     End If
                 End If
 
@@ -92,7 +92,7 @@ Public Class RecordDetailForm
 #Region "Events"
 
     Private Sub Form_Translate(ByRef Ctrl As System.Windows.Forms.Control) Handles MyBase.OnTranslate
-        Ctrl.Text = AppUtils.Translate(Ctrl.Text)
+        Ctrl.Text = AppHelper.Translate(Ctrl.Text)
     End Sub
 
     Private Sub Form_CustomInit(ByRef Filter As String) Handles MyBase.OnCustomInit
@@ -115,11 +115,11 @@ Public Class RecordDetailForm
         Count = CInt(Digital.Utils.Utils.GetItem(SQL))
         If Count > 0 Then
             If Setting = String.Empty Then
-                If AppUtils.ShowFormattedMessage("Alla tomba sono associati dei defunti. Continuare con la cancellazione?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Dalsano", New String() {}) = MsgBoxResult.No Then
+                If AppHelper.ShowFormattedMessage("Alla tomba sono associati dei defunti. Continuare con la cancellazione?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Dalsano", New String() {}) = MsgBoxResult.No Then
                     Cancel = True
                 End If
             Else
-                AppUtils.ShowFormattedMessage("Impossibile cancellare: alla tomba sono associati dei defunti!", MsgBoxStyle.Exclamation, "Dalsano", New String() {})
+                AppHelper.ShowFormattedMessage("Impossibile cancellare: alla tomba sono associati dei defunti!", MsgBoxStyle.Exclamation, "Dalsano", New String() {})
                 Cancel = True
             End If
         End If
@@ -131,7 +131,7 @@ Public Class RecordDetailForm
     ''' but does not stop the tomb deletion, since this handler has no Cancel.
     ''' </summary>
     Private Sub Form_DeleteData() Handles MyBase.OnDeleteData
-        If AppUtils.ShowFormattedMessage("Cancellare anche le registrazioni del registro n. " & CurrentTomba.ToString() & " ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Dalsano", New String() {}) = MsgBoxResult.No Then
+        If AppHelper.ShowFormattedMessage("Cancellare anche le registrazioni del registro n. " & CurrentTomba.ToString() & " ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Dalsano", New String() {}) = MsgBoxResult.No Then
             Exit Sub
         End If
         Digital.Utils.Utils.ExecuteQuery("DELETE FROM tb_registro WHERE NRREGISTR=" & CurrentTomba.ToString())
@@ -140,7 +140,7 @@ Public Class RecordDetailForm
     Private Sub Form_InsertModifyData(ByVal IsInsert As Boolean) Handles MyBase.OnInsertModifyData
         If IsInsert Then
             ' Replaces the -1 placeholder set in Form_NewData.
-            NumberBox1.Value = CStr(AppUtils.GetNextSequence(TableName))
+            NumberBox1.Value = CStr(AppHelper.GetNextSequence(TableName))
         End If
     End Sub
 
@@ -154,7 +154,7 @@ Public Class RecordDetailForm
             Dim db As Digital.Database.DBase
             Dim sWhere As String
 
-            AppUtils.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "tb_sezioni", rs.GetValue(ComboBoxEx2.Tag))
+            AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "tb_sezioni", rs.GetValue(ComboBoxEx2.Tag))
 
             Dim Items(2) As Digital.Controls.ItemObject
             Items(0) = CType(ComboBoxEx1.SelectedItem, Digital.Controls.ItemObject)
@@ -219,7 +219,7 @@ Public Class RecordDetailForm
             db = Nothing
 
             If rs.GetValue("PHTOMB") <> String.Empty Then
-                PhotoBox.ImageLocation = AppUtils.Settings.PhotoFolder & "\" & rs.GetValue("PHTOMB")
+                PhotoBox.ImageLocation = AppHelper.Settings.PhotoFolder & "\" & rs.GetValue("PHTOMB")
                 PhotoBox.Visible = True
             Else
                 PhotoBox.ImageLocation = String.Empty
@@ -271,11 +271,11 @@ Public Class RecordDetailForm
         ' photo folder itself, so the existence check skips copying a file onto itself. A file
         ' already there with the same name is kept, not overwritten. A failed copy only shows a
         ' message and the save goes on.
-        If Not TextBoxEx1.Text = String.Empty And BrowseButton.Tag <> String.Empty AndAlso Not System.IO.File.Exists(AppUtils.Settings.PhotoFolder & "\" & TextBoxEx1.Text) Then
+        If Not TextBoxEx1.Text = String.Empty And BrowseButton.Tag <> String.Empty AndAlso Not System.IO.File.Exists(AppHelper.Settings.PhotoFolder & "\" & TextBoxEx1.Text) Then
             Try
-                System.IO.File.Copy(CStr(BrowseButton.Tag), AppUtils.Settings.PhotoFolder & "\" & TextBoxEx1.Text)
+                System.IO.File.Copy(CStr(BrowseButton.Tag), AppHelper.Settings.PhotoFolder & "\" & TextBoxEx1.Text)
             Catch ex As Exception
-                AppUtils.ShowFormattedMessage("Impossibile copiare il file " & BrowseButton.Tag & " nella cartella " & AppUtils.Settings.PhotoFolder, MsgBoxStyle.Exclamation, "Dalsano", New String() {})
+                AppHelper.ShowFormattedMessage("Impossibile copiare il file " & BrowseButton.Tag & " nella cartella " & AppHelper.Settings.PhotoFolder, MsgBoxStyle.Exclamation, "Dalsano", New String() {})
             End Try
         End If
     End Sub
@@ -284,7 +284,7 @@ Public Class RecordDetailForm
         ' ChangeByCode is set while the form fills controls itself, so LoadData's own reload of
         ' the sections is not repeated.
         If Not ChangeByCode Then
-            AppUtils.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "tb_sezioni", CType(ComboBoxEx1.SelectedItem, Digital.Controls.ItemObject).Data)
+            AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "tb_sezioni", CType(ComboBoxEx1.SelectedItem, Digital.Controls.ItemObject).Data)
         End If
     End Sub
 
@@ -363,14 +363,14 @@ Public Class RecordDetailForm
         Else
             Dim FrmMap As New CemeteryMapForm
             FrmMap.SelectedCode = ObjectId
-            AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmMap, True)
+            AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmMap, True)
         End If
     End Sub
 
     Private Sub ListView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick, ListView2.DoubleClick, ListView3.DoubleClick
         ' Related records open only when the form is not in an edit state.
         If Status <> FormStatus.None Then
-            AppUtils.ShowFormattedMessage("Terminare la modifica prima di aprire un'altra scheda.", MsgBoxStyle.Information, "Dalsano", New String() {})
+            AppHelper.ShowFormattedMessage("Terminare la modifica prima di aprire un'altra scheda.", MsgBoxStyle.Information, "Dalsano", New String() {})
             Exit Sub
         End If
 
@@ -396,26 +396,26 @@ Public Class RecordDetailForm
                 Next
                 Code = ListView1.SelectedItems(0).Text
                 FrmDefunti.CurrentCode = Code
-                AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDefunti, False)
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDefunti, False)
             Case "ListView2"
                 Code = ListView2.SelectedItems(0).Text
-                FrmConcessioni = CType(AppUtils.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), "ConcessionListForm"), ConcessionListForm)
+                FrmConcessioni = CType(AppHelper.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), "ConcessionListForm"), ConcessionListForm)
                 FrmConcessioni.Open(Me, Code)
             Case "ListView3"
                 FrmDati = New DataEntryForm4
                 Code = ListView3.SelectedItems(0).Text
                 FrmDati.CurrentCode = Code
-                AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDati, False)
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDati, False)
         End Select
     End Sub
 
     Private Sub ListView_ColumnAdding(ByRef Column As System.Windows.Forms.ColumnHeader) Handles ListView1.OnColumnAdding, ListView2.OnColumnAdding, ListView3.OnColumnAdding, ListView4.OnColumnAdding, ListView5.OnColumnAdding, ListView6.OnColumnAdding
-        AppUtils.ApplyHeaderSettings(Column)
+        AppHelper.ApplyHeaderSettings(Column)
     End Sub
 
     Private Sub PopupMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuItem1.Click, PopupMenuItem2.Click, PopupMenuItem3.Click
         If Status <> FormStatus.None Then
-            AppUtils.ShowFormattedMessage("Terminare la modifica prima di aprire un'altra scheda.", MsgBoxStyle.Information, "Dalsano", New String() {})
+            AppHelper.ShowFormattedMessage("Terminare la modifica prima di aprire un'altra scheda.", MsgBoxStyle.Information, "Dalsano", New String() {})
             Exit Sub
         End If
 
@@ -435,14 +435,14 @@ Public Class RecordDetailForm
                     End If
                 Next
                 FrmDefunti.CurrentInterment = rs.GetValue("NRPROT")
-                AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDefunti, False)
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDefunti, False)
             Case 2
-                FrmConcessioni = CType(AppUtils.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), "ConcessionListForm"), ConcessionListForm)
+                FrmConcessioni = CType(AppHelper.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), "ConcessionListForm"), ConcessionListForm)
                 FrmConcessioni.OpenEx(Me, rs.GetValue("NRPROT"))
             Case 3
                 FrmDettaglio = New DetailForm
-                AppUtils.CloseChildForm(CType(Me.MdiParent, MainMdiForm), FrmDettaglio.Name)
-                AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDettaglio, False)
+                AppHelper.CloseChildForm(CType(Me.MdiParent, MainMdiForm), FrmDettaglio.Name)
+                AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), FrmDettaglio, False)
                 ' Open is called after the form has been shown as an MDI child.
                 FrmDettaglio.Open(Me, rs.GetValue("NRPROT"))
         End Select
@@ -454,9 +454,9 @@ Public Class RecordDetailForm
                 Exit Sub
             End If
             Dim Info As New ProcessStartInfo
-            Info.FileName = AppUtils.Settings.PhotoFolder & "\" & rs.GetValue("PHTOMB")
+            Info.FileName = AppHelper.Settings.PhotoFolder & "\" & rs.GetValue("PHTOMB")
             Info.UseShellExecute = True
-            Info.WorkingDirectory = AppUtils.Settings.PhotoFolder
+            Info.WorkingDirectory = AppHelper.Settings.PhotoFolder
             ' With UseShellExecute the file opens in its associated program; Start can return
             ' Nothing, hence the check.
             Dim Proc As Process = Process.Start(Info)

@@ -13,14 +13,14 @@ Public Class RecordEditForm6
 #Region "TX"
 
     Private Sub Translate(ByRef Ctrl As Control) Handles MyBase.OnTranslate
-        Ctrl.Text = AppUtils.Translate(Ctrl.Text)
+        Ctrl.Text = AppHelper.Translate(Ctrl.Text)
     End Sub
 
     Private Sub Translate(ByVal Save As Boolean) Handles MyBase.OnInsertModifyData
         If Save Then
             ' The number is drawn from the sequence only when Save is true, so it replaces the -1
             ' set for a new record.
-            NumberBox1.Value = AppUtils.GetNextSequence(TableName)
+            NumberBox1.Value = AppHelper.GetNextSequence(TableName)
         End If
     End Sub
 
@@ -38,26 +38,26 @@ Public Class RecordEditForm6
         ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(String.Empty, String.Empty))
         ' The shown text is translated but the stored value stays fixed, so saved codes do not
         ' depend on the language.
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Analisi Storica"), "Storica"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Valutazione Preventiva"), "Preventiva"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Collaudo"), "Collaudo"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Preliminare"), "Preliminare"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Non Schedulare"), "NonSchedulare"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Verbale"), "Verbale"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Conformità Locali"), "Conformita"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Relazione Tecnica"), "Relazionetec"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Libera"), "Libera"))
-        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Qualità"), "Qualità"))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Sopralluoghi"), "Sopralluoghi"))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Lavori Strutturali"), "LavoriStrutturali"))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate("Lavori Impiantistici"), "LavoriImpiantistici"))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate(ResourceStrings.Resolve(-1070082982)), ResourceStrings.Resolve(-1070082951)))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate(ResourceStrings.Resolve(-1070082917)), ResourceStrings.Resolve(-1070082888)))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate(ResourceStrings.Resolve(-1070082856)), ResourceStrings.Resolve(-1070082874)))
-        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppUtils.Translate(ResourceStrings.Resolve(-1070082841)), ResourceStrings.Resolve(-1070082248)))
-        ComboBoxEx4.Items.Add(New Digital.Controls.ItemObject(ResourceStrings.Resolve(-1070157308), ResourceStrings.Resolve(-1070157308)))
-        ComboBoxEx4.Items.Add(New Digital.Controls.ItemObject(ResourceStrings.Resolve(-1070157251), ResourceStrings.Resolve(-1070157251)))
-        ComboBoxEx4.Items.Add(New Digital.Controls.ItemObject(ResourceStrings.Resolve(-1070106285), ResourceStrings.Resolve(-1070106285)))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Analisi Storica"), "Storica"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Valutazione Preventiva"), "Preventiva"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Collaudo"), "Collaudo"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Preliminare"), "Preliminare"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Non Schedulare"), "NonSchedulare"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Verbale"), "Verbale"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Conformità Locali"), "Conformita"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Relazione Tecnica"), "Relazionetec"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Libera"), "Libera"))
+        ComboBoxEx2.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Qualità"), "Qualità"))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Sopralluoghi"), "Sopralluoghi"))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Lavori Strutturali"), "LavoriStrutturali"))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate("Lavori Impiantistici"), "LavoriImpiantistici"))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate(StringTable.Resolve(-1070082982)), StringTable.Resolve(-1070082951)))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate(StringTable.Resolve(-1070082917)), StringTable.Resolve(-1070082888)))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate(StringTable.Resolve(-1070082856)), StringTable.Resolve(-1070082874)))
+        ComboBoxEx3.Items.Add(New Digital.Controls.ItemObject(AppHelper.Translate(StringTable.Resolve(-1070082841)), StringTable.Resolve(-1070082248)))
+        ComboBoxEx4.Items.Add(New Digital.Controls.ItemObject(StringTable.Resolve(-1070157308), StringTable.Resolve(-1070157308)))
+        ComboBoxEx4.Items.Add(New Digital.Controls.ItemObject(StringTable.Resolve(-1070157251), StringTable.Resolve(-1070157251)))
+        ComboBoxEx4.Items.Add(New Digital.Controls.ItemObject(StringTable.Resolve(-1070106285), StringTable.Resolve(-1070106285)))
     End Sub
 
     Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
@@ -66,7 +66,7 @@ Public Class RecordEditForm6
         If Status = 1 Or Status = 2 Then
             Dim o As New OpenFileDialog
             o.Title = "Seleziona il file"
-            o.InitialDirectory = AppUtils.AppPaths.PathFile
+            o.InitialDirectory = AppHelper.AppPaths.PathFile
             o.ShowDialog()
             ' Keeps only the file name and drops the folder, e.g. "C:\Docs\plan.pdf" gives
             ' "plan.pdf". If the dialog is cancelled, FileName is empty, LastIndexOf gives -1, +1
@@ -76,7 +76,7 @@ Public Class RecordEditForm6
                 TextBoxEx1.Text = Extract
             End If
         Else
-            Process.Start("explorer", AppUtils.AppPaths.PathFile)
+            Process.Start("explorer", AppHelper.AppPaths.PathFile)
         End If
     End Sub
 

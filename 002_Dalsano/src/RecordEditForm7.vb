@@ -8,11 +8,11 @@ Public Class RecordEditForm7
     End Sub
 
     Private Sub InsertModifyData(ByVal e As Boolean) Handles Me.OnInsertModifyData
-        If e = True Then NumberBox1.Value = AppUtils.GetNextSequence(TableName)
+        If e = True Then NumberBox1.Value = AppHelper.GetNextSequence(TableName)
     End Sub
 
     Private Sub LoadData() Handles Me.OnLoadData
-        AppUtils.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "H_Company", rs.GetValue(ComboBoxEx2.Tag))
+        AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "H_Company", rs.GetValue(ComboBoxEx2.Tag))
     End Sub
 
     Private Sub NewData() Handles Me.OnNewData
@@ -38,14 +38,14 @@ Public Class RecordEditForm7
     End Sub
 
     Private Sub Translate(ByRef TT As Control) Handles Me.OnTranslate
-        TT.Text = AppUtils.Translate(TT.Text)
+        TT.Text = AppHelper.Translate(TT.Text)
     End Sub
 
     Private Sub ComboBoxEx1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBoxEx1.SelectedIndexChanged
         ' Only user changes reload the packer list. Selections made while ChangeByCode is set are
         ' skipped.
         If ChangeByCode = False Then
-            AppUtils.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "H_Company", CType(ComboBoxEx1.SelectedItem, Controls.ItemObject).Data)
+            AppHelper.ReloadLinkedCombo(ComboBoxEx1, ComboBoxEx2, "H_Company", CType(ComboBoxEx1.SelectedItem, Controls.ItemObject).Data)
         End If
     End Sub
 

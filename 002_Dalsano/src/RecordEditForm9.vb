@@ -10,7 +10,7 @@ Public Class RecordEditForm9
     Private Sub InsertModifyData(ByVal bIsNew As Boolean) Handles MyBase.OnInsertModifyData
         If bIsNew Then
             ' Assigned only at save, so a cancelled new entry never takes a code.
-            GetNumberBox.Value = AppUtils.GetNextSequence(TableName)
+            GetNumberBox.Value = AppHelper.GetNextSequence(TableName)
         End If
     End Sub
 
@@ -21,6 +21,6 @@ Public Class RecordEditForm9
     End Sub
 
     Private Sub InitComponent(ByRef ctrl As Control) Handles MyBase.OnTranslate
-        ctrl.Text = AppUtils.Translate(ctrl.Text)
+        ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
 End Class

@@ -14,13 +14,13 @@ Public Class RecordPickerDialog
 #Region "Form Event"
 
     Private Overloads Sub Translate(ByRef Control As Control) Handles Me.OnTranslate
-        Control.Text = AppUtils.Translate(Control.Text)
+        Control.Text = AppHelper.Translate(Control.Text)
     End Sub
 
     Private idPlace As Integer
 
     Private Sub RecordPickerDialog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Me.Text = AppUtils.Translate(Me.Text)
+        Me.Text = AppHelper.Translate(Me.Text)
 
         Map.SetZoom(100)
         ' The map stays disabled until a place is chosen in the list.
@@ -42,7 +42,7 @@ Public Class RecordPickerDialog
                     IdRecord = Digital.Utils.Utils.CIntEx(Digital.Utils.Utils.GetItem(key))
                 End If
                 If IdRecord = -1 Then
-                    AppUtils.ShowFormattedMessage("Selezionare un luogo valido.", MsgBoxStyle.Exclamation, "DlgSmallButtons", New String() {})
+                    AppHelper.ShowFormattedMessage("Selezionare un luogo valido.", MsgBoxStyle.Exclamation, "DlgSmallButtons", New String() {})
                 End If
             Case 101 ' Fine
                 IdRecord = 0

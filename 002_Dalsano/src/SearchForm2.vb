@@ -24,7 +24,7 @@ Public Class SearchForm2
 
     Private Sub TranslateControls(ByRef Ctrl As Control) Handles MyBase.OnTranslate
 
-        Ctrl.Text = AppUtils.Translate(Ctrl.Text)
+        Ctrl.Text = AppHelper.Translate(Ctrl.Text)
 
     End Sub
 
@@ -45,30 +45,30 @@ Public Class SearchForm2
                     CustomerFrm = New CustomerForm
                     Code = CStr(Grid.SelectedRows(0).Cells("Code_Value").Value)
                     CustomerFrm.CurrentCode = Code
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), CustomerFrm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), CustomerFrm, False)
                 Case ""
                     DocumentFrm = New DocumentForm
                     Code = CStr(Grid.SelectedRows(0).Cells("Code_Value").Value)
                     DocumentFrm.CurrentCode = Code
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), DocumentFrm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), DocumentFrm, False)
                 Case ""
                     DocumentSearchFrm = New DocumentSearchForm
                     Code = CStr(Grid.SelectedRows(0).Cells("Code_Value").Value)
                     DocumentSearchFrm.CurrentCode = Code
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), DocumentSearchFrm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), DocumentSearchFrm, False)
                 Case ""
                     CodeSearchFrm = New CodeSearchForm
                     Code = CStr(Grid.SelectedRows(0).Cells("Code_Value").Value)
                     CodeSearchFrm.CurrentCode = Code
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), CodeSearchFrm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), CodeSearchFrm, False)
                 Case ""
                     ReportListFrm = New ReportListForm
                     Code = CStr(Grid.SelectedRows(0).Cells("Code_Value").Value)
                     ReportListFrm.CurrentCode = Code
-                    AppUtils.OpenChildForm(CType(Me.MdiParent, MainMdiForm), ReportListFrm, False)
+                    AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), ReportListFrm, False)
             End Select
         Else
-            AppUtils.ShowFormattedMessage("", MsgBoxStyle.Exclamation, "")
+            AppHelper.ShowFormattedMessage("", MsgBoxStyle.Exclamation, "")
         End If
     End Sub
 
@@ -77,7 +77,7 @@ Public Class SearchForm2
     End Sub
 
     Private Sub ToExcel(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExcelButton.Click
-        AppUtils.ExportDataTable(CType(Grid.DataSource, DataTable))
+        AppHelper.ExportDataTable(CType(Grid.DataSource, DataTable))
     End Sub
 
     Private Sub Fill()
@@ -110,8 +110,8 @@ Public Class SearchForm2
 
         DB.FillSchema = False
         DB.SQL(S)
-        AppUtils.LoadGridFromDatabase(Me.Grid, DB)
-        Me.GraphicLabel2.Text = AppUtils.Translate("Documents Found: @X@").Replace("@X@", CStr(DB.Rows))
+        AppHelper.LoadGridFromDatabase(Me.Grid, DB)
+        Me.GraphicLabel2.Text = AppHelper.Translate("Documents Found: @X@").Replace("@X@", CStr(DB.Rows))
         Cursor.Current = Cursors.Arrow
 
     End Sub

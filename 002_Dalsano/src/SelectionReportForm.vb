@@ -10,7 +10,7 @@ Public Class SelectionReportForm
 
     Private Sub Translate(ByRef e As System.Windows.Forms.Control) Handles Me.OnTranslate
 
-        e.Text = AppUtils.Translate(e.Text)
+        e.Text = AppHelper.Translate(e.Text)
 
     End Sub
 
@@ -32,11 +32,11 @@ Public Class SelectionReportForm
 
         If Grid.Rows.Count > 0 Then
 
-            AppUtils.ExportDataTable(CType(Grid.DataSource, DataTable))
+            AppHelper.ExportDataTable(CType(Grid.DataSource, DataTable))
 
         Else
 
-            AppUtils.ShowFormattedMessage("Nessuna concessione da stampare", MsgBoxStyle.Exclamation, "Dalsano")
+            AppHelper.ShowFormattedMessage("Nessuna concessione da stampare", MsgBoxStyle.Exclamation, "Dalsano")
 
         End If
 
@@ -46,7 +46,7 @@ Public Class SelectionReportForm
 
         If Grid.SelectedRows.Count = 0 Then
 
-            AppUtils.ShowFormattedMessage("Selezionare una concessione da stampare", MsgBoxStyle.Exclamation, "Dalsano")
+            AppHelper.ShowFormattedMessage("Selezionare una concessione da stampare", MsgBoxStyle.Exclamation, "Dalsano")
 
         Else
 
@@ -57,7 +57,7 @@ Public Class SelectionReportForm
 
             Preview.PrintReport("Report804.srpx", Grid.SelectedRows(0).Cells("CODCONCESS").Value)
 
-            AppUtils.ShowFormDialog(Preview)
+            AppHelper.ShowFormDialog(Preview)
 
             If Preview.DocumentPrinted Then
 
@@ -77,7 +77,7 @@ Public Class SelectionReportForm
 
         If Grid.Rows.Count = 0 Then
 
-            AppUtils.ShowFormattedMessage("Nessuna concessione da stampare", MsgBoxStyle.Exclamation, "Dalsano")
+            AppHelper.ShowFormattedMessage("Nessuna concessione da stampare", MsgBoxStyle.Exclamation, "Dalsano")
 
         Else
 
@@ -162,7 +162,7 @@ Public Class SelectionReportForm
 
         Db.SQL(Query)
 
-        AppUtils.LoadGridFromDatabase(Grid, Db)
+        AppHelper.LoadGridFromDatabase(Grid, Db)
         ' Stays in the grid though hidden, because Grid_CellFormatting reads it to colour rows
         ' red.
         Grid.Columns("DTINVIOLETT").Visible = False

@@ -43,7 +43,7 @@ Public Class SqlScriptForm
         If (Digital.Utils.Utils.CIntEx(strPsw) <> iSet) Then
 
             'Password errata: esco
-            AppUtils.ShowFormattedMessage("The_Password_Is_Wrong", MsgBoxStyle.Exclamation, DigitalConst.DIGITAL)
+            AppHelper.ShowFormattedMessage("The_Password_Is_Wrong", MsgBoxStyle.Exclamation, DigitalConst.DIGITAL)
             Return
 
         End If
@@ -65,7 +65,7 @@ Public Class SqlScriptForm
 		Dim dbase As New Digital.Database.DBase
 
 		dbase.Start(Digital.ApplicationData.DbEnv)
-		If AppUtils.Settings.DbgDB Then dbase.ShowErrorMsg = True
+		If AppHelper.Settings.DbgDB Then dbase.ShowErrorMsg = True
 
 		' Statements are separated by '#', and pieces that are only whitespace are neither run nor
 		' counted. The replacement is case-sensitive, so lowercase "insert into" is left as
@@ -74,7 +74,7 @@ Public Class SqlScriptForm
 			If sQuery.Trim() <> String.Empty Then
 				dbase.Execute(sQuery)
 				i = i + 1
-				GraphicLabel2.Text = AppUtils.Translate("Record_Is_Imported").Replace("[NUMB]", i.ToString())
+				GraphicLabel2.Text = AppHelper.Translate("Record_Is_Imported").Replace("[NUMB]", i.ToString())
 				' This lets the progress label repaint during the loop.
 				Application.DoEvents()
 			End If
@@ -84,7 +84,7 @@ Public Class SqlScriptForm
 		dbase = Nothing
 
 		Me.Cursor = Cursors.Arrow
-		AppUtils.ShowFormattedMessage("End_Of_Elaboration" & i.ToString(), MsgBoxStyle.Information, DigitalConst.DIGITAL)
+		AppHelper.ShowFormattedMessage("End_Of_Elaboration" & i.ToString(), MsgBoxStyle.Information, DigitalConst.DIGITAL)
 		Me.Close()
 
 	End Sub

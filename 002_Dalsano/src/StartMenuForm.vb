@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class StartMenuForm
     Private Sub Translate(ByRef oCtl As Control) Handles MyBase.OnTranslate
-        oCtl.Text = AppUtils.Translate(oCtl.Text)
+        oCtl.Text = AppHelper.Translate(oCtl.Text)
     End Sub
 
     Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
@@ -21,11 +21,11 @@ Public Class StartMenuForm
                 Process.Start(ExePath)
             Catch ex As Exception
                 'Se e' in uso mi notifica l'errore 
-                AppUtils.ShowFormattedMessage("Errore nell'avvio della stampa : " & ex.Message, MsgBoxStyle.Critical, Me.Text)
+                AppHelper.ShowFormattedMessage("Errore nell'avvio della stampa : " & ex.Message, MsgBoxStyle.Critical, Me.Text)
             End Try
         Else
             'Se il file non esiste mi notifica l'errore 
-            AppUtils.ShowFormattedMessage("Impossibile trovare il programma richiesto", MsgBoxStyle.Critical, "Avvio Registrazione")
+            AppHelper.ShowFormattedMessage("Impossibile trovare il programma richiesto", MsgBoxStyle.Critical, "Avvio Registrazione")
         End If
     End Sub
 End Class

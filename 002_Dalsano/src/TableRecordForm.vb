@@ -15,7 +15,7 @@ Public Class TableRecordForm
     Private Sub SetNewCode(ByVal newData As Boolean) Handles MyBase.OnInsertModifyData
         ' Only inserts take the next key; modifying a record keeps its existing key.
         If newData Then
-            Me.KeyNumberBox.Value = AppUtils.GetNextSequence(Me.TableName)
+            Me.KeyNumberBox.Value = AppHelper.GetNextSequence(Me.TableName)
         End If
     End Sub
     '#######################################
@@ -26,7 +26,7 @@ Public Class TableRecordForm
     End Sub
     '#######################################
     Private Sub SetDesignGraphic(ByRef ctrl As Control) Handles MyBase.OnTranslate
-        ctrl.Text = AppUtils.Translate(ctrl.Text)
+        ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
     '#######################################
 

@@ -5,13 +5,13 @@ Public Class TableSettingsForm
 
     Public Sub New()
         InitializeComponent()
-        TableName = ResourceStrings.Resolve(-1070179925)
+        TableName = StringTable.Resolve(-1070179925)
     End Sub
 
     Private Sub Cargar(ByVal Nuevo As Boolean) Handles Me.OnInsertModifyData
         If Nuevo Then
             ' Only new records take the next sequence code here, replacing the -1 placeholder.
-            NumberBox1.Value = CStr(AppUtils.GetNextSequence(TableName))
+            NumberBox1.Value = CStr(AppHelper.GetNextSequence(TableName))
         End If
     End Sub
 
@@ -23,7 +23,7 @@ Public Class TableSettingsForm
 
 
     Private Sub Traducir(ByRef this As Control) Handles Me.OnTranslate
-        this.Text = AppUtils.Translate(this.Text)
+        this.Text = AppHelper.Translate(this.Text)
     End Sub
 
 End Class
