@@ -8,6 +8,18 @@ Imports Digital.Utils.Utils
 Partial Public Class ConcessionListForm
    Inherits FrmBase
 
+   Private ReadOnly Property trw1() As Digital.CompoundControls.ExplorerView
+      Get
+         Return Explorer
+      End Get
+   End Property
+
+   Private ReadOnly Property cbxPeriodicitaApprovazione() As ComboBoxEx
+      Get
+         Return FourthComboBox
+      End Get
+   End Property
+
    '----------------------------------------------------------------------------------------------------
    '     Form Events (eventi della form)
    '----------------------------------------------------------------------------------------------------
@@ -21,8 +33,8 @@ Partial Public Class ConcessionListForm
       '
       ' --- interfaccia utente ------------------------------------------------------------
 
-      lvwReferent.Items.Clear()
-      lvwPlan.Items.Clear()
+      ThirdListView.Items.Clear()
+      FourthListView.Items.Clear()
       SecondListView.Items.Clear()
       FirstListView.Items.Clear()
 
@@ -43,23 +55,23 @@ Partial Public Class ConcessionListForm
          ' dati anagrafici ------------------------------------------------------------
          '
 
-         DropDown.LoadData(ResourceStrings.Resolve(-1070169940) & rs.GetValue(ResourceStrings.Resolve(-1070183523)))
+         DropDown.LoadData(StringTable.Resolve(-1070169940) & rs.GetValue(StringTable.Resolve(-1070183523)))
          ' Each list is loaded with a query built from the stored key, then that key is selected;
          ' selecting before loading would find no item.
-         DropDown.SelectItemByData(rs.GetValue(ResourceStrings.Resolve(-1070183523)))
-         SecondDropDown.LoadData(ResourceStrings.Resolve(-1070169880) & rs.GetValue(ResourceStrings.Resolve(-1070183500)))
-         SecondDropDown.SelectItemByData(rs.GetValue(ResourceStrings.Resolve(-1070183500)))
+         DropDown.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070183523)))
+         SecondDropDown.LoadData(StringTable.Resolve(-1070169880) & rs.GetValue(StringTable.Resolve(-1070183500)))
+         SecondDropDown.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070183500)))
 
-         ThirdDropDown.LoadData(ResourceStrings.Resolve(-1070169940) & rs.GetValue(ResourceStrings.Resolve(-1070183537)))
-         ThirdDropDown.SelectItemByData(rs.GetValue(ResourceStrings.Resolve(-1070183537)))
+         ThirdDropDown.LoadData(StringTable.Resolve(-1070169940) & rs.GetValue(StringTable.Resolve(-1070183537)))
+         ThirdDropDown.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070183537)))
 
          LoadRelatedData()
 
          ' Each value goes through CDblEx, is formatted with the same format string and gets the
          ' same suffix.
-         SeventhCaptionLabel.Text = CDblEx(rs.GetValue(ResourceStrings.Resolve(-1070123017))).ToString(ResourceStrings.Resolve(-1070159479)) & ResourceStrings.Resolve(-1070173066)
-         NinthCaptionLabel.Text = CDblEx(rs.GetValue(ResourceStrings.Resolve(-1070123036))).ToString(ResourceStrings.Resolve(-1070159479)) & ResourceStrings.Resolve(-1070173066)
-         EleventhCaptionLabel.Text = CDblEx(rs.GetValue(ResourceStrings.Resolve(-1070123499))).ToString(ResourceStrings.Resolve(-1070159479)) & ResourceStrings.Resolve(-1070173066)
+         SeventhCaptionLabel.Text = CDblEx(rs.GetValue(StringTable.Resolve(-1070123017))).ToString(StringTable.Resolve(-1070159479)) & StringTable.Resolve(-1070173066)
+         NinthCaptionLabel.Text = CDblEx(rs.GetValue(StringTable.Resolve(-1070123036))).ToString(StringTable.Resolve(-1070159479)) & StringTable.Resolve(-1070173066)
+         EleventhCaptionLabel.Text = CDblEx(rs.GetValue(StringTable.Resolve(-1070123499))).ToString(StringTable.Resolve(-1070159479)) & StringTable.Resolve(-1070173066)
 
       End If
 
@@ -74,31 +86,31 @@ Partial Public Class ConcessionListForm
       ' inizializza i dati
       '
 
-      txtCode.Value = -1
+      FourthNumberBox.Value = -1
       ' A new record starts with code -1 and revision 0, and the code cannot be typed in.
-      txtCode.ReadOnly = True
+      FourthNumberBox.ReadOnly = True
 
-      txtRev.Value = 0
+      ThirdNumberBox.Value = 0
 
       OptionCheckBox.Checked = True
 
       ' pulizia dell'interfaccia utente
-      lvwReferent.Items.Clear()
-      lvwPlan.Items.Clear()
+      ThirdListView.Items.Clear()
+      FourthListView.Items.Clear()
       FirstListView.Items.Clear()
       SecondListView.Items.Clear()
 
       trw1.Clear()
 
       ' pulizia dati anagrafici
-      dtpMEDate.DateValue = Today.ToShortDateString
+      SecondDateBox.DateValue = Today.ToShortDateString
       ' Dates are assigned as short date strings in the current culture.
-      dtpRevDate.DateValue = Today.ToShortDateString
-      dtpApprovDate.DateValue = Today.ToShortDateString
-      dtpAEDate.DateValue = Today.ToShortDateString
-      dtpMIDate.DateValue = Today.ToShortDateString
-      dtpCIDate.DateValue = Today.ToShortDateString
-      dtpWIDate.DateValue = Today.ToShortDateString
+      ThirdDateBox.DateValue = Today.ToShortDateString
+      FourthDateBox.DateValue = Today.ToShortDateString
+      EighthDateBox.DateValue = Today.ToShortDateString
+      SeventhDateBox.DateValue = Today.ToShortDateString
+      SixthDateBox.DateValue = Today.ToShortDateString
+      FifthDateBox.DateValue = Today.ToShortDateString
       DateBox.DateValue = Today.ToShortDateString
 
       ConfirmButton.Enabled = False
@@ -118,19 +130,19 @@ Partial Public Class ConcessionListForm
       '
       ' SetControls - description
 
-      cbxMacCode.LoadData(ResourceStrings.Resolve(-1070123517))
-      cbxItemKind.LoadData(ResourceStrings.Resolve(-1070123393))
-      cbxCategory.LoadData(ResourceStrings.Resolve(-1070169196))
-      cbxPeriodicitaApprovazione.LoadData(ResourceStrings.Resolve(-1070123348))
+      FirstComboBox.LoadData(StringTable.Resolve(-1070123517))
+      SecondComboBox.LoadData(StringTable.Resolve(-1070123393))
+      ThirdComboBox.LoadData(StringTable.Resolve(-1070169196))
+      cbxPeriodicitaApprovazione.LoadData(StringTable.Resolve(-1070123348))
 
-      cbxFkSupplier.LoadData(ResourceStrings.Resolve(-1070123287))
+      FifthComboBox.LoadData(StringTable.Resolve(-1070123287))
 
-      cbxFkReferent.LoadData(ResourceStrings.Resolve(-1070124766))
+      SixthComboBox.LoadData(StringTable.Resolve(-1070124766))
 
-      cbxFkDept.LoadData(ResourceStrings.Resolve(-1070169588))
+      SeventhComboBox.LoadData(StringTable.Resolve(-1070169588))
 
       ' elimina il primo item della lista
-      cbxFkDept.Items.RemoveAt(0)
+      SeventhComboBox.Items.RemoveAt(0)
 
       trw1.ListControl.GridLines = True
 
@@ -141,7 +153,7 @@ Partial Public Class ConcessionListForm
          SeventhMenuItem.Enabled = False
       End If
 
-      trw1.RootNodeDescription = AppUtils.Translate(trw1.RootNodeDescription)
+      trw1.RootNodeDescription = AppHelper.Translate(trw1.RootNodeDescription)
 
    End Sub
 
@@ -151,7 +163,7 @@ Partial Public Class ConcessionListForm
 
 #Region "      Controls Events      "
 
-   Private Sub trw1_OnMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+   Private Sub trw1_OnMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Explorer.OnNodeMouseClick
       '
       ' mostra il menu contestuale
       ShowContextMenu(e)
@@ -161,7 +173,7 @@ Partial Public Class ConcessionListForm
 #End Region
 
 
-   Private Sub LoadNodeRelations(ByVal level As Integer, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+   Private Sub LoadNodeRelations(ByVal level As Integer, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles Explorer.OnAfterSelect
       '
       ' Carica la ListView con tutti gli item che sono in relazione con quello cliccato
       '
@@ -177,14 +189,14 @@ Partial Public Class ConcessionListForm
          Case 1 ' --- relazioni con il tipo ---
             ' Level 1 reads the key from the clicked node's DataRow; level 2 also reads its
             ' parent's row, so the Tag of both nodes must be a DataRow.
-            sql = ResourceStrings.Resolve(-1070124655) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070185578) & CType(e.Node.Tag, DataRow)(ResourceStrings.Resolve(-1070124556))
+            sql = StringTable.Resolve(-1070124655) & IIf(_isAlternateCode, StringTable.Resolve(-1070178016), StringTable.Resolve(-1070177820)) & StringTable.Resolve(-1070185578) & CType(e.Node.Tag, DataRow)(StringTable.Resolve(-1070124556))
 
          Case 2 ' --- relazioni con il sottotipo ---
-            sql = ResourceStrings.Resolve(-1070125029) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070185578) & CType(e.Node.Parent.Tag, DataRow)(ResourceStrings.Resolve(-1070124556)) & ResourceStrings.Resolve(-1070124263) & CType(e.Node.Tag, DataRow)(ResourceStrings.Resolve(-1070170979))
+            sql = StringTable.Resolve(-1070125029) & IIf(_isAlternateCode, StringTable.Resolve(-1070178016), StringTable.Resolve(-1070177820)) & StringTable.Resolve(-1070185578) & CType(e.Node.Parent.Tag, DataRow)(StringTable.Resolve(-1070124556)) & StringTable.Resolve(-1070124263) & CType(e.Node.Tag, DataRow)(StringTable.Resolve(-1070170979))
 
          Case Else
             ' Any other level lists relations of the current record instead of the clicked node.
-            sql = ResourceStrings.Resolve(-1070124276) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & ResourceStrings.Resolve(-1070174640)
+            sql = StringTable.Resolve(-1070124276) & rs.GetValue(StringTable.Resolve(-1070170979)) & StringTable.Resolve(-1070174640)
       End Select
 
       If sql <> String.Empty Then
@@ -205,13 +217,13 @@ Partial Public Class ConcessionListForm
 
    End Sub
 
-   Private Sub SetColumnWidth(ByRef e As System.Windows.Forms.ColumnHeader)
+   Private Sub SetColumnWidth(ByRef e As System.Windows.Forms.ColumnHeader) Handles Explorer.OnColumnAdding
       '
       ' setta le colonne visibili sul form
       '
 
       Select Case e.Tag
-         Case ResourceStrings.Resolve(-1070170979)
+         Case StringTable.Resolve(-1070170979)
             ' Only the column whose Tag matches this key gets 60 pixels; every other column gets
             ' 120.
             e.Width = 60
@@ -219,11 +231,11 @@ Partial Public Class ConcessionListForm
             e.Width = 120
       End Select
 
-      e.Text = AppUtils.GetColumnCaption(e.Tag)
+      e.Text = AppHelper.GetColumnCaption(e.Tag)
 
    End Sub
 
-   Private Sub OpenSelectedTreeItem()
+   Private Sub OpenSelectedTreeItem() Handles Explorer.OnListViewDoubleClick
       '
       ' visualizza i dati del elemento della lista cliccato
       '
@@ -263,7 +275,7 @@ Partial Public Class ConcessionListForm
             '
             ' crea le maschere in modo interno
             '
-            AppUtils.OpenChildForm(MdiParent, objForm, False)
+            AppHelper.OpenChildForm(MdiParent, objForm, False)
 
          Case Else
 
@@ -283,13 +295,13 @@ Partial Public Class ConcessionListForm
             '
             ' crea le maschere in modo interno
             '
-            AppUtils.OpenChildForm(MdiParent, objForm, False)
+            AppHelper.OpenChildForm(MdiParent, objForm, False)
 
       End Select
 
    End Sub
 
-   Private Sub lvw_OnDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub lvw_OnDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstListView.DoubleClick, SecondListView.DoubleClick, ThirdListView.DoubleClick, FourthListView.DoubleClick
       '
       ' Apre una form in  visualizzazione
       '
@@ -303,7 +315,7 @@ Partial Public Class ConcessionListForm
 
       ' Only the list with this name opens a window; double-clicks on other lists do nothing.
       Select Case CType(sender, ListViewEx).Name
-         Case ResourceStrings.Resolve(-1070126602)
+         Case StringTable.Resolve(-1070126602)
             Dim Frm As New DataEntryForm4
             '
             ' controlla se la maschera non sia già aperta
@@ -320,17 +332,17 @@ Partial Public Class ConcessionListForm
             '
             ' crea le maschere in modo interno
             '
-            AppUtils.OpenChildForm(MdiParent, Frm, False)
+            AppHelper.OpenChildForm(MdiParent, Frm, False)
       End Select
 
    End Sub
 
-   Private Sub ApplyColumnHeader(ByRef e As System.Windows.Forms.ColumnHeader)
+   Private Sub ApplyColumnHeader(ByRef e As System.Windows.Forms.ColumnHeader) Handles FirstListView.OnColumnAdding, SecondListView.OnColumnAdding, ThirdListView.OnColumnAdding, FourthListView.OnColumnAdding
       '
       ' applica le impostazioni standard alla colonna
       '
 
-      AppUtils.ApplyHeaderSettings(e)
+      AppHelper.ApplyHeaderSettings(e)
 
    End Sub
 
@@ -338,7 +350,7 @@ Partial Public Class ConcessionListForm
    '  Carica e visualizza le maschere di gestione collegate
    '***************************************************************************************************
 
-   Private Sub llbLinkRegistry(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+   Private Sub llbLinkRegistry(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SecondLink.LinkClicked, ThirdLink.LinkClicked
       '
       ' Chiamata dalla evento OnLinkClick dei vari LinkLabel
       '
@@ -355,16 +367,16 @@ Partial Public Class ConcessionListForm
 
          If rs.Rows > 0 Then
             Select Case keyID
-               Case ResourceStrings.Resolve(-1070169637) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183523))
-               Case ResourceStrings.Resolve(-1070105668) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183537))
+               Case StringTable.Resolve(-1070169637) : Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183523))
+               Case StringTable.Resolve(-1070105668) : Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183537))
             End Select
             '
             ' crea le maschere in modo interno
             '
-            AppUtils.OpenChildForm(MdiParent, Frm, False)
+            AppHelper.OpenChildForm(MdiParent, Frm, False)
          Else
             ' --- dato non caricato ---
-            AppUtils.OpenChildFormByName(MdiParent, ResourceStrings.Resolve(-1070169928))
+            AppHelper.OpenChildFormByName(MdiParent, StringTable.Resolve(-1070169928))
          End If
 
 
@@ -379,8 +391,8 @@ Partial Public Class ConcessionListForm
 
          If rs.Rows > 0 Then
             Select Case keyID
-               Case ResourceStrings.Resolve(-1070169637) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183523))
-               Case ResourceStrings.Resolve(-1070105668) : Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183537))
+               Case StringTable.Resolve(-1070169637) : Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183523))
+               Case StringTable.Resolve(-1070105668) : Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183537))
             End Select
          End If
 
@@ -394,15 +406,15 @@ Partial Public Class ConcessionListForm
             '  memorizza il codice restituito nel controllo collegato
             '
             Select Case CType(sender, LinkLabel).Name
-               Case ResourceStrings.Resolve(-1070169637)
-                  rs.SetValue(ResourceStrings.Resolve(-1070183523), Frm.CurrentCode)
+               Case StringTable.Resolve(-1070169637)
+                  rs.SetValue(StringTable.Resolve(-1070183523), Frm.CurrentCode)
                   ' The list is reloaded for the new code before selecting it, so the chosen item
                   ' is present in the list.
-                  DropDown.LoadData(ResourceStrings.Resolve(-1070169940) & Frm.CurrentCode)
+                  DropDown.LoadData(StringTable.Resolve(-1070169940) & Frm.CurrentCode)
                   DropDown.SelectItemByData(Frm.CurrentCode)
-               Case ResourceStrings.Resolve(-1070105668)
-                  rs.SetValue(ResourceStrings.Resolve(-1070183537), Frm.CurrentCode)
-                  ThirdDropDown.LoadData(ResourceStrings.Resolve(-1070169940) & Frm.CurrentCode)
+               Case StringTable.Resolve(-1070105668)
+                  rs.SetValue(StringTable.Resolve(-1070183537), Frm.CurrentCode)
+                  ThirdDropDown.LoadData(StringTable.Resolve(-1070169940) & Frm.CurrentCode)
                   ThirdDropDown.SelectItemByData(Frm.CurrentCode)
             End Select
          End If
@@ -415,7 +427,7 @@ Partial Public Class ConcessionListForm
 
    End Sub
 
-   Private Sub llbMechSig(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+   Private Sub llbMechSig(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles FirstLink.LinkClicked
       '
       ' Chiamata dalla evento OnLinkClick del LinkLabel
       '
@@ -425,11 +437,11 @@ Partial Public Class ConcessionListForm
 
       If Status = 0 Then
 
-         Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183500))
+         Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183500))
          '
          ' crea le maschere in modo interno
          '
-         AppUtils.OpenChildForm(MdiParent, Frm, False)
+         AppHelper.OpenChildForm(MdiParent, Frm, False)
 
       Else
          '
@@ -438,10 +450,10 @@ Partial Public Class ConcessionListForm
          Frm.FormBorderStyle = FormBorderStyle.Fixed3D
          Frm.StartPosition = FormStartPosition.CenterParent
 
-         Frm.GetButton56.Visible = False
+         Frm.Button56.Visible = False
 
          If rs.Rows > 0 Then
-            Frm.CurrentCode = rs.GetValue(ResourceStrings.Resolve(-1070183500))
+            Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183500))
          End If
 
          Frm.ShowDialog()
@@ -450,9 +462,9 @@ Partial Public Class ConcessionListForm
          '
          If (Status = 2 Or Status = 1) AndAlso Frm.CurrentCode <> String.Empty Then
             '
-            rs.SetValue(ResourceStrings.Resolve(-1070183500), Frm.CurrentCode)
+            rs.SetValue(StringTable.Resolve(-1070183500), Frm.CurrentCode)
             ' Reload first, then select, as for the other linked lists.
-            SecondDropDown.LoadData(ResourceStrings.Resolve(-1070124544) & Frm.CurrentCode)
+            SecondDropDown.LoadData(StringTable.Resolve(-1070124544) & Frm.CurrentCode)
             SecondDropDown.SelectItemByData(Frm.CurrentCode)
          End If
 
@@ -465,7 +477,7 @@ Partial Public Class ConcessionListForm
 
 #Region "      Menù Popup di albero e tabella      "
 
-   Private Sub mnuOnLvwComposizione(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub mnuOnLvwComposizione(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstMenuItem.Click, SecondMenuItem.Click, FirstListMenuItem.Click, ThirdMenuItem.Click, FourthMenuItem.Click, EighthMenuItem.Click, SixthMenuItem.Click, NinthMenuItem.Click, FifthMenuItem.Click, SeventhMenuItem.Click
 
       '
       ' esegue l'azione indicata nel Tag della voce di menu
@@ -481,7 +493,7 @@ Partial Public Class ConcessionListForm
 
 #Region "      code Controls Events      "
 
-   Private Sub cbxKind_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub cbxKind_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondComboBox.SelectedIndexChanged
       '
       ' imposta l'anno di approvazione basandosi sulla data di revisione corrente e 
       ' la periodicità di revisione selezionata
@@ -499,7 +511,7 @@ Partial Public Class ConcessionListForm
 
       If CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data = String.Empty Then Exit Sub
 
-      Value = ResourceStrings.Resolve(-1070124475) & CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data
+      Value = StringTable.Resolve(-1070124475) & CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data
 
       ' The Double is converted to Integer by rounding half to even, so a period of 1.5 adds 2
       ' years and 2.5 also adds 2 years.
@@ -507,12 +519,12 @@ Partial Public Class ConcessionListForm
 
       ' DateAdd by years keeps day and month; a revision on 29 February plus 1 year gives 28
       ' February.
-      dtpApprovDate.DateValue = DateAdd(DateInterval.Year, iAggiunta, dtpRevDate.Value)
+      FourthDateBox.DateValue = DateAdd(DateInterval.Year, iAggiunta, ThirdDateBox.Value)
 
 
    End Sub
 
-   Private Sub cbxReazione_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub cbxReazione_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondDropDown.SelectedIndexChanged
       '
       ' imposta la data di revisione basandosi sull'elemento selezionato
       '
@@ -525,19 +537,19 @@ Partial Public Class ConcessionListForm
 
       If CType(SecondDropDown.SelectedItem, ItemObject) Is Nothing Then Exit Sub
 
-      Value = ResourceStrings.Resolve(-1070124405) & CType(SecondDropDown.SelectedItem, ItemObject).Data
+      Value = StringTable.Resolve(-1070124405) & CType(SecondDropDown.SelectedItem, ItemObject).Data
 
       sReaz = CStrEx(GetItem(Value))
 
       ' An empty lookup result keeps the current revision date; a non-empty one is parsed by CDate
       ' with the current culture, and a value it cannot read throws.
       If sReaz <> String.Empty Then
-         dtpRevDate.DateValue = CDate(sReaz)
+         ThirdDateBox.DateValue = CDate(sReaz)
       End If
 
    End Sub
 
-   Private Sub cbxPeriodicitaApprovazione_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub cbxPeriodicitaApprovazione_OnItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourthComboBox.SelectedIndexChanged
       '
       ' imposta l'anno di approvazione basandosi sulla data di revisione corrente e 
       ' la periodicità di revisione selezionata
@@ -553,16 +565,16 @@ Partial Public Class ConcessionListForm
 
       If CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data = String.Empty Then Exit Sub
 
-      Value = ResourceStrings.Resolve(-1070124475) & CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data
+      Value = StringTable.Resolve(-1070124475) & CType(cbxPeriodicitaApprovazione.SelectedItem, ItemObject).Data
 
       iAggiunta = CDblEx(GetItem(Value))
 
       ' Same lookup and year arithmetic as cbxKind_OnItemChanged; keep the two in step.
-      dtpApprovDate.Value = DateAdd(DateInterval.Year, iAggiunta, dtpRevDate.Value)
+      FourthDateBox.Value = DateAdd(DateInterval.Year, iAggiunta, ThirdDateBox.Value)
 
    End Sub
 
-   Private Sub lvwModifica(ByVal sender As Object, ByVal e As System.EventArgs)
+   Private Sub lvwModifica(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
       '
       ' opzione di modifica selezionata dal menu
       '
@@ -596,36 +608,36 @@ Partial Public Class ConcessionListForm
       '
       ' legge il codice
       ' 
-      Code = rs.GetValue(ResourceStrings.Resolve(-1070170979))
+      Code = rs.GetValue(StringTable.Resolve(-1070170979))
 
       db.Start(ApplicationData.DbEnv)
 
       Dim Item As String
 
       ' --- carica la prima lista ---
-      Dim sql As String = ResourceStrings.Resolve(-1070124334) & Code & ResourceStrings.Resolve(-1070121629) & Code
+      Dim sql As String = StringTable.Resolve(-1070124334) & Code & StringTable.Resolve(-1070121629) & Code
       db.SQL(sql)
-      lvwReferent.DataSource(db.GetDataTable)
+      ThirdListView.DataSource(db.GetDataTable)
 
       ' --- carica la seconda lista ---
-      sql = ResourceStrings.Resolve(-1070121890) & Code & ResourceStrings.Resolve(-1070174640)
+      sql = StringTable.Resolve(-1070121890) & Code & StringTable.Resolve(-1070174640)
       db.SQL(sql)
-      lvwPlan.DataSource(db.GetDataTable)
+      FourthListView.DataSource(db.GetDataTable)
 
       ' --- carica la terza lista ---
-      If rs.GetValue(ResourceStrings.Resolve(-1070123751)) = ResourceStrings.Resolve(-1070178016) Then
-         sql = ResourceStrings.Resolve(-1070121155) & AppUtils.Translate(ResourceStrings.Resolve(-1070121043)) & _
-               ResourceStrings.Resolve(-1070120996) & AppUtils.Translate(ResourceStrings.Resolve(-1070120961)) & _
-               ResourceStrings.Resolve(-1070120978) & AppUtils.Translate(ResourceStrings.Resolve(-1070121443)) & _
-               ResourceStrings.Resolve(-1070121415) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & _
-               ResourceStrings.Resolve(-1070121325)
+      If rs.GetValue(StringTable.Resolve(-1070123751)) = StringTable.Resolve(-1070178016) Then
+         sql = StringTable.Resolve(-1070121155) & AppHelper.Translate(StringTable.Resolve(-1070121043)) & _
+               StringTable.Resolve(-1070120996) & AppHelper.Translate(StringTable.Resolve(-1070120961)) & _
+               StringTable.Resolve(-1070120978) & AppHelper.Translate(StringTable.Resolve(-1070121443)) & _
+               StringTable.Resolve(-1070121415) & rs.GetValue(StringTable.Resolve(-1070170979)) & _
+               StringTable.Resolve(-1070121325)
 
       Else
-         sql = ResourceStrings.Resolve(-1070121311) & AppUtils.Translate(ResourceStrings.Resolve(-1070121043)) & _
-               ResourceStrings.Resolve(-1070120996) & AppUtils.Translate(ResourceStrings.Resolve(-1070120961)) & _
-               ResourceStrings.Resolve(-1070120978) & AppUtils.Translate(ResourceStrings.Resolve(-1070121443)) & _
-               ResourceStrings.Resolve(-1070121415) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & _
-               ResourceStrings.Resolve(-1070121325)
+         sql = StringTable.Resolve(-1070121311) & AppHelper.Translate(StringTable.Resolve(-1070121043)) & _
+               StringTable.Resolve(-1070120996) & AppHelper.Translate(StringTable.Resolve(-1070120961)) & _
+               StringTable.Resolve(-1070120978) & AppHelper.Translate(StringTable.Resolve(-1070121443)) & _
+               StringTable.Resolve(-1070121415) & rs.GetValue(StringTable.Resolve(-1070170979)) & _
+               StringTable.Resolve(-1070121325)
 
       End If
 
@@ -633,38 +645,38 @@ Partial Public Class ConcessionListForm
       SecondListView.DataSource(db.GetDataTable)
 
       ' --- carica la quarta lista ---
-      sql = ResourceStrings.Resolve(-1070122665) & rs.GetValue(ResourceStrings.Resolve(-1070170979)) & ResourceStrings.Resolve(-1070122852)
+      sql = StringTable.Resolve(-1070122665) & rs.GetValue(StringTable.Resolve(-1070170979)) & StringTable.Resolve(-1070122852)
       db.SQL(sql)
       FirstListView.DataSource(db.GetDataTable)
 
       ' --- carica i dati da visualizzare e configurare ---
 
-      sql = ResourceStrings.Resolve(-1070122875) & rs.GetValue(ResourceStrings.Resolve(-1070183500))
+      sql = StringTable.Resolve(-1070122875) & rs.GetValue(StringTable.Resolve(-1070183500))
       Item = GetItem(sql)
       ' Computed before the tree queries and kept in the field, because LoadNodeRelations reuses
       ' it, so it always reflects the record loaded last.
-      _isAlternateCode = (Item = ResourceStrings.Resolve(-1070178016))
+      _isAlternateCode = (Item = StringTable.Resolve(-1070178016))
 
       ds = New DataSet
       dt = New DataTable(2) {}
-      sql = ResourceStrings.Resolve(-1070122802) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070122088) & rs.GetValue(ResourceStrings.Resolve(-1070183500)) & ResourceStrings.Resolve(-1070122071) & rs.GetValue(ResourceStrings.Resolve(-1070170979))
+      sql = StringTable.Resolve(-1070122802) & IIf(_isAlternateCode, StringTable.Resolve(-1070178016), StringTable.Resolve(-1070177820)) & StringTable.Resolve(-1070122088) & rs.GetValue(StringTable.Resolve(-1070183500)) & StringTable.Resolve(-1070122071) & rs.GetValue(StringTable.Resolve(-1070170979))
       db.SQL(sql)
       ' Copy gives a table that belongs to no DataSet, which Tables.Add requires, since a
       ' DataTable can belong to only one DataSet.
       dt(0) = db.GetDataTable.Copy
-      dt(0).TableName = ResourceStrings.Resolve(-1070122349)
-      sql = ResourceStrings.Resolve(-1070122362) & IIf(_isAlternateCode, ResourceStrings.Resolve(-1070178016), ResourceStrings.Resolve(-1070177820)) & ResourceStrings.Resolve(-1070135863) & Code
+      dt(0).TableName = StringTable.Resolve(-1070122349)
+      sql = StringTable.Resolve(-1070122362) & IIf(_isAlternateCode, StringTable.Resolve(-1070178016), StringTable.Resolve(-1070177820)) & StringTable.Resolve(-1070135863) & Code
       db.SQL(sql)
       dt(1) = db.GetDataTable.Copy
-      dt(1).TableName = ResourceStrings.Resolve(-1070136291)
+      dt(1).TableName = StringTable.Resolve(-1070136291)
       ds.Tables.Add(dt(0))
       ds.Tables.Add(dt(1))
 
-      Dim relName As String = ResourceStrings.Resolve(-1070136313)
+      Dim relName As String = StringTable.Resolve(-1070136313)
       ' Both tables must have a column with this name; if either lookup returns Nothing, the
       ' DataRelation constructor throws.
-      Dim Columns As System.Data.DataColumn() = New DataColumn() {dt(0).Columns(ResourceStrings.Resolve(-1070124556))}
-      Dim childColumns As System.Data.DataColumn() = New DataColumn() {dt(1).Columns(ResourceStrings.Resolve(-1070124556))}
+      Dim Columns As System.Data.DataColumn() = New DataColumn() {dt(0).Columns(StringTable.Resolve(-1070124556))}
+      Dim childColumns As System.Data.DataColumn() = New DataColumn() {dt(1).Columns(StringTable.Resolve(-1070124556))}
       ' Adding the relation also adds a unique constraint on the parent column and a foreign key
       ' on the child column, so duplicate parent keys or child rows with no parent make
       ' Relations.Add throw.
@@ -673,8 +685,8 @@ Partial Public Class ConcessionListForm
       ds.Relations.Add(relation)
 
       ' The tree's value member is the same column that links the two tables in the relation.
-      trw1.ValueMember = ResourceStrings.Resolve(-1070124556)
-      trw1.DisplayMember = ResourceStrings.Resolve(-1070154925)
+      trw1.ValueMember = StringTable.Resolve(-1070124556)
+      trw1.DisplayMember = StringTable.Resolve(-1070154925)
 
       trw1.TreeViewDataSource = ds
       '

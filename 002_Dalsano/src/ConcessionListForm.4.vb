@@ -134,7 +134,7 @@ Partial Public Class ConcessionListForm
         End Set
     End Property
 
-    Private Sub HandleMenuAction(ByVal e As Integer) Handles Me.OnCustomInit
+    Private Sub HandleMenuAction(ByVal e As Integer)
         ' Every action below reads the current row, so an empty set shows a message and stops
         ' here.
         If rs.Rows = 0 Then
@@ -188,7 +188,7 @@ Partial Public Class ConcessionListForm
                 ' Status 2 also stops ShowContextMenu from opening, so no further menu action can
                 ' start on this record.
                 Status = 2
-                txtDescr.ReadOnly = True
+                DescriptionTextBox.ReadOnly = True
                 ConfirmButton.Enabled = False
                 BackGroundColor()
             Case 6

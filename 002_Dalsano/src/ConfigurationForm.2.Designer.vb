@@ -42,7 +42,7 @@ Partial Public Class ConfigurationForm
     Private WithEvents CheckBox01 As System.Windows.Forms.CheckBox
     Friend WithEvents ComboBox03 As Digital.Controls.ComboBoxEx
     Private WithEvents Label15 As System.Windows.Forms.Label
-    Private WithEvents Label16 As System.Windows.Forms.Label
+    Private WithEvents Label16 As Digital.Controls.LabelEx
     Private WithEvents TextBox08 As Digital.Controls.TextBoxEx
     Private WithEvents Label17 As System.Windows.Forms.Label
     Private WithEvents CheckBox02 As System.Windows.Forms.CheckBox

@@ -5,11 +5,26 @@ Imports Digital.Utils
 Partial Public Class ConfigurationForm
     Inherits Digital.Forms.FrmBase
 
-    Friend WithEvents FourthPopupMenuItem As ToolStripMenuItem
-    Friend WithEvents EighthPopupMenuItem As ToolStripMenuItem
     Private WithEvents Label26 As Label
     Private WithEvents Label29 As Label
-    Friend WithEvents FourthLinkLabel As LinkLabel
+
+    Private ReadOnly Property GetButton41() As Button
+        Get
+            Return Button41
+        End Get
+    End Property
+
+    Private ReadOnly Property GetPictureBox42() As PictureBox
+        Get
+            Return PictureBox42
+        End Get
+    End Property
+
+    Private ReadOnly Property GetText39() As Digital.Controls.TextBoxEx
+        Get
+            Return Text39
+        End Get
+    End Property
 
 #Region "FORM EVENTS"
 
@@ -19,7 +34,7 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub AppendStatusText(ByRef strMsg As String) Handles Me.OnDelete
+    Private Sub AppendStatusText(ByRef strMsg As String) Handles Me.OnCustomInit
 
         If _currentCode <> String.Empty Then
             strMsg = StringTable.Resolve(-1070120016) & _currentCode
@@ -31,7 +46,7 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub ConfirmProceed(ByRef bCancel As Boolean) Handles Me.OnCustomInit
+    Private Sub ConfirmProceed(ByRef bCancel As Boolean) Handles Me.OnDelete
 
         Dim iCount As Integer
         Dim sSQL As String
@@ -64,12 +79,12 @@ Partial Public Class ConfigurationForm
         If bIsNew = True Then
 
             NumberBox01.Value = CStr(AppHelper.GetNextSequence(TableName))
-            DatabaseMaintenance.BuildNumberCode(GetNumber18, GetDate43, StringTable.Resolve(-1070171682))
-            DatabaseMaintenance.BuildNumberCode(GetNumber15, GetDate44, StringTable.Resolve(-1070171682))
-            DatabaseMaintenance.BuildNumberCode(GetNumber4, GetDate46, StringTable.Resolve(-1070171682))
-            DatabaseMaintenance.BuildNumberCode(GetNumber8, GetDate45, StringTable.Resolve(-1070171682))
-            DatabaseMaintenance.BuildNumberCode(NumberBox04, GetDate48, StringTable.Resolve(-1070171682))
-            DatabaseMaintenance.BuildNumberCode(NumberBox05, GetDate47, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(Number18, Date43, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(Number15, Date44, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(Number4, Date46, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(Number8, Date45, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(NumberBox04, Date48, StringTable.Resolve(-1070171682))
+            DatabaseMaintenance.BuildNumberCode(NumberBox05, Date47, StringTable.Resolve(-1070171682))
 
         End If
 
@@ -77,7 +92,7 @@ Partial Public Class ConfigurationForm
         rsApp.Start(Digital.ApplicationData.DbEnv)
         rsApp.FillSchema = False
 
-        idCombo = CType(GetDropDown23.SelectedItem, ItemObject).Data
+        idCombo = CType(DropDown23.SelectedItem, ItemObject).Data
         sSQL = StringTable.Resolve(-1070120018) & idCombo
 
         rsApp.SQL(sSQL)
@@ -85,7 +100,7 @@ Partial Public Class ConfigurationForm
         rs.SetValue(StringTable.Resolve(-1070119956), rsApp.GetValue(StringTable.Resolve(-1070158577)))
         rs.SetValue(StringTable.Resolve(-1070120432), rsApp.GetValue(StringTable.Resolve(-1070161161)))
 
-        idCombo = CType(GetDropDown24.SelectedItem, ItemObject).Data
+        idCombo = CType(DropDown24.SelectedItem, ItemObject).Data
         sSQL = StringTable.Resolve(-1070120018) & idCombo
 
         rsApp.SQL(sSQL)
@@ -93,7 +108,7 @@ Partial Public Class ConfigurationForm
         rs.SetValue(StringTable.Resolve(-1070120385), rsApp.GetValue(StringTable.Resolve(-1070158577)))
         rs.SetValue(StringTable.Resolve(-1070120413), rsApp.GetValue(StringTable.Resolve(-1070161161)))
 
-        idCombo = CType(GetDropDown25.SelectedItem, ItemObject).Data
+        idCombo = CType(DropDown25.SelectedItem, ItemObject).Data
         sSQL = StringTable.Resolve(-1070120018) & idCombo
 
         rsApp.SQL(sSQL)
@@ -117,16 +132,16 @@ Partial Public Class ConfigurationForm
 
         If rs.Rows > 0 Then
 
-            GetDropDown23.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070106403)))
-            GetDropDown23.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070106403)))
+            DropDown23.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070106403)))
+            DropDown23.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070106403)))
 
-            GetDropDown24.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070106492)))
-            GetDropDown24.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070106492)))
+            DropDown24.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070106492)))
+            DropDown24.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070106492)))
 
-            GetDropDown25.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070072950)))
-            GetDropDown25.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070072950)))
+            DropDown25.LoadData(StringTable.Resolve(-1070120367) & rs.GetValue(StringTable.Resolve(-1070072950)))
+            DropDown25.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070072950)))
 
-            GetButton56.Enabled = True
+            Button56.Enabled = True
 
             Dim sOldIdDocument As String
             Dim sSQL As String
@@ -146,19 +161,19 @@ Partial Public Class ConfigurationForm
             End If
 
             Rs.SQL(sSQL)
-            GetListView29.DataSource(Rs.GetDataTable())
+            ListView29.DataSource(Rs.GetDataTable())
 
             sSQL = StringTable.Resolve(-1070095203) & rs.GetValue(StringTable.Resolve(-1070155029))
             Rs.SQL(sSQL)
-            GetListView34.DataSource(Rs.GetDataTable())
+            ListView34.DataSource(Rs.GetDataTable())
 
             sSQL = StringTable.Resolve(-1070094507) & rs.GetValue(StringTable.Resolve(-1070170979))
             Rs.SQL(sSQL)
-            GetListView36.DataSource(Rs.GetDataTable())
+            ListView36.DataSource(Rs.GetDataTable())
 
             sSQL = StringTable.Resolve(-1070094340) & rs.GetValue(StringTable.Resolve(-1070170979))
             Rs.SQL(sSQL)
-            GetListView38.DataSource(Rs.GetDataTable())
+            ListView38.DataSource(Rs.GetDataTable())
 
             If rs.GetValue(StringTable.Resolve(-1070119697)) <> String.Empty Then
                 GetPictureBox42.ImageLocation = AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
@@ -171,7 +186,7 @@ Partial Public Class ConfigurationForm
             GetButton41.Tag = GetPictureBox42.ImageLocation
 
         Else
-            GetButton56.Enabled = False
+            Button56.Enabled = False
         End If
 
         Rs.CloseDb()
@@ -191,7 +206,7 @@ Partial Public Class ConfigurationForm
 
         ComboBox03.SelectedIndex = 1
 
-        GetButton56.Enabled = False
+        Button56.Enabled = False
         GetText39.ReadOnly = True
         TaxButton.Enabled = True
 
@@ -201,7 +216,7 @@ Partial Public Class ConfigurationForm
 
         _originalCode = rs.GetValue(StringTable.Resolve(-1070155029))
 
-        GetButton56.Enabled = False
+        Button56.Enabled = False
         GetText39.ReadOnly = True
         TaxButton.Enabled = True
 
@@ -217,9 +232,9 @@ Partial Public Class ConfigurationForm
         ComboBox03.LoadData(StringTable.Resolve(-1070096126))
         ComboBox04.LoadData(StringTable.Resolve(-1070096055))
         ComboBox05.LoadData(StringTable.Resolve(-1070095951))
-        GetComboBox2.LoadData(StringTable.Resolve(-1070096359))
-        GetComboBox54.LoadData(StringTable.Resolve(-1070096257))
-        GetComboBox52.LoadData(StringTable.Resolve(-1070096255))
+        ComboBox2.LoadData(StringTable.Resolve(-1070096359))
+        ComboBox54.LoadData(StringTable.Resolve(-1070096257))
+        ComboBox52.LoadData(StringTable.Resolve(-1070096255))
         ComboBoxEx9.LoadData(StringTable.Resolve(-1070117960))
 
         Dim sWhere As String
@@ -236,7 +251,7 @@ Partial Public Class ConfigurationForm
         End If
 
         If AccessType = 1 Then
-            GetMenuItem59.Enabled = False
+            MenuItem59.Enabled = False
         End If
 
     End Sub
@@ -303,7 +318,7 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub OpenLinkTarget(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub OpenLinkTarget(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel01.LinkClicked
 
         If Status <> 2 And Status <> 1 Then
             Dim fr As CemeteryMapForm = New CemeteryMapForm
@@ -353,7 +368,7 @@ Partial Public Class ConfigurationForm
     End Sub
 
     Private Sub EditLinkedItem(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) _
-        Handles LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, FourthLinkLabel.LinkClicked
+        Handles LinkLabel2.LinkClicked, LinkLabel3.LinkClicked, LinkLabel4.LinkClicked
 
         Dim llCurrent As LinkLabel
 
@@ -375,11 +390,11 @@ Partial Public Class ConfigurationForm
 
                     Select Case llCurrent.Tag
                         Case StringTable.Resolve(-1070106403)
-                            cbo = GetDropDown23
+                            cbo = DropDown23
                         Case StringTable.Resolve(-1070106492)
-                            cbo = GetDropDown24
+                            cbo = DropDown24
                         Case StringTable.Resolve(-1070072950)
-                            cbo = GetDropDown25
+                            cbo = DropDown25
                     End Select
 
                     If Not cbo Is Nothing Then
@@ -392,13 +407,13 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub HandleTaxClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleTaxClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
 
         ShowContextMenu(Nothing)
 
     End Sub
 
-    Private Sub BrowseImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
 
         If Status = 1 Or Status = 2 Then
 
@@ -437,7 +452,7 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub OpenSelectedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenSelectedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView34.DoubleClick
 
         If Status <> 0 Then
             AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070114820), MsgBoxStyle.Information, StringTable.Resolve(-1070178145))
@@ -447,19 +462,19 @@ Partial Public Class ConfigurationForm
         Dim fr As ConcessionListForm
         fr = CType(AppHelper.OpenChildFormByName(CType(Me.MdiParent, MainMdiForm), StringTable.Resolve(-1070154831)), ConcessionListForm)
         fr.Open(Me, StringTable.Resolve(-1070093287) & _
-                GetListView34.SelectedItems(0).Text & StringTable.Resolve(-1070174640))
+                ListView34.SelectedItems(0).Text & StringTable.Resolve(-1070174640))
 
     End Sub
 
 #End Region
 
-    Private Sub SortColumnHeader(ByRef e As ColumnHeader)
+    Private Sub SortColumnHeader(ByRef e As ColumnHeader) Handles ListView29.OnColumnAdding, ListView34.OnColumnAdding, ListView36.OnColumnAdding, ListView38.OnColumnAdding
 
         AppHelper.ApplyHeaderSettings(e)
 
     End Sub
 
-    Private Sub OpenImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox42.DoubleClick
 
         If rs.Rows <> 0 Then
             If rs.GetValue(StringTable.Resolve(-1070119697)) = String.Empty Then

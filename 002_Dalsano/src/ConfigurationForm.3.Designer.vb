@@ -1,65 +1,65 @@
 Partial Public Class ConfigurationForm
     Inherits Digital.Forms.FrmBase
 
-    Friend WithEvents ninthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents seventhComboBox As Digital.Controls.ComboBoxEx
+    Friend WithEvents Label5 As Digital.Controls.LabelEx
+    Friend WithEvents ComboBox52 As Digital.Controls.ComboBoxEx
     Friend WithEvents tenthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents sixthNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents Number18 As Digital.Controls.NumberBox
     Friend WithEvents eleventhLabelEx As Digital.Controls.LabelEx
     Friend WithEvents twelfthLabelEx As Digital.Controls.LabelEx
     Friend WithEvents thirteenthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents seventhNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents Number15 As Digital.Controls.NumberBox
     Friend WithEvents fourteenthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents twelfthTextBox As Digital.Controls.TextBoxEx
+    Friend WithEvents Text50 As Digital.Controls.TextBoxEx
     Friend WithEvents fifteenthLabelEx As Digital.Controls.LabelEx
     Friend WithEvents twentiethLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents thirteenthTextBox As Digital.Controls.TextBoxEx
+    Friend WithEvents Text39 As Digital.Controls.TextBoxEx
     Friend WithEvents sixteenthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents eighthNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents Number4 As Digital.Controls.NumberBox
     Friend WithEvents seventeenthLabelEx As Digital.Controls.LabelEx
     Friend WithEvents eighteenthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents ninthNumberBox As Digital.Controls.NumberBox
+    Friend WithEvents Number8 As Digital.Controls.NumberBox
     Friend WithEvents nineteenthLabelEx As Digital.Controls.LabelEx
-    Friend WithEvents sixthGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents seventhGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents eighthGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents firstDropDown As Digital.Controls.DropDownEx
-    Friend WithEvents secondDropDown As Digital.Controls.DropDownEx
-    Friend WithEvents thirdDropDown As Digital.Controls.DropDownEx
-    Friend WithEvents fourthCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents toolTips As System.Windows.Forms.ToolTip
-    Friend WithEvents fifthTabPage As System.Windows.Forms.TabPage
-    Friend WithEvents mapList As Digital.Controls.ListViewEx
-    Private WithEvents tenthLabel As System.Windows.Forms.Label
-    Friend WithEvents tenthDateBox As Digital.Controls.DateBox
-    Friend WithEvents tabImages As System.Windows.Forms.ImageList
-    Friend WithEvents sixthTabPage As System.Windows.Forms.TabPage
-    Friend WithEvents docList As Digital.Controls.ListViewEx
-    Friend WithEvents seventhTabPage As System.Windows.Forms.TabPage
-    Friend WithEvents lampList As Digital.Controls.ListViewEx
-    Friend WithEvents eighthTabPage As System.Windows.Forms.TabPage
-    Friend WithEvents policeList As Digital.Controls.ListViewEx
-    Private WithEvents fifthTextBox As Digital.Controls.TextBoxEx
-    Private WithEvents nineteenthLabel As System.Windows.Forms.Label
-    Friend WithEvents browseButton As System.Windows.Forms.Button
-    Friend WithEvents photoBox As System.Windows.Forms.PictureBox
-    Friend WithEvents eleventhDateBox As Digital.Controls.DateBox
-    Friend WithEvents ninthDateBox As Digital.Controls.DateBox
-    Friend WithEvents eighthDateBox As Digital.Controls.DateBox
-    Friend WithEvents twelfthDateBox As Digital.Controls.DateBox
-    Friend WithEvents sixthDateBox As Digital.Controls.DateBox
-    Friend WithEvents seventhDateBox As Digital.Controls.DateBox
-    Friend WithEvents ninthGroupBox As System.Windows.Forms.GroupBox
-    Private WithEvents fourteenthTextBox As Digital.Controls.TextBoxEx
-    Private WithEvents twentyFifthLabel As System.Windows.Forms.Label
-    Friend WithEvents eighthComboBox As Digital.Controls.ComboBoxEx
-    Private WithEvents twentyThirdLabel As System.Windows.Forms.Label
-    Friend WithEvents thirdComboBox As Digital.Controls.ComboBoxEx
-    Private WithEvents twentiethLabel As System.Windows.Forms.Label
-    Friend WithEvents menuButton As System.Windows.Forms.Button
-    Friend WithEvents popupMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents firstPopupMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents secondPopupMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents popupMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Group49 As System.Windows.Forms.GroupBox
+    Friend WithEvents Group20 As System.Windows.Forms.GroupBox
+    Friend WithEvents Group21 As System.Windows.Forms.GroupBox
+    Friend WithEvents DropDown23 As Digital.Controls.DropDownEx
+    Friend WithEvents DropDown24 As Digital.Controls.DropDownEx
+    Friend WithEvents DropDown25 As Digital.Controls.DropDownEx
+    Friend WithEvents CheckBox26 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip27 As System.Windows.Forms.ToolTip
+    Friend WithEvents TabPage28 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView29 As Digital.Controls.ListViewEx
+    Private WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Date31 As Digital.Controls.DateBox
+    Friend WithEvents ImageList32 As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage33 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView34 As Digital.Controls.ListViewEx
+    Friend WithEvents TabPage35 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView36 As Digital.Controls.ListViewEx
+    Friend WithEvents TabPage37 As System.Windows.Forms.TabPage
+    Friend WithEvents ListView38 As Digital.Controls.ListViewEx
+    Private WithEvents Text13 As Digital.Controls.TextBoxEx
+    Private WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Button41 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+    Friend WithEvents Date47 As Digital.Controls.DateBox
+    Friend WithEvents Date48 As Digital.Controls.DateBox
+    Friend WithEvents Date44 As Digital.Controls.DateBox
+    Friend WithEvents Date43 As Digital.Controls.DateBox
+    Friend WithEvents Date45 As Digital.Controls.DateBox
+    Friend WithEvents Date46 As Digital.Controls.DateBox
+    Friend WithEvents Group22 As System.Windows.Forms.GroupBox
+    Private WithEvents Text10 As Digital.Controls.TextBoxEx
+    Private WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox54 As Digital.Controls.ComboBoxEx
+    Private WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2 As Digital.Controls.ComboBoxEx
+    Private WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Button56 As System.Windows.Forms.Button
+    Friend WithEvents ContextMenu57 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MenuItem58 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem59 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem60 As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -4,7 +4,7 @@ Imports Digital.Database
 Partial Public Class ConfigurationForm
     Inherits Digital.Forms.FrmBase
 
-    Private Sub ValidateCodeInput(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateCodeInput(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumberBox02.LostFocus
         If (Status = 1 Or Status = 3) Then
             If NumberBox02().Text <> String.Empty Then
                 If Digital.Utils.Utils.GetItem(StringTable.Resolve(-1070093294) & NumberBox02().Value) = String.Empty Then
@@ -14,8 +14,8 @@ Partial Public Class ConfigurationForm
             End If
         End If
     End Sub
-    Private Sub SelectComboItemByData(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim item As Digital.Controls.ItemObject = CType(GetComboBoxEx9().SelectedItem, Digital.Controls.ItemObject)
+    Private Sub SelectComboItemByData(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxEx9.SelectedIndexChanged
+        Dim item As Digital.Controls.ItemObject = CType(ComboBoxEx9().SelectedItem, Digital.Controls.ItemObject)
         If Not item Is Nothing Then
             If item.Data <> String.Empty Then
                 Dim st As String
@@ -31,7 +31,7 @@ Partial Public Class ConfigurationForm
             End If
         End If
     End Sub
-    Private Sub MenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem58.Click, MenuItem59.Click, MenuItem60.Click, PopupMenuItem4.Click, PopupMenuItem8.Click
         ' For the menu click...
         ExecuteMenuAction(CInt(CType(sender, System.Windows.Forms.ToolStripMenuItem).Tag))
     End Sub
@@ -61,15 +61,15 @@ Partial Public Class ConfigurationForm
 
         Dim f As New DateCode
         Dim st As String
-        If GetDropDown23().SelectedItem Is Nothing Or GetPlaceTextBox().Text = String.Empty Or TextBox02().Text = String.Empty Or DateBox01().DateValue = String.Empty Then
+        If DropDown23().SelectedItem Is Nothing Or TextBox01().Text = String.Empty Or TextBox02().Text = String.Empty Or DateBox01().DateValue = String.Empty Then
             AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070115677), MsgBoxStyle.Exclamation, StringTable.Resolve(-1070178145), New String() {})
             Exit Sub
         End If
-        Dim item As Digital.Controls.ItemObject = CType(GetDropDown23().SelectedItem, Digital.Controls.ItemObject)
+        Dim item As Digital.Controls.ItemObject = CType(DropDown23().SelectedItem, Digital.Controls.ItemObject)
         Dim sReserva As String = item.Data
         Dim sTableId As String = StringTable.Resolve(-1070115607) & sReserva
         sReserva = Digital.Utils.Utils.GetItem(sTableId)
-        st = f.SearchCode(GetPlaceTextBox().Text, TextBox02().Text, CDate(DateBox01().DateValue) _
+        st = f.SearchCode(TextBox01().Text, TextBox02().Text, CDate(DateBox01().DateValue) _
                         , CType(ComboBox01().SelectedItem, Digital.Controls.ItemObject).Data, sReserva)
         If st <> String.Empty Then
             TextBox06().Text = st
@@ -83,7 +83,7 @@ Partial Public Class ConfigurationForm
     Private Sub ImportRecord()
         Dim DDF As New DlgImport
         ' Init and open
-        DDF.ConnectionType = CStr(GetImportButton().Tag)
+        DDF.ConnectionType = CStr(ImportButton().Tag)
         If DDF.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim n As Integer
             ' Get selected rows
@@ -345,12 +345,12 @@ Partial Public Class ConfigurationForm
             If Not e Is Nothing Then
                 If e.Button = Windows.Forms.MouseButtons.Right And rs.Rows > 0 Then
                     pt = New Drawing.Point(e.X + 130, e.Y + 150)
-                    GetContextMenu57().Show(pt)
+                    ContextMenu57().Show(pt)
                 End If
             Else
                 If rs.Rows > 0 Then
                     pt = New Drawing.Point(0, 0)
-                    GetContextMenu57().Show(GetButton56(), pt, ToolStripDropDownDirection.AboveRight)
+                    ContextMenu57().Show(Button56(), pt, ToolStripDropDownDirection.AboveRight)
                 End If
             End If
         End If

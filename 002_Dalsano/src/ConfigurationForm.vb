@@ -54,15 +54,15 @@ Partial Public Class ConfigurationForm
     ''' compiles.
     ''' </summary>
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As Digital.Controls.LabelEx
     Friend WithEvents TextBoxEx1 As Digital.Controls.TextBoxEx
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents NumberBox1 As Digital.Controls.NumberBox
-    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As Digital.Controls.LabelEx
     Friend WithEvents TextBoxEx2 As Digital.Controls.TextBoxEx
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As Digital.Controls.LabelEx
+    Friend WithEvents Label9 As Digital.Controls.LabelEx
     Friend WithEvents TextBoxEx6 As Digital.Controls.TextBoxEx
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents TextBoxEx4 As Digital.Controls.TextBoxEx
@@ -143,7 +143,7 @@ Partial Public Class ConfigurationForm
     Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
     Friend WithEvents TextBoxEx5 As Digital.Controls.TextBoxEx
-    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As Digital.Controls.LabelEx
     Friend WithEvents DateBox11 As Digital.Controls.DateBox
     Friend WithEvents DateBox9 As Digital.Controls.DateBox
     Friend WithEvents DateBox8 As Digital.Controls.DateBox

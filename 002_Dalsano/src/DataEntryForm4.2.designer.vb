@@ -37,5 +37,4 @@ Partial Class DataEntryForm4
     Private WithEvents TextBox50 As Digital.Controls.TextBoxEx
     Private WithEvents Label51 As System.Windows.Forms.Label
     Private WithEvents TextBox52 As Digital.Controls.TextBoxEx
-    Friend WithEvents ListView63 As Digital.Controls.ListViewEx
 End Class

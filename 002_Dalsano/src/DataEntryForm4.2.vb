@@ -59,7 +59,7 @@ Partial Public Class DataEntryForm4
         db.Start(DbEnv)
         db.FillSchema = False
 
-        Me.OrderButton.Enabled = False
+        Me.Button53.Enabled = False
         SaveButton.Enabled = False
 
         If rs.Rows > 0 Then
@@ -71,8 +71,8 @@ Partial Public Class DataEntryForm4
 
             Me.DropDown56.LoadData(StringTable.Resolve(-1070120367) & Digital.Utils.Utils.CIntEx(rs.GetValue(StringTable.Resolve(-1070105683))))
             Me.DropDown56.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070105683)))
-            Me.InsertOperatorCombo.LoadData(StringTable.Resolve(-1070120367) & Digital.Utils.Utils.CIntEx(rs.GetValue(StringTable.Resolve(-1070119537))))
-            Me.InsertOperatorCombo.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070119537)))
+            Me.DropDown57.LoadData(StringTable.Resolve(-1070120367) & Digital.Utils.Utils.CIntEx(rs.GetValue(StringTable.Resolve(-1070119537))))
+            Me.DropDown57.SelectItemByData(rs.GetValue(StringTable.Resolve(-1070119537)))
 
             If rs.GetValue(StringTable.Resolve(-1070119697)) <> String.Empty Then
                 Dim path As String = StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
@@ -85,7 +85,7 @@ Partial Public Class DataEntryForm4
 
             Dim SqlText As String = StringTable.Resolve(-1070120292) & rs.GetValue(StringTable.Resolve(-1070170979))
             db.SQL(SqlText)
-            Me.ListView63.DataSource(db.GetDataTable)
+            Me.MainList.DataSource(db.GetDataTable)
 
             SqlText = StringTable.Resolve(-1070117446) & rs.GetValue(StringTable.Resolve(-1070170979))
             db.SQL(SqlText)
@@ -117,7 +117,7 @@ Partial Public Class DataEntryForm4
 
         NumberBox03.Value = -1
         NumberBox03.ReadOnly = True
-        Me.OrderButton.Enabled = True
+        Me.Button53.Enabled = True
         EditButton.Enabled = False
         SaveButton.Enabled = True
         TextBox42.ReadOnly = True
@@ -132,7 +132,7 @@ Partial Public Class DataEntryForm4
 
     Private Sub EnterBrowseMode() Handles Me.OnPrepareToModify
 
-        Me.OrderButton.Enabled = True
+        Me.Button53.Enabled = True
         SaveButton.Enabled = True
         EditButton.Enabled = False
         TextBox42.ReadOnly = True

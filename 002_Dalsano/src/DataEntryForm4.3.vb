@@ -25,21 +25,21 @@ Partial Public Class DataEntryForm4
         ' The copy happens only when a file was picked in this session, because the browse
         ' button's Tag holds its full path. An existing file with the same name in the data folder
         ' is never overwritten.
-        If TextBox42.Text <> String.Empty And BrowseImageButton.Tag <> String.Empty Then
-            If Not System.IO.File.Exists(AppUtils.Settings.DataFolder & "\" & TextBox42.Text) Then
+        If TextBox42.Text <> String.Empty And Button53.Tag <> String.Empty Then
+            If Not System.IO.File.Exists(AppHelper.Settings.DataFolder & "\" & TextBox42.Text) Then
                 Try
-                    System.IO.File.Copy(BrowseImageButton.Tag, AppUtils.Settings.DataFolder & "\" & TextBox42.Text)
+                    System.IO.File.Copy(Button53.Tag, AppHelper.Settings.DataFolder & "\" & TextBox42.Text)
                 Catch ex As Exception
                     ' A failed copy only shows a message; the record update itself is not
                     ' cancelled.
-                    AppUtils.ShowFormattedMessage("Impossibile copiare il file " & BrowseImageButton.Tag & vbCrLf & "Nella cartella " & AppUtils.Settings.DataFolder, MsgBoxStyle.Exclamation, "Attenzione")
+                    AppHelper.ShowFormattedMessage("Impossibile copiare il file " & Button53.Tag & vbCrLf & "Nella cartella " & AppHelper.Settings.DataFolder, MsgBoxStyle.Exclamation, "Attenzione")
                 End Try
             End If
         End If
     End Sub
 
-    Private Sub ApplyColumnHeader(ByRef e As Windows.Forms.ColumnHeader)
-        AppUtils.ApplyHeaderSettings(e)
+    Private Sub ApplyColumnHeader(ByRef e As Windows.Forms.ColumnHeader) Handles MainList.OnColumnAdding, DetailList.OnColumnAdding, SubList.OnColumnAdding, HistoryList.OnColumnAdding
+        AppHelper.ApplyHeaderSettings(e)
     End Sub
 
     Private Sub HighlightPendingItem(ByRef e As ListViewItem)
@@ -50,30 +50,30 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Evento doppio click Delegati"
-    Private Sub OpenSelectedDocument(ByVal e As Object, ByVal f As System.EventArgs)
-        If ListView63.Items.Count > 0 Then
+    Private Sub OpenSelectedDocument(ByVal e As Object, ByVal f As System.EventArgs) Handles MainList.DoubleClick
+        If MainList.Items.Count > 0 Then
             ' This reads the first selected row; the Count test rules out only an empty list.
-            Dim IdR As String = ListView63.SelectedItems(0).Text
+            Dim IdR As String = MainList.SelectedItems(0).Text
             Dim d As New ConcessionListForm
             d.CurrentCode = IdR
-            AppUtils.OpenChildForm(Me.MdiParent, d, False)
+            AppHelper.OpenChildForm(Me.MdiParent, d, False)
         End If
     End Sub
 #End Region
 
 #Region "Evento doppio click Comitati"
-    Private Sub OpenSelectedRecord(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OpenSelectedRecord(ByVal e As Object, ByVal f As System.EventArgs) Handles DetailList.DoubleClick
         If DetailList.Items.Count > 0 Then
             Dim IdR As String = DetailList.SelectedItems(0).Text
             Dim d As New DetailForm
             d.CurrentCode = IdR
-            AppUtils.OpenChildForm(Me.MdiParent, d, False)
+            AppHelper.OpenChildForm(Me.MdiParent, d, False)
         End If
     End Sub
 #End Region
 
 #Region "Lista Parenti"
-    Private Sub BuildItemTag(ByRef e As ListViewItem)
+    Private Sub BuildItemTag(ByRef e As ListViewItem) Handles SubList.OnRowAdding
         ' The tag is the type letter from column 9 followed by the id from column 8.
         ' OpenSelectedDetail splits it back apart, so column 9 must hold exactly one character.
         ' For example, "U" and "123" give "U123", which opens PaymentRecordForm with IdRecord
@@ -81,7 +81,7 @@ Partial Public Class DataEntryForm4
         e.Tag = e.SubItems(9).Text & e.SubItems(8).Text
     End Sub
 
-    Private Sub OpenSelectedDetail(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OpenSelectedDetail(ByVal e As Object, ByVal f As System.EventArgs) Handles SubList.DoubleClick
         Dim IdP As String
         ' The first character of the tag picks the form and the rest is the id. A tag shorter than
         ' one character makes Substring throw.
@@ -91,27 +91,27 @@ Partial Public Class DataEntryForm4
             Case "U"
                 Dim d As New PaymentRecordForm
                 d.IdRecord = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "M"
                 Dim d As New RecordDetailForm2
                 d.IdRecord = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "L"
                 Dim d As New DocumentDetailForm
                 d.IdRecord = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "B"
                 Dim d As New ConcessionForm
                 d.IdBollettino = IdP
                 ' A letter other than U, M, L or B opens nothing.
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
         End Select
     End Sub
 
 #End Region
 
 #Region "Elenca Malati"
-    Private Sub OpenSelectedTypedForm(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OpenSelectedTypedForm(ByVal e As Object, ByVal f As System.EventArgs) Handles HistoryList.DoubleClick
         Dim IdP As String
         ' This uses the same letter-plus-id layout that BuildItemTagAlternate builds. An unknown
         ' letter opens nothing.
@@ -121,27 +121,27 @@ Partial Public Class DataEntryForm4
             Case "A"
                 Dim d As New CustomerForm
                 d.CurrentCode = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "P"
                 Dim d As New DocumentForm
                 d.CurrentCode = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "S"
                 Dim d As New DocumentSearchForm
                 d.CurrentCode = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "I"
                 Dim d As New CodeSearchForm
                 d.CurrentCode = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case "U"
                 Dim d As New ReportListForm
                 d.CurrentCode = IdP
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
         End Select
     End Sub
 
-    Private Sub BuildItemTagAlternate(ByRef e As ListViewItem)
+    Private Sub BuildItemTagAlternate(ByRef e As ListViewItem) Handles HistoryList.OnRowAdding
         ' In HistoryList the type letter comes from column 4 and the id from column 0. For
         ' example, "P" and "55" give "P55", which opens DocumentForm with code "55".
         e.Tag = e.SubItems(4).Text & e.SubItems(0).Text
@@ -149,7 +149,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Modifica dati - menu contestuale"
-    Private Sub ShowContextMenuOnClick(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub ShowContextMenuOnClick(ByVal e As Object, ByVal f As System.EventArgs) Handles EditButton.Click
         ShowContextMenu(Nothing)
     End Sub
 
@@ -159,26 +159,26 @@ Partial Public Class DataEntryForm4
         If Not (Status = FormStatus.EditUpdate) And Not (Status = FormStatus.EditInsert) Then
             If e IsNot Nothing Then
                 If e.Button = MouseButtons.Right And rs.Rows > 0 Then
-                    RecordContextMenu.Show(New Point(e.X + 130, e.Y + 150))
+                    ListContextMenu.Show(New Point(e.X + 130, e.Y + 150))
                 End If
             ElseIf rs.Rows > 0 Then
                 ' When there is no mouse event, the menu opens above EditButton instead of at a
                 ' cursor position.
-                RecordContextMenu.Show(EditButton, New Point(0, 0), ToolStripDropDownDirection.AboveRight)
+                ListContextMenu.Show(EditButton, New Point(0, 0), ToolStripDropDownDirection.AboveRight)
             End If
         End If
     End Sub
 #End Region
 
 #Region "Carica modifica e salva l'immagine"
-    Private Sub BrowseForAttachment(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub BrowseForAttachment(ByVal e As Object, ByVal f As System.EventArgs) Handles Button53.Click
         If Me.Status = FormStatus.EditInsert Or Me.Status = FormStatus.EditUpdate Then
             Dim d As New System.Windows.Forms.OpenFileDialog()
             d.Title = "Cerca l'immagine"
             d.Filter = "File immagine JPG (*.jpg)|*.jpg|File Immagine BMP (*.bmp)|*.bmp|File Immagine GIF (*.gif)|*.gif|File Immagine PNG (*.png)|*.png|Tutti i file|*.*"
             ' The pending path is cleared before the dialog opens, so cancelling leaves nothing to
             ' copy on save.
-            BrowseImageButton.Tag = String.Empty
+            Button53.Tag = String.Empty
             If d.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Only the name after the last backslash is kept; for example, "C:\img\a.jpg"
                 ' gives "a.jpg". Two sources with the same name therefore map to one file in the
@@ -187,7 +187,7 @@ Partial Public Class DataEntryForm4
                 TextBox42.Text = LastImg
                 PictureBox43.ImageLocation = d.FileName
                 PictureBox43.Visible = True
-                BrowseImageButton.Tag = d.FileName
+                Button53.Tag = d.FileName
             End If
         End If
     End Sub
@@ -195,18 +195,18 @@ Partial Public Class DataEntryForm4
 
 #Region "Button di Ricerca"
 
-    Private Sub OnCalculateClick(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OnCalculateClick(ByVal e As Object, ByVal f As System.EventArgs) Handles SaveButton.Click
         CalculatePayment()
     End Sub
 
-    Private Sub OnImportClick(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OnImportClick(ByVal e As Object, ByVal f As System.EventArgs) Handles CancelButton.Click
         ImportSelectedRow()
     End Sub
 
 #End Region
 
 #Region "Evento click Context Menu"
-    Private Sub OnMenuItemClick(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OnMenuItemClick(ByVal e As Object, ByVal f As System.EventArgs) Handles AddMenuItem.Click, EditMenuItem.Click, DeleteMenuItem.Click, ExportMenuItem.Click, PrintMenuItem.Click, CloseMenuItem.Click, HelpMenuItem.Click, SearchMenuItem.Click, RefreshMenuItem.Click, SaveMenuItem.Click
         ' The menu item's Tag holds the action number 1 to 9 as text. An empty Tag does nothing,
         ' and non-numeric text makes CInt throw.
         If CType(e, System.Windows.Forms.ToolStripMenuItem).Tag.ToString <> String.Empty Then RunMenuAction(CInt(CType(e, System.Windows.Forms.ToolStripMenuItem).Tag))
@@ -222,16 +222,16 @@ Partial Public Class DataEntryForm4
             Case 1
                 ' Actions 1 to 3 open other screens for this record, so they are refused unless
                 ' the form is idle.
-                If Status <> FormStatus.None Then AppUtils.ShowFormattedMessage("Operazione non consentita durante la modifica dei dati.", MsgBoxStyle.Information, "Attenzione") : Exit Sub
-                Dim d As ConcessionListForm = AppUtils.OpenChildFormByName(Me.MdiParent, GetType(ConcessionListForm).Name)
+                If Status <> FormStatus.None Then AppHelper.ShowFormattedMessage("Operazione non consentita durante la modifica dei dati.", MsgBoxStyle.Information, "Attenzione") : Exit Sub
+                Dim d As ConcessionListForm = AppHelper.OpenChildFormByName(Me.MdiParent, GetType(ConcessionListForm).Name)
                 d.Open(Me, rs.GetValue("Id"))
             Case 2
-                If Status <> FormStatus.None Then AppUtils.ShowFormattedMessage("Operazione non consentita durante la modifica dei dati.", MsgBoxStyle.Information, "Attenzione") : Exit Sub
-                Dim d As ConfigurationForm = AppUtils.OpenChildFormByName(Me.MdiParent, GetType(ConfigurationForm).Name)
+                If Status <> FormStatus.None Then AppHelper.ShowFormattedMessage("Operazione non consentita durante la modifica dei dati.", MsgBoxStyle.Information, "Attenzione") : Exit Sub
+                Dim d As ConfigurationForm = AppHelper.OpenChildFormByName(Me.MdiParent, GetType(ConfigurationForm).Name)
                 d.Open(Me, rs.GetValue("Id"))
             Case 3
-                If Status <> FormStatus.None Then AppUtils.ShowFormattedMessage("Operazione non consentita durante la modifica dei dati.", MsgBoxStyle.Information, "Attenzione") : Exit Sub
-                Dim d As RecordDetailForm = AppUtils.OpenChildFormByName(Me.MdiParent, GetType(RecordDetailForm).Name)
+                If Status <> FormStatus.None Then AppHelper.ShowFormattedMessage("Operazione non consentita durante la modifica dei dati.", MsgBoxStyle.Information, "Attenzione") : Exit Sub
+                Dim d As RecordDetailForm = AppHelper.OpenChildFormByName(Me.MdiParent, GetType(RecordDetailForm).Name)
                 d.Open(Me, rs.GetValue("Id"))
             Case 4
                 Filtro = "SELECT Idb AS Id FROM DelCom WHERE IdR=" & rs.GetValue("Id")
@@ -245,10 +245,10 @@ Partial Public Class DataEntryForm4
                         db.MoveNext()
                     Next
                     Str = Str.Substring(0, Str.Length - 1) & ")"
-                    Dim d As DetailForm = AppUtils.OpenChildFormByName(Me.MdiParent, GetType(DetailForm).Name)
+                    Dim d As DetailForm = AppHelper.OpenChildFormByName(Me.MdiParent, GetType(DetailForm).Name)
                     d.Open(Me, Str)
                 Else
-                    AppUtils.ShowFormattedMessage("Nessun comitato associato.", MsgBoxStyle.Exclamation, "Attenzione")
+                    AppHelper.ShowFormattedMessage("Nessun comitato associato.", MsgBoxStyle.Exclamation, "Attenzione")
                 End If
             Case 5
                 Filtro = "SELECT Idf AS Id FROM FrmCor WHERE IdR=" & rs.GetValue("Id")
@@ -262,9 +262,9 @@ Partial Public Class DataEntryForm4
                     Str = Str.Substring(0, Str.Length - 1) & ")"
                     Dim d As New RecordDetailForm2
                     d.IdRecord = Str
-                    AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                    AppHelper.OpenChildForm(Me.MdiParent, d, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Nessuna formazione associata.", MsgBoxStyle.Exclamation, "Attenzione")
+                    AppHelper.ShowFormattedMessage("Nessuna formazione associata.", MsgBoxStyle.Exclamation, "Attenzione")
                 End If
             Case 6
                 Filtro = "SELECT Idb AS Id FROM Bollettini WHERE IdR = " & rs.GetValue("Id")
@@ -278,9 +278,9 @@ Partial Public Class DataEntryForm4
                     Str = Str.Substring(0, Str.Length - 1) & ")"
                     Dim d As New ConcessionForm
                     d.IdBollettino = Str
-                    AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                    AppHelper.OpenChildForm(Me.MdiParent, d, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Nessun bollettino associato.", MsgBoxStyle.Exclamation, "Attenzione")
+                    AppHelper.ShowFormattedMessage("Nessun bollettino associato.", MsgBoxStyle.Exclamation, "Attenzione")
                 End If
             Case 7
                 Filtro = "SELECT IdM AS Id FROM Baltes WHERE IdR=" & rs.GetValue("Id")
@@ -294,9 +294,9 @@ Partial Public Class DataEntryForm4
                     Str = Str.Substring(0, Str.Length - 1) & ")"
                     Dim d As New PaymentRecordForm
                     d.IdRecord = Str
-                    AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                    AppHelper.OpenChildForm(Me.MdiParent, d, False)
                 Else
-                    AppUtils.ShowFormattedMessage("Nessun pagamento associato.", MsgBoxStyle.Exclamation, "Attenzione")
+                    AppHelper.ShowFormattedMessage("Nessun pagamento associato.", MsgBoxStyle.Exclamation, "Attenzione")
                 End If
             Case 8
                 Filtro = "SELECT Idf AS Id, TipoP FROM FrmCor WHERE IdR = " & rs.GetValue("Id")
@@ -306,25 +306,25 @@ Partial Public Class DataEntryForm4
                         Case "A"
                             Dim d As New CustomerForm
                             d.CurrentCode = db.GetValue("Id")
-                            AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                            AppHelper.OpenChildForm(Me.MdiParent, d, False)
                         Case "P"
                             Dim d As New DocumentForm
                             d.CurrentCode = db.GetValue("Id")
-                            AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                            AppHelper.OpenChildForm(Me.MdiParent, d, False)
                         Case "S"
                             Dim d As New DocumentSearchForm
                             d.CurrentCode = db.GetValue("Id")
-                            AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                            AppHelper.OpenChildForm(Me.MdiParent, d, False)
                         Case "I"
                             Dim d As New CodeSearchForm
                             d.CurrentCode = db.GetValue("Id")
-                            AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                            AppHelper.OpenChildForm(Me.MdiParent, d, False)
                     End Select
                 Else
-                    AppUtils.ShowFormattedMessage("Nessun corso associato.", MsgBoxStyle.Exclamation, "Attenzione")
+                    AppHelper.ShowFormattedMessage("Nessun corso associato.", MsgBoxStyle.Exclamation, "Attenzione")
                 End If
             Case 9
-                If AppUtils.ShowFormattedMessage("Creare un nuovo progressivo per questo record?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Attenzione") = MsgBoxResult.No Then Exit Sub
+                If AppHelper.ShowFormattedMessage("Creare un nuovo progressivo per questo record?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Attenzione") = MsgBoxResult.No Then Exit Sub
                 Filtro = "SELECT ValInt FROM Config WHERE ValReff=10"
                 ' The next progressive is the stored ValInt plus one; for example, 41 becomes 42.
                 i = Digital.Utils.Utils.CIntEx(Digital.Utils.Utils.GetItem(Filtro)) + 1
@@ -341,8 +341,8 @@ Partial Public Class DataEntryForm4
                 LoadData()
                 Dim d As New ConfigurationForm
                 d.CurrentCode = i
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
-                AppUtils.ShowFormattedMessage("Nuovo progressivo creato.", MsgBoxStyle.Information, "Attenzione")
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.ShowFormattedMessage("Nuovo progressivo creato.", MsgBoxStyle.Information, "Attenzione")
         End Select
         db.CloseDb()
         db = Nothing
@@ -351,22 +351,22 @@ Partial Public Class DataEntryForm4
 
 #Region "Controllo duplicati"
 
-    Private Sub CheckDuplicateCode(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub CheckDuplicateCode(ByVal e As Object, ByVal f As System.EventArgs) Handles TextBox05.LostFocus
         Dim IdRecord As Integer
         ' The check runs only while inserting and only once the trimmed name is longer than 10
         ' characters. It only warns and never stops the save.
-        If Status = FormStatus.EditInsert And CodeTextBox.Text.Trim.Length > 10 Then
-            Dim Str As String = "SELECT ID FROM Malattie Where Nome='" & CodeTextBox.Text.Replace("'", "''") & "'"
+        If Status = FormStatus.EditInsert And TextBox05.Text.Trim.Length > 10 Then
+            Dim Str As String = "SELECT ID FROM Malattie Where Nome='" & TextBox05.Text.Replace("'", "''") & "'"
             IdRecord = Digital.Utils.Utils.GetItem(Str)
             If IdRecord > 0 Then
-                AppUtils.ShowFormattedMessage("Malattia già inserita nel database.", MsgBoxStyle.Exclamation, "Attenzione")
+                AppHelper.ShowFormattedMessage("Malattia già inserita nel database.", MsgBoxStyle.Exclamation, "Attenzione")
             End If
         End If
     End Sub
 #End Region
 
 #Region "Caricamento per ricerca Regione"
-    Private Sub SelectComboItemByData(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub SelectComboItemByData(ByVal e As Object, ByVal f As System.EventArgs) Handles CategoryCombo.SelectedIndexChanged
         Dim Str As String
         Dim i As Integer
         Dim id As ItemObject
@@ -388,15 +388,15 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Carica Referto"
-    Private Sub OpenAttachedFile(ByVal e As Object, ByVal f As System.EventArgs)
+    Private Sub OpenAttachedFile(ByVal e As Object, ByVal f As System.EventArgs) Handles PictureBox43.DoubleClick
         ' Rows is used as a condition, so any non-zero count passes.
         If rs.Rows Then
             If rs.GetValue("Referto") = String.Empty Then Exit Sub
             Dim pp As New System.Diagnostics.ProcessStartInfo
-            pp.FileName = AppUtils.Settings.DataFolder & "\" & rs.GetValue("Referto")
+            pp.FileName = AppHelper.Settings.DataFolder & "\" & rs.GetValue("Referto")
             ' Shell execution opens the file with the program associated with its extension.
             pp.UseShellExecute = True
-            pp.WorkingDirectory = AppUtils.Settings.DataFolder
+            pp.WorkingDirectory = AppHelper.Settings.DataFolder
             Dim p As Process = Process.Start(pp)
             ' Process.Start may return Nothing when no new process is started. Dispose frees only
             ' the handle and leaves the opened program running.
@@ -409,7 +409,7 @@ Partial Public Class DataEntryForm4
     Private Sub CalculatePayment()
         Dim Smu As String
         Dim d As New DateCode
-        If DropDown54.SelectedItem Is Nothing Or TextBox18.Text = String.Empty Or TextBox19.Text = String.Empty Or DateBox25.DateValue = String.Empty Then AppUtils.ShowFormattedMessage("Compilare tutti i campi obbligatori.", MsgBoxStyle.Exclamation, "Attenzione") : Exit Sub
+        If DropDown54.SelectedItem Is Nothing Or TextBox18.Text = String.Empty Or TextBox19.Text = String.Empty Or DateBox25.DateValue = String.Empty Then AppHelper.ShowFormattedMessage("Compilare tutti i campi obbligatori.", MsgBoxStyle.Exclamation, "Attenzione") : Exit Sub
         Dim IdRecord As String = CType(DropDown55.SelectedItem, ItemObject).Data
         Dim Str As String = "SELECT Id FROM Utenti WHERE Id=" & IdRecord
         ' IdRecord becomes whatever the Utenti lookup returns, which is then passed to
@@ -417,7 +417,7 @@ Partial Public Class DataEntryForm4
         IdRecord = Digital.Utils.Utils.GetItem(Str)
         Smu = d.TranslateSmu(TextBox18.Text, TextBox19.Text, CDate(DateBox25.DateValue), CType(ComboBox23.SelectedItem, ItemObject).Data, IdRecord)
         ' An empty result leaves the existing code untouched.
-        If Smu <> String.Empty Then CodeTextBox.Text = Smu
+        If Smu <> String.Empty Then TextBox05.Text = Smu
     End Sub
 #End Region
 
@@ -443,7 +443,7 @@ Partial Public Class DataEntryForm4
             If Smu = String.Empty Then Str = "SELECT ValStr FROM Config WHERE Id=2" : Smu = Digital.Utils.Utils.GetItem(Str)
             ' The new Id is taken from the sequence before the record is created, so the
             ' Progressivi update below can target it.
-            i = AppUtils.GetNextSequence(TableName)
+            i = AppHelper.GetNextSequence(TableName)
             rs.NewRecord()
             rs.SetValue("Id", CStr(i))
             rs.SetValue("Nome", dr("Nome"))
@@ -473,12 +473,12 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Collegamenti"
-    Private Sub OnStatusLinkClicked(ByVal e As Object, ByVal f As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub OnStatusLinkClicked(ByVal e As Object, ByVal f As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles FirstLink.LinkClicked, SecondLink.LinkClicked, ThirdLink.LinkClicked, FourthLink.LinkClicked
         Dim lnk As LinkLabel = CType(e, LinkLabel)
         Select Case Status
             Case FormStatus.None, FormStatus.Find
                 Dim d As New DataEntryForm
-                AppUtils.OpenChildForm(Me.MdiParent, d, False)
+                AppHelper.OpenChildForm(Me.MdiParent, d, False)
             Case FormStatus.EditInsert, FormStatus.EditUpdate
                 Using dlg As New DataEntryForm
                     dlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
