@@ -20,6 +20,13 @@ Module AppHelper
     Public Settings As New DataStore
     Public Translator As New SettingsCache
 
+    ' The paths and language are kept by the same DataStore as the other settings.
+    Public ReadOnly Property AppPaths() As DataStore
+        Get
+            Return Settings
+        End Get
+    End Property
+
     Public Sub LogUsage(ByVal actionCode As Integer, ByVal formCode As String, ByVal details As String)
         If IsDesignTime() Then Exit Sub
         Dim sql As String = StringTable.Resolve(-1070290652) + CStr(Settings._retryCount) + StringTable.Resolve(-1070290582) + actionCode.ToString

@@ -1,5 +1,5 @@
 Imports System.IO
-Imports Ionic.Utils.Zip
+Imports Ionic.Zip
 Imports System.Net.Mail
 Imports System.Net
 Imports Digital.Utils

@@ -19,7 +19,7 @@ Partial Class CemeteryMapForm
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    Friend WithEvents Map As MapControl
+    Friend WithEvents Map As MapLayerPanel
     Friend WithEvents PopupMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents PopupMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PopupMenuItem2 As System.Windows.Forms.ToolStripMenuItem
@@ -44,7 +44,7 @@ Partial Class CemeteryMapForm
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CemeteryMapForm))
-        Me.Map = New MapControl
+        Me.Map = New MapLayerPanel
         Me.PopupMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.PopupMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PopupMenuItem2 = New System.Windows.Forms.ToolStripMenuItem

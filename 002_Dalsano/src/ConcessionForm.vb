@@ -158,7 +158,7 @@ Public Class ConcessionForm
 
     End Sub
 
-    Private Sub CustomDeleteData(ByRef Condition As String) Handles MyBase.OnDeleteData
+    Private Sub CustomDeleteData(ByRef Condition As String) Handles MyBase.OnFindData
         If IdConcessione <> String.Empty Then
             Condition = "" & IdConcessione & "dd/MM/yyyy"
         End If
@@ -168,7 +168,7 @@ Public Class ConcessionForm
 
 #Region " Bottoni Azioni "
 
-    Private Sub UpdateSiad(ByVal Execute As Boolean) Handles MyBase.OnFindData
+    Private Sub UpdateSiad(ByVal Execute As Boolean) Handles MyBase.OnUpdateData
         If Execute Then
             Dim Nro, Count As Int32
             Dim NUM_FATT As String

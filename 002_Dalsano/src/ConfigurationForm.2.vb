@@ -342,7 +342,7 @@ Partial Public Class ConfigurationForm
             sCodice = Utils.GetItem(sSQL)
 
             If sCodice = StringTable.Resolve(-1070177820) Then
-                Dim dlg As New RecordPickerDialog2
+                Dim dlg As New RecordPickerDialog
                 dlg.WindowState = FormWindowState.Maximized
                 dlg.ShowDialog()
                 If dlg.IdRecord > 0 Then

@@ -78,7 +78,7 @@ Public Class CustomerForm
         MasterCtrl.Clear()
     End Sub
 
-    Private Sub OnSetControls() Handles Me.OnSetControls
+    Private Sub SetFormControls() Handles Me.OnSetControls
         Me.rs.ShowErrorMsg = True
         MasterCtrl.Set(rs, "P028CHIUSURE")
         Dim sql As String = "SELECT COUNT(*) FROM T021CHIUSURE"

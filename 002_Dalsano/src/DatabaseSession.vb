@@ -25,6 +25,11 @@ Public NotInheritable Class DatabaseSession
         xnt
     End Enum
 
+    Public Event ReadStream1 As LogCallback
+    Public Event ReadStream2 As ErrorCallback
+    Public Event LogProgressx As MessageCallback
+    Public Event LogProgress As ProgressCallback
+
     Public Sub New()
         Me._defaultText = StringTable.Resolve(-1070177391)
     End Sub

@@ -308,4 +308,12 @@ Public Class DetailForm
         End Set
     End Property
 
+    ''' <summary>
+    ''' The link that opens the lookup record (LinkLabel1); a caller that shows this form modally
+    ''' turns it off.
+    ''' </summary>
+    Public Function GetLookupLink() As LinkLabel
+        Return Me.LinkLabel1
+    End Function
+
 End Class

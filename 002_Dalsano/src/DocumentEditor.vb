@@ -255,4 +255,10 @@ Public NotInheritable Class DocumentEditor
     Public Function IsDirty() As Boolean
         Return dirty
     End Function
+    ''' <summary>
+    ''' restituisce il controllo di testo dell'editor
+    ''' </summary>
+    Public Function GetEditor() As TXTextControl.TextControl
+        Return MyTextControl
+    End Function
 End Class

@@ -48,7 +48,7 @@ Public Class DocumentSearchForm
     End Sub
 
     Private Sub DocumentSearchForm_OnDelete(ByRef Cancel As Boolean) Handles Me.OnDelete
-        BoolParser.ConfirmAndDeleteData(rs.GetValue("OPN_NDOC"), Cancel)
+        DatabaseMaintenance.ConfirmAndDeleteData(rs.GetValue("OPN_NDOC"), Cancel)
     End Sub
 
     Private Sub DocumentSearchForm_OnFindData(ByRef QueryText As String) Handles Me.OnFindData

@@ -590,6 +590,12 @@ Partial Public NotInheritable Class DxfLayerValidator
 
 #Region " Private Structures "
 
+    Private Enum PolyType
+        CloseLine
+        HatchInfo
+        Etichetta
+    End Enum
+
     Partial Private Structure Point2D
         Public X As Double
         Public Y As Double
@@ -600,6 +606,14 @@ Partial Public NotInheritable Class DxfLayerValidator
         ''' </summary>
         Public Overrides Function ToString() As String
             Return StringTable.Resolve(-1070174691) & Me.X.ToString & StringTable.Resolve(-1070174699) & Me.Y.ToString & StringTable.Resolve(-1070174640)
+        End Function
+
+        ''' <summary>
+        ''' True when the end point comes back to the start point (both gaps under 0.01, the
+        ''' tolerance of the save step), so the shape is taken as closed.
+        ''' </summary>
+        Public Shared Function IsOpenLine(ByVal p1 As Point2D, ByVal p2 As Point2D) As Boolean
+            Return Math.Abs(p1.X - p2.X) < 0.01 And Math.Abs(p1.Y - p2.Y) < 0.01
         End Function
     End Structure
 
@@ -615,6 +629,14 @@ Partial Public NotInheritable Class DxfLayerValidator
         Public Sub New()
             Me.Points = New Generic.List(Of Point2D)
         End Sub
+
+        Public Function FirstPoint() As Point2D
+            Return Me.Points(0)
+        End Function
+
+        Public Function LastPoint() As Point2D
+            Return Me.Points(Me.Points.Count - 1)
+        End Function
     End Class
 
 #End Region

@@ -1,7 +1,7 @@
 Public Class Frm433
 
     Private Db As New Digital.Database.DBase
-    Private WithEvents Exp As New ExportJob(ExportJob.ExportMode.Excel)
+    Private WithEvents Exp As New ReportExporter(ReportExporter.ExportFormat.Excel)
 
     Private PrintFileName As String
     Private Count As Integer

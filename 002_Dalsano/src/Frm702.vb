@@ -58,7 +58,7 @@ Public Class Frm702
     ''' This runs both on init and on insert/modify. Only a True generateCode draws a new sequence
     ''' value.
     ''' </summary>
-    Private Sub CustomInit(ByVal generateCode As Boolean) Handles Me.OnCustomInit, Me.OnInsertModifyData
+    Private Sub CustomInit(ByVal generateCode As Boolean) Handles Me.OnInsertModifyData
 
         If generateCode Then
             Me.RecordNumber.Value = CStr(AppHelper.GetNextSequence(Me.TableName))

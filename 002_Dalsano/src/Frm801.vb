@@ -12,7 +12,7 @@ Partial Public Class Frm801
   ''' generation. Each Dt.SQL replaces its current result.
   ''' </summary>
   Dim Dt As New Database.DBase
-  Private WithEvents Exp As New ExportJob(ExportJob.ExportMode.Standard)
+  Private WithEvents Exp As New ReportExporter(ReportExporter.ExportFormat.Standard)
   Private WithEvents Exc As Office.ExcelObject
   Dim ErrorLog As String
   Dim CountError As Integer
@@ -149,7 +149,7 @@ Partial Public Class Frm801
     End If
 
     Dim row As System.Windows.Forms.DataGridViewRow
-    ' This local Exp hides the ExportJob field of the same name for the rest of the method.
+    ' This local Exp hides the ReportExporter field of the same name for the rest of the method.
     Dim Exp As String = " "
 
     For Each row In Me.Grid.Rows

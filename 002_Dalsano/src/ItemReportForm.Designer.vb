@@ -213,7 +213,7 @@ Partial Class ItemReportForm
         '
         Me.PrintButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.PrintButton.Enabled = False
-        Me.PrintButton.Image = CType(Global.ImageResources.GetImage43(), System.Drawing.Image)
+        Me.PrintButton.Image = CType(Global.Dalsano.ImageResources.GetImage43(), System.Drawing.Image)
         Me.PrintButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.PrintButton.Location = New System.Drawing.Point(263, 434)
         Me.PrintButton.Name = "PrintButton"
@@ -226,7 +226,7 @@ Partial Class ItemReportForm
         '
         Me.PreviewButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.PreviewButton.Enabled = False
-        Me.PreviewButton.Image = CType(Global.ImageResources.GetImage01(), System.Drawing.Image)
+        Me.PreviewButton.Image = CType(Global.Dalsano.ImageResources.GetImage01(), System.Drawing.Image)
         Me.PreviewButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.PreviewButton.Location = New System.Drawing.Point(369, 434)
         Me.PreviewButton.Name = "PreviewButton"

@@ -20,7 +20,7 @@ Public Class ItemReportForm
 #Region " Traduzione "
 
     ' Traduzione
-    Private Sub LocalTranslate(ByRef ctlControl As Control)
+    Private Sub LocalTranslate(ByRef ctlControl As Control) Handles MyBase.OnTranslate
 
         ' Traduco
         ctlControl.Text = AppHelper.Translate(ctlControl.Text)
@@ -42,11 +42,10 @@ Public Class ItemReportForm
     End Sub
 
     ''' <summary>
-    ''' This also handles OnTranslate, so each translation runs LoadData again, restarting the
-    ''' database and reloading the warehouse list.
+    ''' Runs LoadData on load, restarting the database and reloading the warehouse list.
     ''' </summary>
     Private Sub FrmCustom212_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles MyBase.Load, MyBase.OnTranslate
+        Handles MyBase.Load
 
         Call LoadData()
 

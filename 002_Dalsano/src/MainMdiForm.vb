@@ -178,6 +178,18 @@ Public Class MainMdiForm
         End With
     End Sub
 
+    Public Function GetMdiTab() As TabControl
+        Return MDITab
+    End Function
+
+    Public Function GetHelpBrowser() As WebBrowser
+        Return HelpBrowser
+    End Function
+
+    Public Function GetMainMenu() As MenuStrip
+        Return MainMenu
+    End Function
+
     Public Sub CreateApplicationPanel()
         Dim rows As DataRow()
 

@@ -47,11 +47,11 @@ Public Class MapImportForm
 
 
 #Region " Private Methods "
-    Private Sub WriteError(ByVal strError As String) Handles MapImporter.OnError
+    Private Sub WriteError(ByVal strError As String) Handles MapImporter.DisplayError
         WriteMsg(2, strError)
         ShowFormattedMessage(strError, MsgBoxStyle.Critical, Me.Text, New String() {})
     End Sub
-    Private Sub WarningMsg(ByVal msg As String) Handles MapImporter.OnMessage
+    Private Sub WarningMsg(ByVal msg As String) Handles MapImporter.EseguiQuery
         WriteMsg(0, msg)
     End Sub
 
@@ -60,7 +60,7 @@ Public Class MapImportForm
     ''' Maximum of 0 means no progress has been reported yet, so the first event sets the bar's
     ''' range and shows it.
     ''' </summary>
-    Private Sub WriteMsg(ByVal imgIndex As Integer, ByVal strMessage As Integer) Handles MapImporter.OnProgress
+    Private Sub WriteMsg(ByVal imgIndex As Integer, ByVal strMessage As Integer) Handles MapImporter.SetMaxIstruzioni
         If Bar.Maximum = 0 Then
             Bar.Maximum = strMessage
             Bar.Visible = True
@@ -70,7 +70,7 @@ Public Class MapImportForm
         Application.DoEvents()
     End Sub
 
-    Private Sub AdvanceMsg(ByVal msg As String) Handles MapImporter.OnWarning
+    Private Sub AdvanceMsg(ByVal msg As String) Handles MapImporter.Modificato
         WriteMsg(1, msg)
     End Sub
 

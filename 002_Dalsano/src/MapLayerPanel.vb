@@ -203,6 +203,35 @@ Public NotInheritable Class MapLayerPanel
         RaiseEvent MapClick(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' Starts what Map_MouseMove and Map_MouseUp finish: a plain left press pans (or selects, when
+    ''' released on the same pixel), Shift draws a box that zooms (selects in edit mode), and
+    ''' Ctrl+Shift in edit mode draws a new area. DlgMode keeps the Ctrl state as GetKeyState
+    ''' gives it (negative while held), so SelectAtPoint adds Ctrl-clicks to the selection.
+    ''' </summary>
+    Private Sub Map_MouseDown(ByVal WorldPos As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        If mpMap Is Nothing Then Exit Sub
+
+        DlgMode = CShort(IIf((Control.ModifierKeys And Keys.Control) = Keys.Control, -128, 0))
+        EditMode = CShort(IIf((Control.ModifierKeys And Keys.Shift) = Keys.Shift, -128, 0))
+
+        PosMouseClick = e.Location
+        aMouseFirstPos = New PointF(CSng(e.X), CSng(e.Y))
+        ' World position from the map last drawn, as Map_MouseUp computes the end point.
+        PtSelect = mpMap.ImageToWorld(aMouseFirstPos)
+        ' No frame is on screen yet.
+        aMouseSize = Rectangle.Empty
+
+        If EditMode < 0 And DlgMode < 0 And bEdit Then
+            bDrawArea = True
+        ElseIf EditMode < 0 Then
+            bMouseFirst = True
+        Else
+            bMousePan = True
+        End If
+    End Sub
+
     Private Sub Map_MouseMove(ByVal WorldPos As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Map.MouseMove
 
         ' The Pan tool is switched on only during a drag. ShowMap switches it back to None.
@@ -1450,6 +1479,22 @@ Public NotInheritable Class MapLayerPanel
     Public Sub SetZoom(ByVal nZoom As Integer)
         aScala = nZoom
         bZoomChanged = True
+    End Sub
+
+    Public Sub AddToggleHandler(ByVal handler As ToggleHandler)
+        AddHandler EditVertice, handler
+    End Sub
+
+    Public Sub AddMapMouseHandler(ByVal handler As MapMouseHandler)
+        AddHandler MapClick, handler
+    End Sub
+
+    Public Sub AddLayerHandler(ByVal handler As LayerHandler)
+        AddHandler ChangeLayer, handler
+    End Sub
+
+    Public Sub AddFeatureHandler(ByVal handler As FeatureHandler)
+        AddHandler ItemClick, handler
     End Sub
 
 #End Region

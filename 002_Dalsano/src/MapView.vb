@@ -93,6 +93,22 @@ Public NotInheritable Class MapView
 
 #Region "Map Navigation"
 
+    ''' <summary>
+    ''' Arms the drag that Map_MapMoveBegin shows with the Pan tool and Map_MapMove applies.
+    ''' </summary>
+    Private Sub Map_MouseDown(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        If Not defEvents Then Exit Sub
+
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            Exit Sub
+        End If
+
+        begin = New PointF(CSng(e.X), CSng(e.Y))
+        defMove = True
+
+    End Sub
+
     Private Sub Map_MapMove(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Map.MouseUp
 
         If Not defEvents Then Exit Sub
@@ -293,6 +309,20 @@ Public NotInheritable Class MapView
 
 #Region "Draw"
 
+
+    ''' <summary>
+    ''' Shows a drawing just imported: the whole extent, centered, with the zoom list rebuilt.
+    ''' </summary>
+    Public Sub ZoomImporter()
+
+        SetText()
+        set_zoom = -1
+        shiftX = 0
+        shiftY = 0
+        RefreshMap()
+        Me.Enabled = True
+
+    End Sub
 
     Public Sub DrawMap()
 

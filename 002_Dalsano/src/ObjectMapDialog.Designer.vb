@@ -14,7 +14,7 @@ Partial Class ObjectMapDialog
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Map As Dalsano.MapControl
+    Friend WithEvents Map As Dalsano.MapLayerPanel
 
     'NOTA: la procedura che segue è richiesta da Progettazione Win Form
     'Può essere modificata in Progettazione Win Form.  
@@ -22,7 +22,7 @@ Partial Class ObjectMapDialog
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Dalsano.ObjectMapDialog))
-        Me.Map = New Dalsano.MapControl
+        Me.Map = New Dalsano.MapLayerPanel
         Me.SuspendLayout()
         '
         'ExitButton

@@ -32,7 +32,7 @@ Public Class ObjectMapDialog
     ''' <summary>
     ''' Map clicks replace ObjectId.
     ''' </summary>
-    Private Sub SelectedObject(ByVal id As Integer) Handles Map.SelectedObject
+    Private Sub SelectedObject(ByVal id As Integer) Handles Map.ItemClick
         Me.ObjectId = id
     End Sub
 

@@ -20,7 +20,7 @@ Partial Class PhotoBrowseForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.Map = New Global.Dalsano.MapControl
+        Me.Map = New Global.Dalsano.MapLayerPanel
         Me.Splitter = New System.Windows.Forms.SplitContainer
         Me.RefreshButton = New System.Windows.Forms.Button
         Me.MapLabel = New System.Windows.Forms.Label
@@ -255,7 +255,7 @@ Partial Class PhotoBrowseForm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Map As Global.Dalsano.MapControl
+    Friend WithEvents Map As Global.Dalsano.MapLayerPanel
     Friend WithEvents Splitter As System.Windows.Forms.SplitContainer
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents ClearTimer As System.Windows.Forms.Timer

@@ -74,7 +74,7 @@ Public Class PhotoBrowseForm
 
     End Sub
 
-    Private Sub SelectImpros(ByVal i As Integer) Handles Map.MapChanged
+    Private Sub SelectImpros(ByVal i As Integer) Handles Map.ItemClick
 
         Select_(i)
 

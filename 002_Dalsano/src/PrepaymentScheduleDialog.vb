@@ -4,6 +4,7 @@ Imports Digital.Utils.Utils
 Public Class PrepaymentScheduleDialog
 
 
+	Private Const DFM As String = "#,##0.00"
 	Private PaymentTotalValue As Double
 	Private PrepaymentValue As Double
 

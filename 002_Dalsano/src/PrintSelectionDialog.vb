@@ -49,7 +49,7 @@ Public Class PrintSelectionDialog
     End Sub
 
     Private Sub PrintDoc(ByVal mSql As String)
-        Dim rpt As New InvoiceReport()
+        Dim rpt As New RptBase()
         Dim ItemC As Digital.Controls.ItemObject
         ItemC = DocBox.SelectedItem
 

@@ -63,7 +63,7 @@ Public Class PrinterSelectionDialog
         ' the query text below.
         If Not Long.TryParse(NumDoc.Trim(), DocNumber) Then Return
 
-        Dim Rpt As InvoiceReport = New InvoiceReport
+        Dim Rpt As RptBase = New RptBase
         Dim Item As ItemObject
 
         ' Read for each document, so every number in one batch uses the same document type.

@@ -20,7 +20,7 @@ Partial Class RecordBrowserForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.Map = New MapControl
+        Me.Map = New MapLayerPanel
         Me.Splitter = New System.Windows.Forms.SplitContainer
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
         Me.OptionPanel = New System.Windows.Forms.Panel
@@ -32,7 +32,7 @@ Partial Class RecordBrowserForm
         Me.ForwardButton = New System.Windows.Forms.Button
         Me.CurrentLabel = New System.Windows.Forms.Label
         Me.TotalLabel = New System.Windows.Forms.Label
-        Me.Player = New MediaPlayerControl
+        Me.Player = New VideoPlayer
         Me.BrowseButton = New System.Windows.Forms.Button
         Me.Label8 = New System.Windows.Forms.Label
         Me.Grid = New System.Windows.Forms.DataGridView
@@ -619,7 +619,7 @@ Partial Class RecordBrowserForm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Map As MapControl
+    Friend WithEvents Map As MapLayerPanel
     Friend WithEvents Splitter As System.Windows.Forms.SplitContainer
     Friend WithEvents CodeLabel As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -636,7 +636,7 @@ Partial Class RecordBrowserForm
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Player As MediaPlayerControl
+    Friend WithEvents Player As VideoPlayer
     Friend WithEvents CurrentLabel As System.Windows.Forms.Label
     Friend WithEvents TotalLabel As System.Windows.Forms.Label
     Friend WithEvents ForwardButton As System.Windows.Forms.Button

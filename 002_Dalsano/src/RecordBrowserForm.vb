@@ -60,9 +60,9 @@ Public Class RecordBrowserForm
         ' Player keys act only while a file is loaded. "+" toggles between play and pause.
         If e.KeyChar = "+" AndAlso Player.GetCurrentFile <> String.Empty Then
             Select Case Player.GetPlaybackState
-                Case MediaPlayerControl.PlayMode.Playing
+                Case VideoPlayer.PlaybackState.Play
                     Player.Pause2()
-                Case MediaPlayerControl.PlayMode.Paused, MediaPlayerControl.PlayMode.Stopped
+                Case VideoPlayer.PlaybackState.Pause, VideoPlayer.PlaybackState.Stop
                     Player.Play2()
             End Select
         End If
@@ -248,7 +248,7 @@ Public Class RecordBrowserForm
     ''' Because the list is cleared here, it only suggests plates entered since the last map
     ''' change.
     ''' </summary>
-    Private Sub ChangeGuide(ByVal Guide As Integer) Handles Map.MapChanged
+    Private Sub ChangeGuide(ByVal Guide As Integer) Handles Map.ItemClick
         RubricaCittadini.Rows.Clear()
         UpdateStatus(Guide)
     End Sub

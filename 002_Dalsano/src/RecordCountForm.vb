@@ -1,5 +1,10 @@
 Public Class RecordCountForm
 
+  ' Categories table; equipment and brand lists for the two combos.
+  Private Const TB_CAT As String = "TB_CAT"
+  Private Const TB_EQ As String = "SELECT * FROM TB_EQ"
+  Private Const TB_MAN As String = "SELECT * FROM TB_MAN"
+
   Public Sub New()
     InitializeComponent()
     TableName = TB_CAT

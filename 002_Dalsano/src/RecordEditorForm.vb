@@ -67,7 +67,7 @@ Public Class RecordEditorForm
         End If
     End Sub
 
-    Private Sub MapFeatureSelected(ByVal Code As Integer) Handles MapView.FeatureSelected
+    Private Sub MapFeatureSelected(ByVal Code As Integer) Handles MapView.ItemClick
         DisplayData(Code)
     End Sub
 

@@ -114,7 +114,7 @@ Partial Class RecordGenerationForm
         '
         Me.OpenButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.OpenButton.Field = Nothing
-        Me.OpenButton.Image = Global.ImageResources.GetImage13()
+        Me.OpenButton.Image = Global.Dalsano.ImageResources.GetImage13()
         Me.OpenButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.OpenButton.Location = New System.Drawing.Point(126, 340)
         Me.OpenButton.Name = "OpenButton"
@@ -149,7 +149,7 @@ Partial Class RecordGenerationForm
         '
         Me.CopyButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.CopyButton.Field = Nothing
-        Me.CopyButton.Image = Global.ImageResources.GetImage08()
+        Me.CopyButton.Image = Global.Dalsano.ImageResources.GetImage08()
         Me.CopyButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CopyButton.Location = New System.Drawing.Point(590, 340)
         Me.CopyButton.Name = "CopyButton"
@@ -163,7 +163,7 @@ Partial Class RecordGenerationForm
         '
         Me.DocsButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.DocsButton.Field = Nothing
-        Me.DocsButton.Image = Global.ImageResources.GetImage43()
+        Me.DocsButton.Image = Global.Dalsano.ImageResources.GetImage43()
         Me.DocsButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DocsButton.Location = New System.Drawing.Point(474, 340)
         Me.DocsButton.Name = "DocsButton"
@@ -177,7 +177,7 @@ Partial Class RecordGenerationForm
         '
         Me.ExportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ExportButton.Field = Nothing
-        Me.ExportButton.Image = Global.ImageResources.GetImage18()
+        Me.ExportButton.Image = Global.Dalsano.ImageResources.GetImage18()
         Me.ExportButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExportButton.Location = New System.Drawing.Point(242, 340)
         Me.ExportButton.Name = "ExportButton"
@@ -765,7 +765,7 @@ Partial Class RecordGenerationForm
         '
         Me.ExcelButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ExcelButton.Field = Nothing
-        Me.ExcelButton.Image = Global.ImageResources.GetImage16()
+        Me.ExcelButton.Image = Global.Dalsano.ImageResources.GetImage16()
         Me.ExcelButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExcelButton.Location = New System.Drawing.Point(358, 340)
         Me.ExcelButton.Name = "ExcelButton"
@@ -796,7 +796,7 @@ Partial Class RecordGenerationForm
         'FindButton
         '
         Me.FindButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.FindButton.Image = Global.ImageResources.GetImage05()
+        Me.FindButton.Image = Global.Dalsano.ImageResources.GetImage05()
         Me.FindButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.FindButton.Location = New System.Drawing.Point(10, 340)
         Me.FindButton.Name = "FindButton"

@@ -14,7 +14,7 @@ Partial Class RecordPickerDialog
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Map As Dalsano.MapControl
+    Friend WithEvents Map As Dalsano.MapLayerPanel
     Friend WithEvents Splitter As System.Windows.Forms.SplitContainer
     Friend WithEvents Place As SearchControl
 
@@ -24,7 +24,7 @@ Partial Class RecordPickerDialog
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Dalsano.RecordPickerDialog))
-        Me.Map = New Dalsano.MapControl
+        Me.Map = New Dalsano.MapLayerPanel
         Me.Splitter = New System.Windows.Forms.SplitContainer
         Me.Place = New SearchControl
         Me.Splitter.Panel1.SuspendLayout()

@@ -34,7 +34,7 @@ Public Class RecordPickerDialog
     Private Sub RecordPickerDialog_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.OnButtonClick
         Select Case CType(sender, Button).Tag
             Case 100 ' OK
-                IdRecord = Place.GetSelectedId()
+                IdRecord = Place.SelectedCamId()
                 ' A map click takes precedence over the list: its id is mapped to a record through
                 ' the Id_Place key.
                 If idPlace > 0 Then
@@ -51,11 +51,11 @@ Public Class RecordPickerDialog
     End Sub
 
 
-    Private Sub SelectedObject(ByVal id As Integer) Handles Map.SelectedObject
+    Private Sub SelectedObject(ByVal id As Integer) Handles Map.ItemClick
         idPlace = id
     End Sub
 
-    Private Sub SelectedPlace(ByVal id As Integer) Handles Place.SelectedPlace
+    Private Sub SelectedPlace(ByVal id As Integer) Handles Place.RowSelected
         ' Choosing from the list cancels any earlier map click, so OK returns this record.
         idPlace = 0
         IdRecord = id

@@ -118,7 +118,7 @@ Partial Class RecordSearchForm
         '
         Me.HoleButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.HoleButton.Field = Nothing
-        Me.HoleButton.Image = Global.ImageResources.GetImage40()
+        Me.HoleButton.Image = Global.Dalsano.ImageResources.GetImage40()
         Me.HoleButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.HoleButton.Location = New System.Drawing.Point(362, 340)
         Me.HoleButton.Name = Global.StringTable.Resolve(-1070087157)
@@ -133,7 +133,7 @@ Partial Class RecordSearchForm
         '
         Me.LampsButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.LampsButton.Field = Nothing
-        Me.LampsButton.Image = Global.ImageResources.GetImage47()
+        Me.LampsButton.Image = Global.Dalsano.ImageResources.GetImage47()
         Me.LampsButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.LampsButton.Location = New System.Drawing.Point(478, 340)
         Me.LampsButton.Name = Global.StringTable.Resolve(-1070088705)
@@ -680,7 +680,7 @@ Partial Class RecordSearchForm
         '
         Me.MapButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.MapButton.Field = Nothing
-        Me.MapButton.Image = Global.ImageResources.GetImage27()
+        Me.MapButton.Image = Global.Dalsano.ImageResources.GetImage27()
         Me.MapButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.MapButton.Location = New System.Drawing.Point(246, 340)
         Me.MapButton.Name = Global.StringTable.Resolve(-1070112793)
@@ -695,7 +695,7 @@ Partial Class RecordSearchForm
         '
         Me.ExcelButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ExcelButton.Field = Nothing
-        Me.ExcelButton.Image = Global.ImageResources.GetImage16()
+        Me.ExcelButton.Image = Global.Dalsano.ImageResources.GetImage16()
         Me.ExcelButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExcelButton.Location = New System.Drawing.Point(594, 340)
         Me.ExcelButton.Name = Global.StringTable.Resolve(-1070113193)
@@ -709,7 +709,7 @@ Partial Class RecordSearchForm
         'FindButton
         '
         Me.FindButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.FindButton.Image = Global.ImageResources.GetImage05()
+        Me.FindButton.Image = Global.Dalsano.ImageResources.GetImage05()
         Me.FindButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.FindButton.Location = New System.Drawing.Point(14, 340)
         Me.FindButton.Name = Global.StringTable.Resolve(-1070113138)
@@ -723,7 +723,7 @@ Partial Class RecordSearchForm
         '
         Me.OpenButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.OpenButton.Field = Nothing
-        Me.OpenButton.Image = Global.ImageResources.GetImage23()
+        Me.OpenButton.Image = Global.Dalsano.ImageResources.GetImage23()
         Me.OpenButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.OpenButton.Location = New System.Drawing.Point(130, 340)
         Me.OpenButton.Name = Global.StringTable.Resolve(-1070113087)

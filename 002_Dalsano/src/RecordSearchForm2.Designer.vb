@@ -165,7 +165,7 @@ Partial Class RecordSearchForm2
         '
         Me.MapButton.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
         Me.MapButton.Field = Nothing
-        Me.MapButton.Image = Global.ImageResources.GetImage27()
+        Me.MapButton.Image = Global.Dalsano.ImageResources.GetImage27()
         Me.MapButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.MapButton.Location = New System.Drawing.Point(477, 340)
         Me.MapButton.Name = StringTable.Resolve(-1070112793)
@@ -180,7 +180,7 @@ Partial Class RecordSearchForm2
         '
         Me.HoleButton.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
         Me.HoleButton.Field = Nothing
-        Me.HoleButton.Image = Global.ImageResources.GetImage40()
+        Me.HoleButton.Image = Global.Dalsano.ImageResources.GetImage40()
         Me.HoleButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.HoleButton.Location = New System.Drawing.Point(361, 340)
         Me.HoleButton.Name = StringTable.Resolve(-1070087157)
@@ -195,7 +195,7 @@ Partial Class RecordSearchForm2
         '
         Me.DeadButton.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left
         Me.DeadButton.Field = Nothing
-        Me.DeadButton.Image = Global.ImageResources.GetImage11()
+        Me.DeadButton.Image = Global.Dalsano.ImageResources.GetImage11()
         Me.DeadButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DeadButton.Location = New System.Drawing.Point(245, 340)
         Me.DeadButton.Name = StringTable.Resolve(-1070087090)

@@ -17,7 +17,7 @@ Public NotInheritable Class ReportBuilder
 
     Public Function CreateReport(ByVal formato As String) As DataDynamics.ActiveReports.ActiveReport3
 
-        Dim rep As New InvoiceReport
+        Dim rep As New RptBase
         Select Case formato
             Case StringTable.Resolve(-1070157308)
                 rep.PageSettings.PaperKind = Printing.PaperKind.A4

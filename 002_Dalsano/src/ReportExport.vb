@@ -12,11 +12,25 @@ Imports DataDynamics.ActiveReports.Export.Pdf
 
 Module ReportExport
 
+#Region "String tables"
+
+    ' The small string tables a(n) and e(n) are hidden strings: they are not decoded and
+    ' return "" for every key.
+    Private Function a(ByVal n As Integer) As String
+        Return ""
+    End Function
+
+    Private Function e(ByVal n As Integer) As String
+        Return ""
+    End Function
+
+#End Region ' String tables
+
 #Region "Import/Export"
 
     Public Function RunReport(ByRef d As ReportBuilder, ByVal FileName As String) As Boolean
 
-        Dim Rpt As New InvoiceReport
+        Dim Rpt As New RptBase
 
         Rpt = d.CreateReport(FileName)
         Rpt.DataSource = d.GetResultTable

@@ -545,6 +545,20 @@ Partial Public NotInheritable Class ReportExporter
         Return True
     End Function
 
+    ''' <summary>
+    ''' Invoice structure to export. Standard, Restricted and Excel are the names the export forms
+    ''' use; they stand for the three structures (full fiscal sale, medical sale without exempt and
+    ''' VAT amounts, local purchase without the "Excel Fiscal" question).
+    ''' </summary>
+    Public Enum ExportFormat
+        VentaMedica
+        VentaFiscal
+        CompraLocal
+        Standard = VentaFiscal
+        Restricted = VentaMedica
+        Excel = CompraLocal
+    End Enum
+
     Public Delegate Sub ProgressCallback(ByVal actual As Integer, ByVal total As Integer)
 
     Public Delegate Sub MessageCallback(ByVal mensaje As String)

@@ -2,7 +2,7 @@ Option Strict Off
 
 Imports Digital
 Imports DataDynamics.ActiveReports
-Imports Dalsano.Utils.Utils
+Imports Dalsano.AppHelper
 Imports Digital.Utils.Utils
 Imports Digital.ApplicationData
 
@@ -21,16 +21,39 @@ Public Class ReportPrintForm
 
   Private saved As Boolean
 
+  ' Names of the A4 report tables (table Rep, columns Rep and Fo, see PrintReport(Sector, CodeValue)).
+  ' The SQL texts and the source-type codes are not known from the code; they stay empty.
+  Private Const FieldCodifica As String = "Codifica"
+  Private Const FieldRep As String = "Rep"
+  Private Const FieldTipoFonte As String = "Fo"
+  Private Const sqlA4Section As String = ""
+  Private Const sqlA4ApprovalReport As String = ""
+  Private Const sqlA4OrderBy As String = ""
+  Private Const LAVORI_A_MISURA As String = ""
+  Private Const LAVORI_A_CORPO As String = ""
+  Private Const LAVORI_IN_ECONOMIA As String = ""
+  Private Const ENTE As String = ""
+  Private Const SOCIETA As String = ""
+  Private Const PERSONA As String = ""
+  Private Const OrdinatoAlfabeticamente_And_Fasi As String = ""
+
+  ' Caption of the messages of this form.
+  Private ReadOnly Property GetSystemMessage() As String
+    Get
+      Return Application.ProductName
+    End Get
+  End Property
+
   Public Sub New()
     MyBase.New()
     InitializeComponent()
   End Sub
 
-  Private Sub FrmReplx_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load, Me.OnTranslate
+  Private Sub FrmReplx_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     GuideButton.Visible = False
   End Sub
 
-  Private Sub Translate(ByRef obj As Control)
+  Private Sub Translate(ByRef obj As Control) Handles Me.OnTranslate
     obj.Text = AppHelper.Translate(obj.Text)
   End Sub
 

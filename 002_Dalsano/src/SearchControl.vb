@@ -341,6 +341,24 @@ Public NotInheritable Class SearchControl
 
     End Function
 
+    ''' <summary>
+    ''' Id in the first column of the selected row, -1 when none is selected.
+    ''' </summary>
+    Public Function fcl() As Integer
+        Return CountSelected()
+    End Function
+
+    ''' <summary>
+    ''' Fills the list with the rows of a whole query given by the caller.
+    ''' </summary>
+    Public Sub ny(ByVal Sql As String)
+        Dim d As New Digital.Database.DBase
+        d.Start(Digital.ApplicationData.DbEnv)
+        d.SQL(Sql)
+        List.DataSource(d.GetDataTable)
+        d.CloseDb()
+    End Sub
+
     Public Function SelectedCamId() As Integer
 
         '' Risposta

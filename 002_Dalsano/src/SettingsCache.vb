@@ -60,6 +60,22 @@ Public NotInheritable Class SettingsCache
     End Sub
 
     ''' <summary>
+    ''' Carga las traducciones de la base de datos, una vez abierta la conexión.
+    ''' </summary>
+    Public Sub Initialize()
+        LoadFromDatabase()
+    End Sub
+
+    ''' <summary>
+    ''' Crea la carpeta temporal <see cref="DataStore.Dir" /> si no existe.
+    ''' </summary>
+    Public Sub CreateTmp()
+        If Not Directory.Exists(AppHelper.Settings.Dir) Then
+            Directory.CreateDirectory(AppHelper.Settings.Dir)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Lee las traducciones de un fichero Xml.
     ''' </summary>
     Public Sub LoadFromFile()

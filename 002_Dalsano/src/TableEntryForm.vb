@@ -1,6 +1,6 @@
 Public Class TableEntryForm
 
-    Private Sub New_OnInsertModifyData(ByVal e As Boolean) Handles MyBase.OnInsertModifyData, MyBase.OnTranslate
+    Private Sub New_OnInsertModifyData(ByVal e As Boolean) Handles MyBase.OnInsertModifyData
         If (e) Then
             ' Also runs on OnTranslate; replaces the -1 placeholder with the next sequence value
             ' of TableName.
@@ -31,7 +31,7 @@ Public Class TableEntryForm
         End If
     End Sub
 
-    Private Sub CheckExString(ByRef Control As System.Windows.Forms.Control)
+    Private Sub CheckExString(ByRef Control As System.Windows.Forms.Control) Handles MyBase.OnTranslate
         Control.Text = AppHelper.Translate(Control.Text)
     End Sub
 

@@ -9,6 +9,11 @@ Public Class VideoPlayer
 
     Public Delegate Sub PositionChangedHandler(ByVal CurrentPos As Integer, ByVal CurrentPosStr As String)
     Public Event PositionChanged As PositionChangedHandler
+    Public Enum PlaybackState
+        Play
+        Pause
+        [Stop]
+    End Enum
     Private WithEvents Player As Video
     Private WithEvents TimerPos As Timer = New Timer
     Private _current_Name As String

@@ -3,11 +3,13 @@
 
 Namespace SharpMap.Geometries
 
+    <Serializable()>
     Public MustInherit Class Geometry
         ''' <summary>Smallest box holding the geometry, or Nothing when it has no vertices.</summary>
         Public MustOverride Function GetBoundingBox() As BoundingBox
     End Class
 
+    <Serializable()>
     Public Class Point
         Inherits Geometry
 
