@@ -123,7 +123,7 @@ Partial Class CodeSearchForm
         'Button1
         '
         Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button1.Image = Global.ImageResources.GetImage43()
+        Me.Button1.Image = Global.Dalsano.ImageResources.GetImage43()
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button1.Location = New System.Drawing.Point(260, 519)
         Me.Button1.Name = StringTable.Resolve(-1070084231)
@@ -421,7 +421,7 @@ Partial Class CodeSearchForm
         'Button2
         '
         Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button2.Image = Global.ImageResources.GetImage42()
+        Me.Button2.Image = Global.Dalsano.ImageResources.GetImage42()
         Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button2.Location = New System.Drawing.Point(391, 519)
         Me.Button2.Name = StringTable.Resolve(-1070089389)

@@ -148,7 +148,7 @@ Partial Public Class ConcessionListForm
 
                 fdi.IdRecord = rs.GetValue("IdRecord")
                 AppHelper.ShowFormDialog(fdi)
-                If fdi.Changed Then RefreshList()
+                If fdi.Changed Then RefreshData()
                 fdi.Dispose()
             Case 2
                 Dim Frm As New DeceasedLinkForm
@@ -157,7 +157,7 @@ Partial Public Class ConcessionListForm
                 Frm.IdRecord = rs.GetValue("IdRecord")
                 Frm.IdDefunto = rs.GetValue("IdDefunto")
                 AppHelper.ShowFormDialog(Frm)
-                If Frm.Changed Then RefreshList()
+                If Frm.Changed Then RefreshData()
                 Frm.Dispose()
             Case 3
                 Dim d As New RecordPickerDialog
@@ -168,14 +168,14 @@ Partial Public Class ConcessionListForm
                 If d.IdRecord > 0 Then
                     q = StringTable.Resolve(-1070180889) & rs.GetValue("IdRecord") & StringTable.Resolve(-1070183041) & d.IdRecord.ToString.ToString & StringTable.Resolve(-1070174640)
                     Utils.ExecuteQuery(q)
-                    RefreshList()
+                    RefreshData()
                 End If
                 My.Forms.RecordPickerDialog.Dispose()
             Case 4
                 Dim fdi As New RecordLinkForm2
                 fdi.IdRecord = rs.GetValue("IdRecord")
                 AppHelper.ShowFormDialog(fdi)
-                If fdi.Changed Then RefreshList()
+                If fdi.Changed Then RefreshData()
                 fdi.Dispose()
             Case 5 'DELETE
                 ' Cancel leaves before anything is written; only OK goes on to the deletion steps.

@@ -69,7 +69,7 @@ Partial Class ExecuteQueryDialog
         '
         'OkButton
         '
-        Me.OkButton.Image = Global.ImageResources.GetImage30()
+        Me.OkButton.Image = Global.Dalsano.ImageResources.GetImage30()
         Me.OkButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.OkButton.Location = New System.Drawing.Point(291, 135)
         Me.OkButton.Name = "OkButton"
@@ -80,7 +80,7 @@ Partial Class ExecuteQueryDialog
         '
         'CloseButton
         '
-        Me.CloseButton.Image = Global.ImageResources.GetImage06()
+        Me.CloseButton.Image = Global.Dalsano.ImageResources.GetImage06()
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(382, 135)
         Me.CloseButton.Name = "CloseButton"

@@ -326,7 +326,7 @@ Partial Class Frm702
         'MoveButton
         '
         Me.MoveButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.MoveButton.Image = Global.ImageResources.GetImage37()
+        Me.MoveButton.Image = Global.Dalsano.ImageResources.GetImage37()
         Me.MoveButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.MoveButton.Location = New System.Drawing.Point(246, 430)
         Me.MoveButton.Name = "MoveButton"

@@ -38,7 +38,7 @@ Partial Class FrmLicense
         '
         Me.OkButton.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OkButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OkButton.Image = CType(Global.ImageResources.GetImage30(), System.Drawing.Image)
+        Me.OkButton.Image = CType(Global.Dalsano.ImageResources.GetImage30(), System.Drawing.Image)
         Me.OkButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.OkButton.Location = New System.Drawing.Point(514, 203)
         Me.OkButton.Name = "OkButton"
@@ -127,7 +127,7 @@ Partial Class FrmLicense
         'CloseButton
         '
         Me.CloseButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CloseButton.Image = CType(Global.ImageResources.GetImage06(), System.Drawing.Image)
+        Me.CloseButton.Image = CType(Global.Dalsano.ImageResources.GetImage06(), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(414, 203)
         Me.CloseButton.Name = "CloseButton"

@@ -145,7 +145,7 @@ Partial Class FrmLogin
         'OkButton
         '
         Me.OkButton.Font = New System.Drawing.Font(StringTable.Resolve(-1070108055), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OkButton.Image = CType(Global.ImageResources.GetImage30(), System.Drawing.Image)
+        Me.OkButton.Image = CType(Global.Dalsano.ImageResources.GetImage30(), System.Drawing.Image)
         Me.OkButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.OkButton.Location = New System.Drawing.Point(526, 209)
         Me.OkButton.Name = StringTable.Resolve(-1070128129)
@@ -156,7 +156,7 @@ Partial Class FrmLogin
         'CloseButton
         '
         Me.CloseButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CloseButton.Image = CType(Global.ImageResources.GetImage06(), System.Drawing.Image)
+        Me.CloseButton.Image = CType(Global.Dalsano.ImageResources.GetImage06(), System.Drawing.Image)
         Me.CloseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.CloseButton.Location = New System.Drawing.Point(415, 209)
         Me.CloseButton.Name = StringTable.Resolve(-1070128153)
