@@ -1,7 +1,6 @@
 Imports System.Runtime.CompilerServices
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports Digital.Forms.UI
 Imports Digital.Utils.Utils
 Public Class AboutForm
 

@@ -1,4 +1,3 @@
-Imports Digital.Data
 Partial Public Class DocumentDetailForm
 
     Inherits Digital.Forms.FrmBase

@@ -1,5 +1,4 @@
 Imports Digital.Utils
-Imports Digital.Tools
 Imports System.Windows.Forms
 Imports System.Drawing
 Imports Digital

@@ -4,7 +4,6 @@ Option Infer Off
 Imports Digital
 Imports Digital.Controls
 Imports Digital.Database
-Imports Digital.ApplicationTexts
 Imports Digital.ApplicationData
 
 

@@ -4,9 +4,7 @@ Imports System.Data.SqlClient
 Imports System.Data.OleDb
 Imports System.Data.Odbc
 Imports Npgsql
-Imports SysExSQL
 Imports System.Windows.Forms
-Imports Digital.DataProvider
 Imports System.Runtime.InteropServices.Marshal
 Imports Microsoft.VisualBasic
 Imports System.Data.SQLite
