@@ -8,7 +8,6 @@ Namespace TXTextControl
 
     Public Enum StreamType
         RichTextFormat
-        PlainText
     End Enum
 
     Public Enum ClipboardFormat
@@ -119,17 +118,12 @@ Namespace TXTextControl
             End Get
         End Property
 
-        Private Shared Function BoxType(ByVal type As StreamType) As RichTextBoxStreamType
-            If type = StreamType.PlainText Then Return RichTextBoxStreamType.PlainText
-            Return RichTextBoxStreamType.RichText
-        End Function
-
         Public Sub Load(ByVal path As String, ByVal type As StreamType)
-            LoadFile(path, BoxType(type))
+            LoadFile(path, RichTextBoxStreamType.RichText)
         End Sub
 
         Public Sub Save(ByVal path As String, ByVal type As StreamType)
-            SaveFile(path, BoxType(type))
+            SaveFile(path, RichTextBoxStreamType.RichText)
         End Sub
 
         ''' <summary>Pastes the clipboard in the given format (Bitmap is the only one).</summary>
