@@ -61,7 +61,7 @@ Public Class FrmEmpty
         CreateControlsList(Me, CtrlList)
 
         'Check if application font is not set
-        If ApplicationData.CurrentDPI <> "Custom" Then
+        If ApplicationData.CurrentDPI <> "96x96" Then
 
             For Each Ctrl In CtrlList
                 ' And binds tighter than Or, so controls placed directly on a form always get the
