@@ -8,14 +8,14 @@ Public Module Constants
     Public Const PrefixButtonFind As String = "btnFind"
 
     Public Const [Select] As String = "SELECT "
-    Public Const [From] As String = " FROM "
+    Public Const [From] As String = " AS value FROM "
     Public Const [Where] As String = " WHERE "
     Public Const Equal As String = "='"
     Public Const SingleQuote As String = "'"
 
     ''' <summary>Placeholders that GetAccessType replaces in the access query.</summary>
-    Public Const SearchUser As String = "@USER"
-    Public Const SearchModule As String = "@MODULE"
+    Public Const SearchUser As String = "%user%"
+    Public Const SearchModule As String = "%module%"
 
     ''' <summary>Values the access query returns.</summary>
     Public Const FormForbidden As String = "F"

@@ -32,8 +32,6 @@ Namespace Excel
                 n += 1
             End While
             Dim sheet As New Worksheet(Me, "Sheet" & n)
-            If TypeOf After Is Sheets Then After = CType(After, Sheets).Active
-            If TypeOf Before Is Sheets Then Before = CType(Before, Sheets).Active
             If After IsNot Nothing Then
                 List.Insert(List.IndexOf(After) + 1, sheet)
             ElseIf Before IsNot Nothing Then
@@ -44,39 +42,6 @@ Namespace Excel
             Active = sheet
             Return sheet
         End Function
-
-        ' The caller keeps Workbook.Worksheets() where it expects a worksheet, so these act on the active sheet.
-        Public Property Name As String
-            Get
-                Return Active.Name
-            End Get
-            Set(ByVal value As String)
-                Active.Name = value
-            End Set
-        End Property
-
-        Public Property Cells(ByVal Row As Integer, ByVal Column As Integer) As Object
-            Get
-                Return Active.Cells(Row, Column)
-            End Get
-            Set(ByVal value As Object)
-                Active.Cells(Row, Column) = value
-            End Set
-        End Property
-
-        Public Function Range(ByVal Address As String) As Excel.Range
-            Return Active.Range(Address)
-        End Function
-
-        Public Function Columns(ByVal Index As Integer) As Excel.Range
-            Return Active.Columns(Index)
-        End Function
-
-        Public ReadOnly Property PageSetup As PageSetup
-            Get
-                Return Active.PageSetup
-            End Get
-        End Property
 
     End Class
 

@@ -213,6 +213,8 @@ Public Class ControlJobTests
         Assert.Equal("1", CType(dd.SelectedItem, ItemObject).Data)
         Assert.Equal("Roma", dd.Text)
         dd.Text = "zz"
+        Handler(dd, "DropDownEx_KeyUp", dd, New KeyEventArgs(Keys.Z))
+        Assert.Equal(0, dd.Items.Count)
         Handler(dd, "DropDownEx_LostFocus", dd, EventArgs.Empty)
         Assert.Equal(0, dd.Items.Count)
         Assert.Equal(String.Empty, dd.Text)
@@ -230,7 +232,7 @@ Public Class ControlJobTests
         Dim button As New ButtonEx With {.Field = "code"}
         Dim rows As Integer, message As String = Nothing
 
-        ' The dialog is modal: pick the second row by double click once it is open.
+        ' The dialog is modal: once it is open, sort by code downwards and confirm the top row.
         Dim pick As New Windows.Forms.Timer With {.Interval = 200}
         AddHandler pick.Tick, Sub()
                                   Dim dlg = Application.OpenForms.OfType(Of Forms.Lookup).FirstOrDefault
@@ -239,8 +241,9 @@ Public Class ControlJobTests
                                   Dim grid = CType(Part(dlg, "Grid"), DataGridView)
                                   rows = grid.Rows.Count
                                   message = CType(Part(dlg, "MsgLabel"), Label).Text
-                                  grid.CurrentCell = grid.Rows(1).Cells(0)
-                                  Handler(dlg, "Grid_DoubleClick", grid, EventArgs.Empty)
+                                  grid.Sort(grid.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+                                  grid.CurrentCell = grid.Rows(0).Cells(0)
+                                  CType(Part(dlg, "OkButton"), Button).PerformClick()
                               End Sub
         pick.Start()
         Utils.Utils.ShowLookup(New List(Of Control) From {code, label}, button, "SELECT code, descr FROM t_code ORDER BY code")

@@ -12,8 +12,8 @@ Public Class DigitalTests
         db.Start(env)
         db.Execute("DROP TABLE IF EXISTS t_kind; CREATE TABLE t_kind (id integer primary key, descr varchar(20));" &
                    "INSERT INTO t_kind VALUES (1, 'uno'), (2, 'due');" &
-                   "DROP TABLE IF EXISTS t_rec; CREATE TABLE t_rec (code integer primary key, kind varchar(5), born varchar(8), flag varchar(1));" &
-                   "INSERT INTO t_rec VALUES (7, '2', '19990704', 'S')")
+                   "DROP TABLE IF EXISTS t_rec; CREATE TABLE t_rec (code integer primary key, kind varchar(5), born varchar(8), flag varchar(1), hour varchar(5));" &
+                   "INSERT INTO t_rec VALUES (7, '2', '19990704', 'S', '09:05')")
         Return db
     End Function
 
@@ -23,18 +23,25 @@ Public Class DigitalTests
         ApplicationData.DbEnv = env
         Dim rs = PgTable(env)
         Dim kind As New ComboBoxEx With {.Tag = "kind"}
-        kind.LoadData("SELECT id, descr FROM t_kind ORDER BY id")
+        kind.LoadData("t_kind")         ' a bare table name loads its rows
         Assert.Equal(3, kind.Items.Count)
         Dim born As New DateBox With {.Tag = "born"}
         Dim flag As New CheckBoxEx With {.Tag = "flag"}
-        Dim ctrls As New List(Of Control) From {kind, born, flag}
+        Dim hour As New TimeBox With {.Tag = "hour"}
+        Dim kindName As New LabelEx With {.Tag = "kind", .Table = "t_kind", .LookupCode = "id", .LookupValue = "descr"}
+        Dim ctrls As New List(Of Control) From {kind, born, flag, hour, kindName}
 
         rs.SQL("SELECT * FROM t_rec")
         Dim fm As New FormManager
         fm.LoadDataValue(rs, ctrls)
         Assert.Equal("due", kind.Text)
         Assert.Equal("19990704", born.NumericValue)
+        Assert.Equal(#7/4/1999#, CDate(born.DateValue))
         Assert.True(flag.Checked)
+        Assert.Equal("09:05", hour.Text)
+        FormJobTests.Run(hour, "OnGotFocus", EventArgs.Empty)
+        Assert.Equal("0905", hour.Text)
+        Assert.Equal("due", kindName.Text)
 
         ' Saving builds its UPDATE from hidden strings (DBase.UpdateRecord), so it stops there.
         rs.ModifyRecord()
@@ -47,6 +54,8 @@ Public Class DigitalTests
         fm.ClearControls(ctrls)
         Assert.Equal(String.Empty, born.DateValue)
         Assert.False(flag.Checked)
+        FormJobTests.Run(hour, "OnGotFocus", EventArgs.Empty)
+        Assert.Equal(String.Empty, hour.Text)
         env.CloseConnection()
     End Sub
 
@@ -62,7 +71,7 @@ Public Class DigitalTests
         Dim fm As New FormManager
         Dim shown As New List(Of String)
         AddHandler fm.OnMsgBox, Sub(ByRef p As String, ByRef b As MsgBoxStyle, ByRef t As String) shown.Add(p)
-        fm.QueryPermission = "SELECT lvl AS value FROM t_acc WHERE usr='@USER' AND module='@MODULE'"
+        fm.QueryPermission = "SELECT lvl AS value FROM t_acc WHERE usr='%user%' AND module='%module%'"
 
         Assert.Equal(FormManager.FormAccess.FormReadOnly, fm.GetAccessType("Frm005"))
         Assert.Equal(FormManager.FormAccess.FormNoAccess, fm.GetAccessType("Frm433"))
@@ -72,6 +81,53 @@ Public Class DigitalTests
         Assert.False(fm.CheckAccess(FormManager.FormAccess.FormNoAccess, FormManager.FormAccess.FormReadOnly))
         Assert.Equal(2, shown.Count)
         env.CloseConnection()
+    End Sub
+
+    <Fact>
+    Public Sub MaxLengthFollowsTheColumnAndReportsAMissingField()
+        Dim env = DatabaseTests.PgEnv()
+        Dim rs As New DBase
+        rs.Start(env)
+        rs.Execute("DROP TABLE IF EXISTS t_len; CREATE TABLE t_len (code varchar(5), note text)")
+        rs.SQL("SELECT * FROM t_len")
+        Dim code As New TextBoxEx With {.Tag = "code"}
+        Dim note As New TextBoxEx With {.Tag = "note"}
+        Dim gone As New TextBoxEx With {.Tag = "gone"}
+        Dim shown = Dialogs.MessagesOf(Sub() Call New FormManager().SetMaxLength(rs, New List(Of Control) From {code, note, gone}))
+        Assert.Equal(5, code.MaxLength)
+        Assert.Equal(32767, note.MaxLength)
+        Assert.Equal(32767, gone.MaxLength)
+        Assert.Equal({ErrorField1 & "gone" & ErrorField2}, shown.ToArray)
+        env.CloseConnection()
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteProcReturnsTheProcedureRowsAfterAnotherQuery()
+        Dim env = DatabaseTests.PgEnv()
+        Dim db As New DBase
+        db.Start(env)
+        db.Execute("CREATE OR REPLACE FUNCTION p_seven() RETURNS TABLE (n integer) AS 'SELECT 7' LANGUAGE sql")
+        db.SQL("SELECT 1 AS n UNION SELECT 2")
+        db.ExecuteProc("p_seven", True)
+        Assert.Equal(1, db.Rows)
+        Assert.Equal("7", db.GetValue("n"))
+        env.CloseConnection()
+    End Sub
+
+    <Fact>
+    Public Sub OutlookBoxPutsTheFirstGroupOnTop()
+        Dim t As New DataTable
+        t.Columns.Add("Code")
+        t.Columns.Add("Description")
+        t.Rows.Add("A", "Anagrafiche")
+        t.Rows.Add("C", "Contabilita")
+        Using f As New Form, box As New CompoundControls.OutlookBox With {.Dock = DockStyle.Fill}
+            f.Controls.Add(box)
+            box.Create(t)
+            f.Show()
+            Dim top = box.Controls.OfType(Of Button).ToDictionary(Function(b) b.Text, Function(b) b.Top)
+            Assert.True(top("Anagrafiche") < top("Contabilita"))
+        End Using
     End Sub
 
     <Fact>
@@ -128,13 +184,14 @@ Public Class DigitalTests
         dt.Rows.Add("Rossi", 42)
         Dim xl As New Office.ExcelObject
         Assert.True(xl.Start())
-        xl.Export(dt, 1, 1)
+        xl.Export(dt, 3, 1)
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString & ".csv")
         Assert.True(xl.Save(file))
-        Dim text = IO.File.ReadAllText(file)
-        Assert.Contains("Nome", text)
-        Assert.Contains("Rossi", text)
-        Assert.Contains("42", text)
+        Dim lines = IO.File.ReadAllLines(file)
+        Assert.Equal(4, lines.Length)
+        Assert.StartsWith("Nome", lines(2))
+        Assert.StartsWith("Rossi", lines(3))
+        Assert.EndsWith("42", lines(3))
         IO.File.Delete(file)
     End Sub
 End Class

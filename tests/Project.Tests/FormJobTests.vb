@@ -8,13 +8,14 @@ Imports Digital.Forms
 
 ''' <summary>
 ''' Jobs of Dalsano's forms and web services, on PostgreSQL (TEST_PG) and SOAP stand-ins on
-''' 127.0.0.1. Forms are not shown (their Load needs the application font), so the tests do what
-''' FrmBase does after Load: list the controls, FormInit, LoadData, then call the handlers.
+''' 127.0.0.1. A form is shown as the program shows it where its Load runs here; where its Load
+''' translates through AppHelper (which stops under Mono), the tests do what FrmBase does after
+''' Load: list the controls, FormInit, LoadData, then call the handlers.
 ''' </summary>
 Public Class FormJobTests
     Private Const Flags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Run(target As Object, name As String, ParamArray args() As Object) As Object
+    Friend Shared Function Run(target As Object, name As String, ParamArray args() As Object) As Object
         Dim t = target.GetType
         While t IsNot Nothing
             Dim m = t.GetMethods(Flags Or BindingFlags.DeclaredOnly).FirstOrDefault(Function(x) x.Name = name AndAlso x.GetParameters.Length = args.Length)
@@ -24,7 +25,7 @@ Public Class FormJobTests
         Throw New MissingMethodException(name)
     End Function
 
-    Private Shared Function Member(target As Object, name As String) As Object
+    Friend Shared Function Member(target As Object, name As String) As Object
         Dim p = target.GetType.GetProperty(name, Flags)
         If p IsNot Nothing Then Return p.GetValue(target)
         Return target.GetType.GetField(name, Flags).GetValue(target)
@@ -63,11 +64,37 @@ Public Class FormJobTests
         Run(f, "ButtonsClick", 4)       ' find mode (F3) clears the controls
         Assert.Equal(String.Empty, text.Text)
         key.Text = "3"
-        Run(f, "ButtonsClick", 100)     ' OK runs the search
+        Dim ok = Member(f, "OkButton")
+        Run(f, "Buttons_Click", ok, EventArgs.Empty)    ' OK runs the search
         Assert.Equal(1, f.ResultSet.Rows)
         Assert.Equal("Pedro", text.Text)
         Assert.Equal(0, f.GetStatus)
+
+        Run(f, "ButtonsClick", 4)
+        key.Text = "9"
+        Assert.Equal({ApplicationData.Messages(3)}, Dialogs.MessagesOf(Sub() Run(f, "Buttons_Click", ok, EventArgs.Empty)))
+        Assert.Equal(0, f.ResultSet.Rows)
         f.Dispose()
+        env.CloseConnection()
+    End Sub
+
+    <Fact>
+    Public Sub WarehouseFormIsShownBrowsesAndClosesOnExit()
+        ' K13 (FieldEditForm, a plain FrmBase form): shown as the program shows it, its Load lists
+        ' the controls and loads the first warehouse; Exit closes it.
+        Dim env = DatabaseTests.PgEnv()
+        ApplicationData.DbEnv = env
+        Utils.Utils.ExecuteQuery("DROP TABLE IF EXISTS tbmagzn; CREATE TABLE tbmagzn (magzn_code varchar(5) primary key, magzn_descr varchar(30), magzn_reparto varchar(1), magzn_racks integer);" &
+                                 "INSERT INTO tbmagzn VALUES ('M2', 'Nord', 'N', 4), ('M1', 'Centrale', 'S', 12)")
+        Dim f As New FieldEditForm
+        f.Show()
+        Dim descr = CType(Member(f, "TextBoxEx1"), TextBoxEx)
+        Assert.Equal("Centrale", descr.Text)
+        Assert.Equal("12", CType(Member(f, "GetValueNumberBox"), NumberBox).Value)
+        Run(f, "ButtonsClick", 8)
+        Assert.Equal("Nord", descr.Text)
+        CType(Member(f, "ExitButton"), Button).PerformClick()
+        Assert.True(f.IsDisposed)
         env.CloseConnection()
     End Sub
 

@@ -156,8 +156,8 @@ Public Class OutlookBox
             AddHandler b.Click, AddressOf Button_Click
             Buttons.Add(b)
         Next
-        ' Bottom-docked controls stack upwards in reverse order of adding
-        For i As Integer = Buttons.Count - 1 To 0 Step -1
+        ' Docking takes the last added first, so the last group lies lowest
+        For i As Integer = 0 To Buttons.Count - 1
             Me.Controls.Add(Buttons(i))
         Next
         ' Keep the fill panel last in docking order

@@ -86,11 +86,13 @@ Namespace Controls
             Me.Items.Clear()
             Me.Items.Add(New ItemObject)
             Call Db.Start(DbEnv)
+            ' A bare table name loads that table's rows.
+            If Not Sql.Contains(" ") Then Sql = "SELECT * FROM " & Sql
             Db.SQL(Sql)
             If Db.IsError Then Exit Sub
             Dim DataCol As Object = IIf(Me.ValueMember = String.Empty, 0, Me.ValueMember)
             Dim TextCol As Object = IIf(Me.DisplayMember = String.Empty, IIf(Db.Columns > 1, 1, 0), Me.DisplayMember)
-            While Not Db.EndOfFile
+            While Db.Rows > 0 AndAlso Not Db.EndOfFile
                 Me.Items.Add(New ItemObject(Db.GetValue(TextCol), Db.GetValue(DataCol)))
                 Db.MoveNext()
             End While

@@ -1,7 +1,7 @@
 Namespace Controls
     ''' <summary>
-    ''' Date picker without time, the DateTimePicker form of SimpleDateBox: DateValue and NumericValue
-    ''' give the date as yyyyMMdd text, and an empty string blanks the display as in DateTimeBox.
+    ''' Date picker without time, the DateTimePicker form of SimpleDateBox: DateValue gives the date as
+    ''' yyyy-MM-dd text and NumericValue as yyyyMMdd, and an empty string blanks the display as in DateTimeBox.
     ''' </summary>
     Public Class DateBox
         Inherits DateTimePicker
@@ -41,7 +41,7 @@ Namespace Controls
         Public Property DateValue() As String
             Get
                 If Me.Format = DateTimePickerFormat.Custom And Me.CustomFormat = " " Then Return String.Empty
-                Return Me.Value.ToString("yyyyMMdd")
+                Return Me.Value.ToString("yyyy-MM-dd")
             End Get
             Set(ByVal Value As String)
                 If Value = String.Empty Then
@@ -57,7 +57,8 @@ Namespace Controls
 
         Public Property NumericValue() As String
             Get
-                Return DateValue
+                If DateValue = String.Empty Then Return String.Empty
+                Return Me.Value.ToString("yyyyMMdd")
             End Get
             Set(ByVal Value As String)
                 DateValue = Value

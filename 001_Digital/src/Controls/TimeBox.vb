@@ -80,7 +80,7 @@ Namespace Controls
                 Me.Text = String.Empty
                 Try
                     If value <> String.Empty Then
-                        Me.Text = Format(value, "HH:mm")
+                        Me.Text = Format(CDate(value), "HH:mm")
                         ' If value does not parse as a date, both parts stay empty and Value reads
                         ' back empty.
                         Dim T As Date = CDate(value)

@@ -229,12 +229,10 @@ Public Class DBase
                 ' Value is the procedure name.
                 command.CommandType = CommandType.StoredProcedure
 
-                ' The adapter and dataset are replaced only when values are pending; otherwise the
-                ' ones from the last query stay in place.
-                If Values.Count > 0 Then
-                    da = New DataAdapterEx(command)
-                    ds = New DataSet
+                da = New DataAdapterEx(command)
+                ds = New DataSet
 
+                If Values.Count > 0 Then
                     For i = 0 To Values.Count - 1
                         field = CType(Values(i), FieldValue)
 

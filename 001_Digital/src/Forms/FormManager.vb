@@ -202,7 +202,7 @@ Namespace Forms
 
             Case ControlCode.TimeBox
               With DirectCast(CtrlList(I), TimeBox)
-                .Text = String.Empty
+                .Value = String.Empty
               End With
 
           End Select
@@ -273,7 +273,7 @@ Namespace Forms
 
           Case ControlCode.TimeBox
             With DirectCast(Ctrl, TimeBox)
-              .Text = rs.GetValue(.Tag)
+              .Value = rs.GetValue(.Tag)
             End With
 
           Case ControlCode.LabelEx
@@ -378,9 +378,9 @@ Namespace Forms
           With DirectCast(CtrlList(I), TextBox)
             If .Tag Is Nothing OrElse .Tag.ToString = String.Empty Then Continue For
             Dim Size As Integer = rs.Size(.Tag)
-            If Size <> -1 Then
+            If Size > 0 Then
               .MaxLength = Size
-            Else
+            ElseIf Size = 0 Then
               If rs.FillSchema Then
                 MsgBox(ErrorField1 & .Tag & ErrorField2, MsgBoxStyle.Critical, StringLookup.cw(-1593437074))
               End If

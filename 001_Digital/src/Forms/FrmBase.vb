@@ -568,7 +568,7 @@ Public Class FrmBase
                 Dim d As DateBox = c
                 If d.PrimaryKey Or d.SearchKey Then
                     If d.DateValue <> String.Empty Then
-                        sql += "" & d.Tag & "='" & d.DateValue & "' AND "
+                        sql += "" & d.Tag & "='" & d.NumericValue & "' AND "
                     End If
 
                     If d.PrimaryKey Then

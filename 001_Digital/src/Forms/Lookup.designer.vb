@@ -53,7 +53,7 @@ Partial Class Lookup
         Me.ExitButton.Name = "ExitButton"
         Me.ExitButton.Size = New System.Drawing.Size(85, 24)
         Me.ExitButton.TabIndex = 2
-        Me.ExitButton.Tag = "1"
+        Me.ExitButton.Tag = "101"
         Me.ExitButton.Text = "Sai"
         Me.ExitButton.UseVisualStyleBackColor = True
         '
@@ -66,7 +66,7 @@ Partial Class Lookup
         Me.OkButton.Name = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(85, 24)
         Me.OkButton.TabIndex = 1
-        Me.OkButton.Tag = "0"
+        Me.OkButton.Tag = "100"
         Me.OkButton.Text = "Ok"
         Me.OkButton.UseVisualStyleBackColor = True
         '

@@ -49,8 +49,6 @@ Public Class Lookup
     End Sub
 
     Private Sub Buttons_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click, ExitButton.Click
-        ' Tags "0" and "1" match no case in ButtonClick, so both buttons close with Code and Descr
-        ' empty.
         ButtonClick(sender.Tag)
     End Sub
 
@@ -72,8 +70,8 @@ Public Class Lookup
             Case 100
 
                 If rs.Rows > 0 Then
-                    ' Takes the grid row index as the row position in rs.
-                    rs.SetBookmark(Grid.CurrentRow.Index)
+                    ' The grid may be sorted: the picked row's place in the table is its place in rs.
+                    rs.SetBookmark(CType(Grid.DataSource, DataTable).Rows.IndexOf(CType(Grid.CurrentRow.DataBoundItem, DataRowView).Row))
                     CodeValue = rs.GetValue(XlatDatabase.Fields.F0080_OutputCode)
                     DescrValue = rs.GetValue(XlatDatabase.Fields.F0100_DescrShort)
                 End If

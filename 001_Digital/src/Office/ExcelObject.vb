@@ -18,7 +18,7 @@ Namespace Office
                 Excel = CreateObject("Excel.Application")
                 Excel.Visible = False
                 Workbook = Excel.Workbooks.Add()
-                Sheet = Workbook.Worksheets()
+                Sheet = Workbook.Worksheets(1)
                 ' Removes sheets from the end until one is left, so a new workbook always starts
                 ' with one sheet, matching NumSheet = 1.
                 While (Excel.Workbooks(1).Worksheets.Count > 1)
@@ -61,7 +61,7 @@ Namespace Office
                 Excel = CreateObject("Excel.Application")
                 Excel.Visible = False
                 Workbook = Excel.Workbooks.Open(FileName)
-                Sheet = Workbook.Worksheets()
+                Sheet = Workbook.Worksheets(1)
                 NumSheet = Excel.Workbooks(1).Worksheets.Count
                 Return True
             Catch ex As Exception
@@ -241,9 +241,8 @@ Namespace Office
             End If
             Dim r, c As Integer
             For c = 0 To dt.Columns.Count - 1
-                ' The header row is always row 1, whatever StartRow is. Data goes from StartRow +
-                ' 1, so StartRow = 1 puts the first data row in row 2.
-                CellText(1, StartCol + c, dt.Columns(c).Caption, MyFontName, MyFontSize, True, Color.Black)
+                ' The header goes in StartRow and the data from StartRow + 1.
+                CellText(StartRow, StartCol + c, dt.Columns(c).Caption, MyFontName, MyFontSize, True, Color.Black)
             Next
             For r = 0 To dt.Rows.Count - 1
                 For c = 0 To dt.Columns.Count - 1
