@@ -369,6 +369,10 @@ Module AppHelper
         LogUsage(4, CType(sender, Form).Name.Substring(3, 3), String.Empty)
     End Sub
 
+    Private Sub FormMsgBox(ByRef Prompt As String, ByRef Buttons As MsgBoxStyle, ByRef Title As String)
+        MsgBox(Prompt, Buttons, Title)
+    End Sub
+
     Private Sub FormMissingData(ByVal key As String, ByRef value As String)
         Dim sql As String
         sql = StringTable.Resolve(-1070287524) + key + StringTable.Resolve(-1070287468)
@@ -390,6 +394,7 @@ Module AppHelper
         Dim access As FormAccess = GetFormAccess(childForm.Name.Substring(3))
         If access = FormAccess.Nessuno Then
             Dim fm As New FormManager
+            AddHandler fm.OnMsgBox, AddressOf FormMsgBox
             fm.CheckAccess(access, FormAccess.SelezioneDati)
             fm = Nothing
             Return Nothing
@@ -428,6 +433,7 @@ Module AppHelper
         Dim access As FormAccess = GetFormAccess(formCode)
         If access = FormAccess.Nessuno Then
             Dim fm As New FormManager
+            AddHandler fm.OnMsgBox, AddressOf FormMsgBox
             fm.CheckAccess(access, FormAccess.SelezioneDati)
             fm = Nothing
             Return Nothing

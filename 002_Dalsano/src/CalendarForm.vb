@@ -35,7 +35,7 @@ Public Class CalendarForm
     End Sub
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        If Digital.ApplicationData.CurrentDPI <> "96" Then Me.Font = Digital.ApplicationData.AppFont.GetFont(Me)
+        If Digital.ApplicationData.CurrentDPI <> "96x96" Then Me.Font = Digital.ApplicationData.AppFont.GetFont(Me)
 
         Me.Cursor = Cursors.WaitCursor
         m_db.Start(Digital.ApplicationData.DbEnv)

@@ -122,13 +122,13 @@ Partial Public Class ConfigurationForm
 
     Private Sub LoadFormData() Handles Me.OnLoadData
 
-        Dim Rs As DBase = New DBase
+        Dim RsList As DBase = New DBase
 
         Me.Cursor = Cursors.WaitCursor
         TaxButton.Enabled = False
 
-        Rs.Start(Digital.ApplicationData.DbEnv)
-        Rs.FillSchema = False
+        RsList.Start(Digital.ApplicationData.DbEnv)
+        RsList.FillSchema = False
 
         If rs.Rows > 0 Then
 
@@ -160,20 +160,20 @@ Partial Public Class ConfigurationForm
                 sSQL = StringTable.Resolve(-1070094983) & sTableList
             End If
 
-            Rs.SQL(sSQL)
-            ListView29.DataSource(Rs.GetDataTable())
+            RsList.SQL(sSQL)
+            ListView29.DataSource(RsList.GetDataTable())
 
             sSQL = StringTable.Resolve(-1070095203) & rs.GetValue(StringTable.Resolve(-1070155029))
-            Rs.SQL(sSQL)
-            ListView34.DataSource(Rs.GetDataTable())
+            RsList.SQL(sSQL)
+            ListView34.DataSource(RsList.GetDataTable())
 
             sSQL = StringTable.Resolve(-1070094507) & rs.GetValue(StringTable.Resolve(-1070170979))
-            Rs.SQL(sSQL)
-            ListView36.DataSource(Rs.GetDataTable())
+            RsList.SQL(sSQL)
+            ListView36.DataSource(RsList.GetDataTable())
 
             sSQL = StringTable.Resolve(-1070094340) & rs.GetValue(StringTable.Resolve(-1070170979))
-            Rs.SQL(sSQL)
-            ListView38.DataSource(Rs.GetDataTable())
+            RsList.SQL(sSQL)
+            ListView38.DataSource(RsList.GetDataTable())
 
             If rs.GetValue(StringTable.Resolve(-1070119697)) <> String.Empty Then
                 GetPictureBox42.ImageLocation = AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
@@ -189,8 +189,8 @@ Partial Public Class ConfigurationForm
             Button56.Enabled = False
         End If
 
-        Rs.CloseDb()
-        Rs = Nothing
+        RsList.CloseDb()
+        RsList = Nothing
 
         Me.Cursor = Cursors.Arrow
 

@@ -357,7 +357,7 @@ Partial Public Class DataEntryForm4
         ' characters. It only warns and never stops the save.
         If Status = FormStatus.EditInsert And TextBox05.Text.Trim.Length > 10 Then
             Dim Str As String = "SELECT ID FROM Malattie Where Nome='" & TextBox05.Text.Replace("'", "''") & "'"
-            IdRecord = Digital.Utils.Utils.GetItem(Str)
+            IdRecord = Digital.Utils.Utils.CIntEx(Digital.Utils.Utils.GetItem(Str))
             If IdRecord > 0 Then
                 AppHelper.ShowFormattedMessage("Malattia già inserita nel database.", MsgBoxStyle.Exclamation, "Attenzione")
             End If

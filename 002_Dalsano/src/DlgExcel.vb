@@ -18,8 +18,7 @@ Public Class DlgExcel
     End Sub
 
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        Dim export As Digital.Controls.ItemObject = TypeBox.SelectedItem
-        If CInt(export.Data) > 1 And TextBox1.Text.Trim = String.Empty Then
+        If ExportType > 1 And TextBox1.Text.Trim = String.Empty Then
             ' No DialogResult is set here, so the dialog stays open for the user to enter a path.
             AppHelper.ShowFormattedMessage("DlgExportDati_EnterFileName", MsgBoxStyle.Exclamation, "DlgExportDati_TypeDiEsportazione", New String() {})
         Else
@@ -61,8 +60,7 @@ Public Class DlgExcel
 
     Public ReadOnly Property ExportType() As Integer
         Get
-            Dim ex As Digital.Controls.ItemObject = TypeBox.SelectedItem
-            Return CInt(ex.Data)
+            Return TypeBox.SelectedIndex + 1
         End Get
     End Property
 

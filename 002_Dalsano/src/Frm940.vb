@@ -187,8 +187,10 @@ Public Class Frm940
 
     Private Sub ModifyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyButton.Click
 
-        ' Saves CurrentProfile as GetProfile last loaded it; the text boxes are not read here.
+        Me.SaveProfile(Me.ProfileBox.Text)
         CurrentProfile.SaveCurrentProfile()
+
+        CurrentProfile.WriteProfiles()
 
         Me.AlertLabel.Visible = False
 

@@ -32,7 +32,7 @@ Public Class FrmConfig
         AppHelper.TranslateForm(Me)
 
         ' Only non-default screen DPI replaces the form font.
-        If Not CurrentDPI = "96" Then
+        If Not CurrentDPI = "96x96" Then
             Me.Font = AppFont.GetFont(Me)
         End If
 

@@ -31,7 +31,7 @@ Public Class FrmLogin
         TranslateForm(Me)
 
         'imposto il font
-        If ApplicationData.CurrentDPI <> "96" Then
+        If ApplicationData.CurrentDPI <> "96x96" Then
             MyClass.Font = ApplicationData.AppFont.GetFont(Me)
         End If
 

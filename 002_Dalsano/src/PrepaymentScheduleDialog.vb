@@ -71,14 +71,14 @@ Public Class PrepaymentScheduleDialog
 		If ComboBox1.SelectedItem Is Nothing Then Return
 
 		Dim interval As Int32 = CType(ComboBox1.SelectedItem, Digital.Controls.ItemObject).Data
-		' The last date is the start plus (count - 1) × interval months, e.g. 4 payments at
-		' interval 3 gives 9 months.
-		LastDateLabel.Text = DateAdd(DateInterval.Month, System.Convert.ToDouble((NumberBox1.Value - 1) * interval), DateBox1.Value)
+		' The last date is the start plus (count - 1) × interval days, e.g. 4 payments at
+		' interval 30 gives 90 days.
+		LastDateLabel.Text = DateAdd(DateInterval.Day, System.Convert.ToDouble((NumberBox1.Value - 1) * interval), DateBox1.Value)
 
 		ListBox1.Items.Clear()
 
 		For i As Integer = 1 To System.Convert.ToInt32(NumberBox1.Value)
-			Dim dte As Date = DateAdd(DateInterval.Month, (i - 1) * interval, DateBox1.Value)
+			Dim dte As Date = DateAdd(DateInterval.Day, (i - 1) * interval, DateBox1.Value)
 			ListBox1.Items.Add(dte.ToShortDateString)
 		Next
 
@@ -100,7 +100,7 @@ Public Class PrepaymentScheduleDialog
 			Dim dt0 As Int32 = 0
 			Dim id As Integer = 0
 
-			Dim dt As Date = DateAdd(DateInterval.Month, i * interval, DateBox1.Value)
+			Dim dt As Date = DateAdd(DateInterval.Day, i * interval, DateBox1.Value)
 			' Only dates in the current year get a YEAR and ID; all other rows store 0 for both.
 			If dt.Year = Today.Year Then
 				dt0 = Today.Year

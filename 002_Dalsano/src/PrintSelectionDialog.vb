@@ -69,7 +69,7 @@ Public Class PrintSelectionDialog
         If Not Long.TryParse(mSql.Trim(), Globalization.NumberStyles.Integer, Globalization.CultureInfo.InvariantCulture, itemId) Then
             Return
         End If
-        Dim sSql As String = "SELECT * FROM tblConfig WHERE Id={0}" & itemId.ToString(Globalization.CultureInfo.InvariantCulture)
+        Dim sSql As String = String.Format("SELECT * FROM tblConfig WHERE Id={0}", itemId.ToString(Globalization.CultureInfo.InvariantCulture))
         Me.dbWindows.SQL(sSql)
 
         ' A fresh builder per record keeps one document's results out of the next.

@@ -360,9 +360,9 @@ Public Class RecordGenerationForm
                 Dim vType As String = BDPrev.GetValue(StringTable.Resolve(-1070179439))
                 If vType = StringTable.Resolve(-1070178300) Then
                     SQL = StringTable.Resolve(-1070274974) + BDPrev.GetValue(StringTable.Resolve(-1070179221))
-                    BDate.SQL(SQL)
-                    If BDate.Rows > 0 Then
-                        If BDate.GetValue(StringTable.Resolve(-1070129747)) <> StringTable.Resolve(-1070178016) Then
+                    BDEmp.SQL(SQL)
+                    If BDEmp.Rows > 0 Then
+                        If BDEmp.GetValue(StringTable.Resolve(-1070129747)) <> StringTable.Resolve(-1070178016) Then
                             SQL = StringTable.Resolve(-1070274906)
                             SQL = SQL + StringTable.Resolve(-1070116269) + CStr(Fact) + StringTable.Resolve(-1070276216) + Date.Today.ToString(StringTable.Resolve(-1070176815)) + StringTable.Resolve(-1070276125) + ItemDate.ToString(StringTable.Resolve(-1070176815)) + StringTable.Resolve(-1070276608) + BDPrev.GetValue(StringTable.Resolve(-1070179221)) + ")"
                             Digital.Utils.Utils.ExecuteQuery(SQL)

@@ -24,7 +24,7 @@ Public Class RecordPickerDialog
         Map.SetZoom(100)
         ' The map stays disabled until a place is chosen in the list.
         Map.Enabled = False
-        If ApplicationData.CurrentDPI <> "96" Then
+        If ApplicationData.CurrentDPI <> "96x96" Then
             ' At any DPI other than 96 the height shrinks by 1.05, e.g. 380 becomes 362.
             Splitter.Size = New System.Drawing.Size(Splitter.Size.Width, Splitter.Size.Height / 1.05)
         End If

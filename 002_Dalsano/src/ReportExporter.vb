@@ -263,7 +263,7 @@ Partial Public NotInheritable Class ReportExporter
         file.Write("Codigo Prov;")
         file.Write("Nombre;")
         file.Write("Rif/Cedula;")
-        file.Write("Dirección Fiscal")
+        file.Write("Dirección Fiscal;")
         file.Write("Direc Alternativa;")
         file.Write("Zona;")
         file.Write("Telefonos;")
@@ -317,6 +317,7 @@ Partial Public NotInheritable Class ReportExporter
             If sqlPago <> String.Empty Then
                 file.Write(CDate(sqlPago) & ";")
             Else
+                file.Write(";")
                 RaiseEvent RecordWarning(StringTable.Resolve(-1070175764) & (i + 2).ToString & StringTable.Resolve(-1070158497) & db.GetValue(StringTable.Resolve(-1070161186)) & " " & db.GetValue(StringTable.Resolve(-1070161204)) & StringTable.Resolve(-1070174640))
             End If
             file.Write(StringTable.Resolve(-1070158485) & CDate(db.GetValue(StringTable.Resolve(-1070179144))).ToShortDateString & ";")
@@ -327,7 +328,7 @@ Partial Public NotInheritable Class ReportExporter
             data = AddItemTab(nomPago, False, bd)
             columna = 19
             For Each word As String In data.Split("#"c)
-                file.Write(word)
+                file.Write(word & ";")
                 columna += 1
             Next
             RaiseEvent ProgressChanged(i + 1, db.Rows)
