@@ -47,9 +47,16 @@ Partial Public NotInheritable Class DatabaseSession
             Db.MoveNext()
         Next
 
-        Db.Execute("INSERT INTO Expedientes (referencia, IDIMPORTACION) SELECT Expedientes1024.ndava1, " & ImportId & " FROM Expedientes1024 LEFT JOIN Expedientes ON Expedientes.referencia = Expedientes1024.ndava1 WHERE Expedientes.referencia IS NULL AND Expedientes1024.ndava1 NOT IN ('0', '1') GROUP BY Expedientes1024.ndava1")
-        Dim Ok As Boolean = Db.LastErrorMsg = String.Empty
-        If Not Ok Then LogError("Expedientes: " & Db.LastErrorMsg)
+        Dim Cn As ConnectionEx = Nothing
+        Digital.ApplicationData.DbEnv.GetConnection(Cn)
+        Dim Cmd As New CommandEx("INSERT INTO Expedientes (referencia, IDIMPORTACION) SELECT Expedientes1024.ndava1, @IdImportacion FROM Expedientes1024 LEFT JOIN Expedientes ON Expedientes.referencia = Expedientes1024.ndava1 WHERE Expedientes.referencia IS NULL AND Expedientes1024.ndava1 NOT IN ('0', '1') GROUP BY Expedientes1024.ndava1", Cn)
+        Dim Param As IDbDataParameter = Cmd.CreateParameter()
+        Param.ParameterName = "@IdImportacion"
+        Param.Value = ImportId
+        Cmd.Parameters.Add(Param)
+        Cmd.ExecuteNonQuery()
+        Dim Ok As Boolean = Cmd.LastException Is Nothing
+        If Not Ok Then LogError("Expedientes: " & Cmd.LastException.Message)
         Db.CloseDb()
 
         RaiseEvent LogProgress(Total, Total, "Expedientes1024")

@@ -39,7 +39,7 @@ Public Class Frm702
     ''' With IdRecord "5" and IdFascicolo "9" this gives "ID=5 AND IDSGDFASC=9". With only
     ''' IdFascicolo it gives "IDSGDFASC=9". In VB an unset string compares equal to String.Empty.
     ''' </summary>
-    Private Sub OnCustomFilter(ByRef WC As String)
+    Private Sub OnCustomFilter(ByRef WC As String) Handles Me.OnCustomInit
 
         If Me.IdRecord <> String.Empty Then
             WC = "ID=" & Me.IdRecord
@@ -55,8 +55,7 @@ Public Class Frm702
 
 
     ''' <summary>
-    ''' This runs both on init and on insert/modify. Only a True generateCode draws a new sequence
-    ''' value.
+    ''' This runs on insert/modify. Only a True generateCode draws a new sequence value.
     ''' </summary>
     Private Sub CustomInit(ByVal generateCode As Boolean) Handles Me.OnInsertModifyData
 

@@ -63,6 +63,10 @@ Public NotInheritable Class SettingsCache
     ''' Carga las traducciones de la base de datos, una vez abierta la conexión.
     ''' </summary>
     Public Sub Initialize()
+        ' Quitamos las entradas que Lookup añadió sin traducir (la cadena misma)
+        For Each sClave As Object In New ArrayList(oTraducciones.Keys)
+            If Object.Equals(oTraducciones(sClave), sClave) Then oTraducciones.Remove(sClave)
+        Next
         LoadFromDatabase()
     End Sub
 

@@ -9,7 +9,7 @@ Namespace DataDynamics.ActiveReports.Document
     ' One page of text lines. Sizes are in inches, the font size in points.
     Public Class Page
 
-        Public ReadOnly Property Lines As New List(Of String)
+        Friend ReadOnly Property Lines As New List(Of String)
         Friend ReadOnly Width As Single
         Friend ReadOnly Height As Single
         Friend ReadOnly Left As Single
@@ -52,7 +52,7 @@ Namespace DataDynamics.ActiveReports.Document
             End Set
         End Property
 
-        Public ReadOnly Property Pages As List(Of Page)
+        Friend ReadOnly Property Pages As List(Of Page)
             Get
                 Return _pages
             End Get

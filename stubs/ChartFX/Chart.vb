@@ -14,7 +14,6 @@ Namespace SoftwareFX.ChartFX.Lite
     End Enum
 
     Public Enum ChartGrid
-        None
         XY
     End Enum
 

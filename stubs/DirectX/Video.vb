@@ -14,7 +14,7 @@ Namespace Microsoft.DirectX.AudioVideoPlayback
 
     Public Class Video
         ''' <summary>The length given to every clip, in seconds, as nothing here can read it from the file.</summary>
-        Public Const ClipSeconds As Double = 60
+        Private Const ClipSeconds As Double = 60
         Private Shared ReadOnly DefaultFrame As New Size(320, 240)
 
         Private ReadOnly clock As New Stopwatch()

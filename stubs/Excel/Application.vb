@@ -70,12 +70,6 @@ Namespace Excel
             End Get
         End Property
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return List.Count
-            End Get
-        End Property
-
         Default Public ReadOnly Property Item(ByVal Index As Object) As Workbook
             Get
                 If TypeOf Index Is String Then Return List.Find(Function(b) String.Compare(b.Name, Index, True) = 0)

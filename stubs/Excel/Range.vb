@@ -203,22 +203,12 @@ Namespace Excel
             End Set
         End Property
 
-        Public Property Size As Double
+        Public Property FontSize As Double
             Get
                 Return Owner.First.FontSize
             End Get
             Set(ByVal value As Double)
                 For Each c In Owner.Area() : c.FontSize = value : Next
-            End Set
-        End Property
-
-        ' The caller writes FontSize; it is the same as Size.
-        Public Property FontSize As Double
-            Get
-                Return Size
-            End Get
-            Set(ByVal value As Double)
-                Size = value
             End Set
         End Property
 

@@ -20,7 +20,6 @@ Namespace TXTextControl
     End Enum
 
     Public Enum RulerBarAlignment
-        Horizontal
         VerticalRightOrBottom
     End Enum
 
