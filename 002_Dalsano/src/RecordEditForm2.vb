@@ -95,10 +95,9 @@ Partial Public Class RecordEditForm2
 
     Private Sub UpdateCaller()
         Dim Frm As Form
-        ' Requires MdiParent to be set. Only children named "Frm000" are cast to CalendarForm and
-        ' reloaded, so this form ("Frm011") never reloads itself.
+        ' Requires MdiParent to be set. Only CalendarForm children are reloaded.
         For Each Frm In Me.MdiParent.MdiChildren
-            If Frm.Name = "Frm000" Then
+            If TypeOf Frm Is CalendarForm Then
                 CType(Frm, CalendarForm).LoadList()
             End If
         Next
