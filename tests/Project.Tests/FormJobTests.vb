@@ -14,7 +14,7 @@ Imports Digital.Forms
 Public Class FormJobTests
     Private Const Flags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Run(target As Object, name As String, ParamArray args() As Object) As Object
+    Friend Shared Function Run(target As Object, name As String, ParamArray args() As Object) As Object
         Dim t = target.GetType
         While t IsNot Nothing
             Dim m = t.GetMethods(Flags Or BindingFlags.DeclaredOnly).FirstOrDefault(Function(x) x.Name = name AndAlso x.GetParameters.Length = args.Length)
@@ -24,7 +24,7 @@ Public Class FormJobTests
         Throw New MissingMethodException(name)
     End Function
 
-    Private Shared Function Member(target As Object, name As String) As Object
+    Friend Shared Function Member(target As Object, name As String) As Object
         Dim p = target.GetType.GetProperty(name, Flags)
         If p IsNot Nothing Then Return p.GetValue(target)
         Return target.GetType.GetField(name, Flags).GetValue(target)
