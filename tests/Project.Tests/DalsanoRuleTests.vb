@@ -2,6 +2,7 @@ Imports System.Reflection
 Imports Dalsano
 Imports Digital
 Imports Digital.Controls
+Imports Project.Tests.FormJobTests
 
 ''' <summary>
 ''' The rules mended on the jobs' paths (issue 11), run through the forms' own handlers on
@@ -9,14 +10,6 @@ Imports Digital.Controls
 ''' TypeInitializationException; the tests check what ran before it.
 ''' </summary>
 Public Class DalsanoRuleTests
-    Private Shared Function Run(target As Object, name As String, ParamArray args() As Object) As Object
-        Return FormJobTests.Run(target, name, args)
-    End Function
-
-    Private Shared Function Member(target As Object, name As String) As Object
-        Return FormJobTests.Member(target, name)
-    End Function
-
     Private Shared Sub StopsAtAppHelper(target As Object, name As String, ParamArray args() As Object)
         Dim ex = Assert.Throws(Of TargetInvocationException)(Sub() Run(target, name, args))
         Assert.IsType(Of TypeInitializationException)(ex.InnerException)
