@@ -81,7 +81,7 @@ Public Class FormJobTests
     <Fact>
     Public Sub WarehouseFormIsShownBrowsesAndClosesOnExit()
         ' K13 (FieldEditForm, a plain FrmBase form): shown as the program shows it, its Load lists
-        ' the controls and loads the first warehouse; Exit closes it.
+        ' the controls and loads the first warehouse; Guide keeps the record, Exit closes it.
         Dim env = DatabaseTests.PgEnv()
         ApplicationData.DbEnv = env
         Utils.Utils.ExecuteQuery("DROP TABLE IF EXISTS tbmagzn; CREATE TABLE tbmagzn (magzn_code varchar(5) primary key, magzn_descr varchar(30), magzn_reparto varchar(1), magzn_racks integer);" &
@@ -93,6 +93,7 @@ Public Class FormJobTests
         Assert.Equal("12", CType(Member(f, "GetValueNumberBox"), NumberBox).Value)
         Run(f, "ButtonsClick", 8)
         Assert.Equal("Nord", descr.Text)
+        CType(Member(f, "GuideButton"), Button).PerformClick() : Assert.Equal("Nord", descr.Text)
         CType(Member(f, "ExitButton"), Button).PerformClick()
         Assert.True(f.IsDisposed)
         env.CloseConnection()

@@ -36,7 +36,7 @@ Partial Class FrmBase
         '
         'GuideButton
         '
-        Me.GuideButton.Tag = "FrmHelp"
+        Me.GuideButton.Tag = "102"
         '
         'GridPanel
         '

@@ -38,7 +38,7 @@ Partial Class FrmEmpty
         Me.ExitButton.Name = "bCancel"
         Me.ExitButton.Size = New System.Drawing.Size(85, 24)
         Me.ExitButton.TabIndex = 7
-        Me.ExitButton.Tag = 101
+        Me.ExitButton.Tag = "101"
         Me.ExitButton.Text = "Esci"
         Me.ExitButton.UseVisualStyleBackColor = True
         '
@@ -51,7 +51,7 @@ Partial Class FrmEmpty
         Me.OkButton.Name = "bOk"
         Me.OkButton.Size = New System.Drawing.Size(85, 24)
         Me.OkButton.TabIndex = 6
-        Me.OkButton.Tag = 100
+        Me.OkButton.Tag = "100"
         Me.OkButton.Text = "Conferma"
         Me.OkButton.UseVisualStyleBackColor = True
         '
@@ -64,7 +64,7 @@ Partial Class FrmEmpty
         Me.GuideButton.Name = "bGuide"
         Me.GuideButton.Size = New System.Drawing.Size(85, 24)
         Me.GuideButton.TabIndex = 8
-        Me.GuideButton.Tag = "Conferma i dati della form"
+        Me.GuideButton.Tag = "102"
         Me.GuideButton.Text = "Guida"
         Me.GuideButton.UseVisualStyleBackColor = True
         '
