@@ -190,13 +190,10 @@ Public Class FrmBase
         End Set
     End Property
 
-    Protected Property RecordSet() As DBase
+    Protected ReadOnly Property RecordSet() As DBase
         Get
             Return Records
         End Get
-        Set(ByVal Value As DBase)
-            Records = Value
-        End Set
     End Property
 
     Public Enum ModuleStatus
