@@ -71,7 +71,7 @@ Public Class ExplorerView
             NodeToAdd.Text = MainDataRow.Item(DisplayMemberValue)
             NodeToAdd.Tag = MainDataRow
             'Find the related data rows from the child datatable
-            DatarowArray = RelationSet.ChildTable.Select(ValueMember & " = " & MainDataRow.Item(ValueMember))
+            DatarowArray = RelationSet.ChildTable.Select(ValueMember & " = '" & MainDataRow.Item(ValueMember).ToString().Replace("'", "''") & "'")
             For j = 0 To DatarowArray.Length - 1
                 DataRowToAdd = DatarowArray(j)
                 MainNode = New TreeNode
