@@ -158,7 +158,9 @@ Namespace Controls
             ' in WParam. It is not passed to the base control.
             If m.Msg = 20 Then
                 Dim g As Graphics = Graphics.FromHdc(m.WParam)
-                g.FillRectangle(New SolidBrush(BckCol), Me.ClientRectangle)
+                Using b As New SolidBrush(BckCol)
+                    g.FillRectangle(b, Me.ClientRectangle)
+                End Using
                 g.Dispose()
             Else
                 MyBase.WndProc(m)
