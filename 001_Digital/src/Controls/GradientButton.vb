@@ -163,6 +163,7 @@ Namespace Controls
                 If Not Selected Then FontTextCust = Font
 
                 e.Graphics.DrawString(Me.Text, FontTextCust, Brushes.Black, 36, CSng((Me.Height / 2) - (Me.Font.Height / 2)))
+                If Selected Then FontTextCust.Dispose()
             End If
 
             If Me.Image IsNot Nothing Then
