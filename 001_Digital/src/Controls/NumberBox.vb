@@ -71,7 +71,7 @@ Namespace Controls
                 ' For "123.45", Indx is 4, so IntPart is "123" and DecPart is "45".
                 IntPart = Me.Text.Substring(0, Indx - 1)
                 ' An IntLen of 0 means the integer part has no limit.
-                If IntLen > 0 And Len(IntPart) > IntLen Then Me.Text = PreviousText
+                If IntLen > 0 And Len(IntPart) > IntLen Then Me.Text = PreviousText : Return
                 DecPart = Me.Text.Substring(Indx, Me.Text.Length - Indx)
                 If Len(DecPart) > DecLen Then
                     Me.Text = PreviousText
@@ -282,10 +282,11 @@ L0:
             '---Format with thousand separator (must not search for thousand separator, must prepare if region changed, etc)
             If FrmThd Then
                 ' Commas are inserted every three digits from the right, stopping before the first
-                ' digit. Seven digits give "0000,000".
-                For I = (FormatString.Length - 3) To 2 Step -3
+                ' digit. Seven digits give "0,000,000".
+                For I = (FormatString.Length - 3) To 1 Step -3
                     FormatString = FormatString.Insert(I, ",")
                 Next
+                If IntLen = 0 Then FormatString = "#,##0"
             End If
 
             If DecLen > 0 Then
