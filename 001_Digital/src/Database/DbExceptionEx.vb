@@ -71,9 +71,9 @@ Public Class DbExceptionEx
                     For c = 0 To SqlEx.Errors.Count - 1
                         err = New DbError
                         err.Message = SqlEx.Errors(c).Message
-                        ' For SQL Server, NativeError and SQLState come from the exception as a
-                        ' whole, so every entry repeats the same code and state.
-                        err.NativeError = SqlEx.ErrorCode
+                        ' For SQL Server, SQLState comes from the exception as a
+                        ' whole, so every entry repeats the same state.
+                        err.NativeError = SqlEx.Errors(c).Number
                         err.Source = SqlEx.Errors(c).Source
                         err.SQLState = SqlEx.State.ToString
                         ret.Add(err)
@@ -82,7 +82,7 @@ Public Class DbExceptionEx
                     For c = 0 To 0
                         err = New DbError
                         err.Message = PostEx.Message
-                        ' For PostgreSQL the code is likewise shared by all entries; SQLState
+                        ' For PostgreSQL the code is shared by all entries; SQLState
                         ' holds each error's own text.
                         err.NativeError = If(TryCast(PostEx, PostgresException)?.SqlState, String.Empty)
                         err.Source = String.Empty
