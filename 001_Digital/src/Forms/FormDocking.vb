@@ -102,6 +102,7 @@ Namespace Forms
             Cursor.Current = Cursors.WaitCursor
 
             Dim FrmName As String = String.Empty
+            FrmNextEmpty = Nothing
             Try
                 ' The type is looked up in the MDI parent's own assembly and created through its
                 ' parameterless constructor.
