@@ -554,6 +554,7 @@ Namespace Forms
               End If
             End With
           Case ControlCode.ComboBox, ControlCode.ComboBoxEx
+            If Not TypeOf CtrlList(I) Is ComboBoxEx Then Continue For
             With DirectCast(CtrlList(I), ComboBoxEx)
               If .PrimaryKey Then
                 C.Add(DirectCast(CtrlList(I), ComboBoxEx))
