@@ -598,7 +598,9 @@ Public Class FrmBase
         RaiseEvent OnFindData(Race)
         sql += Race
 
-        sql += Order.Substring(0, Order.Length - 2)
+        If sql.EndsWith(" AND ") Then sql = sql.Substring(0, sql.Length - 5)
+
+        sql += " " & Order.Substring(0, Order.Length - 2)
 
         RaiseEvent OnQuery(sql)
 
@@ -1001,7 +1003,7 @@ Public Class FrmBase
             If TypeOf CtrlList.Item(i) Is TextBoxEx Then
                 Dim txtbox As TextBoxEx = CtrlList.Item(i)
                 txtbox.Text.Trim()
-                If txtbox.Text = String.Empty And txtbox.NotNull Then
+                If txtbox.Text.Trim() = String.Empty And txtbox.NotNull Then
                     RaiseEvent OnMissingData(txtbox.Tag, s)
                     If s <> String.Empty Then
                         s = " '" & s & "'"
@@ -1113,6 +1115,8 @@ Public Class FrmBase
                     sql += "" & ck.Tag & "='" & IIf(ck.Checked, "1", "0") & "' AND "
                 End If
             Next
+
+            If sql.EndsWith(" AND ") Then sql = sql.Substring(0, sql.Length - 5)
 
             If CInt(GetItem(sql)) > 0 Then
                 MsgBox(ApplicationData.Messages(5), MsgBoxStyle.Exclamation, ApplicationData.Messages(6))
