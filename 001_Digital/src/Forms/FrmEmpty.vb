@@ -130,11 +130,11 @@ Public Class FrmEmpty
         'Skip design time
         If IsDesignTime() Then Exit Sub
 
-        If Not ParentTabControl Is Nothing Then
+        RaiseEvent OnClosingForm(sender, e)
+
+        If Not e.Cancel AndAlso Not ParentTabControl Is Nothing Then
             ParentTabCtrl.TabPages.Remove(TabItem)
         End If
-
-        RaiseEvent OnClosingForm(sender, e)
     End Sub
 
     'Handles all buttons
