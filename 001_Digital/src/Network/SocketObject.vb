@@ -33,14 +33,18 @@ Public Class SocketObject
     End Sub
 
     Sub New(ByRef s As Socket)
+        Me.New(s, True)
+    End Sub
+
+    Private Sub New(ByVal s As Socket, ByVal StartReceive As Boolean)
         SendSocket = s
-        Me.AddressValue = s.LocalEndPoint.ToString.Split(":"c)(0)
+        Me.AddressValue = s.RemoteEndPoint.ToString.Split(":"c)(0)
         Me.PortValue = CInt(s.LocalEndPoint.ToString.Split(":"c)(1))
 
         SocketThread = New Thread(AddressOf Receive)
         SocketThread.Name = "Socket thread"
-        ' Receiving starts here, before OnListening hands this object to handlers.
-        SocketThread.Start(s)
+        ' Receiving starts here unless the caller starts it later, after OnListening.
+        If StartReceive Then SocketThread.Start(s)
     End Sub
 
 
@@ -67,8 +71,8 @@ Public Class SocketObject
 
                 If SendSocket.Connected Then
                     SendSocket.Shutdown(SocketShutdown.Both)
-                    SendSocket.Close()
                 End If
+                SendSocket.Close()
                 If SocketThread IsNot Nothing Then
                     If SocketThread.IsAlive Then
                         SocketThread.Abort()
@@ -101,12 +105,16 @@ Public Class SocketObject
                         Exit For
                     End If
                 Next
-                Dim Endpoint As New IPEndPoint(Dns.GetHostEntry(Address).AddressList(addr), Port)
+                If addr = Addresses.Length Then
+                    Throw New SocketException(CInt(SocketError.AddressFamilyNotSupported))
+                End If
+                Dim Endpoint As New IPEndPoint(Addresses(addr), Port)
                 SendSocket.Connect(Endpoint)
             Else
                 SendSocket.Connect(Address, Port)
             End If
         Catch ex As Sockets.SocketException
+            SendSocket.Close()
             ErrMsg = ex.Message
             RaiseEvent OnError(Me, "Connection failed: " & ex.Message)
             Return False
@@ -145,8 +153,9 @@ Public Class SocketObject
         While True
             ' Accept blocks, so IsClosing is seen only after the next connection arrives; Close
             ' ends this thread by aborting it instead.
-            Dim ns As New SocketObject(ListenSocket.Accept)
+            Dim ns As New SocketObject(ListenSocket.Accept, False)
             RaiseEvent OnListening(ns)
+            If ns.SocketThread IsNot Nothing Then ns.SocketThread.Start(ns.SendSocket)
             If IsClosing = True Then Exit While
         End While
     End Sub
@@ -245,7 +254,7 @@ Public Class SocketObject
     Public ReadOnly Property Connected() As Boolean
 
         Get
-            Return SendSocket.Connected
+            Return SendSocket IsNot Nothing AndAlso SendSocket.Connected
         End Get
     End Property
 
