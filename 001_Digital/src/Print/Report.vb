@@ -254,11 +254,11 @@ Public Class Report
         For Ctr = 0 To Value - 1
             '  Add the label to the label collection
             Comands.Add(Item)
+            '  Record all header rows
+            If Header Then
+                HeaderComands.Add(Item)
+            End If
         Next
-        '  Record all header rows
-        If Header Then
-            HeaderComands.Add(Item)
-        End If
     End Sub
 
     '  Print a new page
@@ -300,6 +300,7 @@ Public Class Report
             pd.Document = Me.doc
             pd.AutoScale = False
             pd.ShowDialog()
+            pd.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Prints")
         End Try
@@ -336,6 +337,22 @@ Public Class Report
         End If
     End Sub
 
+
+    '  State at print start
+    Private StartComands As ArrayList
+    Private StartY As Integer
+
+    Private Sub BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles doc.BeginPrint
+        StartComands = CType(Comands.Clone(), ArrayList)
+        StartY = CurrentY
+    End Sub
+
+    Private Sub EndPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles doc.EndPrint
+        Comands = StartComands
+        CurrentY = StartY
+        Count = 0
+        PageNumber = 1
+    End Sub
 
     '  Print the page elements
     Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles doc.PrintPage
@@ -386,10 +403,10 @@ Public Class Report
                         Case HorizontalAlignment.Left
                             e.Graphics.DrawString(S, PageFont, ForeBrush, Conv(ActItem.X), CurrentY)
                         Case HorizontalAlignment.Right
-                            W = e.Graphics.MeasureString(S, fnt).Width
+                            W = e.Graphics.MeasureString(S, PageFont).Width
                             e.Graphics.DrawString(S, PageFont, ForeBrush, Conv(ActItem.X) - W, CurrentY)
                         Case HorizontalAlignment.Center
-                            W = e.Graphics.MeasureString(S, fnt).Width
+                            W = e.Graphics.MeasureString(S, PageFont).Width
                             e.Graphics.DrawString(S, PageFont, ForeBrush, (Conv(ActItem.X) - W) / 2, CurrentY)
                     End Select
                     PageFont.Dispose()
@@ -423,6 +440,7 @@ Public Class Report
                     FontName = ActItem.Text
                     FontSize = ActItem.X
                 Case CommandKind.SetColor
+                    ForeBrush.Dispose()
                     ForeBrush = New SolidBrush(ActItem.ForeColor)
                     PenColor = ActItem.ForeColor
                 Case CommandKind.BottomPage
