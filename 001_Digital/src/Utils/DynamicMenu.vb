@@ -58,17 +58,20 @@ Public Class DynamicMenu
     '  Fetch menu data from a given table
     Private Sub LoadMenuTable(ByVal Value As String, ByRef MyMenu As MenuStrip)
         Dim A As New Database.DBase
+        MenuDataTable = Nothing
         '  Connect to database
         A.Start(ApplicationData.DbEnv)
-        If Value.StartsWith("select ") Or Value.Split(CType(" ", Char)).Length = 1 Then
+        If Value.Split(CType(" ", Char)).Length = 1 Then
             '  Carica il menu mediante una query tradizionale
             If Char.IsLower(Value.Chars(0)) Then
                 A.SQL("select * from " & Value & " order by ordine")
             Else
                 A.SQL("select * from " & Value & """ order by ordine")
             End If
-        ElseIf Value.ToLower.Contains("union select") Then
+        ElseIf Value.StartsWith("select ") Or Value.ToLower.Contains("union select") Then
             A.SQL(Value)
+        Else
+            Exit Sub
         End If
         '  Print error if occurred
         If A.IsError Then
@@ -98,7 +101,9 @@ Public Class DynamicMenu
         MainMenu = MyMenu
         LoadMenuTable(Value, MyMenu)
         '  Crea il menu
-        CreateMenu(Nothing)
+        If MenuDataTable IsNot Nothing Then
+            CreateMenu(Nothing)
+        End If
     End Sub
     '  Return data table reference
     Public ReadOnly Property MenuTable() As DataTable
