@@ -21,11 +21,11 @@ Public Module Utils
     End Function
 
     <DllImport("gdi32.dll", EntryPoint:="DeleteDC")>
-    Private Function DeleteDC(ByVal hDC As Integer) As Integer
+    Private Function DeleteDC(ByVal hDC As IntPtr) As Integer
     End Function
 
     <DllImport("gdi32.dll", EntryPoint:="CreateDC")>
-    Private Function CreateDC(ByVal lpDriverName As String, ByVal lpDeviceName As String, ByVal lpOutput As String, ByVal lpInitData As String) As Integer
+    Private Function CreateDC(ByVal lpDriverName As String, ByVal lpDeviceName As String, ByVal lpOutput As String, ByVal lpInitData As String) As IntPtr
     End Function
 
 
@@ -331,16 +331,16 @@ Public Module Utils
         Dim hDC As IntPtr
         ' Device context for the whole display. It must be released with DeleteDC, as below. At
         ' 100% scaling both values are 96; at 150% they are 144.
-        hDC = CType(CreateDC("DISPLAY", Nothing, Nothing, Nothing), IntPtr)
+        hDC = CreateDC("DISPLAY", Nothing, Nothing, Nothing)
         DPI_X = GetDeviceCaps(hDC, LOGPIXELSX)
         DPI_Y = GetDeviceCaps(hDC, LOGPIXELSY)
-        DeleteDC(CType(hDC, Integer))
+        DeleteDC(hDC)
     End Sub
 
     Private Declare Function SQLAllocEnv Lib "odbc32.dll" ( _
-        ByRef env As Integer) As Short
+        ByRef env As IntPtr) As Short
     Private Declare Function SQLDataSources Lib "odbc32.dll" _
-    (ByVal WindowHandle As Integer, _
+    (ByVal WindowHandle As IntPtr, _
         ByVal Direction As Short, _
         <MarshalAs(UnmanagedType.VBByRefStr)> ByRef DSNBuffer As String, _
         ByVal DSNBufferLength As Short, _
@@ -351,14 +351,14 @@ Public Module Utils
 
     Private Declare Function SQLFreeHandle Lib "odbc32.dll" ( _
             ByVal handleType As Short, _
-            ByVal Handle As Integer) As Short
+            ByVal Handle As IntPtr) As Short
 
 
     Public Function GetDataSourceNameList() As List(Of String)
 
         Dim res As Short = 0
         Dim desc As String
-        Dim hEnv As Integer
+        Dim hEnv As IntPtr
         Dim nRet As Integer
         Dim DSNLength As Short
         Dim DESCLength As Short
@@ -382,7 +382,7 @@ Public Module Utils
                 ' padding spaces are dropped.
                 buf = desc.Substring(0, DSNLength)
 
-                If buf <> String.Empty Then
+                If (res = 0 Or res = 1) And buf <> String.Empty Then
                     MyList.Add(buf)
                 End If
 
@@ -390,7 +390,7 @@ Public Module Utils
             ' Handle type 1 is SQL_HANDLE_ENV. This frees the environment allocated by
             ' SQLAllocEnv.
             SQLFreeHandle(1, hEnv)
-            hEnv = 0
+            hEnv = IntPtr.Zero
         End If
 
         Return MyList
@@ -402,7 +402,7 @@ Public Module Utils
         Dim res As Short = 0
         Dim DSN As String
         Dim desc As String
-        Dim hEnv As Integer
+        Dim hEnv As IntPtr
         Dim nRet As Integer
         Dim DSNLength As Short
         Dim DESCLength As Short
@@ -420,13 +420,13 @@ Public Module Utils
                 res = SQLDataSources(hEnv, 1, desc, 1024, DSNLength, MyConnectionString, 1024, DESCLength)
                 DSN = desc.Substring(0, DSNLength)
                 buf = MyConnectionString.Substring(0, DESCLength)
-                If DSN <> String.Empty Then
+                If (res = 0 Or res = 1) And DSN <> String.Empty Then
                     MyList.Add(DSN + " | " + buf)
                 End If
 
             Loop
             SQLFreeHandle(1, hEnv)
-            hEnv = 0
+            hEnv = IntPtr.Zero
         End If
 
         Return MyList
@@ -618,6 +618,8 @@ Public Module Utils
                 lb.Text = String.Empty
             End If
         End If
+
+        frm.Dispose()
 
     End Sub
 
