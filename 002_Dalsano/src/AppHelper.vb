@@ -256,8 +256,10 @@ Module AppHelper
             reader.Dispose()
         End Using
         marker = StringTable.Resolve(-1070314631) + section + StringTable.Resolve(-1070287599)
+        If content.IndexOf(marker) < 0 Then Return String.Empty
         startIndex = content.IndexOf(marker) + marker.Length + 2
         marker = StringTable.Resolve(-1070287607) + section + StringTable.Resolve(-1070287599)
+        If content.IndexOf(marker) < 0 Then Return String.Empty
         endIndex = content.IndexOf(marker) - 2
         marker = content.Substring(startIndex, endIndex - startIndex)
         Return marker

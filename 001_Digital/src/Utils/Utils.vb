@@ -285,11 +285,13 @@ Public Module Utils
         res = GetEmbeddedFile(FileName)
 
         s = "[BEGIN-" + QueryName + "]"
+        If res.IndexOf(s) < 0 Then Return String.Empty
         ' The +2 skips the two-character CRLF after the begin marker. For example, "[BEGIN-X]" at
         ' index 0 is 9 characters long, so the query text starts at index 11.
         p = res.IndexOf(s) + s.Length + 2
 
         s = "[END-" + QueryName + "]"
+        If res.IndexOf(s) < 0 Then Return String.Empty
         ' The -2 drops the CRLF just before the end marker, so the returned text has no trailing
         ' line break.
         i = res.IndexOf(s) - 2
