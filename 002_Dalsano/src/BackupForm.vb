@@ -312,7 +312,7 @@ Public Class BackupForm
 
         Mail = Utils.GetItem(Tag)
         If Mail <> String.Empty Then
-            Mail = "(" & Mail
+            Mail = "," & Mail
         End If
 
         'Nom de la société
@@ -329,13 +329,17 @@ Public Class BackupForm
         If Result = String.Empty Then
             Body = "Please find herein attached file for the import data." & vbCrLf & vbCrLf & _
                    "Mobile device synchronization file " & FileName
-            SendMail("noreply@sync.example", Subject, _
+            Result = SendMail("noreply@sync.example", Subject, _
                               "Support<support@sync.example>," & _
                               "operations@sync.example," & _
                               "export@sync.example" & Mail, _
                               "IPGMS " & Subject & " Export Synchronization File " & Today.ToShortDateString(), _
                               Body)
-            AppHelper.ShowFormattedMessage("File sent", MsgBoxStyle.Information, "Export", New String() {})
+            If Result = String.Empty Then
+                AppHelper.ShowFormattedMessage("File sent", MsgBoxStyle.Information, "Export", New String() {})
+            Else
+                AppHelper.ShowFormattedMessage("Can not send the file " & Result, MsgBoxStyle.Exclamation, "Export", New String() {})
+            End If
         Else
             AppHelper.ShowFormattedMessage("Can not send the file " & Result & StringTable.Resolve(-1070315223), MsgBoxStyle.Exclamation, "Export", New String() {})
         End If
