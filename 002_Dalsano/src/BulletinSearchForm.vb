@@ -143,7 +143,7 @@ Public Class BulletinSearchForm
 
 
     Private Sub TextBoxEx3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEx3.KeyPress
-        If e.KeyChar < "0" Or e.KeyChar > "9" Then
+        If Not Char.IsControl(e.KeyChar) And (e.KeyChar < "0" Or e.KeyChar > "9") Then
             e.Handled = True
         End If
     End Sub

@@ -128,10 +128,10 @@ Public Class Frm433
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles TextBoxEx3 and lets only the digits 0 to 9 through.
+    ''' Despite its name, this handles TextBoxEx3 and lets only the digits 0 to 9 and control keys through.
     ''' </summary>
     Private Sub NumberBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEx3.KeyPress
-        If e.KeyChar < "0" Or e.KeyChar > "9" Then
+        If Not Char.IsControl(e.KeyChar) And (e.KeyChar < "0" Or e.KeyChar > "9") Then
             e.Handled = True
         End If
     End Sub

@@ -170,11 +170,10 @@ Partial Public Class Frm801
   End Sub
 
   ''' <summary>
-  ''' Only the digits 0 to 9 get through. Control keys such as Backspace fall below "0" and are
-  ''' discarded too.
+  ''' Only the digits 0 to 9 and control keys such as Backspace get through.
   ''' </summary>
   Private Sub TextBoxEx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEx3.KeyPress
-    If e.KeyChar < "0" Or e.KeyChar > "9" Then
+    If Not Char.IsControl(e.KeyChar) And (e.KeyChar < "0" Or e.KeyChar > "9") Then
       e.Handled = True
     End If
   End Sub
