@@ -186,6 +186,7 @@ Public Class CemeteryMapForm
 
         ' The map is printed on a single page.
         e.HasMorePages = False
+        prtFont.Dispose()
     End Sub
 #End Region
 
@@ -229,12 +230,14 @@ Public Class CemeteryMapForm
                 Dim oDb As New Digital.Database.DBase
                 oDb.Start(Digital.ApplicationData.DbEnv)
                 oDb.SQL("SELECT * FROM events_view WHERE " & AppHelper.AppPaths.RecordFilter)
-                Dim TextBuffer As String = "Command,Year,Row,Position,Code,Situation,Width,Height,DeathPerson,InterventRow,InterventPosition,Row(Text),StartDate,EndDate,GraveName,TextRotation,DrawingRotation"
+                Dim TextBuffer As String = "Command,Year,Row,Position,Code,Situation,Width,Height,DeathPerson,InterventRow,InterventPosition,Row(Text),StartDate,EndDate,GraveName,TextRotation,DrawingRotation" & vbCrLf
                 For I As Integer = 0 To oDb.Rows - 1
                     TextBuffer &= oDb.GetValue("Id_Record") & ","
                     oDb.MoveNext()
                 Next
-                TextBuffer = TextBuffer.Substring(0, TextBuffer.Length - 2) & vbCrLf
+                TextBuffer = TextBuffer.TrimEnd(","c) & vbCrLf
+                oDb.CloseDb()
+                oDb = Nothing
 
                 Using sw As New System.IO.StreamWriter(xPath)
                     sw.WriteLine(TextBuffer)
@@ -310,7 +313,7 @@ Public Class CemeteryMapForm
 
                     CurrentId = "Command,Year,Row,Position,Code,Situation,Width,Height,DeathPerson,InterventRow,InterventPosition,Row(Text),StartDate,EndDate,GraveName,TextRotation,DrawingRotation"
                     For I As Integer = 0 To oDb.Rows - 1
-                        CurrentId = CurrentId & oDb.GetValue("Id_Record") & ","
+                        CurrentId = CurrentId & oDb.GetValue("Expr1") & ","
                         oDb.MoveNext()
                     Next
                     CurrentId = CurrentId.Substring(0, CurrentId.Length - 2) & vbCrLf
