@@ -74,7 +74,7 @@ Partial Class CodeEntryForm2
         Me.TextBoxEx1.Size = New System.Drawing.Size(270, 20)
         Me.TextBoxEx1.TabIndex = 3
         Me.TextBoxEx1.Table = Nothing
-        Me.TextBoxEx1.Tag = "Tab600Assistenza.Descrizione"
+        Me.TextBoxEx1.Tag = "Tab602Estumulatori.Descrizione"
         '
         'Label3
         '
