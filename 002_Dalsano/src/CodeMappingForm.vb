@@ -84,13 +84,13 @@ Public Class CodeMappingForm
         oList = New Digital.Controls.ItemObject(2) {}
         oList(0) = ParentCombo.SelectedItem
         oList(1) = LevelCombo.SelectedItem
-        ' Without both selections the sub-code and detail lists are not refiltered and keep their
-        ' earlier contents.
+        ' Without both selections the sub-code and detail lists are reloaded with the fallback
+        ' filter.
         If oList(0) Is Nothing Or oList(1) Is Nothing Then
-            Exit Sub
+            strWhere = StringTable.Resolve(-1070134951)
+        Else
+            strWhere = StringTable.Resolve(-1070133310) & oList(0).Data & StringTable.Resolve(-1070109749) & oList(1).Data & StringTable.Resolve(-1070133258)
         End If
-
-        strWhere = StringTable.Resolve(-1070133310) & oList(0).Data & StringTable.Resolve(-1070109749) & oList(1).Data & StringTable.Resolve(-1070133258)
 
         Me.SubCombo.LoadData(StringTable.Resolve(-1070133742) & strWhere)
         Me.DetailCombo.LoadData(StringTable.Resolve(-1070133672) & strWhere)
