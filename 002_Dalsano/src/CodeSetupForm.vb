@@ -57,10 +57,11 @@ Public Class CodeSetupForm
 
         For Each Dr In ds.Rows
             ' Single quotes in each code are doubled so they stay inside the SQL string literal.
-            strWhere = strWhere + ((Dr.Item("CD_RIGCOM") & "").Replace("'", "''") & "' OR ")
+            strWhere = strWhere + "CD_RIGCOM = '" + ((Dr.Item("CD_RIGCOM") & "").Replace("'", "''") & "' OR ")
         Next
 
-        strWhere = strWhere.Substring(0, strWhere.Length - 2) + "ORDER BY CD_RIGCOM"
+        If ds.Rows.Count = 0 Then Exit Sub
+        strWhere = strWhere.Substring(0, strWhere.Length - 4)
         rs.Start(DbEnv)
         rs.SQL("SELECT * FROM TABCOM " + strWhere + " ORDER BY CD_RIGCOM")
 
