@@ -419,8 +419,8 @@ Public Class CemeteryMapForm
         ' and anchor the menu above the matching button.
         If e IsNot Nothing Then
             If e.Button = MouseButtons.Right Then
-                ' The menu opens at the click position shifted by 130 and 100.
-                xPoint = New Point(e.X + 130, e.Y + 100)
+                ' The menu opens at the pointer's screen position shifted by 130 and 100.
+                xPoint = New Point(MousePosition.X + 130, MousePosition.Y + 100)
                 xMenu.Show(xPoint)
             End If
         ElseIf xMenu.Name = "PopupMenu" Then

@@ -108,6 +108,7 @@ Public Class CodeSearchForm
         f.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         f.PrintReport(StringTable.Resolve(-1070176520), rs.GetValue(StringTable.Resolve(-1070170979)))
         AppHelper.ShowFormDialog(f)
+        f.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -202,6 +202,7 @@ Public Class ConcessionForm
         newfrm.PrintReport("Dalsano.lbx", IdConcessione, rs.GetValue("CODICE_402"))
 
         AppHelper.ShowFormDialog(newfrm)
+        newfrm.Dispose()
     End Sub
 
     Private Sub RecoverIndicators(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceButton.Click

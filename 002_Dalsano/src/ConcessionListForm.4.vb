@@ -116,7 +116,7 @@ Partial Public Class ConcessionListForm
                 End If
             Else
                 If e.Button = MouseButtons.Right And rs.Rows > 0 Then
-                    Dim p As Point = New Point(e.X + ContextMenu.Width, e.Y)
+                    Dim p As Point = New Point(MousePosition.X + ContextMenu.Width, MousePosition.Y)
                     ContextMenu.Show(p)
                 End If
             End If
@@ -170,7 +170,7 @@ Partial Public Class ConcessionListForm
                     Utils.ExecuteQuery(q)
                     RefreshData()
                 End If
-                My.Forms.RecordPickerDialog.Dispose()
+                d.Dispose()
             Case 4
                 Dim fdi As New RecordLinkForm2
                 fdi.IdRecord = rs.GetValue("IdRecord")
@@ -257,9 +257,10 @@ Partial Public Class ConcessionListForm
                     rs.Refresh()
                     LoadData()
                 End If
+                p.Dispose()
             Case 10
                 Dim id As String
-                q = "SELECT esitoerittura FROM Tab601Concessioni WHERE IdRecord = " & rs.GetValue("IdConcessione")
+                q = "SELECT esitoerittura FROM Tab601Concessioni WHERE IdRecord = " & rs.GetValue("IdRecord")
                 id = Utils.GetItem(q)
                 ' When no value is found, the user may create one by answering Yes. On No, id
                 ' stays empty and no form opens.

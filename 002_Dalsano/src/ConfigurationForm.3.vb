@@ -344,7 +344,7 @@ Partial Public Class ConfigurationForm
         If Status <> 2 And Status <> 1 Then
             If Not e Is Nothing Then
                 If e.Button = Windows.Forms.MouseButtons.Right And rs.Rows > 0 Then
-                    pt = New Drawing.Point(e.X + 130, e.Y + 150)
+                    pt = New Drawing.Point(MousePosition.X + 130, MousePosition.Y + 150)
                     ContextMenu57().Show(pt)
                 End If
             Else

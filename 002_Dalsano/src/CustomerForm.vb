@@ -99,6 +99,7 @@ Public Class CustomerForm
         frmp.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         frmp.PrintReport("P028CHIUSURE", rs.GetValue("CODE"))
         AppHelper.ShowFormDialog(frmp)
+        frmp.Dispose()
     End Sub
     ''' <summary>
     ''' Analisi dei materiali

@@ -159,7 +159,7 @@ Partial Public Class DataEntryForm4
         If Not (Status = FormStatus.EditUpdate) And Not (Status = FormStatus.EditInsert) Then
             If e IsNot Nothing Then
                 If e.Button = MouseButtons.Right And rs.Rows > 0 Then
-                    ListContextMenu.Show(New Point(e.X + 130, e.Y + 150))
+                    ListContextMenu.Show(New Point(MousePosition.X + 130, MousePosition.Y + 150))
                 End If
             ElseIf rs.Rows > 0 Then
                 ' When there is no mouse event, the menu opens above EditButton instead of at a

@@ -213,6 +213,7 @@ Partial Public Class DocumentDetailForm
         frm.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         frm.PrintReport("FATTURA431", Me.rs.GetValue("RIFERIMENTO"))
         AppHelper.ShowFormDialog(frm)
+        frm.Dispose()
     End Sub
     Private Sub InitControlList(ByRef col As System.Windows.Forms.ColumnHeader) Handles ListView1.OnColumnAdding
         AppHelper.ApplyHeaderSettings(col)

@@ -73,6 +73,7 @@ Public Class DocumentForm
         CFrm.FormBorderStyle = FormBorderStyle.Sizable
         CFrm.PrintReport("docsof", rs.GetValue("DocCod"))
         AppHelper.ShowFormDialog(CFrm)
+        CFrm.Dispose()
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Me.Status <> 0 Then

@@ -110,6 +110,7 @@ Public Class DocumentSearchForm
         frm.FormBorderStyle = FormBorderStyle.Sizable
         frm.PrintReport("Frm406.PrescriberReportDefinitionFile.Text", rs.GetValue("OPN_NDOC"))
         AppHelper.ShowFormDialog(frm)
+        frm.Dispose()
     End Sub
 
     Private Sub OpenButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenButton.Click

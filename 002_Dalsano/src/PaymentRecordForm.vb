@@ -122,6 +122,7 @@ Public Class PaymentRecordForm
         frm.WindowState = FormWindowState.Maximized
         frm.PrintReport("v_bollette_utenze", rs.GetValue("autonumber"))
         AppHelper.ShowFormDialog(frm)
+        frm.Dispose()
     End Sub
 
     Private Sub ListViewEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryListView.DoubleClick, SecondaryListView.DoubleClick

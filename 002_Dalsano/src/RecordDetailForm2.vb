@@ -172,6 +172,7 @@ Public Class RecordDetailForm2
         frm.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
         frm.PrintReport("Prot corr", rs.GetValue("num_pratica"))
         AppHelper.ShowFormDialog(frm)
+        frm.Dispose()
     End Sub
 
     Private Sub ItemsListView_OnColumnAdding(ByRef Col As ColumnHeader) Handles ItemsListView.OnColumnAdding

@@ -99,6 +99,7 @@ Public Class ReportListForm
         frm.PrintReport("GET_INT_FASI_PROD", RecordSet.GetValue("CODICE"))
 
         AppHelper.ShowFormDialog(frm)
+        frm.Dispose()
     End Sub
 
     Private Sub OpenLoadingFase(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -68,6 +68,7 @@ Public Class SelectionReportForm
                 LoadData()
 
             End If
+            Preview.Dispose()
 
         End If
 
