@@ -103,7 +103,6 @@ Partial Public Class ConfigurationForm
                 Dim sTableId As String = StringTable.Resolve(-1070115034) & dr(StringTable.Resolve(-1070114972)).ToString.Replace(StringTable.Resolve(-1070176498), StringTable.Resolve(-1070174706)) & StringTable.Resolve(-1070176498)
                 strAbogado = Digital.Utils.Utils.GetItem(sTableId)
             End If
-            If strAbogado = String.Empty Then strAbogado = StringTable.Resolve(-1070177876)
             If strAbogado = String.Empty Then
                 Dim sTableId As String = StringTable.Resolve(-1070093195)
                 strAbogado = Digital.Utils.Utils.GetItem(sTableId)
@@ -112,6 +111,7 @@ Partial Public Class ConfigurationForm
                     strAbogado = StringTable.Resolve(-1070177876)
                 End If
             End If
+            If strAbogado = String.Empty Then strAbogado = StringTable.Resolve(-1070177876)
             ' Get next code
             n = AppHelper.GetNextSequence(TableName)
             rs.NewRecord()
