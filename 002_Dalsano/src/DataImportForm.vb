@@ -123,7 +123,12 @@ Public Class DataImportForm
 #Region "Buttons"
 
     Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        ImportProcedure()
+        Me.OkButton.Enabled = False
+        Try
+            ImportProcedure()
+        Finally
+            Me.OkButton.Enabled = True
+        End Try
     End Sub
 
     Private Sub OptionsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptionsButton.Click

@@ -40,7 +40,12 @@ Public Class MapImportForm
     End Sub
 
     Private Sub PreviewButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewButton.Click
-        LoadMap(TextBox1.Text)
+        Me.PreviewButton.Enabled = False
+        Try
+            LoadMap(TextBox1.Text)
+        Finally
+            Me.PreviewButton.Enabled = True
+        End Try
     End Sub
 
 #End Region

@@ -27,7 +27,12 @@ Public Class MoneyBatchForm
   End Sub
 
   Private Sub CreateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateButton.Click
-    GenerateSchede()
+    Me.CreateButton.Enabled = False
+    Try
+      GenerateSchede()
+    Finally
+      Me.CreateButton.Enabled = True
+    End Try
   End Sub
 
 
