@@ -111,7 +111,7 @@ Friend Module DatabaseMaintenance
             dbs.MoveNext()
         Next
 
-        sql = "update ar_news_image set data_mod='" & Today.ToString("yyyy-MM-dd") & "' where id=" & Aggiorna
+        sql = "update ar_news_image set data_mod='" & Today.ToString("yyyy-MM-dd") & "' where id=" & ar_news_id
         Digital.Utils.Utils.ExecuteQuery(sql)
 
         sql = "update z4 set data_mod='" & Today.ToString("yyyy-MM-dd") & "' where table_id=" & Aggiorna
