@@ -27,7 +27,9 @@ Public NotInheritable Class DateTextBox
             Case 8
                 dateText = dateText.Substring(0, 2) & StringTable.Resolve(-1070177868) & dateText.Substring(2, 2) & StringTable.Resolve(-1070177868) & dateText.Substring(4)
             Case 6
-                year = CInt(dateText.Substring(4))
+                If Not Integer.TryParse(dateText.Substring(4), year) Then
+                    dateText = String.Empty
+                Else
                 dateText = dateText.Substring(0, 2) & StringTable.Resolve(-1070177868) & dateText.Substring(2, 2) & StringTable.Resolve(-1070177868)
                 ' Today.Year - 2000 is the pivot: if it is 25, year 24 takes the first prefix and
                 ' 30 the second.
@@ -35,6 +37,7 @@ Public NotInheritable Class DateTextBox
                     dateText = dateText & StringTable.Resolve(-1070177890) & year.ToString(StringTable.Resolve(-1070177940))
                 Else
                     dateText = dateText & StringTable.Resolve(-1070177897) & year
+                End If
                 End If
             ' Any length other than 6 or 8 clears the box.
             Case Else

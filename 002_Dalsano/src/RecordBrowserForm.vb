@@ -381,7 +381,8 @@ Public Class RecordBrowserForm
                 Dim Text As String = CType(sender, TextBox).Text.Trim
                 Dim Ora As Integer
                 ' Only 8- and 6-digit input yields the 10-character dd/MM/yyyy form that OnOK
-                ' accepts, e.g. "14042008" becomes "14/04/2008".
+                ' accepts, e.g. "14042008" becomes "14/04/2008". Pasted text that is not a number is dropped.
+                If Not IsNumeric(Text) Then Text = String.Empty
                 Select Case Text.Length
                     Case 8
                         Text = Text.Substring(0, 2) & "/" & Text.Substring(2, 2) & "/" & Text.Substring(4)
