@@ -131,7 +131,7 @@ Public Class DeceasedLinkForm
         'Costruzione delle stringhe di ricerca
         Sql_Command = "select * from view_lin_pty where id_pty in " + _
                                             "(SELECT ID_DFT_2 as ID_PTY FROM VIEW_LEGAMI_LIN_PTY " + _
-                                            "WHERE ID_DFT_1 = " + IdRecord.ToString + " and ID_COM = " + CStr(IdCimitero) + ")"
+                                            "WHERE ID_DFT_1 = " + IdRecord.ToString + " and ID_COM = " + CStr(IdComune) + ")"
 
         Place.ny(Sql_Command)
 
@@ -143,7 +143,7 @@ Public Class DeceasedLinkForm
         'Colorazione della riga del record selezionato (nel caso fosse presenta) in Grigio
         Dim i As Integer
         For i = 0 To ListView2.Items.Count - 1
-            If CStr(ListView2.Items(i).Text) = IdCimitero Then
+            If CStr(ListView2.Items(i).Text) = IdRecord.ToString Then
                 ListView2.Items(i).BackColor = Color.LightGray
             End If
         Next
