@@ -80,7 +80,7 @@ Partial Public Class DocumentDetailForm
             Dim strCommand As String
             strCommand = "SELECT * FROM FT_IMPORTI WHERE ID_DOCCNT=" & Me.rs.GetValue("NUMERO")
             dbDocuments.SQL(strCommand)
-            ' With no FT_IMPORTI row, the three amount labels keep their previous text.
+            ' With no FT_IMPORTI row, the three amount labels are cleared.
             If dbDocuments.Rows > 0 Then
 
                 ' "H" shows paid, remaining and valuation amounts; any other value shows taxable,
@@ -95,6 +95,10 @@ Partial Public Class DocumentDetailForm
                     Me.Descr4.Text = Format(CDbl(dbDocuments.GetValue("STATOFT_TOT")), "0.00")
                 End If
 
+            Else
+                Me.Descr2.Text = String.Empty
+                Me.Descr3.Text = String.Empty
+                Me.Descr4.Text = String.Empty
             End If
             ' The list source follows the same "H" switch as the amounts above.
             If Me.rs.GetValue("SALDOEFFETTIVO") = "H" Then
