@@ -194,9 +194,9 @@ Public NotInheritable Class DocumentEditor
             Case "A4 210 x 297 mm"
                 MyTextControl.PageSize = New TXTextControl.PageSize(210, 297)
             Case "A5 148 x 210 mm"
-                MyTextControl.PageSize = New TXTextControl.PageSize()
+                MyTextControl.PageSize = New TXTextControl.PageSize(148, 210)
             Case "62 x 1000 mm"
-                MyTextControl.PageSize = New TXTextControl.PageSize(216, 356)
+                MyTextControl.PageSize = New TXTextControl.PageSize(62, 1000)
         End Select
     End Sub
     ''' <summary>
@@ -217,8 +217,11 @@ Public NotInheritable Class DocumentEditor
             sw.Write(text) 'scrive nel file il testo passato come parametro
             sw.Close()
             sw.Dispose()
-            MyTextControl.Load(path, TXTextControl.StreamType.RichTextFormat)
-            System.IO.File.Delete(path)
+            Try
+                MyTextControl.Load(path, TXTextControl.StreamType.RichTextFormat)
+            Finally
+                System.IO.File.Delete(path)
+            End Try
         End Using
 
     End Sub
@@ -231,6 +234,9 @@ Public NotInheritable Class DocumentEditor
         ' LoadFile must have run first, or savedPath is Nothing and ToLower throws. Example:
         ' "C:\Docs\Note.CMM" gives "c:\docs\noteTemp.cmm".
         Dim randomName As String = savedPath.ToLower().Replace(".cmm", "Temp.cmm")
+        If String.Compare(randomName, savedPath, True) = 0 Then
+            randomName = System.IO.Path.GetTempFileName()
+        End If
         MyTextControl.Save(randomName, TXTextControl.StreamType.RichTextFormat)
 
         Dim text As String
