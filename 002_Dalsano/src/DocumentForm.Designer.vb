@@ -221,7 +221,7 @@ Partial Class DocumentForm
         Me.DropDownEx1.TabIndex = 1
         Me.DropDownEx1.TableName = "cliente"
         Me.DropDownEx1.Tag = "ImmobileCod"
-        Me.DropDownEx1.ValueMember = "DocCod"
+        Me.DropDownEx1.ValueMember = "ClientCod"
         '
         'Button2
         '
