@@ -108,6 +108,9 @@ Partial Public NotInheritable Class DxfLayerValidator
             End If
 
             sqlCmd = StringTable.Resolve(-1070160471) & Tipo & StringTable.Resolve(-1070160420) & Start.ToString & StringTable.Resolve(-1070160386) & Db.GetValue(StringTable.Resolve(-1070160412)) & StringTable.Resolve(-1070174666) & TmpCod & StringTable.Resolve(-1070160875)
+            Db.Execute(sqlCmd)
+            Start += 1
+            Db.MoveNext()
         Next
         RaiseEvent EseguiQuery(AppHelper.Translate(StringTable.Resolve(-1070160882)))
         Db.CloseDb()
