@@ -17,7 +17,7 @@ Public Class ExecuteQueryDialog
         Dim item As Digital.Controls.ItemObject = CType(ComboBox2.SelectedItem, Digital.Controls.ItemObject)
         ' Quotes are doubled so the code cannot close the SQL literal early.
         Dim sql As String = "UPDATE IscrizioneTares SET CodiceCartella = '" & item.Data.Replace("'", "''") & "'"
-        If item.Data = "@NULL" Then
+        If item.Data <> "@NULL" Then
             sql &= ", DataCartella = '" & Today.ToString("yyyyMMdd") & "'"
         Else
             sql &= ", DataCartella = NULL"
