@@ -58,8 +58,11 @@ Public Class FascicoloItemsForm
     End Sub
 
     Private Sub MyOkButtonClick(sender As Object, e As EventArgs) Handles OkButton.Click
-        dbfascicoli.CloseDb()
         Me.Close()
+    End Sub
+
+    Private Sub MyFormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        dbfascicoli.CloseDb()
     End Sub
 
     Private Sub RemoveButton_Click(sender As Object, e As EventArgs) Handles RemoveButton.Click
