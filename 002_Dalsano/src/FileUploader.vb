@@ -19,8 +19,8 @@ Public NotInheritable Class FileUploader
         Dim part As Integer
         Dim proxy As New Dalsano.Upload.UploadFile
         Dim bytesRead As Integer
-        Dim stream As FileStream
-        Dim reader As BinaryReader
+        Dim stream As FileStream = Nothing
+        Dim reader As BinaryReader = Nothing
         Dim reading As Boolean
         Dim startTime As Date
         Dim info As FileInfo
@@ -29,6 +29,7 @@ Public NotInheritable Class FileUploader
         Try
 
             uploading = True
+            aborted = False
             info = New FileInfo(fileName)
             proxy.Timeout = -1
             totalParts = CInt(Math.Ceiling((CDbl(info.Length) / 4096)))
@@ -71,6 +72,8 @@ Public NotInheritable Class FileUploader
         Catch ex As Exception
             UploadFile = ex.Message
             uploading = False
+            If reader IsNot Nothing Then reader.Close()
+            If stream IsNot Nothing Then stream.Close()
         End Try
 
         proxy.Dispose()
