@@ -135,8 +135,10 @@ Public Class Frm005
         Else
             profil = ProfileBox.Text
             ' Single quotes in the name are doubled so the DataTable filter stays valid, e.g.
-            ' O'Neil becomes 'O''Neil'. Indexing with (0) throws if no row has this name.
-            NewRow = ApplicationEngine.GetApplication.GetConfigDatabases.Select("PROFIL='" + profil.Replace("'", "''") + "'")(0)
+            ' O'Neil becomes 'O''Neil'. A name with no stored row ends the modify without saving.
+            Dim Found() As DataRow = ApplicationEngine.GetApplication.GetConfigDatabases.Select("PROFIL='" + profil.Replace("'", "''") + "'")
+            If Found.Length = 0 Then Return
+            NewRow = Found(0)
         End If
 
         NewRow("PROFIL") = profil
@@ -211,7 +213,9 @@ Public Class Frm005
         ' Any answer other than No goes on to remove the profile.
         If ApplicationEngine.MsgAlert("Do you really want to remove the selected profile?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Settings", profil) = MsgBoxResult.No Then Return
 
-        NewRow = ApplicationEngine.GetApplication.GetConfigDatabases.Select("PROFIL='" + profil.Replace("'", "''") + "'")(0)
+        Dim Found() As DataRow = ApplicationEngine.GetApplication.GetConfigDatabases.Select("PROFIL='" + profil.Replace("'", "''") + "'")
+        If Found.Length = 0 Then Return
+        NewRow = Found(0)
         ApplicationEngine.GetApplication.GetConfigDatabases.Rows.Remove(NewRow)
         ApplicationEngine.GetApplication.SaveConfigDatabases()
         ' The list entry is removed only after the configuration has been saved.
