@@ -331,7 +331,7 @@
         Me.DateBox2.SearchKey = False
         Me.DateBox2.Size = New System.Drawing.Size(84, 20)
         Me.DateBox2.TabIndex = 3
-        Me.DateBox2.Tag = ">=det_date_from"
+        Me.DateBox2.Tag = "<=det_date_from"
         Me.DateBox2.Value = New Date(2007, 7, 25, 0, 0, 0, 0)
         '
         'Label6
@@ -396,7 +396,7 @@
         Me.DateBox6.SearchKey = False
         Me.DateBox6.Size = New System.Drawing.Size(84, 20)
         Me.DateBox6.TabIndex = 13
-        Me.DateBox6.Tag = "act_date_from"
+        Me.DateBox6.Tag = "<=act_date_from"
         Me.DateBox6.Value = New Date(2007, 7, 25, 0, 0, 0, 0)
         '
         'DateBox7
@@ -446,7 +446,7 @@
         Me.DateBox5.SearchKey = False
         Me.DateBox5.Size = New System.Drawing.Size(86, 20)
         Me.DateBox5.TabIndex = 11
-        Me.DateBox5.Tag = "act_status"
+        Me.DateBox5.Tag = "act_date_from"
         Me.DateBox5.Value = New Date(2007, 7, 25, 0, 0, 0, 0)
         '
         'Label8

@@ -173,7 +173,12 @@ Public Class Frm433
                 Dim dte As String = CType(Ctr, Digital.Controls.DateBox).DateValue
                 If dte <> String.Empty Then
                     ' Single quotes are doubled so the value stays inside the SQL literal.
-                    Condition = Condition & " AND (" & Ctr.Tag & ">='" & dte.Replace("'", "''") & "')"
+                    ' A tag starting with "<=" is an upper bound on the column after it.
+                    If CStr(Ctr.Tag).StartsWith("<=") Then
+                        Condition = Condition & " AND (" & CStr(Ctr.Tag).Substring(2) & "<='" & dte.Replace("'", "''") & "')"
+                    Else
+                        Condition = Condition & " AND (" & Ctr.Tag & ">='" & dte.Replace("'", "''") & "')"
+                    End If
                 End If
 
             End If
