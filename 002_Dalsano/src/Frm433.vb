@@ -187,7 +187,7 @@ Public Class Frm433
                 If Itm.Data <> String.Empty Then
                     ' Only the part of Data before the first "/" is compared, so "X/Y" filters on
                     ' "X".
-                    Condition += " AND (" & Ctr.Tag & "='" & Itm.Data.Split("/"c)(0).Replace("'", "''")
+                    Condition += " AND (" & Ctr.Tag & "='" & Itm.Data.Split("/"c)(0).Replace("'", "''") & "')"
                 End If
             End If
             ' NumberBox controls are excluded here so they are handled only by the numeric branch
