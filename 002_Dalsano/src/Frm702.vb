@@ -97,6 +97,7 @@ Public Class Frm702
             tmpArr = Digital.Utils.Utils.GetItem(tmpUff).Split("-"c)
             Dim cod As String
 
+            Me.DescriptionLabel.Text = String.Empty
             For Each cod In tmpArr
                 Me.DescriptionLabel.Text &= cod.Trim & Chr(13) + Chr(10)
             Next
