@@ -29,7 +29,7 @@ Public Class Frm998
         fSave()
     End Sub
     Private Sub UploadLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles UploadLabel.LinkClicked
-        Process.Start("explorer.exe", UploadLabel.Text)
+        Process.Start("explorer.exe", """" & CStr(UploadLabel.Tag) & """")
     End Sub
     ''' <summary>
     ''' Writes the fixed two-column sheet to the path in FileBox. Does nothing if the box is empty.
@@ -39,6 +39,7 @@ Public Class Frm998
         If FileBox.Text = String.Empty Then Exit Sub
         Dim l_strFileName As String = FileBox.Text
         Me.Cursor = Cursors.WaitCursor
+        Try
 
         Dim l_oExcel As New ExcelFile
         ' Each call adds one row of two cells, and the calls set the row order in the file.
@@ -65,10 +66,13 @@ Public Class Frm998
         l_oExcel.Save(l_strFileName)
 
         ' The link and message appear only after Save has returned.
+        UploadLabel.Tag = l_strFileName
         UploadLabel.Visible = True
         ' The %1 placeholder is replaced after translation, so every translation must keep it.
         MsgLabel.Text = UserTools.fgetTranslation("Lo_stato_informativo_è_stato_salvato_nel_file %1").Replace("%1", l_strFileName)
         MsgLabel.Visible = True
-        Me.Cursor = Cursors.Arrow
+        Finally
+            Me.Cursor = Cursors.Arrow
+        End Try
     End Sub
 End Class
