@@ -75,17 +75,21 @@ Public Class FrmConfig
             Try
                 Dns.GetHostAddresses(Me.ServerBox.Text)
             Catch ex As Exception
-                AppHelper.ShowFormattedMessage(AppHelper.Settings.Server & " - Host Not Found !", MsgBoxStyle.Critical, "Connection Error", New String() {})
+                AppHelper.ShowFormattedMessage(Me.ServerBox.Text & " - Host Not Found !", MsgBoxStyle.Critical, "Connection Error", New String() {})
                 Exit Sub
             End Try
         End If
 
-        ' An empty entry, including a cancelled prompt, ends the test and leaves the OK button as
-        ' it was.
-        Dim Username As String = InputBox("Please enter Your DB Username", "Username Input")
-        If Username = String.Empty Then Exit Sub
-        Dim Password As String = InputBox("Please enter Your DB Password", "Username Input")
-        If Password = String.Empty Then Exit Sub
+        ' SQLite needs no credentials. For the other types an empty entry, including a cancelled
+        ' prompt, ends the test and leaves the OK button as it was.
+        Dim Username As String = String.Empty
+        Dim Password As String = String.Empty
+        If CInt(DirectCast(Me.ServerTypeBox.SelectedItem, ItemObject).Data) <> 2 Then
+            Username = InputBox("Please enter Your DB Username", "Username Input")
+            If Username = String.Empty Then Exit Sub
+            Password = InputBox("Please enter Your DB Password", "Username Input")
+            If Password = String.Empty Then Exit Sub
+        End If
 
         Dim Item As ItemObject = DirectCast(Me.ServerTypeBox.SelectedItem, ItemObject)
         Dim ConnectionResult As Boolean
