@@ -80,7 +80,7 @@ Public Class ImportForm
             Sr.Close()
             Sr.Dispose()
 
-            Lenght = Filecontent.Replace(Chr(34), String.Empty).Split(Chr(9)).Length - 2
+            Lenght = Filecontent.Replace(Chr(34), String.Empty).Split(Chr(10)).Length - 2
         End Using
 
         Log1 = "SELECT * FROM [DBDITTA]"
@@ -94,6 +94,7 @@ Public Class ImportForm
                 Sr.Dispose()
                 Return
             Else
+                Me.OkButton.Enabled = False
                 Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             End If
             Log = Log.Substring(1, Log.Length - 2)
@@ -174,7 +175,7 @@ Public Class ImportForm
                     Loop
 
                 Case "PIANO DEI CONTI VOCI"
-                    i = 1
+                    i = 0
                     Do
                         Filecontent = Sr.ReadLine
                         If Filecontent = String.Empty Then
@@ -189,7 +190,7 @@ Public Class ImportForm
                             Log1 = "SELECT * FROM PDV WHERE C_CARTELLA = '" & Chiavi(0).Replace("'", String.Empty) & _
                                 "' AND C2 = '" & Chiavi(1).Replace("'", String.Empty) & "' AND C_CONTO = '" & _
                                 Chiavi(2).Replace("'", "''") & "' AND C_SOTTOCONTO = '" & Chiavi(4).Replace("'", "''") & "' AND DESCRIZIONE = '" & Chiavi(6).Replace("'", "''") & _
-                                "' AND D_AZIENDALE = '" & Chiavi(7).Replace("'", "''") & "' AND GG = '" & Chiavi(9).Replace("'", String.Empty) & "'"
+                                "' AND D_AZIENDALE = '" & Chiavi(7).Replace("'", "''") & "' AND GG = '" & Chiavi(8).Replace("'", String.Empty) & "'"
 
                             DbImporta.SQL(Log1)
                             If DbImporta.Rows = 0 Then
@@ -312,9 +313,9 @@ Public Class ImportForm
                                 DbImporta.Execute(Log1)
                             End If
                         End If
+                        i += 1
                         GraphicLabel2.Text = AppHelper.Translate("Record Letti: <Tot>/<Totale>").Replace("<Tot>", i.ToString).Replace("<Totale>", Lenght.ToString)
                         Application.DoEvents()
-                        i += 1
                     Loop
 
                     Log1 = "SELECT * FROM PDV"
