@@ -65,7 +65,7 @@ Public Class ItemBrowserForm
         ' The relation pairs two columns of dt(0) with two of dt(1). By default it also adds
         ' constraints, so Add throws if the parent pairs repeat or a branch row has no matching
         ' parent.
-        rel = New DataRelation("Table", New DataColumn() {dt(0).Columns(Tabelle.tbl_Cimitero), dt(0).Columns("IdCimiteroTipo")}, New DataColumn() {dt(1).Columns(Tabelle.tbl_Cimitero), dt(1).Columns(Tabelle.tbl_CimiteroRami)})
+        rel = New DataRelation("Table", New DataColumn() {dt(0).Columns(Tabelle.tbl_Cimitero), dt(0).Columns("IdCimiteroTipo")}, New DataColumn() {dt(1).Columns(Tabelle.tbl_Cimitero), dt(1).Columns("IdCimiteroTipo")})
         ds.Relations.Add(rel)
 
         FillTree(ds)
@@ -116,7 +116,7 @@ Public Class ItemBrowserForm
             t1Node.Nodes.Add(t2Node)
 
             ' Only branches matching both columns of this parent row become its child nodes.
-            rws = ds.Tables(1).Select(CStr("[IdCimitero]" & rw(Tabelle.tbl_Cimitero) & " AND [IdCimiteroTipo]" & rw("IdCimiteroTipo")))
+            rws = ds.Tables(1).Select(CStr("[IdCimitero] = " & rw(Tabelle.tbl_Cimitero) & " AND [IdCimiteroTipo] = " & rw("IdCimiteroTipo")))
 
             For Each rw1 In rws
                 t3Node = New TreeNode
