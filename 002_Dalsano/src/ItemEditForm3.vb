@@ -19,7 +19,7 @@ Public Class ItemEditForm3
        End Sub
        Private Sub Form_LoadData() Handles Me.OnLoadData
            If RecordSet.Rows > 0 Then
-               DropDown1.LoadData("SELECT * FROM banche WHERE " + RecordSet.GetValue("CODICE_IBAN"))
+               DropDown1.LoadData("SELECT * FROM banche WHERE " + DropDown1.ValueMember + " = '" + RecordSet.GetValue("CODICE_IBAN").Replace("'", "''") + "'")
                DropDown1.SelectItemByData(RecordSet.GetValue("CODICE_IBAN"))
            End If
        End Sub
