@@ -257,7 +257,7 @@ Public Class ItemForm
 
         MyDbase.ShowErrorMsg = False
         MyDbase.Start(ApplicationData.DbEnv)
-        MyCommand = "UPDATE Tipo_modello SET Descrizione = REPLACE(Descrizione, '" & Replace(RecordSet.GetValue("Descrizione"), "'", "''") & "', '" & Replace(newDesc, "'", "''") & "')"
+        MyCommand = "UPDATE Tipo_modello SET Descrizione = REPLACE(Descrizione, '" & Replace(RecordSet.GetValue("Descrizione"), "'", "''") & "', '" & Replace(newDesc, "'", "''") & "') WHERE Descrizione = '" & Replace(RecordSet.GetValue("Descrizione"), "'", "''") & "'"
         MyDbase.Execute(MyCommand)
         If MyDbase.LastErrorMsg = String.Empty Then
             AppHelper.ShowFormattedMessage("Il tipo modello N° " & RecordSet.GetValue("Descrizione") & " - " & RecordSet.GetValue("Esecutore") & "dd/MM/yyyy" & RecordSet.GetValue("Descr_sottoservizio") & " è stato aggiornato a " & newDesc, MsgBoxStyle.Information, Me.Text, New String() {})
