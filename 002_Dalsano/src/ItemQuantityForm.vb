@@ -148,7 +148,7 @@ Public Class ItemQuantityForm
 
             ' These indices follow the column order of the ListView2 query in RefreshList, so
             ' reordering that select shifts them.
-            Qta = CType(ListView2.ListView.SelectedItems(0).SubItems(5).Text, Integer)
+            Qta = CType(ListView2.ListView.SelectedItems(0).SubItems(3).Text, Integer)
             PrezzoTot = CType(ListView2.ListView.SelectedItems(0).SubItems(4).Text, Double)
 
             ' Both buttons share this handler; only a name starting with "AddQtyButton"
@@ -161,10 +161,10 @@ Public Class ItemQuantityForm
                 Digital.Utils.Utils.ExecuteQuery(sql)
 
                 'aggiorna il risultato
-                ListView2.ListView.SelectedItems(0).SubItems(5).Text = (Qta + 1).ToString
+                ListView2.ListView.SelectedItems(0).SubItems(3).Text = (Qta + 1).ToString
                 ' The update changes only QUANTITA, and the total is computed here for display.
                 ' For example, 2.5 at quantity 3 raised to 4 shows 10.
-                ListView2.ListView.SelectedItems(0).SubItems(6).Text = (PrezzoTot * (Qta + 1)).ToString
+                ListView2.ListView.SelectedItems(0).SubItems(5).Text = (PrezzoTot * (Qta + 1)).ToString
             Else
                 ' At 1 or below the click does nothing and shows no message.
                 If Qta > 1 Then 'controlla che non si raggiunga un valore negativo
@@ -175,8 +175,8 @@ Public Class ItemQuantityForm
                     Digital.Utils.Utils.ExecuteQuery(sql)
 
                     'aggiorna il risultato
-                    ListView2.ListView.SelectedItems(0).SubItems(5).Text = (Qta - 1).ToString
-                    ListView2.ListView.SelectedItems(0).SubItems(6).Text = (PrezzoTot * (Qta - 1)).ToString
+                    ListView2.ListView.SelectedItems(0).SubItems(3).Text = (Qta - 1).ToString
+                    ListView2.ListView.SelectedItems(0).SubItems(5).Text = (PrezzoTot * (Qta - 1)).ToString
                 End If
             End If
 
