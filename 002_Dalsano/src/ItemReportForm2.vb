@@ -52,7 +52,7 @@ Partial Public Class ItemReportForm2
 
         StrControllo = Arrotonda.ToString
 
-        StrControllo = Space(12 - StrControllo.Length) & StrControllo
+        StrControllo = New String("0"c, 12 - StrControllo.Length) & StrControllo
         ' ToString follows the current culture, so a decimal comma can appear; it becomes a 0 so
         ' every position is read as a digit.
         StrControllo = StrControllo.Replace(",", "0")
@@ -201,6 +201,7 @@ Partial Public Class ItemReportForm2
                 End If
 
                 intScheda = CInt(drPagamenti("SCHEDA"))
+                intOrdine = drPagamenti("ODLN")
                 intScheda2 = 1
             ElseIf drPagamenti("ODLN") <> intOrdine Then
 
