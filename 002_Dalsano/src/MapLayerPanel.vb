@@ -364,7 +364,9 @@ Public NotInheritable Class MapLayerPanel
                 aOffsetY -= OffsetY
 
                 'Rideterminazione del fattore di zoom
-                Dim LocalBox As New SharpMap.Geometries.BoundingBox(CDbl(aMouseFirstPos.X), CDbl(aMouseFirstPos.Y), CDbl(OffsetPointF.X), CDbl(OffsetPointF.Y))
+                Dim LocalFirst As SharpMap.Geometries.Point = mpMap.ImageToWorld(aMouseFirstPos)
+                Dim LocalLast As SharpMap.Geometries.Point = mpMap.ImageToWorld(OffsetPointF)
+                Dim LocalBox As New SharpMap.Geometries.BoundingBox(LocalFirst.X, LocalFirst.Y, LocalLast.X, LocalLast.Y)
                 mpMap.ZoomToBox(LocalBox)
 
                 aScala = CSng(mpMap.Zoom)
@@ -857,8 +859,8 @@ Public NotInheritable Class MapLayerPanel
             ZoomBox.Items.Add(Zoom.ToString())
         Next
 
-        If Not ZoomBox.Items.Contains(snScale) Then
-            ZoomBox.Items.Add(CInt(snScale))
+        If Not ZoomBox.Items.Contains(CInt(snScale).ToString()) Then
+            ZoomBox.Items.Add(CInt(snScale).ToString())
         End If
 
         ' Seleziona ultimo
@@ -1005,6 +1007,7 @@ Public NotInheritable Class MapLayerPanel
             RaiseEvent ChangeLayer(strLayer)
             RaiseEvent ItemClick(IdFeature)
         Catch ex As Exception
+            AppHelper.ShowFormattedMessage(ex.Message, MsgBoxStyle.Critical, StringTable.Resolve(-1070178145))
         End Try
     End Sub
 
@@ -1019,6 +1022,7 @@ Public NotInheritable Class MapLayerPanel
                                                       StringTable.Resolve(-1070165438), StringTable.Resolve(-1070164535), StringTable.Resolve(-1070170979))
 
         Feature = dcFeature.GetFeature(CUInt(IdFeature))
+        If Feature Is Nothing Then Exit Sub
 
         ' The top-left corner of the bounding box is used, not the center. ShowMap calls this
         ' while the map is still at the fitted zoom.
