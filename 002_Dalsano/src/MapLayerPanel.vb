@@ -610,7 +610,9 @@ Public NotInheritable Class MapLayerPanel
         ' Visualizza informazioni in barra stato
         Try
             ' Drawing errors are shown in Msg, and Msg_Click opens them as a message.
+            Dim OldImage As Image = Map.Image
             Map.Image = mpMap.GetMap()
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             Map.ActiveTool = SharpMap.Forms.MapImage.Tools.None
             Msg.Text = AppHelper.Translate(StringTable.Resolve(-1070164785)).Replace(StringTable.Resolve(-1070160380), aScala.ToString(StringTable.Resolve(-1070177876))).Replace(StringTable.Resolve(-1070167410), CInt(aOffsetX).ToString()).Replace(StringTable.Resolve(-1070164764), CInt(aOffsetY).ToString())
         Catch ex As Exception

@@ -249,12 +249,15 @@ Public NotInheritable Class MapView
         mapa.Zoom = set_zoom
 
         Try
+            Dim oldImage As Image = Map.Image
             Map.Image = mapa.GetMap
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             Map.ActiveTool = MapImage.Tools.None
 
         Catch ex As Exception
-
+            Map.ActiveTool = MapImage.Tools.None
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -274,7 +277,7 @@ Public NotInheritable Class MapView
                 ZoomBox.Items.Add(w.ToString)
             Next
 
-            If Not ZoomBox.Items.Contains(original_zoom) Then
+            If Not ZoomBox.Items.Contains(CInt(original_zoom).ToString) Then
                 ZoomBox.Items.Add(CInt(original_zoom))
             End If
 
