@@ -85,7 +85,7 @@ Public Class MoneyBatchForm
 
     _DataContrattoI = DateBox1.Value.Year
     _IntestazioneD = AppHelper.GetOrCreateId(_DataContrattoI)
-    _DataContrattoF = DateBox1.Value.Year
+    _DataContrattoF = DateBox2.Value.Year
     _IntestazioneEP = AppHelper.GetNextNumber(_DataContrattoF, Database.Bridge.TIM_TIT.Table)
 
     ' Start from the first row whatever position grid loading left.
