@@ -88,9 +88,8 @@ Public Class MovePointForm
         Dim sql As String
 
 
-        ' The IDSTRADA value of the current row is used as IdComune in both the select and the
-        ' update.
-        IdRow = CInt(rs.GetValue("IDSTRADA"))
+        ' The IDCOMUNE value of the current row is used in both the select and the update.
+        IdRow = CInt(rs.GetValue("IDCOMUNE"))
 
 
         sql = "Select " & AppSettings.GeoDBField & " from Comuni where IdComune = " & IdRow.ToString
