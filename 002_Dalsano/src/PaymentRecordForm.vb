@@ -134,11 +134,11 @@ Public Class PaymentRecordForm
             num = lista.SelectedItems().Item(0).Text
             elem = lista.SelectedItems().Item(0).SubItems(3).Text
             Select Case elem
-                Case "bollette_utenze_file"
+                Case "utenze"
                     Dim frm As New ConcessionForm
                     frm.IdBollettino = num
                     AppHelper.OpenChildForm(Me.MdiParent, frm, False)
-                Case "bollette_utenze_immagine"
+                Case "cond"
                     Dim frm As New RecordDetailForm2
                     frm.IdRecord = num
                     AppHelper.OpenChildForm(Me.MdiParent, frm, False)
@@ -212,7 +212,12 @@ Public Class PaymentRecordForm
         Me.SecondaryListView.DataSource(dbase.GetDataTable())
 
         sql = "SELECT MAX(datapagamento) as maxdate FROM Ripartizioni_totale_scadenze WHERE Ripartizioni_totale_scadenze.subrif = " + rs.GetValue("autonumber")
-        TypeLookupLabel.Text = Digital.Utils.Utils.CDblEx(Digital.Utils.Utils.GetItem(sql)).ToString("yyyyMMdd")
+        Dim maxdate As String = Convert.ToString(Digital.Utils.Utils.GetItem(sql))
+        If IsDate(maxdate) Then
+            TypeLookupLabel.Text = CDate(maxdate).ToString("yyyyMMdd")
+        Else
+            TypeLookupLabel.Text = String.Empty
+        End If
 
         dbase.CloseDb()
         dbase = Nothing
