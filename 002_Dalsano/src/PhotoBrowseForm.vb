@@ -61,7 +61,7 @@ Public Class PhotoBrowseForm
 
     Private Sub OnRefresh(sender As Object, e As System.EventArgs) Handles RefreshButton.Click
 
-        Select_()
+        If photoPath <> String.Empty Then Select_()
 
     End Sub
 
@@ -182,9 +182,9 @@ Public Class PhotoBrowseForm
 
         Dim n As Integer = 0
         For Each Photo As FileInfo In Files
-            ' This is a substring test on that list, so a file whose name appears inside any
-            ' stored Photos value is also left out.
-            If Not strF.Contains(Photo.Name) Then
+            ' Each name is matched whole between pipes, so only a file whose name equals a
+            ' stored Photos value is left out.
+            If Not ("|" & strF).Contains("|" & Photo.Name & "|") Then
 
                 PhotoListBox.Items.Add(Photo.Name)
                 n = n + 1
