@@ -157,7 +157,7 @@ Public Class RecordBrowserForm
         ' The default is the current position in minutes, e.g. 150 s shows as 2.5. CStr and
         ' CDbl both use the current culture, so the default reads back.
         Dim Posizione As String = InputBox("Vaia a Minuti", "Vai A", CStr(Player.GetPositionSeconds / 60))
-        If Posizione <> String.Empty Then
+        If Posizione <> String.Empty AndAlso IsNumeric(Posizione) Then
             Player.Stop()
             ' Converts minutes back to seconds: "2.5" seeks to 150. Cancel returns an empty
             ' string, so nothing happens.
@@ -462,6 +462,7 @@ Public Class RecordBrowserForm
         Dim dt As DataTable
         Dim sql As String
         d.Start(Digital.ApplicationData.DbEnv)
+        Try
         sql = "select * from Equipaggi"
         d.SQL(sql)
         dt = d.GetDataTable
@@ -499,15 +500,16 @@ Public Class RecordBrowserForm
             writer.Close()
             writer.Dispose()
         End Using
-        Cursor = Cursors.Arrow
+        Finally
+            d.CloseDb()
+            Cursor = Cursors.Arrow
+        End Try
         Dim s As String = "Vuoi aprire il documento ?"
         Dim t As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Question
         Dim u As String = "?"
         If AppHelper.ShowFormattedMessage(s, CType(t, MsgBoxStyle), u, New String() {filename}) = MsgBoxResult.Yes Then
-            sql = "Excel "
-            d.Execute(sql)
+            System.Diagnostics.Process.Start(filename)
         End If
-        d.CloseDb()
         d = Nothing
     End Sub
 
@@ -519,7 +521,10 @@ Public Class RecordBrowserForm
         Me.Cursor = Cursors.WaitCursor
         Dim sql As String = "Select * from equipaggi where IdEl = " & GuideId.ToString
         DBase.SQL(sql)
-        If DBase.Rows = 0 Then Return
+        If DBase.Rows = 0 Then
+            Me.Cursor = Cursors.Arrow
+            Return
+        End If
         CodeLabel.Text = DBase.GetValue("IdEl")
         CodeLabel.Tag = GuideId
         MapLabel.Text = DBase.GetValue("AUTISTA") & " - " & DBase.GetValue("AUTISTA2") & " - " & DBase.GetValue("IdDo")
