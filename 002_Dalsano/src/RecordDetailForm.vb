@@ -240,6 +240,8 @@ Public Class RecordDetailForm
         ListView2.Items.Clear()
         ListView3.Items.Clear()
         ListView4.Items.Clear()
+        ListView5.Items.Clear()
+        ListView6.Items.Clear()
         BrowseButton.Enabled = True
         ' The photo file name is read-only so it can only be set through BrowseButton.
         TextBoxEx1.ReadOnly = True
@@ -369,7 +371,7 @@ Public Class RecordDetailForm
 
     Private Sub ListView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.DoubleClick, ListView2.DoubleClick, ListView3.DoubleClick
         ' Related records open only when the form is not in an edit state.
-        If Status <> FormStatus.None Then
+        If Status <> FormStatus.None And Status <> FormStatus.View Then
             AppHelper.ShowFormattedMessage("Terminare la modifica prima di aprire un'altra scheda.", MsgBoxStyle.Information, "Dalsano", New String() {})
             Exit Sub
         End If
@@ -414,7 +416,7 @@ Public Class RecordDetailForm
     End Sub
 
     Private Sub PopupMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PopupMenuItem1.Click, PopupMenuItem2.Click, PopupMenuItem3.Click
-        If Status <> FormStatus.None Then
+        If Status <> FormStatus.None And Status <> FormStatus.View Then
             AppHelper.ShowFormattedMessage("Terminare la modifica prima di aprire un'altra scheda.", MsgBoxStyle.Information, "Dalsano", New String() {})
             Exit Sub
         End If
