@@ -163,6 +163,7 @@ Public Class RecordDetailForm2
         frm.IdRecord = CInt(rs.GetValue("num_pratica"))
         frm.IdFascicolo = CInt(rs.GetValue("idfascicolo"))
         frm.ShowDialog()
+        frm.Dispose()
         FrmBase_OnLoadData()
     End Sub
 

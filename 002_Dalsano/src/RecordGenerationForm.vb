@@ -84,6 +84,7 @@ Public Class RecordGenerationForm
             Digital.Utils.Utils.ExecuteQuery(vSql)
             Call FindData()
         End If
+        VDlg622.Dispose()
 
     End Sub
 

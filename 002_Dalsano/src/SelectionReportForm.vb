@@ -113,6 +113,7 @@ Public Class SelectionReportForm
                 LoadData()
 
             End If
+            Form.Dispose()
 
         End If
 
