@@ -70,8 +70,7 @@ Partial Public Class RecordEditForm2
         ' The font changes only when both a name and a positive size are set.
         If Not FontTitleName = String.Empty And FontTitleSize > 0 Then
             Rpt.Font(FontTitleName, FontTitleSize)
-        End If
-        If Not FontBodyName = String.Empty And FontBodySize > 0 Then
+        ElseIf Not FontBodyName = String.Empty And FontBodySize > 0 Then
             Rpt.Font(FontBodyName, FontBodySize)
         End If
         Rpt.PrintString(-1, RecordSet.GetValue("CI_SVIL.SV_DATA") & "" & RecordSet.GetValue("CI_SVIL.SV_DESC"), System.Drawing.FontStyle.Regular, System.Windows.Forms.HorizontalAlignment.Left, 0)
