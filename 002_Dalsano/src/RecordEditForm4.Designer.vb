@@ -215,7 +215,7 @@ Partial Class RecordEditForm4
         Me.TextBoxEx5.Size = New System.Drawing.Size(270, 20)
         Me.TextBoxEx5.TabIndex = 11
         Me.TextBoxEx5.Table = Nothing
-        Me.TextBoxEx5.Tag = "Fax"
+        Me.TextBoxEx5.Tag = "Mobitel"
         '
         'TextBoxEx4
         '
@@ -227,7 +227,7 @@ Partial Class RecordEditForm4
         Me.TextBoxEx4.Size = New System.Drawing.Size(270, 20)
         Me.TextBoxEx4.TabIndex = 7
         Me.TextBoxEx4.Table = Nothing
-        Me.TextBoxEx4.Tag = "Mobitel"
+        Me.TextBoxEx4.Tag = "Ime"
         '
         'TextBoxEx3
         '
