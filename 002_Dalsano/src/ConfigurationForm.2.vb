@@ -435,6 +435,7 @@ Partial Public Class ConfigurationForm
                 GetButton41.Tag = String.Empty
                 GetPictureBox42.ImageLocation = Nothing
             End If
+            oFileDialog.Dispose()
 
         End If
 

@@ -189,6 +189,7 @@ Partial Public Class DataEntryForm4
                 PictureBox43.Visible = True
                 Button53.Tag = d.FileName
             End If
+            d.Dispose()
         End If
     End Sub
 #End Region

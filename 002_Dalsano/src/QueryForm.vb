@@ -67,6 +67,7 @@ Public Class QueryForm
         O.Title = "Carica file SQL"
         O.Filter = "Script SQL (*.sql)|*.sql"
         If O.ShowDialog() = DialogResult.Cancel Then
+            O.Dispose()
             Exit Sub
         End If
 
@@ -75,6 +76,7 @@ Public Class QueryForm
             SR.Close()
             SR.Dispose()
         End Using
+        O.Dispose()
 
     End Sub
 

@@ -341,6 +341,7 @@ Public Class RecordDetailForm
                 BrowseButton.Tag = String.Empty
                 PhotoBox.ImageLocation = Nothing
             End If
+            Dlg.Dispose()
         End If
     End Sub
 

@@ -72,6 +72,7 @@ Public Class RecordEditForm6
             ' "plan.pdf". If the dialog is cancelled, FileName is empty, LastIndexOf gives -1, +1
             ' makes 0, and the result is empty, so the check below leaves the text as it was.
             Dim Extract As String = o.FileName.Substring(o.FileName.LastIndexOf("\") + 1)
+            o.Dispose()
             If Extract <> String.Empty Then
                 TextBoxEx1.Text = Extract
             End If
