@@ -131,6 +131,10 @@ Public Class RecordEditorForm
             'Totales
             SQLText = "select bureau_code as key from bureau where " & AppHelper.Settings.SearchFilter & ";"
             CodeDb.SQL(SQLText)
+            If CodeDb.Rows = 0 Then
+                Me.Cursor = Cursors.Arrow
+                Exit Sub
+            End If
             QueryIDs = "("
             For i As Integer = 0 To CodeDb.Rows - 1
                 QueryIDs = QueryIDs & CodeDb.GetValue("key") & ", "
@@ -226,6 +230,7 @@ Public Class RecordEditorForm
             SQLText = "select * from bureau where bureau_code=" & Code.ToString
             CodeDb.SQL(SQLText)
             If CodeDb.Rows = 0 Then
+                Me.Cursor = Cursors.Arrow
                 Exit Sub
             End If
             CodeLabel.Text = CodeDb.GetValue("key")
@@ -381,7 +386,7 @@ Public Class RecordEditorForm
             Next
             CodeDb.UpdateRecord("bureau_code")
             GraphicLabel2.Text = AppHelper.Translate("446")
-            Call DisplayData(CInt(CodeDb.GetValue("bureau_id")))
+            Call DisplayData(CInt(CodeDb.GetValue("bureau_code")))
 
         Else
             'Totales
