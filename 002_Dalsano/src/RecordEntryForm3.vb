@@ -49,7 +49,7 @@ Public Class RecordEntryForm3
         ' VB treats a Nothing string as equal to String.Empty, so the search stays unnarrowed
         ' until CurrentCode is set.
         If fixedCodes <> String.Empty Then
-            strSel = " AND codvoce IN (" & fixedCodes
+            strSel = " AND codvoce IN (" & fixedCodes & ")"
         End If
 
     End Sub
