@@ -65,7 +65,7 @@ Partial Public Class RecordForm
 
         mCat = DirectCast(CategoryComboBox.SelectedItem, Digital.Controls.ItemObject).Data
 
-        If ModeComboBox.Items.Count > 0 Then
+        If ModeComboBox.Items.Count > 0 And ModeComboBox.SelectedItem IsNot Nothing Then
             mCat2 = DirectCast(ModeComboBox.SelectedItem, Digital.Controls.ItemObject).Data
         End If
 
@@ -255,7 +255,7 @@ Partial Public Class RecordForm
         mForm = New SearchDialog
 
         mCat = DirectCast(CategoryComboBox.SelectedItem, Digital.Controls.ItemObject).Data
-        If ModeComboBox.Items.Count > 0 Then
+        If ModeComboBox.Items.Count > 0 And ModeComboBox.SelectedItem IsNot Nothing Then
             mCat2 = DirectCast(ModeComboBox.SelectedItem, Digital.Controls.ItemObject).Data
         End If
         If ClassComboBox.Items.Count > 0 And ClassComboBox.SelectedItem IsNot Nothing Then
@@ -281,6 +281,7 @@ Partial Public Class RecordForm
             'forzo l'aggiornamento della combo
             FormInitCategoria(SubjectComboBox, Nothing)
         End If
+        mForm.Dispose()
 
     End Sub
 
@@ -291,6 +292,7 @@ Partial Public Class RecordForm
     Private Sub ViewComboButton(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles PeopleButton.Click
 
+        If SecondaryDropDown.SelectedItem Is Nothing Then Exit Sub
         InsertPerson(False)
 
         Dim mFind As String = StringTable.Resolve(-1070072573) & dNewStatus
@@ -311,6 +313,8 @@ Partial Public Class RecordForm
         Handles NewRecordButton.Click
 
         InsertPerson(True)
+        If TextBoxEx6.Text.Trim = String.Empty Or TextBoxEx7.Text.Trim = String.Empty Or
+           SearchEndDateBox.Text = String.Empty Or SearchDateBox.Text = String.Empty Then Exit Sub
         Dim mFind As String = StringTable.Resolve(-1070074930) & dNewStatus
         dDatabase.SQL(mFind)
         ResultsGrid.DataSource = dDatabase.GetDataTable
@@ -677,8 +681,9 @@ Partial Public Class RecordForm
 
         ' Each of these three combos needs a selection, since Data is read from the selected
         ' item directly.
-        If DirectCast(StatusComboBox.SelectedItem, Digital.Controls.ItemObject).Data = String.Empty Or
-           DirectCast(GroupComboBox.SelectedItem, Digital.Controls.ItemObject).Data = String.Empty Or
+        If DocumentComboBox.SelectedItem Is Nothing OrElse
+           DirectCast(StatusComboBox.SelectedItem, Digital.Controls.ItemObject).Data = String.Empty OrElse
+           DirectCast(GroupComboBox.SelectedItem, Digital.Controls.ItemObject).Data = String.Empty OrElse
            DirectCast(DocumentComboBox.SelectedItem, Digital.Controls.ItemObject).Data = String.Empty Then
             AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070073507), MsgBoxStyle.Exclamation, StringTable.Resolve(-1070178145), New String() {})
             Exit Sub
