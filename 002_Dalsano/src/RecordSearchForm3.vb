@@ -158,6 +158,7 @@ Public Class RecordSearchForm3
                 Sql = Sql & "DistanzaLinea_ like '%" & TextBoxEx3.Text.Trim.Replace("'", "''") & "%' And "
             End If
 
+            Sql = Sql.Substring(0, Sql.Length - 4)
             Sql += ") AND (SUBSTRING(IDGuid,1,11)=Guidref_)) "
 
         End If
