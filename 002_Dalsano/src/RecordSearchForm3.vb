@@ -81,6 +81,7 @@ Public Class RecordSearchForm3
 
     Private Sub ExcelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExcelButton.Click
 
+        If Me.Grid.DataSource Is Nothing Then Exit Sub
         AppHelper.ExportDataTable(CType(Grid.DataSource, DataTable))
 
     End Sub

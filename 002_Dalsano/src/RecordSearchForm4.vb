@@ -52,6 +52,7 @@ Public Class RecordSearchForm4
         End If
     End Sub
     Private Sub OpenExcel(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExcelButton.Click
+        If Me.Grid.DataSource Is Nothing Then Exit Sub
         ' Works on a copy so removing Codice for the export leaves the grid's table intact.
         Dim table As DataTable = CType(Me.Grid.DataSource, DataTable).Copy()
         table.Columns.Remove("Codice")

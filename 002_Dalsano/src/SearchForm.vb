@@ -61,6 +61,7 @@ Public Class SearchForm
     End Sub
 
     Private Sub ExcelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcelButton.Click
+        If Me.Grid.DataSource Is Nothing Then Exit Sub
         AppHelper.ExportDataTable(CType(Grid.DataSource, DataTable))
     End Sub
 

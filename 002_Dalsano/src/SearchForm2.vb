@@ -76,6 +76,7 @@ Public Class SearchForm2
     End Sub
 
     Private Sub ToExcel(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExcelButton.Click
+        If Me.Grid.DataSource Is Nothing Then Exit Sub
         AppHelper.ExportDataTable(CType(Grid.DataSource, DataTable))
     End Sub
 
