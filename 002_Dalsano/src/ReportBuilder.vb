@@ -80,11 +80,11 @@ Public NotInheritable Class ReportBuilder
             aux = String.Empty
             Select Case tipo
                 Case StringTable.Resolve(-1070157160)
-                    aux = dbPri.IsField(StringTable.Resolve(-1070157166))
+                    aux = dbPri.GetValue(StringTable.Resolve(-1070157166))
                     dw = dw.Replace(stam.Value, Format(Utils.Utils.CDblEx(aux), StringTable.Resolve(-1070157171)))
                     error_value = True
                 Case StringTable.Resolve(-1070157127)
-                    aux = dbPri.IsField(StringTable.Resolve(-1070157133))
+                    aux = dbPri.GetValue(StringTable.Resolve(-1070157133))
                     dw = dw.Replace(stam.Value, Format(Utils.Utils.CDblEx(aux), StringTable.Resolve(-1070157171)))
                     error_value = True
                 Case StringTable.Resolve(-1070157138)
@@ -134,6 +134,7 @@ Public NotInheritable Class ReportBuilder
                     error_value = True
                 Case StringTable.Resolve(-1070153896)
                     dw = dw.Replace(stam.Value, MonthName(CInt(dbPri.GetValue(StringTable.Resolve(-1070153902)))))
+                    error_value = True
                 Case StringTable.Resolve(-1070153907)
                     dw = dw.Replace(stam.Value, CStr(Today.Year))
                     error_value = True
@@ -253,6 +254,7 @@ Public NotInheritable Class ReportBuilder
                     error_value = True
                 Case StringTable.Resolve(-1070154063)
                     dw = dw.Replace(stam.Value, MonthName(CInt(dbPri.GetValue(StringTable.Resolve(-1070154069)))))
+                    error_value = True
                 Case StringTable.Resolve(-1070154074), StringTable.Resolve(-1070154032), StringTable.Resolve(-1070154038), StringTable.Resolve(-1070154044), StringTable.Resolve(-1070153986), StringTable.Resolve(-1070154008), StringTable.Resolve(-1070154014), StringTable.Resolve(-1070155492), StringTable.Resolve(-1070155498), StringTable.Resolve(-1070155520), StringTable.Resolve(-1070155462)
                     If stam.Value.IndexOf(StringTable.Resolve(-1070155468)) > 0 Then
                         num = CInt(stam.Value.Substring(5, stam.Value.Length - 6))
