@@ -181,7 +181,7 @@ Public Class ReportPrintForm
     For Each sect In sects
       SelectFields &= ",'" & sect & "'"
     Next
-    SelectFields = SelectFields.Substring(0, SelectFields.Length - 2) & ")"
+    SelectFields = SelectFields & ")"
     ReportSQL = sqlA4Section & SelectFields & ")"
     ComboBoxEx1.LoadData(ReportSQL)
 
@@ -198,7 +198,7 @@ Public Class ReportPrintForm
     For Each sect In sects
       SelectFields &= ",'" & sect & "'"
     Next
-    SelectFields = SelectFields.Substring(0, SelectFields.Length - 2) & ")"
+    SelectFields = SelectFields & ")"
     ReportSQL = sqlA4Section & SelectFields & ")"
     ComboBoxEx1.LoadData(ReportSQL)
 
