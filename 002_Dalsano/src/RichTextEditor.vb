@@ -116,6 +116,7 @@ Public Class RichTextEditor
             Clipboard.SetImage(picture)
             RtfBox.Paste()
             Clipboard.Clear()
+            picture.Dispose()
         End If
     End Sub
 
@@ -206,7 +207,7 @@ Public Class RichTextEditor
         fmt.Size = Marshal.SizeOf(fmt)
         SendMessage(RtfBox.Handle.ToInt32, &H43D, 1, fmt)
         ' EM_GETPARAFORMAT
-        Return (fmt.Mask And 8UI) <> 0UI
+        Return (fmt.Mask And 8UI) <> 0UI AndAlso fmt.NumberingStyle = 4
         ' PFM_ALIGNMENT
     End Function
 
