@@ -65,7 +65,8 @@ Public NotInheritable Class SearchControl
     End Sub
 
     Private Sub SetSelected(sender As Object, e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles List.ItemSelectionChanged
-        Dim Obj As Integer = CInt(e.Item.SubItems(1).Text)
+        If Not e.IsSelected Then Exit Sub
+        Dim Obj As Integer = SelectedCamId()
         RaiseEvent RowSelected(Obj)
     End Sub
 
@@ -128,6 +129,7 @@ Public NotInheritable Class SearchControl
                 Case 7
                     StrSql &= "%') AND (CamConcat LIKE '%" & SqlValue(Ambito.Split("/"c)(1)) & ". " & SqlValue(Ambito.Split("/"c)(2)) & "%' AND CamConcat LIKE '%" & SqlValue(Ambito.Split("/"c)(3)) & "%' AND CamToponymy LIKE '%" & SqlValue(Ambito.Split("/"c)(4)) & "%' AND CmFoglio LIKE '" & SqlValue(Ambito.Split("/"c)(5)) & "%' AND CmCartella LIKE '%" & SqlValue(Ambito.Split("/"c)(6))
             End Select
+            StrSql &= "%') "
 
         Else
             StrSql = "AND (" & TextBox1.Text & ") "
