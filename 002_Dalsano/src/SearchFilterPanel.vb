@@ -9,7 +9,7 @@ Partial Public NotInheritable Class SearchFilterPanel
         Dim state2 As Byte = CType(Me.ParentForm, FrmBase).GetStatus
         ' In states 1 and 2 the link never opens the related window.
         If state2 = 1 Or state2 = 2 Then
-            AppHelper.OpenChildFormByName(CType(Me.ParentForm.MdiParent, Dalsano.MainMdiForm), "Associazione non disponibile in questa modalità")
+            AppHelper.ShowFormattedMessage("Associazione non disponibile in questa modalità", MsgBoxStyle.Information, "Dalsano", New String() {})
         Else
             ' With no current record there is no code to pass, so the click does nothing.
             If oRs2.Rows > 0 Then
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class SearchFilterPanel
         Dim oRs2 As DBase = CType(Me.ParentForm, FrmBase).ResultSet
         Dim state2 As Byte = CType(Me.ParentForm, FrmBase).GetStatus
         If state2 = 1 Or state2 = 2 Then
-            AppHelper.OpenChildFormByName(CType(Me.ParentForm.MdiParent, Dalsano.MainMdiForm), "Associazione non disponibile in questa modalità")
+            AppHelper.ShowFormattedMessage("Associazione non disponibile in questa modalità", MsgBoxStyle.Information, "Dalsano", New String() {})
         Else
             If oRs2.Rows > 0 Then
                 Dim frm501 As New Dalsano.DataEntryForm4
