@@ -51,7 +51,7 @@ Public Class SearchForm
         Dim codf As String
         If Grid.SelectedRows.Count = 1 Then
             codf = CStr(Grid.SelectedRows(0).Cells("Data").Value)
-            Dim key As String = "ACOD822='" & codf
+            Dim key As String = "ACOD822='" & codf & "'"
             codf = Digital.Utils.Utils.GetItem(key)
             form.SelectedCode = Digital.Utils.Utils.CIntEx(codf)
             AppHelper.OpenChildForm(CType(Me.MdiParent, MainMdiForm), form, True)
@@ -122,14 +122,16 @@ Public Class SearchForm
             End If
         Next
         item = CType(ComboBox7.SelectedItem, ItemObject)
-        ' Only U, N and S add a condition. The blank first item adds nothing.
-        Select Case item.Data
+        ' Only U, N and S add a usage condition. Any other choice adds an always-true condition.
+        Select Case If(item Is Nothing, String.Empty, item.Data)
             Case "U"
                 sql &= "DISCTUTENT='U'"
             Case "N"
                 sql &= "DISCTUTENT='N'"
             Case "S"
                 sql &= "DISCTUTENT='S'"
+            Case Else
+                sql &= "1=1"
         End Select
 
         sql &= " ORDER BY ANR822"
