@@ -27,7 +27,7 @@ Handles Me.Load
 Handles Grid.CellFormatting
 
         ' Column 0 stays in normal weight on the total row.
-        If Grid.Rows(e.RowIndex).Cells("Articolo").Value = String.Empty And e.ColumnIndex > 0 Then
+        If Convert.ToString(Grid.Rows(e.RowIndex).Cells("Articolo").Value) = String.Empty And e.ColumnIndex > 0 Then
 
             Dim obj As Font = e.CellStyle.Font
 

@@ -132,8 +132,8 @@ Public Class SelectionReportForm
     Private Sub Grid_Enter(ByVal e As System.Object, ByVal s As DataGridViewCellEventArgs) Handles Grid.RowEnter
 
         ' Each row entered overrides the row-count enabling set in LoadData.
-        WarningButton.Enabled = (Grid.Rows(s.RowIndex).Cells("ACUMGIORNI").Value = "")
-        WarningsButton.Enabled = (Grid.Rows(s.RowIndex).Cells("ACUMGIORNI").Value = "")
+        WarningButton.Enabled = (Convert.ToString(Grid.Rows(s.RowIndex).Cells("ACUMGIORNI").Value) = "")
+        WarningsButton.Enabled = (Convert.ToString(Grid.Rows(s.RowIndex).Cells("ACUMGIORNI").Value) = "")
 
     End Sub
 
