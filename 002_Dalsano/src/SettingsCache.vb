@@ -100,7 +100,7 @@ Public NotInheritable Class SettingsCache
                 ' Recorremos las filas para rellenar la tabla
                 For Each drFila As DataRow In dsAux.Tables(0).Rows
                     ' Añadimos la fila a la tabla de traducciones
-                    oTraducciones.Add(drFila(StringTable.Resolve(-1070168694)), drFila(StringTable.Resolve(-1070168647)))
+                    oTraducciones.Item(drFila(StringTable.Resolve(-1070168694))) = drFila(StringTable.Resolve(-1070168647))
                 Next
 
             End Using
