@@ -52,10 +52,10 @@ Public Class SqlScriptForm
 
 		Dim qrySb As New StringBuilder(TextBox1.Text.Length)
 
-		' Splitting on CR alone leaves each LF at the start of the next piece, and any line
-		' containing "--" anywhere is dropped, even after code on that line.
+		' Splitting on CR alone leaves each LF at the start of the next piece, and only lines
+		' that begin with "--" (after leading whitespace) are dropped.
 		For Each sLine As String In TextBox1.Text.Split(vbCr)
-			If sLine.IndexOf("--") = -1 Then
+			If Not sLine.TrimStart().StartsWith("--", StringComparison.Ordinal) Then
 				qrySb.AppendLine(sLine)
 			End If
 		Next
