@@ -45,6 +45,11 @@ Public Class VideoPlayer
 
     Public Sub OpenFile(ByVal Name As String)
         _current_Name = Name
+        TimerPos.Enabled = False
+        If Not Player Is Nothing Then
+            Player.Stop()
+            Player.Dispose()
+        End If
         ' The False argument keeps the video from starting until Play2 is called.
         Player = New Video(Name, False)
         Player.Fullscreen = False
@@ -83,6 +88,7 @@ Public Class VideoPlayer
     ''' second, and only while playing.
     ''' </summary>
     Public Sub Play2()
+        If Player Is Nothing Then Exit Sub
         TimerPos.Interval = 1000
         TimerPos.Enabled = True
         Player.Play()
@@ -100,7 +106,9 @@ Public Class VideoPlayer
 
     Public Sub Pause2()
         TimerPos.Enabled = False
-        Player.Pause()
+        If Not Player Is Nothing Then
+            Player.Pause()
+        End If
     End Sub
 
 
@@ -184,6 +192,9 @@ Public Class VideoPlayer
     ' del video. 
     Private Sub TimerPos_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPos.Tick
         RaiseEvent PositionChanged(CInt(Player.CurrentPosition), Position(CInt(Player.CurrentPosition)))
+        If Player.CurrentPosition >= Player.Duration Then
+            TimerPos.Enabled = False
+        End If
     End Sub
 
 #End Region

@@ -78,6 +78,15 @@ Namespace Microsoft.DirectX.AudioVideoPlayback
             _state = StateFlags.Stopped
         End Sub
 
+        ''' <summary>Stops at once and goes back to the start.</summary>
+        Public Sub [Stop]()
+            StopWhenReady()
+        End Sub
+
+        Public Sub Dispose()
+            clock.Stop()
+        End Sub
+
     End Class
 
 End Namespace
