@@ -56,6 +56,12 @@ Public Class ControlJobTests
         Assert.Equal(0, vp.GetPositionSeconds())
         vp.SetVideoWidth(160)
         Assert.Equal(New Drawing.Size(160, 120), vp.Size)
+
+        ' Opening another file stops the one that plays.
+        vp.Play2()
+        Dim playing = CType(Part(vp, "Player"), Microsoft.DirectX.AudioVideoPlayback.Video)
+        vp.OpenFile(file)
+        Assert.Equal(Microsoft.DirectX.AudioVideoPlayback.StateFlags.Stopped, playing.State)
         IO.File.Delete(file)
     End Sub
 
@@ -188,6 +194,11 @@ Public Class ControlJobTests
         key("5"c)
         nb.Text = "12" & sep & "345"
         Assert.Equal("12" & sep & "34", nb.Text)
+        ' So is a key that would give four integer digits.
+        nb.Text = "123" & sep
+        key("9"c)
+        nb.Text = "9123" & sep
+        Assert.Equal("123" & sep, nb.Text)
         nb.Text = "5"
         nb.FocusOut()
         Assert.Equal((5.0).ToString("000.00"), nb.Text)

@@ -116,9 +116,9 @@ Public Class FormJobTests
             ' No PostGIS here: the test keeps the geometry as WKB, so ST_AsBinary just returns it.
             Utils.Utils.ExecuteQuery("CREATE OR REPLACE FUNCTION st_asbinary(bytea) RETURNS bytea AS 'SELECT $1' LANGUAGE sql;" &
                                      "DROP TABLE IF EXISTS comuni; CREATE TABLE comuni (idstrada integer primary key, idcomune integer, id varchar(20), descrizione varchar(40), comuni bytea);" &
-                                     "INSERT INTO comuni VALUES (5, 5, 'Roma', 'Via Appia', decode('" & BitConverter.ToString(wkb.ToArray).Replace("-", "") & "', 'hex'));" &
+                                     "INSERT INTO comuni VALUES (5, 7, 'Roma', 'Via Appia', decode('" & BitConverter.ToString(wkb.ToArray).Replace("-", "") & "', 'hex'));" &
                                      "DROP TABLE IF EXISTS strade; CREATE TABLE strade (idstrada integer, idcomune integer, comuni text);" &
-                                     "INSERT INTO strade VALUES (9, 5, NULL)")
+                                     "INSERT INTO strade VALUES (9, 7, NULL)")
             Dim f As New MovePointForm
             Browse(f)
             Assert.Equal("Roma", CType(Member(f, "Descr1"), Label).Text)
@@ -127,7 +127,7 @@ Public Class FormJobTests
             Dim stepBox = CType(Member(f, "StepBox"), NumberBox)
             stepBox.Value = "2"
             Run(f, "_Move", Member(f, "UpButton"), EventArgs.Empty)
-            Assert.Equal("POINT (10 22)", Utils.Utils.GetItem("SELECT comuni AS value FROM strade WHERE idstrada = 9 AND idcomune = 5"))
+            Assert.Equal("POINT (10 22)", Utils.Utils.GetItem("SELECT comuni AS value FROM strade WHERE idstrada = 9 AND idcomune = 7"))
             Run(f, "_Move", Member(f, "LeftButton"), EventArgs.Empty)
             Assert.Equal("POINT (8 20)", Utils.Utils.GetItem("SELECT comuni AS value FROM strade WHERE idstrada = 9"))
             Assert.Equal(2.0, stepBox.Number)
