@@ -10,8 +10,8 @@ Public Class ListViewEx
     ''' Handlers receive the header or item ByRef, so they can change it or replace it before it is
     ''' added.
     ''' </summary>
-    Public Delegate Sub ColumnAddingHandler(ByRef p0 As ColumnHeader)
-    Public Delegate Sub RowAddingHandler(ByRef p0 As ListViewItem)
+    Public Delegate Sub ColumnAddingHandler(ByRef ColHeader As ColumnHeader)
+    Public Delegate Sub RowAddingHandler(ByRef Item As ListViewItem)
     Public Event OnColumnAdding As ColumnAddingHandler
     Public Event OnRowAdding As RowAddingHandler
 #End Region
@@ -127,7 +127,6 @@ Public Class ListViewEx
                 ' The first column becomes the item text, and every later column becomes a subitem
                 ' in header order.
                 If idx = 0 Then
-                    Lv = Nothing
                     Lv = New ListViewItem
                     ' DBNull values are shown as an empty string.
                     Lv.Text = CStr(IIf(dtRow(Fld) Is DBNull.Value, String.Empty, dtRow(Fld)))

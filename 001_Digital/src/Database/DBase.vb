@@ -636,8 +636,6 @@ Public Class DBase
         ''' </summary>
         Dim command As CommandEx
         Dim col As DataColumn
-        Dim db_ex As DbException
-        Dim ex As Exception
         Dim web As DBaseZip
 
         IsErr = False
@@ -683,11 +681,9 @@ Public Class DBase
                     dt.AcceptChanges()
                 End If
 
-            Catch ex_ As DbException
-                db_ex = ex_
+            Catch db_ex As DbException
                 ShowError(db_ex)
-            Catch ex_ As Exception
-                ex = ex_
+            Catch ex As Exception
                 ShowError(ex)
             End Try
 

@@ -61,7 +61,7 @@ Public Class DynamicMenu
         MenuDataTable = Nothing
         '  Connect to database
         A.Start(ApplicationData.DbEnv)
-        If Value.Split(CType(" ", Char)).Length = 1 Then
+        If Value.Split(" "c).Length = 1 Then
             '  Carica il menu mediante una query tradizionale
             If Char.IsLower(Value.Chars(0)) Then
                 A.SQL("select * from " & Value & " order by ordine")

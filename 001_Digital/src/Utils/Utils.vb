@@ -238,7 +238,7 @@ Public Module Utils
 
         Try
             thisAssembly = Assembly.GetEntryAssembly
-            AssemblyName = thisAssembly.GetName.Name.ToString
+            AssemblyName = thisAssembly.GetName.Name
             ' Resource names are prefixed with the entry assembly's name, not this library's. A
             ' missing resource makes the StreamReader throw, and an empty string is returned.
             ResStream = thisAssembly.GetManifestResourceStream(AssemblyName & "." & FileName)
@@ -264,7 +264,7 @@ Public Module Utils
 
         Try
             thisAssembly = Assembly.GetEntryAssembly
-            AssemblyName = thisAssembly.GetName.Name.ToString
+            AssemblyName = thisAssembly.GetName.Name
             ' ".ico" is appended to FileName. Any failure falls back to the program icon, so the
             ' result is never Nothing.
             ResStream = New Icon(thisAssembly.GetManifestResourceStream(AssemblyName & "." & FileName & ".ico"))
@@ -437,8 +437,7 @@ Public Module Utils
 
     Public Function GetApplicationDataFolder() As String
         ' The folder is shared by all users of the machine.
-        Dim p As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData).ToString()
-        Return p
+        Return System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData)
     End Function
 
     Public Function RowsToTable(ByVal rows() As DataRow) As DataTable
