@@ -516,7 +516,7 @@ Public Class FrmBase
 
         Dim sql As String
         sql = "SELECT * FROM " & TableName & " WHERE "
-        Dim Race As String = String.Empty
+        Dim Condition As String = String.Empty
         Dim Order As String = "ORDER BY "
         For Each c As Control In CtrlList
             If TypeOf c Is TextBoxEx Then
@@ -595,8 +595,8 @@ Public Class FrmBase
             End If
         Next
 
-        RaiseEvent OnFindData(Race)
-        sql += Race
+        RaiseEvent OnFindData(Condition)
+        sql += Condition
 
         If sql.EndsWith(" AND ") Then sql = sql.Substring(0, sql.Length - 5)
 
@@ -1002,7 +1002,6 @@ Public Class FrmBase
             'controllo text
             If TypeOf CtrlList.Item(i) Is TextBoxEx Then
                 Dim txtbox As TextBoxEx = CtrlList.Item(i)
-                txtbox.Text.Trim()
                 If txtbox.Text.Trim() = String.Empty And txtbox.NotNull Then
                     RaiseEvent OnMissingData(txtbox.Tag, s)
                     If s <> String.Empty Then
@@ -1017,7 +1016,6 @@ Public Class FrmBase
             'controllo numberbox
             If TypeOf CtrlList.Item(i) Is NumberBox Then
                 Dim numbox As NumberBox = CtrlList.Item(i)
-                numbox.Text.Trim()
                 If numbox.Text = String.Empty And numbox.NotNull Then
                     RaiseEvent OnMissingData(numbox.Tag, s)
                     If s <> String.Empty Then
@@ -1081,13 +1079,11 @@ Public Class FrmBase
 
                 If TypeOf PrimaryKeys.Item(i) Is TextBoxEx Then
                     Dim txtbox As TextBoxEx = PrimaryKeys.Item(i)
-                    txtbox.Text.Trim()
                     sql += "" & txtbox.Tag & "='" & Replace(txtbox.Text, "'", "''") & "' AND "
                 End If
 
                 If TypeOf PrimaryKeys.Item(i) Is NumberBox Then
                     Dim numbox As NumberBox = PrimaryKeys.Item(i)
-                    numbox.Text.Trim()
                     sql += "" & numbox.Tag & "=" & numbox.Text & " "
                 End If
 
