@@ -107,11 +107,11 @@ Public Class FrmBase
     Private Sub FrmBase_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.F3
-                ButtonsClick(4)
+                ButtonsClick(FormManager.IdFind)
             Case Keys.F4
-                ButtonsClick(1)
+                ButtonsClick(FormManager.IdNew)
             Case Keys.F6
-                ButtonsClick(11)
+                ButtonsClick(FormManager.IdGrid)
             Case Keys.Enter
                 For Each c As Control In Me.CtrlList
                     If TypeOf c Is TextBoxEx Then
@@ -120,9 +120,9 @@ Public Class FrmBase
                         End If
                     End If
                 Next
-                ButtonsClick(100)
+                ButtonsClick(FormManager.IdOk)
             Case Keys.Escape
-                ButtonsClick(101)
+                ButtonsClick(FormManager.IdCancel)
         End Select
     End Sub
 
@@ -136,7 +136,7 @@ Public Class FrmBase
     End Sub
 
     Private Sub FrmBase_OnToolbarItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles Me.OnToolbarItemClicked
-        If (Status = 4 And e.ClickedItem.Tag = 11) Or Status = 0 Then
+        If (Status = FormManager.StatusGrid And e.ClickedItem.Tag = FormManager.IdGrid) Or Status = FormManager.StatusRead Then
             ButtonsClick(e.ClickedItem.Tag)
         End If
     End Sub
@@ -245,13 +245,13 @@ Public Class FrmBase
         Dim StatusColor As Color
 
         Select Case Status
-            Case 1, 2
+            Case FormManager.StatusNew, FormManager.StatusModify
                 'solo campi obbligatori
                 StatusColor = Color.Yellow
-            Case 0
+            Case FormManager.StatusRead
                 'background iniziale
                 StatusColor = Color.White
-            Case 3
+            Case FormManager.StatusFind
                 'background in ricerca
                 StatusColor = Color.Cyan
         End Select
@@ -262,15 +262,15 @@ Public Class FrmBase
                     'textbox
                     Dim txt As TextBoxEx = CtrlList(i)
 
-                    If (Status = 1 Or Status = 2) AndAlso txt.NotNull Then
+                    If (Status = FormManager.StatusNew Or Status = FormManager.StatusModify) AndAlso txt.NotNull Then
                         txt.BackColor = StatusColor
                     End If
 
-                    If Status = 3 AndAlso (txt.PrimaryKey Or txt.SearchKey) Then
+                    If Status = FormManager.StatusFind AndAlso (txt.PrimaryKey Or txt.SearchKey) Then
                         txt.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         txt.BackColor = StatusColor
                     End If
 
@@ -278,15 +278,15 @@ Public Class FrmBase
                     'numberbox
                     Dim num As NumberBox = CtrlList(i)
 
-                    If (Status = 1 Or Status = 2) AndAlso num.NotNull Then
+                    If (Status = FormManager.StatusNew Or Status = FormManager.StatusModify) AndAlso num.NotNull Then
                         num.BackColor = StatusColor
                     End If
 
-                    If Status = 3 AndAlso (num.PrimaryKey Or num.SearchKey) Then
+                    If Status = FormManager.StatusFind AndAlso (num.PrimaryKey Or num.SearchKey) Then
                         num.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         num.BackColor = StatusColor
                     End If
 
@@ -294,15 +294,15 @@ Public Class FrmBase
                     'combo
                     Dim cb As ComboBoxEx = CtrlList(i)
 
-                    If (Status = 1 Or Status = 2) AndAlso cb.NotNull Then
+                    If (Status = FormManager.StatusNew Or Status = FormManager.StatusModify) AndAlso cb.NotNull Then
                         cb.BackColor = StatusColor
                     End If
 
-                    If Status = 3 AndAlso (cb.PrimaryKey Or cb.SearchKey) Then
+                    If Status = FormManager.StatusFind AndAlso (cb.PrimaryKey Or cb.SearchKey) Then
                         cb.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         cb.BackColor = StatusColor
                     End If
 
@@ -310,15 +310,15 @@ Public Class FrmBase
                     'dropdownex
                     Dim ddl As DropDownEx = CtrlList(i)
 
-                    If (Status = 1 Or Status = 2) AndAlso ddl.NotNull Then
+                    If (Status = FormManager.StatusNew Or Status = FormManager.StatusModify) AndAlso ddl.NotNull Then
                         ddl.BackColor = StatusColor
                     End If
 
-                    If Status = 3 AndAlso (ddl.PrimaryKey Or ddl.SearchKey) Then
+                    If Status = FormManager.StatusFind AndAlso (ddl.PrimaryKey Or ddl.SearchKey) Then
                         ddl.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         ddl.BackColor = StatusColor
                     End If
 
@@ -326,15 +326,15 @@ Public Class FrmBase
                     'data
                     Dim dt As DateBox = CtrlList(i)
 
-                    If (Status = 1 Or Status = 2) AndAlso dt.NotNull Then
+                    If (Status = FormManager.StatusNew Or Status = FormManager.StatusModify) AndAlso dt.NotNull Then
                         dt.BackColor = StatusColor
                     End If
 
-                    If Status = 3 AndAlso dt.SearchKey Then
+                    If Status = FormManager.StatusFind AndAlso dt.SearchKey Then
                         dt.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         dt.BackColor = StatusColor
                     End If
 
@@ -342,15 +342,15 @@ Public Class FrmBase
                     'data/ora
                     Dim dt As DateTimeBox = CtrlList(i)
 
-                    If (Status = 1 Or Status = 2) AndAlso dt.NotNull Then
+                    If (Status = FormManager.StatusNew Or Status = FormManager.StatusModify) AndAlso dt.NotNull Then
                         dt.BackColor = StatusColor
                     End If
 
-                    If Status = 3 AndAlso dt.SearchKey Then
+                    If Status = FormManager.StatusFind AndAlso dt.SearchKey Then
                         dt.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         dt.BackColor = StatusColor
                     End If
 
@@ -358,11 +358,11 @@ Public Class FrmBase
                     'checkbox
                     Dim chk As CheckBoxEx = CtrlList(i)
 
-                    If Status = 3 AndAlso chk.SearchKey Then
+                    If Status = FormManager.StatusFind AndAlso chk.SearchKey Then
                         chk.BackColor = StatusColor
                     End If
 
-                    If Status = 0 Then
+                    If Status = FormManager.StatusRead Then
                         chk.BackColor = StatusColor
                     End If
             End Select
@@ -372,104 +372,104 @@ Public Class FrmBase
     Protected Sub ButtonsClick(ByVal Index As Integer)
         'simula il click sulla toolbar e sui pulsanti della form
         Select Case Index
-            Case 8
+            Case FormManager.IdMoveNext
                 Records.MoveNext()
                 Call LoadData()
-            Case 9
+            Case FormManager.IdMoveLast
                 Records.MoveLast()
                 Call LoadData()
-            Case 7
+            Case FormManager.IdMovePrevious
                 Records.MovePrevious()
                 Call LoadData()
-            Case 6
+            Case FormManager.IdMoveFirst
                 Records.MoveFirst()
                 Call LoadData()
-            Case 1
-                If Status <> 0 Or GridPanel.Visible = True Then
+            Case FormManager.IdNew
+                If Status <> FormManager.StatusRead Or GridPanel.Visible = True Then
                     Exit Sub
                 End If
 
                 If Me.NewData = True Then
-                    Status = 1
+                    Status = FormManager.StatusNew
                     Call BackGroundColor()
                 End If
-            Case 2
-                If Status <> 0 Or GridPanel.Visible = True Or Records.Rows = 0 Then
+            Case FormManager.IdDelete
+                If Status <> FormManager.StatusRead Or GridPanel.Visible = True Or Records.Rows = 0 Then
                     Exit Sub
                 End If
 
                 Call DeleteData()
-            Case 3
-                If Status <> 0 Or GridPanel.Visible = True Or Records.Rows = 0 Then
+            Case FormManager.IdModify
+                If Status <> FormManager.StatusRead Or GridPanel.Visible = True Or Records.Rows = 0 Then
                     Exit Sub
                 End If
 
                 If Me.PrepareToModify = True Then
-                    Status = 2
+                    Status = FormManager.StatusModify
                     Call BackGroundColor()
                 End If
-            Case 4
+            Case FormManager.IdFind
                 Call PrepareToFind()
-                Status = 3
+                Status = FormManager.StatusFind
                 Call BackGroundColor()
-            Case 100
-                If Status = 1 Then
+            Case FormManager.IdOk
+                If Status = FormManager.StatusNew Then
                     'inserimento nuovo dato
                     If VerifyData() = False Then
                         Exit Sub
                     End If
                     InsertModifyData(True)
-                    Status = 0
+                    Status = FormManager.StatusRead
                     Call BackGroundColor()
                     Call Frm.EnableToolbar(Tool, OkButton, True)
                 End If
 
-                If Status = 2 Then
+                If Status = FormManager.StatusModify Then
                     'modifica dati
                     If VerifyData() = False Then
                         Exit Sub
                     End If
                     InsertModifyData(False)
-                    Status = 0
+                    Status = FormManager.StatusRead
                     Call BackGroundColor()
                     Call Frm.EnableToolbar(Tool, OkButton, True)
                 End If
 
-                If Status = 3 Then
+                If Status = FormManager.StatusFind Then
                     'ricerca dati
                     Call FindData()
-                    Status = 0
+                    Status = FormManager.StatusRead
                     Call BackGroundColor()
                     Call Frm.EnableToolbar(Tool, OkButton, True)
                 End If
-            Case 101
-                If Status = 0 Then
+            Case FormManager.IdCancel
+                If Status = FormManager.StatusRead Then
                     Me.Close()
                     Exit Sub
                 End If
 
-                If Status = 4 Then
+                If Status = FormManager.StatusGrid Then
                     Call FormMode()
                 End If
 
-                If Status = 1 Or Status = 2 Or Status = 3 Then
-                    Status = 0
+                If Status = FormManager.StatusNew Or Status = FormManager.StatusModify Or Status = FormManager.StatusFind Then
+                    Status = FormManager.StatusRead
                     Call BackGroundColor()
                     Call EnableControls(False)
                     Call LoadData()
                 End If
 
                 Call Frm.EnableToolbar(Tool, OkButton, True)
-            Case 12
+            Case FormManager.IdRefresh
                 Records.Refresh()
                 Call LoadData()
-            Case 13
+            Case FormManager.IdPrint
                 Call PrintData(True)
-            Case 14
+            Case FormManager.IdPreview
                 Call PrintData(False)
-            Case 11
+            Case FormManager.IdGrid
                 Call FormMode()
-            Case 102
+            Case FormManager.IdHelp
         End Select
 
         Call Frm.SetStatusForm(GraphicLabel2, OkButton, ExitButton, Status)
@@ -619,7 +619,7 @@ Public Class FrmBase
 
     Protected Sub FormMode()
         'attiva la modalita griglia agenda
-        If Status <> 0 And Status <> 4 Then
+        If Status <> FormManager.StatusRead And Status <> FormManager.StatusGrid Then
             Exit Sub
         End If
 
@@ -637,15 +637,15 @@ Public Class FrmBase
             End If
 
             Call Frm.EnableToolbar(Tool, OkButton, True)
-            Status = 0
+            Status = FormManager.StatusRead
         Else
             'visualizza griglia
             MainPanel.Visible = False
             GridPanel.Visible = True
 
             Call Frm.EnableToolbar(Tool, OkButton, False)
-            Call Frm.EnableToolbarButton(Tool, 11, True)
-            Status = 4
+            Call Frm.EnableToolbarButton(Tool, FormManager.IdGrid, True)
+            Status = FormManager.StatusGrid
 
             Call LoadGrid()
 
@@ -1072,7 +1072,7 @@ Public Class FrmBase
 
         Dim sql As String
 
-        If Status = 1 Then
+        If Status = FormManager.StatusNew Then
             'verifica se nell'aggiunta di un record esiste gia la sua chiave
             sql = "SELECT COUNT(*) FROM " & TableName & " WHERE "
             For i As Integer = 0 To PrimaryKeys.Count - 1
