@@ -26,13 +26,13 @@ Namespace Controls
 #End Region
 
         Public Sub New()
-            Me.CustomFormat = "dd/MM/yyyy HH:mm:ss"
+            Me.CustomFormat = DateFormat
             Me.Format = DateTimePickerFormat.Custom
             Me.Value = Now
             BckCol = SystemColors.Window
         End Sub
 #Region "Events"
-        Public Delegate Sub CheckHandler(ByVal p0 As Object)
+        Public Delegate Sub CheckHandler(ByVal Sender As Object)
         Public Event OnCheck As CheckHandler
 #End Region
 
@@ -94,22 +94,22 @@ Namespace Controls
         ''' Closing the calendar always restores the full format, so picking a date also clears a
         ''' blank display.
         ''' </summary>
-        Private Sub DateBox_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CloseUp
+        Private Sub DateTimeBox_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CloseUp
             LastTick = Environment.TickCount
             Me.Format = DateTimePickerFormat.Custom
             Me.CustomFormat = DateFormat
             IsOpen = False
         End Sub
 
-        Private Sub DateBox_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DropDown
+        Private Sub DateTimeBox_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DropDown
             IsOpen = True
         End Sub
 
-        Private Sub DateBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
+        Private Sub DateTimeBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
             LastTick = Environment.TickCount
         End Sub
 
-        Private Sub DateBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Private Sub DateTimeBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
             LastTick = Environment.TickCount
             ' Delete blanks the display without touching Value.
             If e.KeyCode = Keys.Delete Then
@@ -120,7 +120,7 @@ Namespace Controls
             End If
         End Sub
 
-        Private Sub DateBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+        Private Sub DateTimeBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
             ' OnCheck is raised only if more than 50 ms have passed since the last key, mouse,
             ' value or focus event and the calendar is not open. Focus moving into the dropdown
             ' therefore does not trigger a check.
@@ -130,7 +130,7 @@ Namespace Controls
             LastTick = Environment.TickCount
         End Sub
 
-        Private Sub DateBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        Private Sub DateTimeBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
             LastTick = Environment.TickCount
         End Sub
 
@@ -148,7 +148,7 @@ Namespace Controls
             End Set
         End Property
 
-        Private Sub DateBox_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ValueChanged
+        Private Sub DateTimeBox_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ValueChanged
             LastTick = Environment.TickCount
         End Sub
 #End Region

@@ -64,7 +64,7 @@ Public Class GradientLabel
             BorderBottomValue = Value
         End Set
     End Property
-    Private Sub GradientButton_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub GradientLabel_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim drawBrush As System.Drawing.Brush
         Dim drawRectangle As New System.Drawing.Rectangle(0, 0, Me.Width, Me.Height)
         Dim P As New Point

@@ -5,7 +5,7 @@ Public Class Lookup
 
 #Region " Declarations "
 
-    Public Delegate Sub TranslateHandler(ByRef p0 As String)
+    Public Delegate Sub TranslateHandler(ByRef Text As String)
 
     Public Event OnTranslate As TranslateHandler
 
