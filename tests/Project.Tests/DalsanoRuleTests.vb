@@ -5,7 +5,7 @@ Imports Digital.Controls
 Imports Project.Tests.FormJobTests
 
 ''' <summary>
-''' The rules mended on the jobs' paths (issue 11), run through the forms' own handlers on
+''' Rules on the jobs' paths, run through the forms' own handlers on
 ''' PostgreSQL (TEST_PG). Where a path goes on into the AppHelper module it stops there with a
 ''' TypeInitializationException; the tests check what ran before it.
 ''' </summary>
