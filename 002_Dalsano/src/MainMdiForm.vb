@@ -256,7 +256,7 @@ Public Class MainMdiForm
 
     Public Property HelpVisible() As Boolean
         Get
-            Return RightSplitter.SplitPosition() > 0
+            Return RightSplitter.SplitPosition > 0
         End Get
         Set(ByVal bValue As Boolean)
             If bValue Then

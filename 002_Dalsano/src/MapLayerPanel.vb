@@ -335,7 +335,6 @@ Public NotInheritable Class MapLayerPanel
                 strLayer = vecLayer.LayerName
                 Dim pgSource As Dalsano.DatabaseMap.PostGIS
                 pgSource = CType(vecLayer.DataSource, Dalsano.DatabaseMap.PostGIS)
-                pgSource = CType(vecLayer.DataSource, Dalsano.DatabaseMap.PostGIS)
                 Dim endPos As SharpMap.Geometries.Point = mpMap.ImageToWorld(New PointF(CSng(e.X), CSng(e.Y)))
                 ' The box runs from PtSelect to the release point, both in world coordinates.
                 Dim selBox As New SharpMap.Geometries.BoundingBox(PtSelect.X, PtSelect.Y, endPos.X, endPos.Y)

@@ -329,8 +329,7 @@ Public NotInheritable Class MapView
 
     Public Sub DrawMap()
 
-        Dim QID As String = "numero_quaderno"
-        Dim quad As Integer = CInt(GetItem(QID))
+        Dim quad As Integer = CInt(GetItem("numero_quaderno"))
 
         ' Draws only when the current record has a positive quaderno number.
         If quad > 0 Then

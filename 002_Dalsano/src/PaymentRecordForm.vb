@@ -131,8 +131,8 @@ Public Class PaymentRecordForm
         Dim num As Integer
         lista = CType(sender, Digital.Controls.ListViewEx)
         If lista.SelectedItems.Count > 0 Then
-            num = lista.SelectedItems().Item(0).Text
-            elem = lista.SelectedItems().Item(0).SubItems(3).Text
+            num = lista.SelectedItems.Item(0).Text
+            elem = lista.SelectedItems.Item(0).SubItems(3).Text
             Select Case elem
                 Case "utenze"
                     Dim frm As New ConcessionForm

@@ -334,7 +334,7 @@ Public Class RecordBrowserForm
             ' text.
             Row = RubricaCittadini.Select("Targa like '" & Text.Replace("'", ";") & "%'")
             If CheckBox1.Checked AndAlso Row.Length = 1 AndAlso Row(0)("TARGA") <> Text Then
-                My.Computer.Audio.Play(CType(ImageResources.GetImageStream, IO.Stream), AudioPlayMode.Background)
+                My.Computer.Audio.Play(ImageResources.GetImageStream, AudioPlayMode.Background)
                 TextBox1.Text = CStr(Row(0)("TARGA"))
                 TextBox2.Focus()
                 LastAutoComplete = Now.Ticks
@@ -344,7 +344,7 @@ Public Class RecordBrowserForm
             If CheckBox2.Checked AndAlso Row.Length = 0 Then
                 Row = RubricaTrasportatori.Select("Targa like '" & Text.Replace("'", ";") & "%'")
                 If Row.Length = 1 AndAlso Row(0)("TARGA") <> Text Then
-                    My.Computer.Audio.Play(CType(ImageResources.GetImageStream, IO.Stream), AudioPlayMode.Background)
+                    My.Computer.Audio.Play(ImageResources.GetImageStream, AudioPlayMode.Background)
                     TextBox1.Text = CStr(Row(0)("TARGA"))
                     TextBox2.Focus()
                     LastAutoComplete = Now.Ticks
@@ -364,7 +364,7 @@ Public Class RecordBrowserForm
             If CheckBox3.Checked Then
                 Row = RubricaEquipaggi.Select("AUTISTAS Like '" & Text.Replace("'", ";") & "%'")
                 If Row.Length = 1 AndAlso Row(0)("AUTISTAS") <> Text Then
-                    My.Computer.Audio.Play(CType(ImageResources.GetImageStream, IO.Stream), AudioPlayMode.Background)
+                    My.Computer.Audio.Play(ImageResources.GetImageStream, AudioPlayMode.Background)
                     TextBox2.Text = CStr(Row(0)("AUTISTAS"))
                     TextBox3.Focus()
                 End If
@@ -504,10 +504,7 @@ Public Class RecordBrowserForm
             d.CloseDb()
             Cursor = Cursors.Arrow
         End Try
-        Dim s As String = "Vuoi aprire il documento ?"
-        Dim t As Integer = MsgBoxStyle.YesNo Or MsgBoxStyle.Question
-        Dim u As String = "?"
-        If AppHelper.ShowFormattedMessage(s, CType(t, MsgBoxStyle), u, New String() {filename}) = MsgBoxResult.Yes Then
+        If AppHelper.ShowFormattedMessage("Vuoi aprire il documento ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "?", New String() {filename}) = MsgBoxResult.Yes Then
             System.Diagnostics.Process.Start(filename)
         End If
         d = Nothing

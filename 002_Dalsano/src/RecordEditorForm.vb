@@ -16,7 +16,6 @@ Public Class RecordEditorForm
     End Sub
 
 #Region "Translate"
-#If 1 Then
     Private Sub Translate(ByRef C As Control) Handles MyBase.OnTranslate
 
         Select Case C.Text
@@ -26,12 +25,10 @@ Public Class RecordEditorForm
 
     End Sub
 
-#End If
 #End Region
 
 #Region "Default control events"
 
-#If 1 Then
     Private Sub Frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         InitControls()
     End Sub
@@ -41,11 +38,9 @@ Public Class RecordEditorForm
         CodeDb = Nothing
     End Sub
 
-#End If
 #End Region
 
 #Region "Control events"
-#If 1 Then
     Private Sub ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.OnButtonClick
         Select Case CType(sender, Button).Tag
             Case "452"
@@ -79,7 +74,6 @@ Public Class RecordEditorForm
     Private Sub PopupMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportListItem.Click, ExportDetailItem.Click
         ExportData(CInt(CType(sender, ToolStripMenuItem).Tag))
     End Sub
-#End If
 #End Region
 
 #Region "Methods"
@@ -394,7 +388,7 @@ Public Class RecordEditorForm
             For Each Ctrl In MainSplitter.Panel2.Controls
                 If TypeOf Ctrl Is TextBox And Not TypeOf Ctrl Is NumberBox Then
                     If Ctrl.Text <> String.Empty Then
-                        SQLText = CStr(SQLText + (Ctrl.Tag & "='" & Ctrl.Text.Replace(";", ",").Replace("'", "''") & "', "))
+                        SQLText = SQLText + (Ctrl.Tag & "='" & Ctrl.Text.Replace(";", ",").Replace("'", "''") & "', ")
                     End If
                 End If
 
@@ -402,7 +396,7 @@ Public Class RecordEditorForm
                     ID = CType(CType(Ctrl, ComboBoxEx).SelectedItem, ItemObject)
                     If ID IsNot Nothing Then
                         If ID.Data <> String.Empty Then
-                            SQLText = CStr(SQLText + (Ctrl.Tag & "='" & ID.Data.Replace(";", ",").Replace("'", "''") & "', "))
+                            SQLText = SQLText + (Ctrl.Tag & "='" & ID.Data.Replace(";", ",").Replace("'", "''") & "', ")
                         End If
                     End If
                 End If
@@ -410,7 +404,7 @@ Public Class RecordEditorForm
                 If TypeOf Ctrl Is NumberBox And Not TypeOf Ctrl Is TextBox Then
                     If Ctrl.Tag <> "bureau_contact" Then
                         If Ctrl.Text <> String.Empty Then
-                            SQLText = CStr(SQLText + (Ctrl.Tag & "=" & CType(Ctrl, NumberBox).Value & ", "))
+                            SQLText = SQLText + (Ctrl.Tag & "=" & CType(Ctrl, NumberBox).Value & ", ")
                         End If
                     End If
                 End If

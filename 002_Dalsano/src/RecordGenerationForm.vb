@@ -181,7 +181,7 @@ Public Class RecordGenerationForm
     Private Sub NumberBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxEx3.KeyPress
 
         ' Allows only digits and control keys such as Backspace.
-        If (e.KeyChar() < "0" Or e.KeyChar() > "9") And Not Char.IsControl(e.KeyChar) Then
+        If (e.KeyChar < "0" Or e.KeyChar > "9") And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
 

@@ -169,9 +169,7 @@ Public Class RecordSearchForm3
         Oper.FillSchema = False
         Oper.SQL(Sql)
 
-        Dim tmpGrid As DataGridView = Grid
-        AppHelper.LoadGridFromDatabase(tmpGrid, Oper)
-        Grid = tmpGrid
+        AppHelper.LoadGridFromDatabase(Grid, Oper)
 
         GraphicLabel2.Text = Oper.Rows & " rows"
 

@@ -155,7 +155,7 @@ Public NotInheritable Class SearchControl
         Dim i As Integer
         For i = 0 To List.Items.Count - 1
             If List.Items(i).SubItems.Item(12).Text.StartsWith(("GroupMeter")) Then
-                List.Items(i).BackColor = Color.FromArgb(CType(255, Integer), CType(192, Integer), CType(128, Integer))
+                List.Items(i).BackColor = Color.FromArgb(255, 192, 128)
             End If
         Next
 

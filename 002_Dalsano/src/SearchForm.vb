@@ -11,10 +11,8 @@ Public Class SearchForm
     Private codf As String
 
     Private Sub SearchForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Dim Grid As DataGridView = Me.Grid
         ' The order saved here is reapplied after each search by RestoreColumnOrder.
         AppHelper.SaveColumnOrder(Me, Grid)
-        Me.Grid = Grid
         db.CloseDb()
         db = Nothing
     End Sub

@@ -167,7 +167,7 @@ Public Class VideoPlayer
     Public Function GetPositionSeconds() As Integer
         If Not Player Is Nothing Then
             ' CInt rounds half to even, so 12.5 seconds gives 12.
-            Return CInt(Player.CurrentPosition())
+            Return CInt(Player.CurrentPosition)
         Else
             Return -1
         End If
