@@ -137,7 +137,7 @@ Public Class RecordDetailForm2
 
     Private Sub ElementLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ElementLink.LinkClicked
         Dim frms As New DetailForm
-        If Status = 2 Or Status = 1 Then
+        If Status = FormStatus.Edit Or Status = FormStatus.Insert Then
             frms.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
             frms.StartPosition = FormStartPosition.CenterParent
             frms.CurrentCode = ProgressiveNumberBox.Value

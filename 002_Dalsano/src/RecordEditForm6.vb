@@ -63,7 +63,7 @@ Public Class RecordEditForm6
     Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         ' In any other Status the button opens the file folder in Explorer instead of picking a
         ' file.
-        If Status = 1 Or Status = 2 Then
+        If Status = FormStatus.Insert Or Status = FormStatus.Edit Then
             Dim o As New OpenFileDialog
             o.Title = "Seleziona il file"
             o.InitialDirectory = AppHelper.AppPaths.PathFile

@@ -163,7 +163,7 @@ Module ReportExport
             ws.Dispose()
         End Using
 
-        AppHelper.ShowFormattedMessage(e(1013), 64, a(1), f)
+        AppHelper.ShowFormattedMessage(e(1013), MsgBoxStyle.Information, a(1), f)
 
     End Sub
 
@@ -199,7 +199,7 @@ Module ReportExport
             he.Export(Rpt.Document, f)
             he.Dispose()
             Cursor.Current = Cursors.Arrow
-            AppHelper.ShowFormattedMessage(e(1013), 64, e(857), f)
+            AppHelper.ShowFormattedMessage(e(1013), MsgBoxStyle.Information, e(857), f)
 
         End If
     End Sub
@@ -231,7 +231,7 @@ Module ReportExport
             pdfe.Export(Rpt.Document, f)
             pdfe.Dispose()
             Cursor.Current = Cursors.Arrow
-            AppHelper.ShowFormattedMessage(e(1013), 64, e(857), f)
+            AppHelper.ShowFormattedMessage(e(1013), MsgBoxStyle.Information, e(857), f)
 
         End If
     End Sub

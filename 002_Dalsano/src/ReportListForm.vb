@@ -104,7 +104,7 @@ Public Class ReportListForm
 
     Private Sub OpenLoadingFase(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The detail window opens only when Status is 0, the selection state.
-        If Status <> 0 Then
+        If Status <> FormStatus.None Then
             AppHelper.ShowFormattedMessage("Disponibile solo a fase di selezione!", MsgBoxStyle.Information, "Lavorazioni ...", New String() {})
         Else
             If RecordSet.Rows = 0 Then

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class SearchFilterPanel
         Dim oRs2 As DBase = CType(Me.ParentForm, FrmBase).ResultSet
         Dim state2 As Byte = CType(Me.ParentForm, FrmBase).GetStatus
         ' In states 1 and 2 the link never opens the related window.
-        If state2 = 1 Or state2 = 2 Then
+        If state2 = FormStatus.Insert Or state2 = FormStatus.Edit Then
             AppHelper.ShowFormattedMessage("Associazione non disponibile in questa modalità", MsgBoxStyle.Information, "Dalsano", New String() {})
         Else
             ' With no current record there is no code to pass, so the click does nothing.
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class SearchFilterPanel
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim oRs2 As DBase = CType(Me.ParentForm, FrmBase).ResultSet
         Dim state2 As Byte = CType(Me.ParentForm, FrmBase).GetStatus
-        If state2 = 1 Or state2 = 2 Then
+        If state2 = FormStatus.Insert Or state2 = FormStatus.Edit Then
             AppHelper.ShowFormattedMessage("Associazione non disponibile in questa modalità", MsgBoxStyle.Information, "Dalsano", New String() {})
         Else
             If oRs2.Rows > 0 Then
