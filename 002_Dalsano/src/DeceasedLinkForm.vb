@@ -56,7 +56,7 @@ Public Class DeceasedLinkForm
 
     Private Sub AddButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddButton.Click
         'Verfica che sia stata scelto un cimitero su cui aggiungere la scheda
-        If Place.fcl() = -1 Then
+        If Place.SelectedRowId() = -1 Then
             AppHelper.ShowFormattedMessage("Please select a record", MsgBoxStyle.Exclamation, "Notice", New String() {})
             Exit Sub
         End If
@@ -64,7 +64,7 @@ Public Class DeceasedLinkForm
         'Costruisco la query per inserire un nuovo record nella tabella dei legami
         Dim SqlCommand As String = "insert into TB_INTER_DFT_DFT values " + _
                     "(" + CStr(IdRecord) + "," + _
-                    CStr(Place.fcl()) + ")"
+                    CStr(Place.SelectedRowId()) + ")"
 
         Digital.Utils.Utils.ExecuteQuery(SqlCommand)
 
@@ -133,7 +133,7 @@ Public Class DeceasedLinkForm
                                             "(SELECT ID_DFT_2 as ID_PTY FROM VIEW_LEGAMI_LIN_PTY " + _
                                             "WHERE ID_DFT_1 = " + IdRecord.ToString + " and ID_COM = " + CStr(IdComune) + ")"
 
-        Place.ny(Sql_Command)
+        Place.FillList(Sql_Command)
 
         Sql_Command = "" + CStr(IdComune) + "" + IdRecord.ToString + "" + CStr(IdCimitero) + ""
 

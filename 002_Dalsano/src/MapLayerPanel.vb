@@ -255,12 +255,12 @@ Public NotInheritable Class MapLayerPanel
             Dim SmallPoint As New Point(CInt(aMouseFirstPos.X), CInt(aMouseFirstPos.Y))
             ' Reversible frames use screen coordinates, so the start point is converted from map
             ' control coordinates.
-            Dim RetailxV As New Rectangle(Map.PointToScreen(SmallPoint).X, Map.PointToScreen(SmallPoint).Y, NewRec.Width, NewRec.Height)
+            Dim ScreenRect As New Rectangle(Map.PointToScreen(SmallPoint).X, Map.PointToScreen(SmallPoint).Y, NewRec.Width, NewRec.Height)
 
-            aMouseSize = RetailxV
+            aMouseSize = ScreenRect
 
             ' Disegna nuovo rettangolo
-            ControlPaint.DrawReversibleFrame(RetailxV, Color.Azure, FrameStyle.Dashed)
+            ControlPaint.DrawReversibleFrame(ScreenRect, Color.Azure, FrameStyle.Dashed)
         End If
 
         ' Disegna frame durante il movimento
@@ -275,12 +275,12 @@ Public NotInheritable Class MapLayerPanel
                 ControlPaint.DrawReversibleFrame(aMouseSize, Color.Azure, FrameStyle.Dashed)
             End If
             Dim SmallPoint As New Point(CInt(aMouseFirstPos.X), CInt(aMouseFirstPos.Y))
-            Dim RetailxV As New Rectangle(Map.PointToScreen(SmallPoint).X, Map.PointToScreen(SmallPoint).Y, NewRec.Width, NewRec.Height)
+            Dim ScreenRect As New Rectangle(Map.PointToScreen(SmallPoint).X, Map.PointToScreen(SmallPoint).Y, NewRec.Width, NewRec.Height)
 
-            aMouseSize = RetailxV
+            aMouseSize = ScreenRect
 
             ' Disegna nuovo rettangolo
-            ControlPaint.DrawReversibleFrame(RetailxV, Color.Azure, FrameStyle.Dashed)
+            ControlPaint.DrawReversibleFrame(ScreenRect, Color.Azure, FrameStyle.Dashed)
         End If
 
         ' Visualizza posizione
@@ -624,7 +624,7 @@ Public NotInheritable Class MapLayerPanel
     ''' <summary>
     ''' Picks the row whose polygon centroid is closest, in image pixels, to the clicked point.
     ''' </summary>
-    Private Function ShearestFeature(ByVal PointX As PointF, ByRef vertices As FeatureDataTable) As FeatureDataRow
+    Private Function NearestFeature(ByVal PointX As PointF, ByRef vertices As FeatureDataTable) As FeatureDataRow
         ' Trova l'oggetto più vicino al punto cliccato
         Dim dis() As Double
         Dim vrTemp As Double
@@ -671,7 +671,7 @@ Public NotInheritable Class MapLayerPanel
             End If
         Next
 
-        ShearestFeature = d(rTemp)
+        NearestFeature = d(rTemp)
 
     End Function
 
@@ -998,7 +998,7 @@ Public NotInheritable Class MapLayerPanel
                 Case 1
                     drFeature = dtFeatures(0)
                 Case Else
-                    drFeature = ShearestFeature(ptClick, dtFeatures)
+                    drFeature = NearestFeature(ptClick, dtFeatures)
             End Select
 
             IdFeature = CInt(drFeature(StringTable.Resolve(-1070170979)))

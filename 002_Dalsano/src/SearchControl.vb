@@ -346,14 +346,14 @@ Public NotInheritable Class SearchControl
     ''' <summary>
     ''' Id in the first column of the selected row, -1 when none is selected.
     ''' </summary>
-    Public Function fcl() As Integer
+    Public Function SelectedRowId() As Integer
         Return CountSelected()
     End Function
 
     ''' <summary>
     ''' Fills the list with the rows of a whole query given by the caller.
     ''' </summary>
-    Public Sub ny(ByVal Sql As String)
+    Public Sub FillList(ByVal Sql As String)
         Dim d As New Digital.Database.DBase
         d.Start(Digital.ApplicationData.DbEnv)
         d.SQL(Sql)

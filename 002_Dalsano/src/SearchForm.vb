@@ -22,7 +22,7 @@ Public Class SearchForm
     End Sub
 
     Private Sub SearchForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Grid_Click()
+        InitForm()
     End Sub
 
     Private Sub FindButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindButton.Click
@@ -109,7 +109,7 @@ Public Class SearchForm
                     End If
                 End If
             End If
-            ' Grid_Click empties the NumberBox text, so the number filter is only added once the
+            ' InitForm empties the NumberBox text, so the number filter is only added once the
             ' user types a value.
             If TypeOf cntr Is Digital.Controls.NumberBox And cntr.Text <> String.Empty Then
                 sql &= " " & cntr.Tag & "='" & Replace(CStr(CType(cntr, Digital.Controls.NumberBox).Value), "'", "''") & "' AND "
@@ -142,7 +142,7 @@ Public Class SearchForm
         Cursor.Current = Cursors.Arrow
     End Sub
 
-    Private Sub Grid_Click()
+    Private Sub InitForm()
         ' This connection is used by every later query and is closed only in FormClosed.
         db.Start(ApplicationData.DbEnv)
 
