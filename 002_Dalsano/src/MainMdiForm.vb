@@ -105,7 +105,7 @@ Public Class MainMdiForm
 
     End Sub
 
-    Private Sub MDITab_SelectedIndexChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MDITab.SelectedIndexChanged
+    Private Sub MDITab_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MDITab.SelectedIndexChanged
         Dim i As Integer
 
         ' Gestione del Focus di selezione in seguito alla

@@ -65,13 +65,13 @@ Public Class MapImportForm
     ''' Maximum of 0 means no progress has been reported yet, so the first event sets the bar's
     ''' range and shows it.
     ''' </summary>
-    Private Sub WriteMsg(ByVal imgIndex As Integer, ByVal strMessage As Integer) Handles MapImporter.SetMaxIstruzioni
+    Private Sub ShowProgress(ByVal current As Integer, ByVal total As Integer) Handles MapImporter.SetMaxIstruzioni
         If Bar.Maximum = 0 Then
-            Bar.Maximum = strMessage
+            Bar.Maximum = total
             Bar.Visible = True
         End If
-        Bar.Value = imgIndex
-        MsgLabel.Text = imgIndex.ToString & "/" & strMessage.ToString
+        Bar.Value = current
+        MsgLabel.Text = current.ToString & "/" & total.ToString
         Application.DoEvents()
     End Sub
 

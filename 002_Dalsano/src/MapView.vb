@@ -94,7 +94,7 @@ Public NotInheritable Class MapView
 #Region "Map Navigation"
 
     ''' <summary>
-    ''' Arms the drag that Map_MapMoveBegin shows with the Pan tool and Map_MapMove applies.
+    ''' Arms the drag that Map_MouseMove shows with the Pan tool and Map_MouseUp applies.
     ''' </summary>
     Private Sub Map_MouseDown(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs)
 
@@ -109,7 +109,7 @@ Public NotInheritable Class MapView
 
     End Sub
 
-    Private Sub Map_MapMove(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Map.MouseUp
+    Private Sub Map_MouseUp(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Map.MouseUp
 
         If Not defEvents Then Exit Sub
 
@@ -136,7 +136,7 @@ Public NotInheritable Class MapView
 
     End Sub
 
-    Private Sub Map_MapMoveBegin(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Map.MouseMove
+    Private Sub Map_MouseMove(ByVal point As SharpMap.Geometries.Point, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Map.MouseMove
 
         If Not defEvents Then Exit Sub
 

@@ -36,7 +36,7 @@ Public Class MoneyBatchForm
   End Sub
 
 
-  Private Sub FrmTranslate(ByRef Sender As ColumnHeader) Handles MoneyListView.OnColumnAdding
+  Private Sub MoneyListView_OnColumnAdding(ByRef Sender As ColumnHeader) Handles MoneyListView.OnColumnAdding
     AppHelper.ApplyHeaderSettings(Sender)
   End Sub
 

@@ -22,15 +22,15 @@ Public Class MovePointForm
 
 #Region " Event Handler "
 
-    Private Sub _OnTranslate(ByRef s As String) Handles Me.OnQuery
+    Private Sub _OnQuery(ByRef s As String) Handles Me.OnQuery
         s = s.Replace("pkId", "ID")
     End Sub
 
-    Private Sub _OnSetControls(ByRef c As Control) Handles Me.OnTranslate
+    Private Sub _OnTranslate(ByRef c As Control) Handles Me.OnTranslate
         c.Text = AppHelper.Translate(c.Text)
     End Sub
 
-    Private Sub _OnQuery(ByVal IsNew As Boolean) Handles Me.OnInsertModifyData
+    Private Sub _OnInsertModifyData(ByVal IsNew As Boolean) Handles Me.OnInsertModifyData
         If IsNew Then
             IdBox.Value = AppHelper.GetNextSequence(TableName)
         End If

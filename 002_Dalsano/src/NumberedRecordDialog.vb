@@ -18,7 +18,7 @@ Public Class NumberedRecordDialog
         NumberBox1.Value = CStr(-1)
         NumberBox1.ReadOnly = True
     End Sub
-    Private Sub InsertModifyData(ByRef ctrl As Control) Handles MyBase.OnTranslate
+    Private Sub Translate(ByRef ctrl As Control) Handles MyBase.OnTranslate
         ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
 End Class

@@ -29,7 +29,7 @@ Public Class NumberingDetailForm
     End Sub
 
 
-    Private Sub InsertModifyData(ByRef c As Control) Handles MyBase.OnTranslate
+    Private Sub Translate(ByRef c As Control) Handles MyBase.OnTranslate
         c.Text = AppHelper.Translate(c.Text)
     End Sub
 

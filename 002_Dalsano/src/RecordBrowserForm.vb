@@ -435,10 +435,10 @@ Public Class RecordBrowserForm
     End Sub
 
     ''' <summary>
-    ''' This is the player position callback. The one-argument UpdateStatus overloads reload
+    ''' This is the player position callback. The UpdateStatus overloads reload
     ''' records instead.
     ''' </summary>
-    Private Sub UpdateStatus(ByVal e As Integer, ByVal Status As String) Handles Player.PositionChanged
+    Private Sub Player_PositionChanged(ByVal e As Integer, ByVal Status As String) Handles Player.PositionChanged
         CurrentLabel.Text = Status
     End Sub
 

@@ -9,7 +9,7 @@ Public Class RecordEditForm10
         obj.Text = AppHelper.Translate(obj.Text)
     End Sub
 
-    Private Sub Translate(ByVal addInsertCode As Boolean) Handles Me.OnInsertModifyData
+    Private Sub Form_InsertModifyData(ByVal addInsertCode As Boolean) Handles Me.OnInsertModifyData
         If addInsertCode Then QuantityBox.Value = CStr(AppHelper.GetNextSequence(TableName))
         Dim item As String
         Dim uso As String = "TBF" & AppHelper.Settings.cp & " AND HLP = "

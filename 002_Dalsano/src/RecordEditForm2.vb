@@ -24,7 +24,7 @@ Partial Public Class RecordEditForm2
         TextLabel.Text = AppHelper.Translate(TextLabel.Text)
     End Sub
 
-    Private Sub Form_UpdateData() Handles Me.OnDeleteData
+    Private Sub Form_DeleteData() Handles Me.OnDeleteData
         UpdateCaller()
     End Sub
 
@@ -42,7 +42,7 @@ Partial Public Class RecordEditForm2
         Me.NumberBox1.ReadOnly = True
     End Sub
 
-    Private Sub Form_DeleteData(ByVal Deleted As Boolean) Handles Me.OnUpdateData
+    Private Sub Form_UpdateData(ByVal Saved As Boolean) Handles Me.OnUpdateData
         UpdateCaller()
     End Sub
 

@@ -16,7 +16,7 @@ Public Class RecordEditForm6
         Ctrl.Text = AppHelper.Translate(Ctrl.Text)
     End Sub
 
-    Private Sub Translate(ByVal Save As Boolean) Handles MyBase.OnInsertModifyData
+    Private Sub Form_InsertModifyData(ByVal Save As Boolean) Handles MyBase.OnInsertModifyData
         If Save Then
             ' The number is drawn from the sequence only when Save is true, so it replaces the -1
             ' set for a new record.

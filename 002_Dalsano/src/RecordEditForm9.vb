@@ -20,7 +20,7 @@ Public Class RecordEditForm9
         GetNumberBox.ReadOnly = True
     End Sub
 
-    Private Sub InitComponent(ByRef ctrl As Control) Handles MyBase.OnTranslate
+    Private Sub Translate(ByRef ctrl As Control) Handles MyBase.OnTranslate
         ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
 End Class

@@ -9,7 +9,7 @@ Public Class RecordEntryForm3
 
     End Sub
 
-    Private Sub CustomInit(ByRef sender As System.Windows.Forms.Control) Handles Me.OnTranslate
+    Private Sub Translate(ByRef sender As System.Windows.Forms.Control) Handles Me.OnTranslate
 
         sender.Text = AppHelper.Translate(sender.Text)
 

@@ -46,7 +46,7 @@ Public Class RecordLinkForm
       RicaricaButton_Click()
    End Sub
 
-   Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+   Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
       Me.Close()
    End Sub
 

@@ -29,7 +29,7 @@ Public Class RecordSearchForm
 #Region " Actions "
 
 
-  Private Sub Open(ByVal E As Object, ByVal Q As EventArgs) Handles FindButton.Click
+  Private Sub FindButton_Click(ByVal E As Object, ByVal Q As EventArgs) Handles FindButton.Click
     Search()
   End Sub
 
@@ -67,7 +67,7 @@ Public Class RecordSearchForm
 
   End Sub
 
-  Private Sub Row(ByVal E As Object, ByVal Q As EventArgs) Handles OpenButton.Click
+  Private Sub OpenButton_Click(ByVal E As Object, ByVal Q As EventArgs) Handles OpenButton.Click
     If Grid.SelectedRows.Count = 1 Then
       Dim Value As String
       Dim Form = New ConfigurationForm

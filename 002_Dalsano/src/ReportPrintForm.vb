@@ -61,7 +61,7 @@ Public Class ReportPrintForm
     Me.Close()
   End Sub
 
-  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
+  Private Sub PrintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
     PrintReport()
   End Sub
 
@@ -70,7 +70,7 @@ Public Class ReportPrintForm
     saved = True
   End Sub
 
-  Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HtmlButton.Click
+  Private Sub HtmlButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HtmlButton.Click
     ReportExport.ExportHtml(rep)
     saved = True
   End Sub

@@ -31,7 +31,7 @@ Public Class SearchForm2
         InitForm()
     End Sub
 
-    Private Sub FrmGood_OnbtnVwRecs(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenButton.Click
+    Private Sub OpenButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenButton.Click
         If Grid.SelectedRows.Count = 1 Then
             Dim Code As String = CStr(Grid.SelectedRows(0).Cells("").Value)
             Dim CustomerFrm As CustomerForm

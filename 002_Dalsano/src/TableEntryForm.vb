@@ -31,7 +31,7 @@ Public Class TableEntryForm
         End If
     End Sub
 
-    Private Sub CheckExString(ByRef Control As System.Windows.Forms.Control) Handles MyBase.OnTranslate
+    Private Sub Translate(ByRef Control As System.Windows.Forms.Control) Handles MyBase.OnTranslate
         Control.Text = AppHelper.Translate(Control.Text)
     End Sub
 

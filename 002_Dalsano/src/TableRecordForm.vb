@@ -25,7 +25,7 @@ Public Class TableRecordForm
         Me.KeyNumberBox.ReadOnly = True
     End Sub
     '#######################################
-    Private Sub SetDesignGraphic(ByRef ctrl As Control) Handles MyBase.OnTranslate
+    Private Sub Translate(ByRef ctrl As Control) Handles MyBase.OnTranslate
         ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
     '#######################################
