@@ -13,7 +13,7 @@ Public Class CodeSelectionDialog
             sql = "SELECT '" & _defaultvalues.Replace("'", "''") & "' AS Data, '' AS Display "
         End If
         ComboBox2.LoadData(sql)
-        DirectCast(ComboBox2, System.Windows.Forms.ComboBox).Items.RemoveAt(0)
+        ComboBox2.Items.RemoveAt(0)
         ' This throws ArgumentOutOfRangeException if no item is left after the first one is
         ' removed.
         ComboBox2.SelectedIndex = 0

@@ -166,7 +166,7 @@ Partial Public Class ConcessionListForm
                 ' Only a positive IdRecord from the picker counts as a choice; 0 or less writes
                 ' nothing.
                 If d.IdRecord > 0 Then
-                    q = StringTable.Resolve(-1070180889) & rs.GetValue("IdRecord") & StringTable.Resolve(-1070183041) & d.IdRecord.ToString.ToString & StringTable.Resolve(-1070174640)
+                    q = StringTable.Resolve(-1070180889) & rs.GetValue("IdRecord") & StringTable.Resolve(-1070183041) & d.IdRecord.ToString & StringTable.Resolve(-1070174640)
                     Utils.ExecuteQuery(q)
                     RefreshData()
                 End If

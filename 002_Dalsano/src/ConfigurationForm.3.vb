@@ -6,25 +6,25 @@ Partial Public Class ConfigurationForm
 
     Private Sub ValidateCodeInput(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumberBox02.LostFocus
         If (Status = 1 Or Status = 3) Then
-            If NumberBox02().Text <> String.Empty Then
-                If Digital.Utils.Utils.GetItem(StringTable.Resolve(-1070093294) & NumberBox02().Value) = String.Empty Then
+            If NumberBox02.Text <> String.Empty Then
+                If Digital.Utils.Utils.GetItem(StringTable.Resolve(-1070093294) & NumberBox02.Value) = String.Empty Then
                     AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070093221), MsgBoxStyle.Exclamation, Me.Text, New String() {})
-                    NumberBox02().Text = String.Empty
+                    NumberBox02.Text = String.Empty
                 End If
             End If
         End If
     End Sub
     Private Sub SelectComboItemByData(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxEx9.SelectedIndexChanged
-        Dim item As Digital.Controls.ItemObject = CType(ComboBoxEx9().SelectedItem, Digital.Controls.ItemObject)
+        Dim item As Digital.Controls.ItemObject = CType(ComboBoxEx9.SelectedItem, Digital.Controls.ItemObject)
         If Not item Is Nothing Then
             If item.Data <> String.Empty Then
                 Dim st As String
                 st = StringTable.Resolve(-1070115682) & item.Data
                 Dim sSeldo As String = Digital.Utils.Utils.GetItem(st)
                 Dim i As Integer
-                For i = 0 To ComboBox01().Items.Count - 1
-                    If CType(ComboBox01().Items.Item(i), Digital.Controls.ItemObject).Data = sSeldo Then
-                        ComboBox01().SelectedIndex = i
+                For i = 0 To ComboBox01.Items.Count - 1
+                    If CType(ComboBox01.Items.Item(i), Digital.Controls.ItemObject).Data = sSeldo Then
+                        ComboBox01.SelectedIndex = i
                         Exit For
                     End If
                 Next
@@ -61,18 +61,18 @@ Partial Public Class ConfigurationForm
 
         Dim f As New DateCode
         Dim st As String
-        If DropDown23().SelectedItem Is Nothing Or TextBox01().Text = String.Empty Or TextBox02().Text = String.Empty Or DateBox01().DateValue = String.Empty Then
+        If DropDown23.SelectedItem Is Nothing Or TextBox01.Text = String.Empty Or TextBox02.Text = String.Empty Or DateBox01.DateValue = String.Empty Then
             AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070115677), MsgBoxStyle.Exclamation, StringTable.Resolve(-1070178145), New String() {})
             Exit Sub
         End If
-        Dim item As Digital.Controls.ItemObject = CType(DropDown23().SelectedItem, Digital.Controls.ItemObject)
+        Dim item As Digital.Controls.ItemObject = CType(DropDown23.SelectedItem, Digital.Controls.ItemObject)
         Dim sReserva As String = item.Data
         Dim sTableId As String = StringTable.Resolve(-1070115607) & sReserva
         sReserva = Digital.Utils.Utils.GetItem(sTableId)
-        st = f.SearchCode(TextBox01().Text, TextBox02().Text, CDate(DateBox01().DateValue) _
-                        , CType(ComboBox01().SelectedItem, Digital.Controls.ItemObject).Data, sReserva)
+        st = f.SearchCode(TextBox01.Text, TextBox02.Text, CDate(DateBox01.DateValue) _
+                        , CType(ComboBox01.SelectedItem, Digital.Controls.ItemObject).Data, sReserva)
         If st <> String.Empty Then
-            TextBox06().Text = st
+            TextBox06.Text = st
         End If
     End Sub
     ''' -----------------------------------------------------
@@ -83,7 +83,7 @@ Partial Public Class ConfigurationForm
     Private Sub ImportRecord()
         Dim DDF As New DlgImport
         ' Init and open
-        DDF.ConnectionType = CStr(ImportButton().Tag)
+        DDF.ConnectionType = CStr(ImportButton.Tag)
         If DDF.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim n As Integer
             ' Get selected rows
@@ -345,12 +345,12 @@ Partial Public Class ConfigurationForm
             If Not e Is Nothing Then
                 If e.Button = Windows.Forms.MouseButtons.Right And rs.Rows > 0 Then
                     pt = New Drawing.Point(MousePosition.X + 130, MousePosition.Y + 150)
-                    ContextMenu57().Show(pt)
+                    ContextMenu57.Show(pt)
                 End If
             Else
                 If rs.Rows > 0 Then
                     pt = New Drawing.Point(0, 0)
-                    ContextMenu57().Show(Button56(), pt, ToolStripDropDownDirection.AboveRight)
+                    ContextMenu57.Show(Button56, pt, ToolStripDropDownDirection.AboveRight)
                 End If
             End If
         End If

@@ -30,9 +30,9 @@ Friend Module DatabaseMaintenance
     ''' date's year. Quotes in Table_name are doubled.
     ''' </summary>
     Public Sub BuildNumberCode(ByRef numeric As Digital.Controls.NumberBox, Day As Digital.Controls.DateBox, Table_name As String)
-        If CType(numeric, TextBox).Text = "0" And Day.DateValue <> String.Empty Then
-            Dim SQL As String = "select count(*) from " & CType(numeric, Control).Tag & " where item='" & Replace(Table_name, "'", "''") & "' and " & CType(Day, Control).Tag & "=" & Year(CType(Day, DateTimePicker).Value)
-            CType(numeric, TextBox).Text = Digital.Utils.Utils.GetItem(SQL)
+        If numeric.Text = "0" And Day.DateValue <> String.Empty Then
+            Dim SQL As String = "select count(*) from " & numeric.Tag & " where item='" & Replace(Table_name, "'", "''") & "' and " & Day.Tag & "=" & Year(Day.Value)
+            numeric.Text = Digital.Utils.Utils.GetItem(SQL)
 
         End If
     End Sub
@@ -45,9 +45,9 @@ Friend Module DatabaseMaintenance
                 ' PostgreSQL matches with LIKE on a table-qualified column, while SQLite uses
                 ' equality. Any other server type runs "select 'x'", which puts "x" in the field.
                 Case Dalsano.ServerTypeEnum.PostgreSQL_8, Dalsano.ServerTypeEnum.PostgreSQL_9
-                    SQL = "select count(*) from " & CType(numeric, Control).Tag & " where " & CType(Day, Control).Tag & " is not null and " & CType(numeric, Control).Tag & "." & CType(numeric, Control).Tag & " like '" & Replace(Table_name, "'", "''") & "' and year=" & Year(CType(Day, DateTimePicker).Value)
+                    SQL = "select count(*) from " & numeric.Tag & " where " & Day.Tag & " is not null and " & numeric.Tag & "." & numeric.Tag & " like '" & Replace(Table_name, "'", "''") & "' and year=" & Year(Day.Value)
                 Case Dalsano.ServerTypeEnum.SQLite
-                    SQL = "select count(*) from " & CType(numeric, Control).Tag & " where " & CType(Day, Control).Tag & " is not null and " & CType(numeric, Control).Tag & "='" & Replace(Table_name, "'", "''") & "' and year=" & Year(CType(Day, DateTimePicker).Value)
+                    SQL = "select count(*) from " & numeric.Tag & " where " & Day.Tag & " is not null and " & numeric.Tag & "='" & Replace(Table_name, "'", "''") & "' and year=" & Year(Day.Value)
                 Case Else
                     SQL = "select 'x'"
             End Select

@@ -55,8 +55,7 @@ Public NotInheritable Class DateTextBox
         If (Text <> String.Empty) Then
             GetDate = CDate(MyBase.Text).ToString(StringTable.Resolve(-1070176815))
         Else
-            Dim result As String = String.Empty
-            GetDate = result
+            GetDate = String.Empty
             Exit Function
         End If
     End Function

@@ -143,7 +143,7 @@ Public Class DeceasedLinkForm
         'Colorazione della riga del record selezionato (nel caso fosse presenta) in Grigio
         Dim i As Integer
         For i = 0 To ListView2.Items.Count - 1
-            If CStr(ListView2.Items(i).Text) = IdRecord.ToString Then
+            If ListView2.Items(i).Text = IdRecord.ToString Then
                 ListView2.Items(i).BackColor = Color.LightGray
             End If
         Next

@@ -45,15 +45,15 @@ Partial Public Class DocumentDetailForm
             If frm.Name = Me.FrmCaller Then
                 Select Case Me.FrmCaller
                     Case "FT_CNTDOCVENDITE"
-                        DirectCast(CObj(frm), CustomerForm).RefreshData()
+                        DirectCast(frm, CustomerForm).RefreshData()
                     Case "FT_CNTDOCACQUISTI"
-                        DirectCast(CObj(frm), DocumentForm).RefreshData()
+                        DirectCast(frm, DocumentForm).RefreshData()
                     Case "FT_CNTDOCRICEVUTI"
-                        DirectCast(CObj(frm), DocumentSearchForm).RefreshData()
+                        DirectCast(frm, DocumentSearchForm).RefreshData()
                     Case "FT_CNTORDCLIENTI"
-                        DirectCast(CObj(frm), CodeSearchForm).RefreshData()
+                        DirectCast(frm, CodeSearchForm).RefreshData()
                     Case "FT_CNTORDFORNITORI"
-                        DirectCast(CObj(frm), ReportListForm).RefreshData()
+                        DirectCast(frm, ReportListForm).RefreshData()
                 End Select
             End If
         Next
@@ -179,23 +179,23 @@ Partial Public Class DocumentDetailForm
             Case "C"
                 Dim frm As New CustomerForm
                 frm.CurrentCode = Me.NumberBox4.Value
-                AppHelper.OpenChildForm(DirectCast(CObj(Me.MdiParent), MainMdiForm), frm, False)
+                AppHelper.OpenChildForm(DirectCast(Me.MdiParent, MainMdiForm), frm, False)
             Case "V"
                 Dim frm As New DocumentForm
                 frm.CurrentCode = Me.NumberBox4.Value
-                AppHelper.OpenChildForm(DirectCast(CObj(Me.MdiParent), MainMdiForm), frm, False)
+                AppHelper.OpenChildForm(DirectCast(Me.MdiParent, MainMdiForm), frm, False)
             Case "B"
                 Dim frm As New DocumentSearchForm
                 frm.CurrentCode = Me.NumberBox4.Value
-                AppHelper.OpenChildForm(DirectCast(CObj(Me.MdiParent), MainMdiForm), frm, False)
+                AppHelper.OpenChildForm(DirectCast(Me.MdiParent, MainMdiForm), frm, False)
             Case "F"
                 Dim frm As New CodeSearchForm
                 frm.CurrentCode = Me.NumberBox4.Value
-                AppHelper.OpenChildForm(DirectCast(CObj(Me.MdiParent), MainMdiForm), frm, False)
+                AppHelper.OpenChildForm(DirectCast(Me.MdiParent, MainMdiForm), frm, False)
             Case "H"
                 Dim frm As New ReportListForm
                 frm.CurrentCode = Me.NumberBox4.Value
-                AppHelper.OpenChildForm(DirectCast(CObj(Me.MdiParent), MainMdiForm), frm, False)
+                AppHelper.OpenChildForm(DirectCast(Me.MdiParent, MainMdiForm), frm, False)
         End Select
     End Sub
     Private Sub OnClickDocumenti(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click

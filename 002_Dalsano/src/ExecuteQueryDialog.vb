@@ -4,7 +4,7 @@ Public Class ExecuteQueryDialog
     Private Sub ExecuteQueryDialog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim sql As String = "SELECT '' AS Data, '' AS Display "
         ComboBox2.LoadData(sql)
-        DirectCast(ComboBox2, System.Windows.Forms.ComboBox).Items.RemoveAt(0)
+        ComboBox2.Items.RemoveAt(0)
         ComboBox2.SelectedIndex = 0
         AppHelper.TranslateForm(Me)
     End Sub

@@ -69,7 +69,7 @@ Public Class ItemReportForm
 
         ' A chosen warehouse reloads the other three lists for that warehouse; an empty one clears
         ' them so no old filter value stays selected.
-        If CType(strMag, String) <> String.Empty Then
+        If strMag <> String.Empty Then
             ComboBox2.LoadData(StringTable.Resolve(-1070087841) & _codEnv & StringTable.Resolve(-1070109749) & strMag & StringTable.Resolve(-1070133258))
             ComboBox3.LoadData(StringTable.Resolve(-1070075640) & _codEnv & StringTable.Resolve(-1070109749) & strMag & StringTable.Resolve(-1070133258))
             ComboBox4.LoadData(StringTable.Resolve(-1070087728) & _codEnv & StringTable.Resolve(-1070109749) & strMag & StringTable.Resolve(-1070133258))
