@@ -8,12 +8,6 @@ Imports Digital.Utils.Utils
 Partial Public Class ConcessionListForm
    Inherits FrmBase
 
-   Private ReadOnly Property trw1() As Digital.CompoundControls.ExplorerView
-      Get
-         Return Explorer
-      End Get
-   End Property
-
    Private ReadOnly Property cbxPeriodicitaApprovazione() As ComboBoxEx
       Get
          Return FourthComboBox
@@ -38,7 +32,7 @@ Partial Public Class ConcessionListForm
       SecondListView.Items.Clear()
       FirstListView.Items.Clear()
 
-      trw1.Clear()
+      Explorer.Clear()
 
       '
       ' dati anagrafici ------------------------------------------------------------
@@ -100,7 +94,7 @@ Partial Public Class ConcessionListForm
       FirstListView.Items.Clear()
       SecondListView.Items.Clear()
 
-      trw1.Clear()
+      Explorer.Clear()
 
       ' pulizia dati anagrafici
       SecondDateBox.DateValue = Today.ToShortDateString
@@ -144,7 +138,7 @@ Partial Public Class ConcessionListForm
       ' elimina il primo item della lista
       SeventhComboBox.Items.RemoveAt(0)
 
-      trw1.ListControl.GridLines = True
+      Explorer.ListControl.GridLines = True
 
       ' Read-only access disables these two menu items.
       If AccessType = FormManager.FormAccess.ReadOnly Then
@@ -153,7 +147,7 @@ Partial Public Class ConcessionListForm
          SeventhMenuItem.Enabled = False
       End If
 
-      trw1.RootNodeDescription = AppHelper.Translate(trw1.RootNodeDescription)
+      Explorer.RootNodeDescription = AppHelper.Translate(Explorer.RootNodeDescription)
 
    End Sub
 
@@ -163,7 +157,7 @@ Partial Public Class ConcessionListForm
 
 #Region "      Controls Events      "
 
-   Private Sub trw1_OnMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Explorer.OnNodeMouseClick
+   Private Sub Explorer_OnNodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Explorer.OnNodeMouseClick
       '
       ' mostra il menu contestuale
       ShowContextMenu(e)
@@ -204,7 +198,7 @@ Partial Public Class ConcessionListForm
          '
          ' carica nella listview il DataTable già caricato con i valori
          '
-         trw1.ListControl.DataSource(db.GetDataTable)
+         Explorer.ListControl.DataSource(db.GetDataTable)
          ' Recorded only after the list is filled, so OpenSelectedTreeItem opens the form that
          ' matches the rows actually shown.
          _currentIndex = level
@@ -246,12 +240,12 @@ Partial Public Class ConcessionListForm
       '
       ' se non esiste un items selezionato non fa nulla
       '
-      If trw1.ListControl.SelectedItems.Count <> 1 Then Return
+      If Explorer.ListControl.SelectedItems.Count <> 1 Then Return
 
       '
       ' recupera il valore da aprire
       '
-      keyID = trw1.ListControl.SelectedItems(0).Text
+      keyID = Explorer.ListControl.SelectedItems(0).Text
 
       ' Relies on LoadNodeRelations having run; before any load the field is 0 and falls to Case
       ' Else.
@@ -685,10 +679,10 @@ Partial Public Class ConcessionListForm
       ds.Relations.Add(relation)
 
       ' The tree's value member is the same column that links the two tables in the relation.
-      trw1.ValueMember = StringTable.Resolve(-1070124556)
-      trw1.DisplayMember = StringTable.Resolve(-1070154925)
+      Explorer.ValueMember = StringTable.Resolve(-1070124556)
+      Explorer.DisplayMember = StringTable.Resolve(-1070154925)
 
-      trw1.TreeViewDataSource = ds
+      Explorer.TreeViewDataSource = ds
       '
       db.CloseDb()
 

@@ -8,24 +8,6 @@ Partial Public Class ConfigurationForm
     Private WithEvents Label26 As Label
     Private WithEvents Label29 As Label
 
-    Private ReadOnly Property GetButton41() As Button
-        Get
-            Return Button41
-        End Get
-    End Property
-
-    Private ReadOnly Property GetPictureBox42() As PictureBox
-        Get
-            Return PictureBox42
-        End Get
-    End Property
-
-    Private ReadOnly Property GetText39() As Digital.Controls.TextBoxEx
-        Get
-            Return Text39
-        End Get
-    End Property
-
 #Region "FORM EVENTS"
 
     Private Sub TranslateControlText(ByRef e As System.Windows.Forms.Control) Handles Me.OnTranslate
@@ -176,14 +158,14 @@ Partial Public Class ConfigurationForm
             ListView38.DataSource(RsList.GetDataTable())
 
             If rs.GetValue(StringTable.Resolve(-1070119697)) <> String.Empty Then
-                GetPictureBox42.ImageLocation = AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
-                GetPictureBox42.Visible = True
+                PictureBox42.ImageLocation = AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
+                PictureBox42.Visible = True
             Else
-                GetPictureBox42.ImageLocation = String.Empty
-                GetPictureBox42.Visible = False
+                PictureBox42.ImageLocation = String.Empty
+                PictureBox42.Visible = False
             End If
 
-            GetButton41.Tag = GetPictureBox42.ImageLocation
+            Button41.Tag = PictureBox42.ImageLocation
 
         Else
             Button56.Enabled = False
@@ -207,7 +189,7 @@ Partial Public Class ConfigurationForm
         ComboBox03.SelectedIndex = 1
 
         Button56.Enabled = False
-        GetText39.ReadOnly = True
+        Text39.ReadOnly = True
         TaxButton.Enabled = True
 
     End Sub
@@ -217,7 +199,7 @@ Partial Public Class ConfigurationForm
         _originalCode = rs.GetValue(StringTable.Resolve(-1070155029))
 
         Button56.Enabled = False
-        GetText39.ReadOnly = True
+        Text39.ReadOnly = True
         TaxButton.Enabled = True
 
     End Sub
@@ -305,12 +287,12 @@ Partial Public Class ConfigurationForm
 
         End If
 
-        If GetText39.Text <> String.Empty And GetButton41.Tag <> String.Empty AndAlso _
-            Not System.IO.File.Exists(AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & GetText39.Text) Then
+        If Text39.Text <> String.Empty And Button41.Tag <> String.Empty AndAlso _
+            Not System.IO.File.Exists(AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & Text39.Text) Then
             Try
-                System.IO.File.Copy(CStr(GetButton41.Tag), AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & GetText39.Text)
+                System.IO.File.Copy(CStr(Button41.Tag), AppHelper.Settings.StartupPath & StringTable.Resolve(-1070176594) & Text39.Text)
             Catch ex As System.Exception
-                AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070115574) & GetButton41.Tag & StringTable.Resolve(-1070115504) _
+                AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070115574) & Button41.Tag & StringTable.Resolve(-1070115504) _
                     & AppHelper.Settings.StartupPath, MsgBoxStyle.Exclamation, _
                     StringTable.Resolve(-1070178145))
             End Try
@@ -385,7 +367,7 @@ Partial Public Class ConfigurationForm
                     fr.ShowDialog()
 
                     Dim cbo As DropDownEx = Nothing
-                    Dim iNewId As Integer = CInt(fr.ToolBarMode.Value)
+                    Dim iNewId As Integer = CInt(fr.NumberBox1.Value)
                     rs.SetValue(CStr(llCurrent.Tag), CStr(iNewId))
 
                     Select Case llCurrent.Tag
@@ -421,19 +403,19 @@ Partial Public Class ConfigurationForm
             oFileDialog.Title = StringTable.Resolve(-1070092804)
             oFileDialog.Filter = StringTable.Resolve(-1070115429)
 
-            GetButton41.Tag = String.Empty
+            Button41.Tag = String.Empty
 
             If oFileDialog.ShowDialog() = DialogResult.OK Then
                 Dim sFileName As String
                 sFileName = oFileDialog.FileName.Substring(oFileDialog.FileName.LastIndexOf(StringTable.Resolve(-1070176594)) + 1)
-                GetText39.Text = sFileName
-                GetPictureBox42.ImageLocation = oFileDialog.FileName
-                GetPictureBox42.Visible = True
-                GetButton41.Tag = oFileDialog.FileName
+                Text39.Text = sFileName
+                PictureBox42.ImageLocation = oFileDialog.FileName
+                PictureBox42.Visible = True
+                Button41.Tag = oFileDialog.FileName
             Else
-                GetText39.Text = String.Empty
-                GetButton41.Tag = String.Empty
-                GetPictureBox42.ImageLocation = Nothing
+                Text39.Text = String.Empty
+                Button41.Tag = String.Empty
+                PictureBox42.ImageLocation = Nothing
             End If
             oFileDialog.Dispose()
 

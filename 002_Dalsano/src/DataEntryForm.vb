@@ -43,27 +43,4 @@ Public Class DataEntryForm
     End Sub
 
 #End Region
-
-#Region " Properties "
-
-    ' The id of the record saved here, read by the forms that open this one to add a lookup value.
-    Public ReadOnly Property Ds() As Digital.Controls.NumberBox
-        Get
-            Return NumberBox1
-        End Get
-    End Property
-
-    Public ReadOnly Property ValueUpDown() As Digital.Controls.NumberBox
-        Get
-            Return NumberBox1
-        End Get
-    End Property
-
-    Public ReadOnly Property ToolBarMode() As Digital.Controls.NumberBox
-        Get
-            Return NumberBox1
-        End Get
-    End Property
-
-#End Region
 End Class

@@ -76,7 +76,7 @@ Partial Public Class DataEntryForm4
 
             If rs.GetValue(StringTable.Resolve(-1070119697)) <> String.Empty Then
                 Dim path As String = StringTable.Resolve(-1070176594) & rs.GetValue(StringTable.Resolve(-1070119697))
-                PictureBox43.ImageLocation = AppHelper.Settings.cw & path
+                PictureBox43.ImageLocation = AppHelper.Settings.DataFolder & path
                 PictureBox43.Visible = True
             Else
                 PictureBox43.ImageLocation = String.Empty
@@ -95,7 +95,7 @@ Partial Public Class DataEntryForm4
             SqlText &= StringTable.Resolve(-1070117773) & AppHelper.Translate(StringTable.Resolve(-1070165867)) & StringTable.Resolve(-1070116917) & rs.GetValue(StringTable.Resolve(-1070170979)) & StringTable.Resolve(-1070116903)
             SqlText &= StringTable.Resolve(-1070117773) & AppHelper.Translate(StringTable.Resolve(-1070120136)) & StringTable.Resolve(-1070117225) & rs.GetValue(StringTable.Resolve(-1070170979)) & StringTable.Resolve(-1070116903)
             SqlText &= StringTable.Resolve(-1070118582) & AppHelper.Translate(StringTable.Resolve(-1070118457)) & StringTable.Resolve(-1070118431) & rs.GetValue(StringTable.Resolve(-1070170979))
-            If AppHelper.Settings.df <> ServerTypeEnum.SQLite Then SqlText &= StringTable.Resolve(-1070118792)
+            If AppHelper.Settings.ServerType <> ServerTypeEnum.SQLite Then SqlText &= StringTable.Resolve(-1070118792)
             db.SQL(SqlText)
             Me.SubList.DataSource(db.GetDataTable)
 
@@ -157,7 +157,7 @@ Partial Public Class DataEntryForm4
         If CancelButton.Tag <> String.Empty Then
             CancelButton.Visible = True
         End If
-        If AppHelper.Settings.ct = StringTable.Resolve(-1070115555) Then
+        If AppHelper.Settings.CurrentUser = StringTable.Resolve(-1070115555) Then
             Me.SaveButton.Visible = True
         End If
 

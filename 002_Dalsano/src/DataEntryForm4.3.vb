@@ -414,9 +414,9 @@ Partial Public Class DataEntryForm4
         Dim IdRecord As String = CType(DropDown55.SelectedItem, ItemObject).Data
         Dim Str As String = "SELECT Id FROM Utenti WHERE Id=" & IdRecord
         ' IdRecord becomes whatever the Utenti lookup returns, which is then passed to
-        ' TranslateSmu.
+        ' SearchCode.
         IdRecord = Digital.Utils.Utils.GetItem(Str)
-        Smu = d.TranslateSmu(TextBox18.Text, TextBox19.Text, CDate(DateBox25.DateValue), CType(ComboBox23.SelectedItem, ItemObject).Data, IdRecord)
+        Smu = d.SearchCode(TextBox18.Text, TextBox19.Text, CDate(DateBox25.DateValue), CType(ComboBox23.SelectedItem, ItemObject).Data, IdRecord)
         ' An empty result leaves the existing code untouched.
         If Smu <> String.Empty Then TextBox05.Text = Smu
     End Sub
@@ -485,7 +485,7 @@ Partial Public Class DataEntryForm4
                     dlg.FormBorderStyle = Windows.Forms.FormBorderStyle.Fixed3D
                     dlg.ShowDialog()
                     Dim combo As DropDownEx = Nothing
-                    Dim NewId As Integer = CInt(dlg.ValueUpDown.Value)
+                    Dim NewId As Integer = CInt(dlg.NumberBox1.Value)
                     rs.SetValue(CStr(lnk.Tag), CStr(NewId))
                     ' The link's Tag names both the record field being set and the combo to
                     ' reload. Other tags set the field only.

@@ -178,12 +178,6 @@ Public NotInheritable Class DataStore
         End Get
     End Property
 
-    Public ReadOnly Property df() As Dalsano.ServerTypeEnum
-        Get
-            Return Me._serverType
-        End Get
-    End Property
-
     Public Property Server() As String
         Get
             Return Me._serverName
@@ -247,12 +241,6 @@ Public NotInheritable Class DataStore
     End Property
 
     Public ReadOnly Property StartupPath() As String
-        Get
-            Return Me._dataFolder
-        End Get
-    End Property
-
-    Public ReadOnly Property cw() As String
         Get
             Return Me._dataFolder
         End Get
@@ -414,12 +402,6 @@ Public NotInheritable Class DataStore
     Public ReadOnly Property CurrentProgram() As String
         Get
             Return Me._lastCommand
-        End Get
-    End Property
-
-    Public ReadOnly Property ct() As String
-        Get
-            Return Me.CurrentUser
         End Get
     End Property
 

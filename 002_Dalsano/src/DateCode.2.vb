@@ -14,14 +14,6 @@ Partial Public NotInheritable Class DateCode
         Return String.Empty
     End Function
 
-    Public Function cg(ByVal rfcEnvio As String, ByVal RFCEmisor As String, ByVal fecha As DateTime, ByVal tipoComprobante As String, ByVal folioString As String) As String
-        Return SearchCode(rfcEnvio, RFCEmisor, fecha, tipoComprobante, folioString)
-    End Function
-
-    Public Function TranslateSmu(ByVal rfcEnvio As String, ByVal RFCEmisor As String, ByVal fecha As DateTime, ByVal tipoComprobante As String, ByVal folioString As String) As String
-        Return SearchCode(rfcEnvio, RFCEmisor, fecha, tipoComprobante, folioString)
-    End Function
-
     ''' <summary>
     ''' The months 1 to 12 as the letters A to L.
     ''' </summary>

@@ -102,7 +102,7 @@ Public Class DocumentForm
                     EntryFrm.FormBorderStyle = FormBorderStyle.Fixed3D
                     EntryFrm.ShowDialog()
                     Dim DD As DropDownEx = Nothing
-                    Dim I As Integer = EntryFrm.Ds.Value
+                    Dim I As Integer = EntryFrm.NumberBox1.Value
                     rs.SetValue(LL.Tag, I)
                     Select Case LL.Tag
                         Case "ImmobileCod" : DD = Me.DropDownEx1

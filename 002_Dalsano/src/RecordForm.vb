@@ -371,7 +371,7 @@ Partial Public Class RecordForm
         ' The fourth argument uses the same ending test on TextBoxEx2 as SaveRecord and
         ' InsertPerson. The result replaces TextBoxEx4 only when it is non-empty, so an empty
         ' result leaves the previous text.
-        mFind = mCode.cg(TextBoxEx1.Text, TextBoxEx2.Text, CDate(StartDateBox.Text),
+        mFind = mCode.SearchCode(TextBoxEx1.Text, TextBoxEx2.Text, CDate(StartDateBox.Text),
                          CStr(IIf(TextBoxEx2.Text.EndsWith(StringTable.Resolve(-1070176536)) And Not StringTable.Resolve(-1070072355).Contains(TextBoxEx2.Text),
                                   StringTable.Resolve(-1070176528), StringTable.Resolve(-1070176520))),
                          mCategoria)
