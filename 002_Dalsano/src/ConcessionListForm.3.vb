@@ -357,7 +357,7 @@ Partial Public Class ConcessionListForm
 
       ' With Status 0 the linked record opens as a non-modal MDI child; with any other status it
       ' opens as a modal dialog whose returned code is written back to this record.
-      If Status = 0 Then
+      If Status = FormManager.StatusRead Then
 
          If rs.Rows > 0 Then
             Select Case keyID
@@ -395,7 +395,7 @@ Partial Public Class ConcessionListForm
          ' verifica se la form di dettaglio ha restituito un codice
          '
 
-         If (Status = 2 Or Status = 1) AndAlso Frm.CurrentCode <> String.Empty Then
+         If (Status = FormManager.StatusModify Or Status = FormManager.StatusNew) AndAlso Frm.CurrentCode <> String.Empty Then
             '
             '  memorizza il codice restituito nel controllo collegato
             '
@@ -429,7 +429,7 @@ Partial Public Class ConcessionListForm
       '
       Dim Frm As New ConfigurationForm
 
-      If Status = 0 Then
+      If Status = FormManager.StatusRead Then
 
          Frm.CurrentCode = rs.GetValue(StringTable.Resolve(-1070183500))
          '
@@ -454,7 +454,7 @@ Partial Public Class ConcessionListForm
 
          ' verifica se la form di dettaglio ha restituito un codice
          '
-         If (Status = 2 Or Status = 1) AndAlso Frm.CurrentCode <> String.Empty Then
+         If (Status = FormManager.StatusModify Or Status = FormManager.StatusNew) AndAlso Frm.CurrentCode <> String.Empty Then
             '
             rs.SetValue(StringTable.Resolve(-1070183500), Frm.CurrentCode)
             ' Reload first, then select, as for the other linked lists.
@@ -527,7 +527,7 @@ Partial Public Class ConcessionListForm
 
       ' Acts only while Status is 1; in any other state choosing an item leaves the revision date
       ' as it is.
-      If Status <> 1 Then Exit Sub
+      If Status <> FormManager.StatusNew Then Exit Sub
 
       If CType(SecondDropDown.SelectedItem, ItemObject) Is Nothing Then Exit Sub
 

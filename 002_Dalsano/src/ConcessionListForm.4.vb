@@ -8,7 +8,7 @@ Partial Public Class ConcessionListForm
         Select Case FrmCaller.Name
             Case "Frm102"
                 ' Only statuses 0 and 4 react; in any other status the call is ignored.
-                If (Status = 0 Or Status = 4) Then
+                If (Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid) Then
                     ' Value must hold at least one character. Its first letter picks the deceased
                     ' ("M") or applicant ("R") branch and is stripped before use; any other prefix
                     ' does nothing.
@@ -17,10 +17,10 @@ Partial Public Class ConcessionListForm
                         Value = Value.Substring(1)
                         Q = "SELECT * FROM " & TableName & " WHERE IdDefunto = " & Value & " AND IdTomba = " & Value & " AND IdLoculo = " & Value & StringTable.Resolve(-1070174640)
                         rs.SQL(Q)
-                        ' With no matching concession, ButtonsClick(1) runs and the person is then
+                        ' With no matching concession, the new button action runs and the person is then
                         ' preselected in the dropdown. Otherwise the existing rows are loaded.
                         If rs.Rows = 0 Then
-                            ButtonsClick(1)
+                            ButtonsClick(Digital.Forms.FormManager.IdNew)
                             SecondDropDown.LoadData("SELECT IdRecord,(COGNOME || ' ' || NOME) AS DESCR FROM Tab102Defunti WHERE IdRecord = " & Value)
                             SecondDropDown.SelectItemByData(Value)
                         Else
@@ -31,7 +31,7 @@ Partial Public Class ConcessionListForm
                         Q = "SELECT * FROM " & TableName & " WHERE IdRichiedente =" & Value
                         rs.SQL(Q)
                         If rs.Rows = 0 Then
-                            ButtonsClick(1)
+                            ButtonsClick(Digital.Forms.FormManager.IdNew)
                             DropDown.LoadData("SELECT IdRecord,(COGNOME || ' ' || NOME) AS DESCR FROM Tab102Richiedenti WHERE IdRecord = " & Value)
                             DropDown.SelectItemByData(Value)
                         Else
@@ -40,11 +40,11 @@ Partial Public Class ConcessionListForm
                     End If
                 End If
             Case "Frm119"
-                If (Status = 0 Or Status = 4) Then
+                If (Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid) Then
                     Q = "SELECT * FROM " & TableName & " WHERE IdProprietario = " & Value & StringTable.Resolve(-1070136410) & Value & StringTable.Resolve(-1070160875)
                     rs.SQL(Q)
                     If rs.Rows = 0 Then
-                        ButtonsClick(1)
+                        ButtonsClick(Digital.Forms.FormManager.IdNew)
                         SecondDropDown.LoadData("SELECT IdRecord,(COGNOME || ' ' || NOME) AS DESCR FROM Tab102Defunti WHERE IdRecord = " & Value)
                         SecondDropDown.SelectItemByData(Value)
                     Else
@@ -52,11 +52,11 @@ Partial Public Class ConcessionListForm
                     End If
                 End If
             Case StringTable.Resolve(-1070120046), "Frm103"
-                If (Status = 0 Or Status = 4) Then
+                If (Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid) Then
                     Q = "SELECT * FROM " & TableName & " WHERE IdRichiedente = " & Value & StringTable.Resolve(-1070136767) & Value & StringTable.Resolve(-1070174640)
                     rs.SQL(Q)
                     If rs.Rows = 0 Then
-                        ButtonsClick(1)
+                        ButtonsClick(Digital.Forms.FormManager.IdNew)
                         DropDown.LoadData("SELECT IdRecord,(COGNOME || ' ' || NOME) AS DESCR FROM Tab102Richiedenti WHERE IdRecord = " & Value)
                         DropDown.SelectItemByData(Value)
                     Else
@@ -66,11 +66,11 @@ Partial Public Class ConcessionListForm
             ' All these callers take the applicant path with Value used as it is, without a prefix
             ' letter.
             Case StringTable.Resolve(-1070136658), StringTable.Resolve(-1070136613), StringTable.Resolve(-1070136632), StringTable.Resolve(-1070136635), StringTable.Resolve(-1070136590)
-                If (Status = 0 Or Status = 4) Then
+                If (Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid) Then
                     Q = "SELECT * FROM " & TableName & " WHERE IdRichiedente =" & Value
                     rs.SQL(Q)
                     If rs.Rows = 0 Then
-                        ButtonsClick(1)
+                        ButtonsClick(Digital.Forms.FormManager.IdNew)
                         DropDown.LoadData("SELECT IdRecord,(COGNOME || ' ' || NOME) AS DESCR FROM Tab102Richiedenti WHERE IdRecord = " & Value)
                         DropDown.SelectItemByData(Value)
                     Else
@@ -85,11 +85,11 @@ Partial Public Class ConcessionListForm
         Select Case FrmCaller.Name
             ' Only this one caller name is handled; any other form passed in is ignored.
             Case StringTable.Resolve(-1070136632)
-                If (Status = 0 Or Status = 4) Then
+                If (Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid) Then
                     Q = "SELECT * FROM " & TableName & StringTable.Resolve(-1070136593) & Value & StringTable.Resolve(-1070174640)
                     rs.SQL(Q)
                     If rs.Rows = 0 Then
-                        ButtonsClick(1)
+                        ButtonsClick(Digital.Forms.FormManager.IdNew)
                         SecondDropDown.LoadData(StringTable.Resolve(-1070133980) & Value & StringTable.Resolve(-1070174640))
                         SecondDropDown.SelectItemByData(Value)
                     Else
@@ -100,13 +100,13 @@ Partial Public Class ConcessionListForm
     End Sub
 
     Public Sub RefreshData()
-        ' Delegates to button action 12.
-        ButtonsClick(12)
+        ' Delegates to the refresh button action.
+        ButtonsClick(Digital.Forms.FormManager.IdRefresh)
     End Sub
 
     Private Sub ShowContextMenu(ByVal e As MouseEventArgs)
         ' No menu appears while Status is 1 or 2, nor when the set has no rows.
-        If Status <> 2 And Status <> 1 Then
+        If Status <> Digital.Forms.FormManager.StatusModify And Status <> Digital.Forms.FormManager.StatusNew Then
             ' Without mouse arguments the menu opens above ConfirmButton. A right click places it
             ' shifted right by the menu's own width.
             If e Is Nothing Then
@@ -187,7 +187,7 @@ Partial Public Class ConcessionListForm
                 PrepareToModify()
                 ' Status 2 also stops ShowContextMenu from opening, so no further menu action can
                 ' start on this record.
-                Status = 2
+                Status = Digital.Forms.FormManager.StatusModify
                 DescriptionTextBox.ReadOnly = True
                 ConfirmButton.Enabled = False
                 BackGroundColor()

@@ -232,7 +232,7 @@ Partial Public Class ConfigurationForm
             TaxButton.Visible = True
         End If
 
-        If AccessType = 1 Then
+        If AccessType = Digital.Forms.FormManager.FormAccess.ReadOnly Then
             MenuItem59.Enabled = False
         End If
 
@@ -302,7 +302,7 @@ Partial Public Class ConfigurationForm
 
     Private Sub OpenLinkTarget(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel01.LinkClicked
 
-        If Status <> 2 And Status <> 1 Then
+        If Status <> Digital.Forms.FormManager.StatusModify And Status <> Digital.Forms.FormManager.StatusNew Then
             Dim fr As CemeteryMapForm = New CemeteryMapForm
             Dim sIdDocument As String
             Dim sSQL As String
@@ -397,7 +397,7 @@ Partial Public Class ConfigurationForm
 
     Private Sub BrowseImageFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
 
-        If Status = 1 Or Status = 2 Then
+        If Status = Digital.Forms.FormManager.StatusNew Or Status = Digital.Forms.FormManager.StatusModify Then
 
             Dim oFileDialog As New OpenFileDialog
             oFileDialog.Title = StringTable.Resolve(-1070092804)
@@ -437,7 +437,7 @@ Partial Public Class ConfigurationForm
 
     Private Sub OpenSelectedRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView34.DoubleClick
 
-        If Status <> 0 Then
+        If Status <> Digital.Forms.FormManager.StatusRead Then
             AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070114820), MsgBoxStyle.Information, StringTable.Resolve(-1070178145))
             Exit Sub
         End If

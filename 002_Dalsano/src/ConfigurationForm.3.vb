@@ -5,7 +5,7 @@ Partial Public Class ConfigurationForm
     Inherits Digital.Forms.FrmBase
 
     Private Sub ValidateCodeInput(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumberBox02.LostFocus
-        If (Status = 1 Or Status = 3) Then
+        If (Status = Digital.Forms.FormManager.StatusNew Or Status = Digital.Forms.FormManager.StatusFind) Then
             If NumberBox02.Text <> String.Empty Then
                 If Digital.Utils.Utils.GetItem(StringTable.Resolve(-1070093294) & NumberBox02.Value) = String.Empty Then
                     AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070093221), MsgBoxStyle.Exclamation, Me.Text, New String() {})
@@ -146,7 +146,7 @@ Partial Public Class ConfigurationForm
     Private Sub ExecuteMenuAction(ByVal Index As Integer)
         Select Case Index
             Case 1
-                If Status <> 0 Then
+                If Status <> Digital.Forms.FormManager.StatusRead Then
                     AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070114820), MsgBoxStyle.Information, StringTable.Resolve(-1070178145), New String() {})
                     Exit Sub
                 End If
@@ -155,7 +155,7 @@ Partial Public Class ConfigurationForm
                 f.Open(Me, StringTable.Resolve(-1070092488) & rs.GetValue(StringTable.Resolve(-1070170979)) & StringTable.Resolve(-1070174640))
 
             Case 2
-                If Status <> 0 Then
+                If Status <> Digital.Forms.FormManager.StatusRead Then
                     AppHelper.ShowFormattedMessage(StringTable.Resolve(-1070092495), MsgBoxStyle.Exclamation, StringTable.Resolve(-1070178145), New String() {})
                     Exit Sub
                 End If
@@ -316,7 +316,7 @@ Partial Public Class ConfigurationForm
         Dim st As String
         Select Case FrmCaller.Name
             Case StringTable.Resolve(-1070120046)
-                If Status = 0 Or Status = 4 Then
+                If Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid Then
                     st = StringTable.Resolve(-1070180206) & TableName & StringTable.Resolve(-1070091371) _
                         & Value & StringTable.Resolve(-1070091270) _
                         & Value & StringTable.Resolve(-1070174640)
@@ -328,7 +328,7 @@ Partial Public Class ConfigurationForm
                     End If
                 End If
             Case StringTable.Resolve(-1070136632)
-                If (Status = 0 Or Status = 4) Then
+                If (Status = Digital.Forms.FormManager.StatusRead Or Status = Digital.Forms.FormManager.StatusGrid) Then
                     st = StringTable.Resolve(-1070180206) & TableName & StringTable.Resolve(-1070091739) & Value
                     rs.SQL(st)
                     If rs.Rows > 0 Then
@@ -341,7 +341,7 @@ Partial Public Class ConfigurationForm
     End Sub
     Private Sub ShowContextMenu(ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim pt As Drawing.Point
-        If Status <> 2 And Status <> 1 Then
+        If Status <> Digital.Forms.FormManager.StatusModify And Status <> Digital.Forms.FormManager.StatusNew Then
             If Not e Is Nothing Then
                 If e.Button = Windows.Forms.MouseButtons.Right And rs.Rows > 0 Then
                     pt = New Drawing.Point(MousePosition.X + 130, MousePosition.Y + 150)

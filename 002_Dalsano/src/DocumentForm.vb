@@ -64,7 +64,7 @@ Public Class DocumentForm
         Dim SQL As String = "SELECT ffrag_userID FROM umana LIMIT 1"
         DipendID = CIntEx(GetItem(SQL))
         If DipendID > 20 Then
-            Me.UserAccessType = 1
+            Me.UserAccessType = FormManager.FormAccess.ReadOnly
         End If
     End Sub
     Private Sub OnButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -95,9 +95,9 @@ Public Class DocumentForm
         Dim Frm As DataEntryForm
         Dim LL As LinkLabel = DirectCast(sender, LinkLabel)
         Select Case Status
-            Case FormStatus.AddNew, FormStatus.Empty
+            Case FormStatus.Find, FormStatus.None
                 Frm = New DataEntryForm : AppHelper.OpenChildForm(MdiParent, Frm, False)
-            Case FormStatus.Browse, FormStatus.SearchDo
+            Case FormStatus.Insert, FormStatus.Edit
                 Using EntryFrm As New DataEntryForm
                     EntryFrm.FormBorderStyle = FormBorderStyle.Fixed3D
                     EntryFrm.ShowDialog()

@@ -7,19 +7,15 @@ Imports Digital.Forms
 ''' </summary>
 Public Enum FormStatus
     None = FormManager.StatusRead
-    Empty = FormManager.StatusRead
     Insert = FormManager.StatusNew
     EditInsert = FormManager.StatusNew
     NewData = FormManager.StatusNew
-    Browse = FormManager.StatusNew
     Edit = FormManager.StatusModify
     EditUpdate = FormManager.StatusModify
     ModifyData = FormManager.StatusModify
-    SearchDo = FormManager.StatusModify
     Find = FormManager.StatusFind
     Search = FormManager.StatusFind
     View = FormManager.StatusFind
-    AddNew = FormManager.StatusFind
 End Enum
 
 Public Enum FormStatusEnum
