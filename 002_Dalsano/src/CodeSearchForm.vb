@@ -36,11 +36,11 @@ Public Class CodeSearchForm
         End If
     End Sub
 
-    Private Sub GetSearch(ByRef e As Boolean) Handles Me.OnDelete
+    Private Sub ConfirmDelete(ByRef e As Boolean) Handles Me.OnDelete
         DatabaseMaintenance.ConfirmAndDeleteData(rs.GetValue(StringTable.Resolve(-1070170979)), e)
     End Sub
 
-    Private Sub GetNextNumber(ByRef e As String) Handles Me.OnFindData
+    Private Sub GetFindFilter(ByRef e As String) Handles Me.OnFindData
         e = StringTable.Resolve(-1070101256)
     End Sub
 
@@ -67,7 +67,7 @@ Public Class CodeSearchForm
         End If
     End Sub
 
-    Private Sub doBeforeSave() Handles Me.OnNewData
+    Private Sub doNewData() Handles Me.OnNewData
         ' A new slip starts with -1 as a read-only placeholder. On insert, SetNextNumber replaces
         ' it with the next sequence value.
         MasterCtrl.OrdinalNumber.Value = CStr(-1)

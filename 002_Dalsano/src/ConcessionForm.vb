@@ -158,7 +158,7 @@ Public Class ConcessionForm
 
     End Sub
 
-    Private Sub CustomDeleteData(ByRef Condition As String) Handles MyBase.OnFindData
+    Private Sub CustomFindData(ByRef Condition As String) Handles MyBase.OnFindData
         If IdConcessione <> String.Empty Then
             Condition = "" & IdConcessione & "dd/MM/yyyy"
         End If

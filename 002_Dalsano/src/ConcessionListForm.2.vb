@@ -127,7 +127,7 @@ Partial Public Class ConcessionListForm
         iControl.Text = AppHelper.Translate(iControl.Text)
     End Sub
     ''' <summary>
-    ''' Runs when the form translates its caption. When a current code is set, the incoming value is
+    ''' Runs on OnCustomInit, which sets the load condition. When a current code is set, the incoming value is
     ''' replaced outright, not prefixed: it becomes a resolved fixed text followed by the code. An
     ''' empty code leaves the value as it came.
     ''' </summary>
@@ -137,7 +137,7 @@ Partial Public Class ConcessionListForm
         End If
     End Sub
     ''' <summary>
-    ''' Runs on insert or modify. Four statements are built by appending the current record's value
+    ''' Runs on delete (OnDelete). Four statements are built by appending the current record's value
     ''' of one field to four resolved texts, and they run one after another in this order. The field
     ''' is read again for each statement, so each uses whatever RecordSet holds at that moment.
     ''' iResult is neither read nor set here.
@@ -159,7 +159,7 @@ Partial Public Class ConcessionListForm
 
     End Sub
     ''' <summary>
-    ''' Handles the delete event. Nothing changes unless iResult is True.
+    ''' Runs on insert or modify (OnInsertModifyData); iResult is True for an insert. Nothing changes unless iResult is True.
     ''' </summary>
     Private Sub LoadDefaults(ByVal iResult As Boolean) Handles Me.OnInsertModifyData
 

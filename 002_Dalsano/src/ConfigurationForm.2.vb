@@ -194,7 +194,7 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub EnterViewMode() Handles Me.OnPrepareToModify
+    Private Sub EnterEditMode() Handles Me.OnPrepareToModify
 
         _originalCode = rs.GetValue(StringTable.Resolve(-1070155029))
 
@@ -389,7 +389,7 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub HandleTaxClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
+    Private Sub ShowContextMenuOnClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
 
         ShowContextMenu(Nothing)
 
@@ -423,15 +423,15 @@ Partial Public Class ConfigurationForm
 
     End Sub
 
-    Private Sub OnLoadClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton.Click
+    Private Sub OnImportClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton.Click
 
         ImportRecord()
 
     End Sub
 
-    Private Sub OnViewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxButton.Click
+    Private Sub OnCalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxButton.Click
 
-        SaveRecord()
+        CalculateCode()
 
     End Sub
 

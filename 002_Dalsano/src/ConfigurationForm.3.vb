@@ -57,7 +57,7 @@ Partial Public Class ConfigurationForm
     ''' Searches the code for the selected place, date and reservation
     ''' </summary>
     ''' --------------------------------------------------------------------
-    Private Sub SaveRecord()
+    Private Sub CalculateCode()
 
         Dim f As New DateCode
         Dim st As String

@@ -7,7 +7,7 @@ Public Class CounterEntryForm2
         ' Add cualquier inicialización después de la llamada a  InitializeComponent().
         TableName = "TAREAS"
     End Sub
-    Private Sub CERRAR(ByVal modal As Boolean) Handles MyBase.OnInsertModifyData
+    Private Sub INSERT_MODIFY_DATA(ByVal modal As Boolean) Handles MyBase.OnInsertModifyData
         If modal Then
             ' Replaces the -1 placeholder set in NEW_DATA with the next sequence value for
             ' TableName, but only when modal is True.
@@ -18,7 +18,7 @@ Public Class CounterEntryForm2
         NumberBox1.Value = -1
         NumberBox1.ReadOnly = True
     End Sub
-    Private Sub CERRAR(ByRef SendingControl As System.Windows.Forms.Control) Handles MyBase.OnTranslate
+    Private Sub TRANSLATE(ByRef SendingControl As System.Windows.Forms.Control) Handles MyBase.OnTranslate
         SendingControl.Text = AppHelper.Translate(SendingControl.Text)
     End Sub
 End Class

@@ -29,7 +29,7 @@ Public Class CustomerForm
         TableName = "T021CHIUSURE"
     End Sub
 
-    Private Sub AssignListViewEvt(ByRef ctrl As Control) Handles Me.OnTranslate
+    Private Sub TranslateControlText(ByRef ctrl As Control) Handles Me.OnTranslate
         ctrl.Text = AppHelper.Translate(ctrl.Text)
     End Sub
 
@@ -63,12 +63,12 @@ Public Class CustomerForm
     Private Sub AssignDefaultValues(ByVal IsNew As Boolean) Handles Me.OnInsertModifyData
         If IsNew = True Then
             ' The next sequence value for this table replaces the -1 placeholder set in
-            ' Table_Load.
+            ' ResetToNewRecord.
             MasterCtrl.CODE.Value = AppHelper.GetNextSequence(Me.TableName)
             MasterCtrl.UpdateValues()
         End If
     End Sub
-    Private Sub Table_Load() Handles Me.OnNewData
+    Private Sub ResetToNewRecord() Handles Me.OnNewData
         ' -1 marks a code that is not yet assigned. The field is read-only so the user cannot type
         ' one.
         MasterCtrl.CODE.Value = -1
@@ -154,7 +154,7 @@ Public Class CustomerForm
         Cursor.Current = Cursors.Arrow
     End Sub
 
-    Private Sub OnFormSetControls() Handles Me.OnLoadData
+    Private Sub LoadFormData() Handles Me.OnLoadData
         ListView1.Items.Clear()
         ListView2.Items.Clear()
         ' Print and analysis both need a current CODE, so they are disabled when there are no

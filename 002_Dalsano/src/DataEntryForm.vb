@@ -17,7 +17,7 @@ Public Class DataEntryForm
 
 #Region " Form events "
 
-    Private Sub OkCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DataEntryForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Me.Modal Then ButtonsClick(1)
     End Sub
 

@@ -5,7 +5,7 @@ Public Class DataEntryForm2
         Me.TableName = "刊例客戶"
     End Sub
 
-    Private Sub Translate(ByVal doit As Boolean) Handles Me.OnInsertModifyData
+    Private Sub FrmInsertModifyData(ByVal doit As Boolean) Handles Me.OnInsertModifyData
         If doit Then
             Me.IdNumberBox.Value = CStr(AppHelper.GetNextSequence(Me.TableName))
         End If
@@ -23,7 +23,7 @@ Public Class DataEntryForm2
         Me.TypeComboBox.LoadData("刊例客戶")
     End Sub
 
-    Private Sub SetControl(ByRef ctl As Control) Handles Me.OnTranslate
+    Private Sub FrmTranslate(ByRef ctl As Control) Handles Me.OnTranslate
         ctl.Text = AppHelper.Translate(ctl.Text)
     End Sub
 End Class

@@ -113,7 +113,7 @@ Partial Public Class DataEntryForm4
 
     End Sub
 
-    Private Sub EnterViewMode() Handles Me.OnNewData
+    Private Sub ResetToNewRecord() Handles Me.OnNewData
 
         NumberBox03.Value = -1
         NumberBox03.ReadOnly = True
@@ -130,7 +130,7 @@ Partial Public Class DataEntryForm4
 
     End Sub
 
-    Private Sub EnterBrowseMode() Handles Me.OnPrepareToModify
+    Private Sub EnterEditMode() Handles Me.OnPrepareToModify
 
         Me.Button53.Enabled = True
         SaveButton.Enabled = True

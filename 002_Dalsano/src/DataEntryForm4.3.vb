@@ -50,7 +50,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Evento doppio click Delegati"
-    Private Sub OpenSelectedDocument(ByVal e As Object, ByVal f As System.EventArgs) Handles MainList.DoubleClick
+    Private Sub OpenSelectedDocument(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainList.DoubleClick
         If MainList.Items.Count > 0 Then
             ' This reads the first selected row; the Count test rules out only an empty list.
             Dim IdR As String = MainList.SelectedItems(0).Text
@@ -62,7 +62,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Evento doppio click Comitati"
-    Private Sub OpenSelectedRecord(ByVal e As Object, ByVal f As System.EventArgs) Handles DetailList.DoubleClick
+    Private Sub OpenSelectedRecord(ByVal sender As Object, ByVal e As System.EventArgs) Handles DetailList.DoubleClick
         If DetailList.Items.Count > 0 Then
             Dim IdR As String = DetailList.SelectedItems(0).Text
             Dim d As New DetailForm
@@ -81,7 +81,7 @@ Partial Public Class DataEntryForm4
         e.Tag = e.SubItems(9).Text & e.SubItems(8).Text
     End Sub
 
-    Private Sub OpenSelectedDetail(ByVal e As Object, ByVal f As System.EventArgs) Handles SubList.DoubleClick
+    Private Sub OpenSelectedDetail(ByVal sender As Object, ByVal e As System.EventArgs) Handles SubList.DoubleClick
         Dim IdP As String
         ' The first character of the tag picks the form and the rest is the id. A tag shorter than
         ' one character makes Substring throw.
@@ -111,7 +111,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Elenca Malati"
-    Private Sub OpenSelectedTypedForm(ByVal e As Object, ByVal f As System.EventArgs) Handles HistoryList.DoubleClick
+    Private Sub OpenSelectedTypedForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles HistoryList.DoubleClick
         Dim IdP As String
         ' This uses the same letter-plus-id layout that BuildItemTagAlternate builds. An unknown
         ' letter opens nothing.
@@ -149,7 +149,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Modifica dati - menu contestuale"
-    Private Sub ShowContextMenuOnClick(ByVal e As Object, ByVal f As System.EventArgs) Handles EditButton.Click
+    Private Sub ShowContextMenuOnClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditButton.Click
         ShowContextMenu(Nothing)
     End Sub
 
@@ -171,7 +171,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Carica modifica e salva l'immagine"
-    Private Sub BrowseForAttachment(ByVal e As Object, ByVal f As System.EventArgs) Handles Button53.Click
+    Private Sub BrowseForAttachment(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button53.Click
         If Me.Status = FormStatus.EditInsert Or Me.Status = FormStatus.EditUpdate Then
             Dim d As New System.Windows.Forms.OpenFileDialog()
             d.Title = "Cerca l'immagine"
@@ -196,21 +196,21 @@ Partial Public Class DataEntryForm4
 
 #Region "Button di Ricerca"
 
-    Private Sub OnCalculateClick(ByVal e As Object, ByVal f As System.EventArgs) Handles SaveButton.Click
-        CalculatePayment()
+    Private Sub OnCalculateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+        CalculateCode()
     End Sub
 
-    Private Sub OnImportClick(ByVal e As Object, ByVal f As System.EventArgs) Handles CancelButton.Click
+    Private Sub OnImportClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         ImportSelectedRow()
     End Sub
 
 #End Region
 
 #Region "Evento click Context Menu"
-    Private Sub OnMenuItemClick(ByVal e As Object, ByVal f As System.EventArgs) Handles AddMenuItem.Click, EditMenuItem.Click, DeleteMenuItem.Click, ExportMenuItem.Click, PrintMenuItem.Click, CloseMenuItem.Click, HelpMenuItem.Click, SearchMenuItem.Click, RefreshMenuItem.Click, SaveMenuItem.Click
+    Private Sub OnMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddMenuItem.Click, EditMenuItem.Click, DeleteMenuItem.Click, ExportMenuItem.Click, PrintMenuItem.Click, CloseMenuItem.Click, HelpMenuItem.Click, SearchMenuItem.Click, RefreshMenuItem.Click, SaveMenuItem.Click
         ' The menu item's Tag holds the action number 1 to 9 as text. An empty Tag does nothing,
         ' and non-numeric text makes CInt throw.
-        If CType(e, System.Windows.Forms.ToolStripMenuItem).Tag.ToString <> String.Empty Then RunMenuAction(CInt(CType(e, System.Windows.Forms.ToolStripMenuItem).Tag))
+        If CType(sender, System.Windows.Forms.ToolStripMenuItem).Tag.ToString <> String.Empty Then RunMenuAction(CInt(CType(sender, System.Windows.Forms.ToolStripMenuItem).Tag))
     End Sub
 
     Private Sub RunMenuAction(ByVal e As Integer)
@@ -352,7 +352,7 @@ Partial Public Class DataEntryForm4
 
 #Region "Controllo duplicati"
 
-    Private Sub CheckDuplicateCode(ByVal e As Object, ByVal f As System.EventArgs) Handles TextBox05.LostFocus
+    Private Sub CheckDuplicateCode(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox05.LostFocus
         Dim IdRecord As Integer
         ' The check runs only while inserting and only once the trimmed name is longer than 10
         ' characters. It only warns and never stops the save.
@@ -367,7 +367,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Caricamento per ricerca Regione"
-    Private Sub SelectComboItemByData(ByVal e As Object, ByVal f As System.EventArgs) Handles CategoryCombo.SelectedIndexChanged
+    Private Sub SelectComboItemByData(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryCombo.SelectedIndexChanged
         Dim Str As String
         Dim i As Integer
         Dim id As ItemObject
@@ -389,7 +389,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Carica Referto"
-    Private Sub OpenAttachedFile(ByVal e As Object, ByVal f As System.EventArgs) Handles PictureBox43.DoubleClick
+    Private Sub OpenAttachedFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox43.DoubleClick
         ' Rows is used as a condition, so any non-zero count passes.
         If rs.Rows Then
             If rs.GetValue("Referto") = String.Empty Then Exit Sub
@@ -407,7 +407,7 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Calcolo codice"
-    Private Sub CalculatePayment()
+    Private Sub CalculateCode()
         Dim Smu As String
         Dim d As New DateCode
         If DropDown54.SelectedItem Is Nothing Or TextBox18.Text = String.Empty Or TextBox19.Text = String.Empty Or DateBox25.DateValue = String.Empty Then AppHelper.ShowFormattedMessage("Compilare tutti i campi obbligatori.", MsgBoxStyle.Exclamation, "Attenzione") : Exit Sub
@@ -474,8 +474,8 @@ Partial Public Class DataEntryForm4
 #End Region
 
 #Region "Collegamenti"
-    Private Sub OnStatusLinkClicked(ByVal e As Object, ByVal f As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles FirstLink.LinkClicked, SecondLink.LinkClicked, ThirdLink.LinkClicked, FourthLink.LinkClicked
-        Dim lnk As LinkLabel = CType(e, LinkLabel)
+    Private Sub OnStatusLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles FirstLink.LinkClicked, SecondLink.LinkClicked, ThirdLink.LinkClicked, FourthLink.LinkClicked
+        Dim lnk As LinkLabel = CType(sender, LinkLabel)
         Select Case Status
             Case FormStatus.None, FormStatus.Find
                 Dim d As New DataEntryForm

@@ -31,7 +31,7 @@ Partial Public NotInheritable Class DateCode
     ''' <summary>
     ''' True for a 16-character code whose last character is the check character of the rest.
     ''' </summary>
-    Private Shared Function IsCaptcha_Vz_02(ByVal Code As String) As Boolean
+    Private Shared Function IsValidCode(ByVal Code As String) As Boolean
         If Len(Code) <> 16 Then Return False
         Return Mid(Code, 16, 1) = CheckChar(Left(Code, 15))
     End Function

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class DateCode
         End If
 
         If Me._code <> String.Empty Then
-            Me._isValid = IsCaptcha_Vz_02(Me._code)
+            Me._isValid = IsValidCode(Me._code)
         End If
 
 

@@ -5,7 +5,7 @@ Public Class ExportForm
 
     'Codice generato da Progettazione Windows Form.
 
-    Private Sub Text2_Textchanged(ByRef Ctl As Windows.Forms.Control) _
+    Private Sub TranslateControlText(ByRef Ctl As Windows.Forms.Control) _
         Handles MyBase.OnTranslate
 
         ' Overwrites the control's text with its translation, so the designer text is the input.

@@ -19,9 +19,9 @@ Public Class ItemQuantityForm
     '                                  EVENTI
     '---------------------------------------------------------------------------------
     '
-    Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        ' Despite its name, this handler is wired to OkButton, and ExitButton is hidden, so this
-        ' is the only place that closes the connection opened in Form_Load.
+    Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+        ' ExitButton is hidden, so this handler is the only place that closes the connection
+        ' opened in Form_Load.
         DBase.CloseDb()
         Me.Close()
     End Sub
