@@ -102,7 +102,7 @@ Inherits Digital.Forms.FrmGraphics
         Sql = "SELECT COUNT(*) AS TOT FROM RILIEVO_BARE WHERE STATO=3" & Data
         Value(2) = Utils.GetItem(Sql)
         With DataChart
-            .OpenData(COD.Values, 0, 2)
+            .OpenData(COD.Values, 1, 3)
             .Value(0, 0) = Value(0)
             .Value(0, 1) = Value(1)
             .Value(0, 2) = Value(2)

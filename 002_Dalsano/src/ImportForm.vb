@@ -97,7 +97,8 @@ Public Class ImportForm
                 Me.OkButton.Enabled = False
                 Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             End If
-            Log = Log.Substring(1, Log.Length - 2)
+            ' The quotes and the RIGA marker with its separator go; what is left names the section.
+            Log = Log.Substring(5, Log.Length - 6)
             Filecontent = Sr.ReadLine
             Filecontent = Filecontent.Substring(1, Filecontent.Length - 2)
 

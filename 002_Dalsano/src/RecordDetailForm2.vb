@@ -124,7 +124,7 @@ Public Class RecordDetailForm2
         If Val Then
             Dim sq As String = "select * from pratica where id_mail = " + ProgressiveNumberBox.Value
             Dim itemNumber As Integer = Utils.CIntEx(Utils.GetItem(sq))
-            Dim code As String = Format(CInt(CodeNumberBox.Value), "00000") & Format(CInt(DateAndTime.Today.Year.ToString.Substring(2) / 1000), "0000") _
+            Dim code As String = Format(CInt(CodeNumberBox.Value), "00000") & Format(CInt(DateAndTime.Today.Year.ToString.Substring(2)), "0000") _
                 & Format(DateAndTime.Today.Month, "0000") & Format(CInt(CodeNumberBox.Value), "00000") & Format(itemNumber, "0000")
             Dim checkValue As Integer = CDec(code) Mod 93
             code &= checkValue.ToString("0000")

@@ -23,12 +23,14 @@ Public Class RecordLinkForm2
     End Sub
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles AddButton.Click
-        If ListView1.SelectedItems.Count = 0 Then
+        If ListView2.SelectedItems.Count = 0 Then
             AppHelper.ShowFormattedMessage("Nessun elemento selezionato.", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
             Exit Sub
         End If
+        ' Only the first selected row is added, even though ListView2 allows several to be
+        ' selected.
         Dim str As String = "INSERT INTO FornCons (idforn, cod) VALUES (" & _
-        IdRecord & ", " & ListView1.SelectedItems(0).Text.Replace("'", "''") & ")"
+        IdRecord & ", " & ListView2.SelectedItems(0).Text.Replace("'", "''") & ")"
         Digital.Utils.Utils.ExecuteQuery(str)
         _Changed = True
         ' Reloads both lists so the row moves from one to the other.
@@ -42,15 +44,13 @@ Handles OkButton.Click
 
     Private Sub RemoveButton_Click(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles RemoveButton.Click
-        If ListView2.SelectedItems.Count = 0 Then
+        If ListView1.SelectedItems.Count = 0 Then
             AppHelper.ShowFormattedMessage("Nessun elemento selezionato.", MsgBoxStyle.Exclamation, "Attenzione", New String() {})
             Exit Sub
 
         End If
-        ' Only the first selected row is removed, even though ListView2 allows several to be
-        ' selected.
         Dim str As String = "DELETE FROM FornCons WHERE idforn=" & IdRecord.ToString & _
-        " AND cod=" & ListView2.SelectedItems(0).Text.Replace("'", "''")
+        " AND cod=" & ListView1.SelectedItems(0).Text.Replace("'", "''")
         Digital.Utils.Utils.ExecuteQuery(str)
         _Changed = True
         DisplayData()
@@ -80,7 +80,7 @@ Handles OkButton.Click
 
         Dim instr As String
         If TextBox1.Text = String.Empty And TextBox2.Text = String.Empty Then
-            instr = "SELECT * from ConsFisso WHERE ConsFisso.cod in (select FornCons.cod from FornCons where FornCons.idforn="
+            instr = "SELECT * from ConsFisso WHERE ConsFisso.cod in (select FornCons.cod from FornCons where FornCons.idforn=" & IdRecord.ToString & ")"
         Else
             instr = "SELECT * from ConsFisso WHERE ConsFisso.cod in (select FornCons.cod from FornCons where FornCons.idforn=" _
              & IdRecord.ToString & "" & IdRecord.ToString & ""

@@ -92,7 +92,7 @@ Partial Public NotInheritable Class ReportExporter
 
         db.CloseDb()
         db = Nothing
-        codtext(posicion) = codtext(posicion) & vbNewLine & nFilas.ToString("000000")
+        If Not saveInfo Then codtext(posicion) = codtext(posicion) & vbNewLine & nFilas.ToString("000000")
         facturas = String.Empty
         For c As Integer = 0 To codtext.Count - 1
             If c > 0 Then

@@ -57,6 +57,58 @@ Public Class DalsanoRuleTests
     End Sub
 
     <Fact>
+    Public Sub ConditionsAreAddedFromTheUnlinkedListAndRemovedFromTheLinkedOne()
+        ' E5 (RecordLinkForm2): ListView1 holds the supplier's conditions, ListView2 the others.
+        ' Its Load ends in AppHelper.TranslateForm, so DisplayData is called as Load calls it; the
+        ' headers, which AppHelper lays out, are given here.
+        Dim env = DatabaseTests.PgEnv()
+        ApplicationData.DbEnv = env
+        Utils.Utils.ExecuteQuery("DROP TABLE IF EXISTS consfisso; CREATE TABLE consfisso (cod integer, impfisso numeric);" &
+                                 "INSERT INTO consfisso VALUES (1, 10), (2, 20), (3, 30);" &
+                                 "DROP TABLE IF EXISTS forncons; CREATE TABLE forncons (idforn integer, cod integer);" &
+                                 "INSERT INTO forncons VALUES (5, 1), (6, 2)")
+        Dim f As New RecordLinkForm2 With {.IdRecord = 5}
+        Dim linked = CType(Member(f, "ListView1"), ListViewEx)
+        Dim unlinked = CType(Member(f, "ListView2"), ListViewEx)
+        For Each list In {linked, unlinked}
+            list.AutoGenerateColumns = ListViewEx.AutoGenerateValues.Never
+            list.Columns.Add(New ColumnHeader With {.Tag = "cod"})
+            list.Handle.ToString()
+        Next
+        Run(f, "DisplayData")
+        Assert.Equal({"1"}, linked.Items.Cast(Of ListViewItem).Select(Function(x) x.Text))
+        Assert.Equal({"2", "3"}, unlinked.Items.Cast(Of ListViewItem).Select(Function(x) x.Text).OrderBy(Function(x) x))
+        unlinked.Items.Cast(Of ListViewItem).First(Function(x) x.Text = "3").Selected = True
+        Run(f, "AddButton_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("2", Utils.Utils.GetItem("SELECT COUNT(*) AS value FROM forncons WHERE idforn = 5"))
+        linked.Items.Cast(Of ListViewItem).First(Function(x) x.Text = "1").Selected = True
+        Run(f, "RemoveButton_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("3", Utils.Utils.GetItem("SELECT string_agg(cod::text, ',') AS value FROM forncons WHERE idforn = 5"))
+        Assert.True(f.Changed)
+        f.Dispose()
+        env.CloseConnection()
+    End Sub
+
+    <Fact>
+    Public Sub ProtocolCodeCarriesTheTwoDigitYear()
+        ' G3 (RecordDetailForm2): saving builds number, year, month, number, item count and the
+        ' mod-93 check into num_competenza.
+        Dim env = DatabaseTests.PgEnv()
+        ApplicationData.DbEnv = env
+        Utils.Utils.ExecuteQuery("DROP TABLE IF EXISTS posta; CREATE TABLE posta (num_pratica integer, num_competenza varchar(40));" &
+                                 "INSERT INTO posta VALUES (12, NULL)")
+        Dim f As New RecordDetailForm2
+        CType(Member(f, "CodeNumberBox"), NumberBox).Value = "12"
+        CType(Member(f, "ProgressiveNumberBox"), NumberBox).Value = "4"
+        Run(f, "FrmBase_OnUpdateData", True)
+        Dim code = "00012" & Today.Year.ToString.Substring(2).PadLeft(4, "0"c) & Today.Month.ToString("0000") & "00012" & "0000"
+        code &= (CDec(code) Mod 93).ToString("0000")
+        Assert.Equal(code, Utils.Utils.GetItem("SELECT num_competenza AS value FROM posta WHERE num_pratica = 12"))
+        f.Dispose()
+        env.CloseConnection()
+    End Sub
+
+    <Fact>
     Public Sub ModifiedProfileIsWrittenAndReadBack()
         ' Frm940: Modify takes the edited fields and writes Profiles.xml (under a private
         ' XDG_CONFIG_HOME, Mono's ApplicationData folder).

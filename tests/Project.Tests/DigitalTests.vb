@@ -45,6 +45,7 @@ Public Class DigitalTests
 
         ' Saving builds its UPDATE from hidden strings (DBase.UpdateRecord), so it stops there.
         rs.ModifyRecord()
+        Assert.False(rs.IsError)
         fm.SetDataValue(rs, ctrls)
         rs.UpdateRecord("t_rec")
         Assert.True(rs.IsError)

@@ -479,7 +479,7 @@ Public Class DBase
             Me.ShowError(StringLookup.cw(-1593435062))
         End If
 
-        IsErr = True
+        IsErr = (Me.RowCount = 0)
     End Sub
 
     Public Sub MoveFirst()
