@@ -60,7 +60,8 @@ Public Class DalsanoRuleTests
     Public Sub ConditionsAreAddedFromTheUnlinkedListAndRemovedFromTheLinkedOne()
         ' E5 (RecordLinkForm2): ListView1 holds the supplier's conditions, ListView2 the others.
         ' Its Load ends in AppHelper.TranslateForm, so DisplayData is called as Load calls it; the
-        ' headers, which AppHelper lays out, are given here.
+        ' headers, which AppHelper lays out, are given here, and each list gets its handle, without
+        ' which Mono keeps no selection.
         Dim env = DatabaseTests.PgEnv()
         ApplicationData.DbEnv = env
         Utils.Utils.ExecuteQuery("DROP TABLE IF EXISTS consfisso; CREATE TABLE consfisso (cod integer, impfisso numeric);" &
