@@ -410,7 +410,7 @@ Partial Public Class DataEntryForm4
     Private Sub CalculateCode()
         Dim Smu As String
         Dim d As New DateCode
-        If DropDown54.SelectedItem Is Nothing Or TextBox18.Text = String.Empty Or TextBox19.Text = String.Empty Or DateBox25.DateValue = String.Empty Then AppHelper.ShowFormattedMessage("Compilare tutti i campi obbligatori.", MsgBoxStyle.Exclamation, "Attenzione") : Exit Sub
+        If DropDown55.SelectedItem Is Nothing Or TextBox18.Text = String.Empty Or TextBox19.Text = String.Empty Or DateBox25.DateValue = String.Empty Then AppHelper.ShowFormattedMessage("Compilare tutti i campi obbligatori.", MsgBoxStyle.Exclamation, "Attenzione") : Exit Sub
         Dim IdRecord As String = CType(DropDown55.SelectedItem, ItemObject).Data
         Dim Str As String = "SELECT Id FROM Utenti WHERE Id=" & IdRecord
         ' IdRecord becomes whatever the Utenti lookup returns, which is then passed to
@@ -486,6 +486,8 @@ Partial Public Class DataEntryForm4
                     dlg.ShowDialog()
                     Dim combo As DropDownEx = Nothing
                     Dim NewId As Integer = CInt(dlg.NumberBox1.Value)
+                    ' A dialog closed without saving keeps the -1 of its new record.
+                    If NewId = -1 Then Exit Sub
                     rs.SetValue(CStr(lnk.Tag), CStr(NewId))
                     ' The link's Tag names both the record field being set and the combo to
                     ' reload. Other tags set the field only.

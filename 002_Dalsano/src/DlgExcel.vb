@@ -38,7 +38,7 @@ Public Class DlgExcel
                     f.Filter = "Office XLS|*.xls"
                 Case "TXT"
                     f.DefaultExt = "txt"
-                    f.Filter = "DlgExportDati_FileTesto"
+                    f.Filter = AppHelper.Translate("DlgExportDati_FileTesto") & "|*.txt"
             End Select
             If f.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' A cancelled browse keeps whatever path was already typed.

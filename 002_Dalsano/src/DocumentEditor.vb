@@ -158,8 +158,8 @@ Public NotInheritable Class DocumentEditor
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub SaveDocument()
-        ' VB compares Nothing as equal to String.Empty, so before any LoadFile nothing is written,
-        ' yet dirty is still cleared below.
+        ' VB compares Nothing as equal to String.Empty, so before any LoadFile nothing is written
+        ' and dirty stays set.
         If (Me.savedPath <> String.Empty) Then
             MyTextControl.Save(Me.savedPath, TXTextControl.StreamType.RichTextFormat)
             ' The round trip rewrites the saved file with RichTextBox-generated RTF.
@@ -168,8 +168,8 @@ Public NotInheritable Class DocumentEditor
                 rtb.SaveFile(Me.savedPath)
                 rtb.Dispose()
             End Using
+            dirty = False
         End If
-        dirty = False
     End Sub
     ''' <summary>
     ''' salva il file in un nuovo percorso

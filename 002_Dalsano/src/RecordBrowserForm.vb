@@ -413,16 +413,16 @@ Public Class RecordBrowserForm
                         Else
                             Text = "19" & CInt(Text).ToString("00")
                         End If
-                    ' A lone "0" becomes the sentinel year "1970" for the start field or
-                    ' "1901" for the end field. These are the same values Paste uses for
+                    ' A lone "0" becomes the sentinel date "01/01/1970" for the start field or
+                    ' "01/01/1901" for the end field. These are the same values Paste uses for
                     ' missing dates. Any other single digit clears the field.
                     Case 1
                         If Text = "0" Then
                             If CType(sender, TextBox).Name = "TextBox3" Then
-                                Text = "1970"
+                                Text = "01/01/1970"
                             End If
                             If CType(sender, TextBox).Name = "TextBox4" Then
-                                Text = "1901"
+                                Text = "01/01/1901"
                             End If
                         Else
                             Text = String.Empty
@@ -578,14 +578,14 @@ Public Class RecordBrowserForm
             If Values.Length > 1 Then TextBox2.Text = Values(1).ToUpper
             ' Missing or empty dates get the same sentinels as typing "0".
             If Values.Length > 2 Then
-                TextBox3.Text = IIf(Values(2) <> String.Empty, Values(2), "1970")
+                TextBox3.Text = IIf(Values(2) <> String.Empty, Values(2), "01/01/1970")
             Else
-                TextBox3.Text = "1970"
+                TextBox3.Text = "01/01/1970"
             End If
             If Values.Length > 3 Then
-                TextBox4.Text = IIf(Values(3) <> String.Empty, Values(3), "1901")
+                TextBox4.Text = IIf(Values(3) <> String.Empty, Values(3), "01/01/1901")
             Else
-                TextBox4.Text = "1901"
+                TextBox4.Text = "01/01/1901"
             End If
             If RawData.Split(";"c).Length > 4 Then
                 Demurrage = RawData.Split(";"c)(4).ToUpper

@@ -83,7 +83,7 @@ Handles OkButton.Click
             instr = "SELECT * from ConsFisso WHERE ConsFisso.cod in (select FornCons.cod from FornCons where FornCons.idforn=" & IdRecord.ToString & ")"
         Else
             instr = "SELECT * from ConsFisso WHERE ConsFisso.cod in (select FornCons.cod from FornCons where FornCons.idforn=" _
-             & IdRecord.ToString & "" & IdRecord.ToString & ""
+             & IdRecord.ToString & ""
             If TextBox1.Text <> String.Empty Then instr &= NumericFilter("ConsFisso.cod", TextBox1.Text)
             If TextBox2.Text <> String.Empty Then instr &= NumericFilter("ConsFisso.impfisso", TextBox2.Text)
 

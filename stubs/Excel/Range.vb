@@ -203,7 +203,7 @@ Namespace Excel
             End Set
         End Property
 
-        Public Property FontSize As Double
+        Public Property Size As Double
             Get
                 Return Owner.First.FontSize
             End Get

@@ -108,6 +108,24 @@ Public Class ControlJobTests
     End Sub
 
     <Fact>
+    Public Sub DocumentEditorStaysUnsavedUntilAFileIsWritten()
+        ' DocumentBrowserForm's editor: typing marks it dirty; saving with no loaded file writes
+        ' nothing and keeps it dirty; saving a loaded template clears it.
+        Dim ed As New DocumentEditor
+        Dim typed = Sub() Handler(ed, "MyTextControl_KeyPress", ed, New KeyPressEventArgs("a"c))
+        typed()
+        ed.SaveDocument()
+        Assert.True(ed.IsDirty())
+        Dim file = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, "{\rtf1 ciao}")
+        ed.LoadFile(file)
+        typed()
+        ed.SaveDocument()
+        Assert.False(ed.IsDirty())
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
     Public Sub SocketObjectCarriesTextBothWaysOnLoopback()
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()

@@ -34,6 +34,8 @@ Public Class DalsanoRuleTests
         ' A file type with no path asks for one (the message goes through AppHelper).
         CType(Member(d, "TextBox1"), TextBox).Text = String.Empty
         StopsAtAppHelper(d, "OkButton_Click", Nothing, EventArgs.Empty)
+        ' Browsing for a text file builds a description|pattern filter (the caption from AppHelper).
+        StopsAtAppHelper(d, "BrowseButton_Click", Nothing, EventArgs.Empty)
         d.Dispose()
     End Sub
 
@@ -86,6 +88,10 @@ Public Class DalsanoRuleTests
         Run(f, "RemoveButton_Click", Nothing, EventArgs.Empty)
         Assert.Equal("3", Utils.Utils.GetItem("SELECT string_agg(cod::text, ',') AS value FROM forncons WHERE idforn = 5"))
         Assert.True(f.Changed)
+        ' A typed filter narrows the linked list of the same supplier.
+        CType(Member(f, "TextBox2"), TextBox).Text = "30"
+        Run(f, "DisplayData")
+        Assert.Equal({"3"}, linked.Items.Cast(Of ListViewItem).Select(Function(x) x.Text))
         f.Dispose()
         env.CloseConnection()
     End Sub

@@ -22,6 +22,10 @@ Public Class DatabaseTests
         Assert.False(db.IsError, db.LastErrorMsg)
         db.SQL("SELECT id, name FROM t_db ORDER BY id")
         Assert.Equal(2, db.Rows)
+        db.MoveNext()
+        db.ModifyRecord()       ' the key of the row at the pointer, not of the row SQL loaded
+        Dim key = CType(FormJobTests.Member(db, "Values"), ArrayList)(0)
+        Assert.Equal("2", FormJobTests.Member(key, "Value"))
         db.MoveLast()
         Assert.Equal("due", db.GetValue("name"))
         Assert.Equal("2", Utils.Utils.GetItem(env, "SELECT count(*) AS value FROM t_db"))

@@ -469,9 +469,8 @@ Public Class DBase
                 dc = dt.PrimaryKey(i)
                 field.Name = dc.ColumnName
 
-                ' The key values come from dr, the row last loaded by SQL, GetValue or an update,
-                ' not from the record pointer; the Move methods do not refresh dr.
-                field.Value = CType(dr(field.Name), String)
+                ' The key values come from the row at the record pointer.
+                field.Value = CType(dt.Rows(Me.current)(field.Name), String)
                 Me.Values.Add(field)
             Next
 

@@ -127,7 +127,7 @@ Namespace Office
         End Sub
         Public Sub CellFont(ByVal Row As Integer, ByVal Col As Integer, ByVal FontName As String, ByVal FontSize As Integer, ByVal Bold As Boolean, ByVal FontColor As Color)
             Sheet.Cells(Row, Col).Font.Name = FontName
-            Sheet.Cells(Row, Col).Font.FontSize = FontSize
+            Sheet.Cells(Row, Col).Font.Size = FontSize
             Sheet.Cells(Row, Col).Font.Bold = Bold
             Sheet.Cells(Row, Col).Font.ColorIndex = ColorIndex(FontColor)
         End Sub
@@ -150,7 +150,7 @@ Namespace Office
         Public Sub CellText(ByVal Row As Integer, ByVal Col As Integer, ByVal Text As String, ByVal FontName As String, ByVal FontSize As Integer, ByVal Bold As Boolean, ByVal FontColor As Color)
             CellText(Row, Col, Text)
             Sheet.Cells(Row, Col).Font.Name = FontName
-            Sheet.Cells(Row, Col).Font.FontSize = FontSize
+            Sheet.Cells(Row, Col).Font.Size = FontSize
             Sheet.Cells(Row, Col).Font.Bold = Bold
             Sheet.Cells(Row, Col).Font.ColorIndex = ColorIndex(FontColor)
         End Sub
